@@ -1,0 +1,63 @@
+Option Explicit On 
+Option Strict On
+
+'======================================================================================
+'クラス定義
+'======================================================================================
+Namespace Define.Objects.Address.Parameter.ProgramKey
+''' <summary>
+''' （スタンプ情報）日付時刻
+''' </summary>
+Public Class CHeaderFooterDateTime
+
+    ''' <summary>
+    ''' Enable starts as a new CDefineItem, so a fresh instance has no Nothing member. It is the
+    ''' only member, so Copy and Equals cover it alone, and a new member must be added to both.
+    ''' </summary>
+    Private myEnable As Define.Objects.Defines.Parameter.CDefineItem = New Define.Objects.Defines.Parameter.CDefineItem()
+
+    Public Property Enable() As Define.Objects.Defines.Parameter.CDefineItem
+        Get
+            Return myEnable
+        End Get
+        Set(ByVal Value As Define.Objects.Defines.Parameter.CDefineItem)
+            myEnable = Value
+        End Set
+    End Property
+
+    '------------------------------------------
+    ' コピー処理
+    '-----------------------------------------
+    ''' <summary>
+    ''' 全てのプロパティをコピーした新しいオブジェクトを返します。
+    ''' </summary>
+    ''' <returns>この構造体の新しいコピー</returns>
+    Public Function Copy() As CHeaderFooterDateTime
+        ' Enable is assigned as it stands, without a Copy call.
+        Dim objNew As CHeaderFooterDateTime = New CHeaderFooterDateTime()
+
+        With objNew
+            .Enable = Me.Enable
+        End With
+
+        Return objNew
+    End Function
+
+    '------------------------------------------
+    ' 等価処理
+    '-----------------------------------------
+    ''' <summary>
+    ''' 全てのプロパティが等しい場合、Trueを返します。
+    ''' </summary>
+    ''' <param name="objInfo">比較する値</param>
+    Public Function Equals(ByVal objInfo As CHeaderFooterDateTime) As Boolean
+        ' objInfo must not be Nothing, or reading .Enable throws NullReferenceException.
+        With objInfo
+            If Me.Enable.Equals(.Enable) = False Then Return False
+        End With
+
+        Return True
+    End Function
+
+End Class
+End Namespace

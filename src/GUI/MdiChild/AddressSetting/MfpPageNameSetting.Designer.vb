@@ -1,0 +1,167 @@
+Namespace GUI.MdiChild.AddressSetting
+Partial Class MfpPageNameSetting
+    Inherits AbstractMfpView
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents pnlTitle As System.Windows.Forms.Panel
+    Friend WithEvents pnlButton As System.Windows.Forms.Panel
+    Friend WithEvents lblText As System.Windows.Forms.Label
+    Friend WithEvents imgState As System.Windows.Forms.ImageList
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ctmEdit As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmDelete As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmLine1 As System.Windows.Forms.MenuItem
+    Friend WithEvents EditContextMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents btnDelete_Acs As System.Windows.Forms.Button
+    Friend WithEvents btnEdit_AcsD As System.Windows.Forms.Button
+    Friend WithEvents pnlList As System.Windows.Forms.Panel
+    Friend WithEvents lstTitle As System.Windows.Forms.ListView
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MfpPageNameSetting))
+        Me.pnlTitle = New System.Windows.Forms.Panel()
+        Me.pnlList = New System.Windows.Forms.Panel()
+        Me.lstTitle = New System.Windows.Forms.ListView()
+        Me.EditContextMenu = New System.Windows.Forms.ContextMenu()
+        Me.ctmEdit = New System.Windows.Forms.MenuItem()
+        Me.ctmLine1 = New System.Windows.Forms.MenuItem()
+        Me.ctmDelete = New System.Windows.Forms.MenuItem()
+        Me.lblText = New System.Windows.Forms.Label()
+        Me.pnlButton = New System.Windows.Forms.Panel()
+        Me.btnDelete_Acs = New System.Windows.Forms.Button()
+        Me.btnEdit_AcsD = New System.Windows.Forms.Button()
+        Me.imgState = New System.Windows.Forms.ImageList(Me.components)
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.pnlTitle.SuspendLayout()
+        Me.pnlList.SuspendLayout()
+        Me.pnlButton.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlTitle
+        '
+        Me.pnlTitle.Controls.Add(Me.pnlList)
+        Me.pnlTitle.Controls.Add(Me.lblText)
+        Me.pnlTitle.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlTitle.Location = New System.Drawing.Point(0, 0)
+        Me.pnlTitle.Name = "pnlTitle"
+        Me.pnlTitle.Size = New System.Drawing.Size(529, 429)
+        Me.pnlTitle.TabIndex = 0
+        '
+        'pnlList
+        '
+        Me.pnlList.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.pnlList.Controls.Add(Me.lstTitle)
+        Me.pnlList.Location = New System.Drawing.Point(0, 36)
+        Me.pnlList.Name = "pnlList"
+        Me.pnlList.Size = New System.Drawing.Size(332, 392)
+        Me.pnlList.TabIndex = 2
+        '
+        'lstTitle
+        '
+        Me.lstTitle.ContextMenu = Me.EditContextMenu
+        Me.lstTitle.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lstTitle.Location = New System.Drawing.Point(0, 0)
+        Me.lstTitle.Name = "lstTitle"
+        Me.lstTitle.Size = New System.Drawing.Size(332, 392)
+        Me.lstTitle.TabIndex = 1
+        Me.lstTitle.UseCompatibleStateImageBehavior = False
+        '
+        'EditContextMenu
+        '
+        Me.EditContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ctmEdit, Me.ctmLine1, Me.ctmDelete})
+        '
+        'ctmEdit
+        '
+        Me.ctmEdit.Index = 0
+        Me.ctmEdit.Text = "ページ名編集"
+        '
+        'ctmLine1
+        '
+        Me.ctmLine1.Index = 1
+        Me.ctmLine1.Text = "-"
+        '
+        'ctmDelete
+        '
+        Me.ctmDelete.Index = 2
+        Me.ctmDelete.Text = "ページ名消去"
+        '
+        'lblText
+        '
+        Me.lblText.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblText.Location = New System.Drawing.Point(4, 6)
+        Me.lblText.Name = "lblText"
+        Me.lblText.Size = New System.Drawing.Size(192, 24)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "プログラム宛先ページ名"
+        '
+        'pnlButton
+        '
+        Me.pnlButton.Controls.Add(Me.btnDelete_Acs)
+        Me.pnlButton.Controls.Add(Me.btnEdit_AcsD)
+        Me.pnlButton.Dock = System.Windows.Forms.DockStyle.Right
+        Me.pnlButton.Location = New System.Drawing.Point(335, 0)
+        Me.pnlButton.Name = "pnlButton"
+        Me.pnlButton.Size = New System.Drawing.Size(194, 429)
+        Me.pnlButton.TabIndex = 2
+        '
+        'btnDelete_Acs
+        '
+        Me.btnDelete_Acs.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnDelete_Acs.Image = CType(resources.GetObject("btnDelete_Acs.Image"), System.Drawing.Image)
+        Me.btnDelete_Acs.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnDelete_Acs.Location = New System.Drawing.Point(10, 68)
+        Me.btnDelete_Acs.Name = "btnDelete_Acs"
+        Me.btnDelete_Acs.Size = New System.Drawing.Size(176, 29)
+        Me.btnDelete_Acs.TabIndex = 1
+        Me.btnDelete_Acs.Text = "ページ名削除"
+        '
+        'btnEdit_AcsD
+        '
+        Me.btnEdit_AcsD.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEdit_AcsD.Image = CType(resources.GetObject("btnEdit_AcsD.Image"), System.Drawing.Image)
+        Me.btnEdit_AcsD.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnEdit_AcsD.Location = New System.Drawing.Point(10, 36)
+        Me.btnEdit_AcsD.Name = "btnEdit_AcsD"
+        Me.btnEdit_AcsD.Size = New System.Drawing.Size(176, 29)
+        Me.btnEdit_AcsD.TabIndex = 0
+        Me.btnEdit_AcsD.Text = "ページ名編集"
+        '
+        'imgState
+        '
+        Me.imgState.ImageStream = CType(resources.GetObject("imgState.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgState.TransparentColor = System.Drawing.Color.Transparent
+        Me.imgState.Images.SetKeyName(0, "")
+        Me.imgState.Images.SetKeyName(1, "")
+        Me.imgState.Images.SetKeyName(2, "")
+        '
+        'MfpPageNameSetting
+        '
+        Me.Controls.Add(Me.pnlButton)
+        Me.Controls.Add(Me.pnlTitle)
+        Me.Name = "MfpPageNameSetting"
+        Me.Size = New System.Drawing.Size(529, 429)
+        Me.pnlTitle.ResumeLayout(False)
+        Me.pnlList.ResumeLayout(False)
+        Me.pnlButton.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,213 @@
+Namespace GUI.MdiChild.AddressSetting
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MfpTextSetting
+    Inherits Setting.AbstractMfpView
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+
+    Friend WithEvents pnlButton As System.Windows.Forms.Panel
+    Friend WithEvents pnlTitle As System.Windows.Forms.Panel
+    Friend WithEvents lblTextDefault As System.Windows.Forms.Label
+    Friend WithEvents lblText As System.Windows.Forms.Label
+    Friend WithEvents EditContextMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents ctmEdit As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmLine1 As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmDelete As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmLine2 As System.Windows.Forms.MenuItem
+    Friend WithEvents ctmDefaultSetting As System.Windows.Forms.MenuItem
+    Friend WithEvents btnEdit_AcsD As System.Windows.Forms.Button
+    Friend WithEvents btnDelete_Acs As System.Windows.Forms.Button
+    Friend WithEvents btnDefaultSetting_Acs As System.Windows.Forms.Button
+    Friend WithEvents imgState As System.Windows.Forms.ImageList
+    Friend WithEvents pnlList As System.Windows.Forms.Panel
+    Friend WithEvents lstTitle As System.Windows.Forms.ListView
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MfpTextSetting))
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.pnlButton = New System.Windows.Forms.Panel()
+        Me.btnDefaultSetting_Acs = New System.Windows.Forms.Button()
+        Me.btnDelete_Acs = New System.Windows.Forms.Button()
+        Me.btnEdit_AcsD = New System.Windows.Forms.Button()
+        Me.EditContextMenu = New System.Windows.Forms.ContextMenu()
+        Me.ctmEdit = New System.Windows.Forms.MenuItem()
+        Me.ctmLine1 = New System.Windows.Forms.MenuItem()
+        Me.ctmDelete = New System.Windows.Forms.MenuItem()
+        Me.ctmLine2 = New System.Windows.Forms.MenuItem()
+        Me.ctmDefaultSetting = New System.Windows.Forms.MenuItem()
+        Me.pnlTitle = New System.Windows.Forms.Panel()
+        Me.pnlList = New System.Windows.Forms.Panel()
+        Me.lstTitle = New System.Windows.Forms.ListView()
+        Me.lblTextDefault = New System.Windows.Forms.Label()
+        Me.lblText = New System.Windows.Forms.Label()
+        Me.imgState = New System.Windows.Forms.ImageList(Me.components)
+        Me.pnlButton.SuspendLayout()
+        Me.pnlTitle.SuspendLayout()
+        Me.pnlList.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlButton
+        '
+        Me.pnlButton.Controls.Add(Me.btnDefaultSetting_Acs)
+        Me.pnlButton.Controls.Add(Me.btnDelete_Acs)
+        Me.pnlButton.Controls.Add(Me.btnEdit_AcsD)
+        Me.pnlButton.Dock = System.Windows.Forms.DockStyle.Right
+        Me.pnlButton.Location = New System.Drawing.Point(335, 0)
+        Me.pnlButton.Name = "pnlButton"
+        Me.pnlButton.Size = New System.Drawing.Size(194, 429)
+        Me.pnlButton.TabIndex = 1
+        '
+        'btnDefaultSetting_Acs
+        '
+        Me.btnDefaultSetting_Acs.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnDefaultSetting_Acs.Image = CType(resources.GetObject("btnDefaultSetting_Acs.Image"), System.Drawing.Image)
+        Me.btnDefaultSetting_Acs.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnDefaultSetting_Acs.Location = New System.Drawing.Point(10, 136)
+        Me.btnDefaultSetting_Acs.Name = "btnDefaultSetting_Acs"
+        Me.btnDefaultSetting_Acs.Size = New System.Drawing.Size(176, 40)
+        Me.btnDefaultSetting_Acs.TabIndex = 2
+        Me.btnDefaultSetting_Acs.Text = "デフォルト設定"
+        '
+        'btnDelete_Acs
+        '
+        Me.btnDelete_Acs.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnDelete_Acs.Image = CType(resources.GetObject("btnDelete_Acs.Image"), System.Drawing.Image)
+        Me.btnDelete_Acs.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnDelete_Acs.Location = New System.Drawing.Point(10, 68)
+        Me.btnDelete_Acs.Name = "btnDelete_Acs"
+        Me.btnDelete_Acs.Size = New System.Drawing.Size(176, 29)
+        Me.btnDelete_Acs.TabIndex = 1
+        Me.btnDelete_Acs.Text = "本文消去"
+        '
+        'btnEdit_AcsD
+        '
+        Me.btnEdit_AcsD.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEdit_AcsD.Image = CType(resources.GetObject("btnEdit_AcsD.Image"), System.Drawing.Image)
+        Me.btnEdit_AcsD.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnEdit_AcsD.Location = New System.Drawing.Point(10, 36)
+        Me.btnEdit_AcsD.Name = "btnEdit_AcsD"
+        Me.btnEdit_AcsD.Size = New System.Drawing.Size(176, 29)
+        Me.btnEdit_AcsD.TabIndex = 0
+        Me.btnEdit_AcsD.Text = "本文編集"
+        '
+        'EditContextMenu
+        '
+        Me.EditContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ctmEdit, Me.ctmLine1, Me.ctmDelete, Me.ctmLine2, Me.ctmDefaultSetting})
+        '
+        'ctmEdit
+        '
+        Me.ctmEdit.Index = 0
+        Me.ctmEdit.Text = "本文編集"
+        '
+        'ctmLine1
+        '
+        Me.ctmLine1.Index = 1
+        Me.ctmLine1.Text = "-"
+        '
+        'ctmDelete
+        '
+        Me.ctmDelete.Index = 2
+        Me.ctmDelete.Text = "本文消去"
+        '
+        'ctmLine2
+        '
+        Me.ctmLine2.Index = 3
+        Me.ctmLine2.Text = "-"
+        '
+        'ctmDefaultSetting
+        '
+        Me.ctmDefaultSetting.Index = 4
+        Me.ctmDefaultSetting.Text = "デフォルト設定"
+        '
+        'pnlTitle
+        '
+        Me.pnlTitle.Controls.Add(Me.pnlList)
+        Me.pnlTitle.Controls.Add(Me.lblTextDefault)
+        Me.pnlTitle.Controls.Add(Me.lblText)
+        Me.pnlTitle.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlTitle.Location = New System.Drawing.Point(0, 0)
+        Me.pnlTitle.Name = "pnlTitle"
+        Me.pnlTitle.Size = New System.Drawing.Size(335, 429)
+        Me.pnlTitle.TabIndex = 0
+        '
+        'pnlList
+        '
+        Me.pnlList.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.pnlList.Controls.Add(Me.lstTitle)
+        Me.pnlList.Location = New System.Drawing.Point(0, 36)
+        Me.pnlList.Name = "pnlList"
+        Me.pnlList.Size = New System.Drawing.Size(332, 392)
+        Me.pnlList.TabIndex = 1
+        '
+        'lstTitle
+        '
+        Me.lstTitle.ContextMenu = Me.EditContextMenu
+        Me.lstTitle.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lstTitle.Location = New System.Drawing.Point(0, 0)
+        Me.lstTitle.Name = "lstTitle"
+        Me.lstTitle.Size = New System.Drawing.Size(332, 392)
+        Me.lstTitle.TabIndex = 0
+        Me.lstTitle.UseCompatibleStateImageBehavior = False
+        '
+        'lblTextDefault
+        '
+        Me.lblTextDefault.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTextDefault.Location = New System.Drawing.Point(197, 8)
+        Me.lblTextDefault.Name = "lblTextDefault"
+        Me.lblTextDefault.Size = New System.Drawing.Size(140, 24)
+        Me.lblTextDefault.TabIndex = 2
+        Me.lblTextDefault.Text = "*:デフォルト"
+        Me.lblTextDefault.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblText
+        '
+        Me.lblText.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblText.Location = New System.Drawing.Point(4, 6)
+        Me.lblText.Name = "lblText"
+        Me.lblText.Size = New System.Drawing.Size(192, 24)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "本文"
+        '
+        'imgState
+        '
+        Me.imgState.ImageStream = CType(resources.GetObject("imgState.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgState.TransparentColor = System.Drawing.Color.Transparent
+        Me.imgState.Images.SetKeyName(0, "")
+        Me.imgState.Images.SetKeyName(1, "")
+        Me.imgState.Images.SetKeyName(2, "")
+        '
+        'MfpTextSetting
+        '
+        Me.Controls.Add(Me.pnlTitle)
+        Me.Controls.Add(Me.pnlButton)
+        Me.Name = "MfpTextSetting"
+        Me.Size = New System.Drawing.Size(529, 429)
+        Me.pnlButton.ResumeLayout(False)
+        Me.pnlTitle.ResumeLayout(False)
+        Me.pnlList.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
+End Namespace

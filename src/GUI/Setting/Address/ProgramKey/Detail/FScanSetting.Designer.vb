@@ -1,0 +1,70 @@
+Namespace GUI.Setting.Address.ProgramKey.Detail
+Partial Class FScanSetting
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ctlSize As GUI.Setting.Address.UserControl.UCtlDetailSize
+    Friend WithEvents ctlErase As GUI.Setting.Address.UserControl.UCtlDetailErase
+    Friend WithEvents ctlBookCopy As GUI.Setting.Address.UserControl.UCtlDetailBookCopy
+    Friend WithEvents ctlFillImage As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlThick As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlDividedReading As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlNegPosReverse As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlNoImageAreaErase As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlStamp As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlAutoColor As GUI.Setting.Address.UserControl.UCtlDetailColorInfo
+    Friend WithEvents ctlPageCopy As GUI.Setting.Address.UserControl.UCtlDetailPageCopy
+    Friend WithEvents ctlOrientation As GUI.Setting.Address.UserControl.UCtlDetailOrientation
+    Friend WithEvents ctlBindDirection As GUI.Setting.Address.UserControl.UCtlDetailBindDirection
+    Friend WithEvents ctlDensity As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlResolution As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlFileFormat As GUI.Setting.Address.UserControl.UCtlDetailFileFormat
+    Friend WithEvents ctlBackDensity As GUI.Setting.Address.UserControl.UCtlDetailRadioCheck
+    Friend WithEvents ctlDuplexMode As GUI.Setting.Address.UserControl.UCtlDetailDuplex
+    Friend WithEvents txtCombiErrorList As System.Windows.Forms.TextBox
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents ctlOverLay_D As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlOverLay_D_DateFormat As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_TimeFormat As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_PrintPage As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_Color As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_FontSize As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_PrintPos As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_SetAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_SetAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlOverLay_P_PageKind As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_CoverPos As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_CopyIntrpt As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_Color As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_FontSize As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_PrintPos As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_SetAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_SetAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S As GUI.Setting.Address.UserControl.UCtlDetailCheck
+    Friend WithEvents ctlOverLay_S_Color As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_StampType As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_PrintPage As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_FontSize As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_PrintPos As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_SetAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_SetAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_D_AmountAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_D_AmountAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_P_AmountAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_P_AmountAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_S_AmountAdjustLR As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_S_AmountAdjustTB As GUI.Setting.Address.UserControl.UCtlDetailRange
+    Friend WithEvents ctlOverLay_P_StartPage As GUI.Setting.Address.UserControl.UCtlDetailText
+    Friend WithEvents ctlOverLay_P_StartChapter As GUI.Setting.Address.UserControl.UCtlDetailText
+    Friend WithEvents ctlSpecial As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlStampComposit As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_TypeSelect As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_S_StampTypeUser As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlHeaderFooter As GUI.Setting.Address.UserControl.UCtlDetailHeaderFooter
+    Friend WithEvents ctlOverLay_D_FontType As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlOverLay_P_FontType As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents ctlSearchablepdf As GUI.Setting.Address.UserControl.UCtlDetailSearchablepdf
+    Friend WithEvents ctlSharpNess As GUI.Setting.Address.UserControl.UCtlDetailCombo
+    Friend WithEvents lblNecessary As System.Windows.Forms.Label
+End Class
+End Namespace

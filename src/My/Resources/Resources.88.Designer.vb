@@ -1,0 +1,407 @@
+Namespace My.Resources
+    
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    Partial Friend Module Resources
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxBody_grpSetting_txtBox_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxBody_grpSetting_txtBox_lblSupplement", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxBody_grpSetting_txtBox_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxBody_grpSetting_txtBox_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_btnBrowse_AcsD() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_btnBrowse_AcsD", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_btnUnSelect_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_btnUnSelect_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_lblTitleBoxName_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_lblTitleBoxName_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_lblTitleBoxName_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_lblTitleBoxName_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_txtBox_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_txtBox_lblSupplement", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlBoxFiery_grpSetting_txtBox_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlBoxFiery_grpSetting_txtBox_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeDelete_AcsD() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeDelete_AcsD", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeDelete_AcsD_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeDelete_AcsD_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeLoad_AcsD() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeLoad_AcsD", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeLoad_AcsD_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_btnSMimeLoad_AcsD_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_lblSMimeExist() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_lblSMimeExist", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_lblSMimeStates() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_grpSMime_lblSMimeStates", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_lblAddress_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_lblAddress_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_lblAddress_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_lblAddress_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_lblHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_lblHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_txtAddress_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_txtAddress_lblSupplement", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlEmail_grpSetting_txtAddress_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlEmail_grpSetting_txtAddress_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkCheck_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkCheck_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkCheck_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkCheck_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkComm_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkComm_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkComm_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkComm_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkG3_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkG3_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_chkG3_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_chkG3_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_chkECM_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_chkECM_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_chkV34_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_chkV34_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoECM_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoECM_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoECM_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoECM_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoNoSetting_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoNoSetting_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoNoSetting_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoNoSetting_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoV34_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoV34_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoV34_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_grpV34ECM_rdoV34_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_lblLine_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_lblLine_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_lblLine_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_lblLine_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_lblNumber_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_lblNumber_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_lblNumber_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_lblNumber_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_lblNumberHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_lblNumberHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_txtNumber_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_txtNumber_lblSupplement", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFax_grpSetting_txtNumber_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFax_grpSetting_txtNumber_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkAnonymous_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkAnonymous_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkAnonymous_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkAnonymous_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkPassive_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkPassive_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkPassive_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkPassive_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkProxy_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkProxy_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_chkProxy_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_chkProxy_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePath_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePath_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePath_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePath_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePathHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_lblFilePathHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblHost_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_lblHost_Acs", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblHost_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_F"& _ 
+                        "SingleEdit_pnlMain_ctlFtp_grpSetting_lblHost_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,0 +1,397 @@
+Namespace My.Resources
+
+    Partial Friend Module Resources
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblHostHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblHostHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPassword_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPassword_Acs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPassword_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPassword_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPasswordHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPasswordHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPortNo_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPortNo_Acs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPortNo_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPortNo_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblPortNoHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblPortNoHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblUserID_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblUserID_Acs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblUserID_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblUserID_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_lblUserIDHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_lblUserIDHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtFilePath_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtFilePath_lblSupplement", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtFilePath_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtFilePath_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtHost_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtHost_lblSupplement", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtHost_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtHost_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtPassword_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtPassword_lblSupplement", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtPassword_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtPassword_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtPortNo_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtPortNo_lblSupplement", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtPortNo_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtPortNo_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtUserID_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtUserID_lblSupplement", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlFtp_grpSetting_txtUserID_lblSupplement_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlFtp_grpSetting_txtUserID_lblSupplement_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_chkIfaxSetting() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_chkIfaxSetting", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_chkIfaxSetting_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_chkIfaxSetting_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionColor() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionColor", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMH() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMH", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMH_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMH_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMMR() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMMR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMMR_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMMR_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMono() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMono", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMR() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMR", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMR_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpCompression_chkCompressionMR_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3_US() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA3_US", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4_US() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperA4_US", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4_US() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpPaper_chkPaperB4_US", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_100() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_100", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_100_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_100_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_200() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_200", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_200_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_200_200_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_400_400() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_400_400", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_400_400_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_400_400_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_600_600() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_600_600", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_600_600_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_grpResolution_chkResolution_600_600_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_lblAddress_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_lblAddress_Acs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_lblAddress_Acs_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_lblAddress_Acs_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_lblHelp_ToolTip() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_lblHelp_ToolTip", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_lblIfaxAddress_Acs() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_lblIfaxAddress_Acs", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_pnlMain_ctlIfax_grpSetting_txtAddress_lblSupplement() As String
+            Get
+                Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_SpeedDial_FSingleEdit_" & _
+                        "pnlMain_ctlIfax_grpSetting_txtAddress_lblSupplement", resourceCulture)
+            End Get
+        End Property
+    End Module
+End Namespace
