@@ -50,7 +50,7 @@ Namespace GUI
         ''' This list is Shared, so one instance serves every CParameterInfo. The constructor
         ''' creates it only while it is still Nothing.
         ''' </summary>
-        Private Shared IconImageLst As ImageList
+        Public Shared IconImageLst As ImageList
 
         '文字列リソース格納変数
         '20090720 仕様検討中の為追加 10.26.1A対応

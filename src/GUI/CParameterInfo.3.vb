@@ -17,7 +17,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Model.CModelTypeInfo
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceInfoManager.CResolutionInfo
 
-Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.CCtrPh10PluginTypes
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CCtrPh10PluginTypes
 
 #End Region
 
@@ -346,139 +346,139 @@ Namespace GUI
             ' Labels are stored by position, so each index constant must be the position of its
             ' node type in FunctionValueArray for label and type to line up, and must lie within 0
             ' to 63, or the assignment throws IndexOutOfRangeException.
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_DeviceInfo) = _
+            FunctionStringArray(TreeItem_DeviceInfo) = _
                 Library.CResource.GetResource("TreeItem_DeviceInfo", "", "")          ' 0:デバイス情報ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_SystemInfo) = _
+            FunctionStringArray(TreeItem_SystemInfo) = _
                 Library.CResource.GetResource("TreeItem_SystemInfo", "", "")          ' 1:システム情報ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_CounterInfo) = _
+            FunctionStringArray(TreeItem_CounterInfo) = _
                 Library.CResource.GetResource("TreeItem_CounterInfo", "", "")    ' 3:カウンタ情報ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AuthSetting) = _
+            FunctionStringArray(TreeItem_AuthSetting) = _
                 Library.CResource.GetResource("TreeItem_AuthSetting", "", "")    ' 4:認証設定ノード 
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_TrackSetting) = _
+            FunctionStringArray(TreeItem_TrackSetting) = _
                 Library.CResource.GetResource("TreeItem_TrackSetting", "", "")   ' 5:アカウントノード 
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_UserSetting) = _
+            FunctionStringArray(TreeItem_UserSetting) = _
                 Library.CResource.GetResource("TreeItem_UserSetting", "", "")    ' 6:ユーザー情報ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AddressInfo) = _
+            FunctionStringArray(TreeItem_AddressInfo) = _
                 Library.CResource.GetResource("TreeItem_AddressInfo", "", "")    ' 7:アドレス情報ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AddressSetting) = _
+            FunctionStringArray(TreeItem_AddressSetting) = _
                 Library.CResource.GetResource("TreeItem_AddressSetting", "", "") ' 8:アドレス帳　個人ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_GroupSetting) = _
+            FunctionStringArray(TreeItem_GroupSetting) = _
                 Library.CResource.GetResource("TreeItem_GroupSetting", "", "") ' 9:アドレス帳　Group
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_ProgramKeySetting) = _
+            FunctionStringArray(TreeItem_ProgramKeySetting) = _
                  Library.CResource.GetResource("TreeItem_ProgramKeySetting", "", "") ' 10:アドレス帳　Program Key
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_PageNameSetting) = _
+            FunctionStringArray(TreeItem_PageNameSetting) = _
                  Library.CResource.GetResource("TreeItem_PageNameSetting", "", "") ' ページ名
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_ProhibitionSetting) = _
+            FunctionStringArray(TreeItem_ProhibitionSetting) = _
                  Library.CResource.GetResource("TreeItem_ProhibitionSetting", "", "") ' 印章定型文
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_TitleSetting) = _
+            FunctionStringArray(TreeItem_TitleSetting) = _
                  Library.CResource.GetResource("TreeItem_TitleSetting", "", "") ' 送り状
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_TextSetting) = _
+            FunctionStringArray(TreeItem_TextSetting) = _
                  Library.CResource.GetResource("TreeItem_TextSetting", "", "") ' 定形文章
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_PrefixSetting) = _
+            FunctionStringArray(TreeItem_PrefixSetting) = _
                  Library.CResource.GetResource("TreeItem_PrefixSetting", "", "") ' PreFix/suffix
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_BoxInfo) = _
+            FunctionStringArray(TreeItem_BoxInfo) = _
                 Library.CResource.GetResource("TreeItem_BoxInfo", "", "")        ' Boxノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AdminSetting) = _
+            FunctionStringArray(TreeItem_AdminSetting) = _
                 Library.CResource.GetResource("TreeItem_AdminSetting", "", "")    ' 管理者設定ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_OnLineSupport) = _
+            FunctionStringArray(TreeItem_OnLineSupport) = _
                 Library.CResource.GetResource("TreeItem_OnLineSupport", "", "")    ' オンライン管理ノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Scan) = _
+            FunctionStringArray(TreeItem_Scan) = _
                 Library.CResource.GetResource("TreeItem_Scan", "", "")    ' スキャンノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_FaxRoot) = _
+            FunctionStringArray(TreeItem_FaxRoot) = _
                 Library.CResource.GetResource("TreeItem_FaxRoot", "", "")  ' Faxノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_FaxMultiLine) = _
+            FunctionStringArray(TreeItem_FaxMultiLine) = _
                 Library.CResource.GetResource("TreeItem_FaxMultiLine", "", "")  ' Fax回線１FAX
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_SecurityRoot) = _
+            FunctionStringArray(TreeItem_SecurityRoot) = _
                 Library.CResource.GetResource("TreeItem_SecurityRoot", "", "")       ' セキュリティノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_PowerManageRoot) = _
+            FunctionStringArray(TreeItem_PowerManageRoot) = _
                 Library.CResource.GetResource("TreeItem_PowerManageRoot", "", "")          ' 電源管理ノード
             ' The literal 22 is the position of AdminSleepSettingType in FunctionValueArray,
             ' counting from DeviceInfoRootType at 0; it has to move with that entry if the list
             ' above is reordered.
             FunctionStringArray(22) = _
                 Library.CResource.GetResource("TreeItem_SleepSetting", "", "")  ' スリープ設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_WeeklySetting) = _
+            FunctionStringArray(TreeItem_WeeklySetting) = _
                 Library.CResource.GetResource("TreeItem_WeeklySetting", "", "")  ' 週間電源設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_OperatingDaySetting) = _
+            FunctionStringArray(TreeItem_OperatingDaySetting) = _
                 Library.CResource.GetResource("TreeItem_OperatingDaySetting", "", "")  ' 電源ON設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_NetworkRoot) = _
+            FunctionStringArray(TreeItem_NetworkRoot) = _
                 Library.CResource.GetResource("TreeItem_NetworkRoot", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Dns) = _
+            FunctionStringArray(TreeItem_Dns) = _
                 Library.CResource.GetResource("TreeItem_Dns", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Raw) = _
+            FunctionStringArray(TreeItem_Raw) = _
                 Library.CResource.GetResource("TreeItem_Raw", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_IpFilterRoot) = _
+            FunctionStringArray(TreeItem_IpFilterRoot) = _
                 Library.CResource.GetResource("TreeItem_IpFilterRoot", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_IpFilterAdmission) = _
+            FunctionStringArray(TreeItem_IpFilterAdmission) = _
                 Library.CResource.GetResource("TreeItem_IpFilterAdmission", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_IpFilterRejection) = _
+            FunctionStringArray(TreeItem_IpFilterRejection) = _
                 Library.CResource.GetResource("TreeItem_IpFilterRejection", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_NetWare) = _
+            FunctionStringArray(TreeItem_NetWare) = _
                 Library.CResource.GetResource("TreeItem_NetWare", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Ipp) = _
+            FunctionStringArray(TreeItem_Ipp) = _
                 Library.CResource.GetResource("TreeItem_Ipp", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Ftp) = _
+            FunctionStringArray(TreeItem_Ftp) = _
                 Library.CResource.GetResource("TreeItem_Ftp", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Snmp) = _
+            FunctionStringArray(TreeItem_Snmp) = _
                 Library.CResource.GetResource("TreeItem_Snmp", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Smb) = _
+            FunctionStringArray(TreeItem_Smb) = _
                 Library.CResource.GetResource("TreeItem_Smb", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AppleTalk) = _
+            FunctionStringArray(TreeItem_AppleTalk) = _
                 Library.CResource.GetResource("TreeItem_AppleTalk", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Bonjour) = _
+            FunctionStringArray(TreeItem_Bonjour) = _
                 Library.CResource.GetResource("TreeItem_Bonjour", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_Ldap) = _
+            FunctionStringArray(TreeItem_Ldap) = _
                 Library.CResource.GetResource("TreeItem_Ldap", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_LdapServer1) = _
+            FunctionStringArray(TreeItem_LdapServer1) = _
                 Library.CResource.GetResource("TreeItem_LdapServer1", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_LdapServer2) = _
+            FunctionStringArray(TreeItem_LdapServer2) = _
                 Library.CResource.GetResource("TreeItem_LdapServer2", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_LdapServer3) = _
+            FunctionStringArray(TreeItem_LdapServer3) = _
                 Library.CResource.GetResource("TreeItem_LdapServer3", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_LdapServer4) = _
+            FunctionStringArray(TreeItem_LdapServer4) = _
                 Library.CResource.GetResource("TreeItem_LdapServer4", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_LdapServer5) = _
+            FunctionStringArray(TreeItem_LdapServer5) = _
                 Library.CResource.GetResource("TreeItem_LdapServer5", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_EMailSmtp) = _
+            FunctionStringArray(TreeItem_EMailSmtp) = _
                 Library.CResource.GetResource("TreeItem_EMailSmtp", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_EMailPop) = _
+            FunctionStringArray(TreeItem_EMailPop) = _
                 Library.CResource.GetResource("TreeItem_EMailPop", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_TcpSocket) = _
+            FunctionStringArray(TreeItem_TcpSocket) = _
                 Library.CResource.GetResource("TreeItem_TcpSocket", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_TimeCompensation) = _
+            FunctionStringArray(TreeItem_TimeCompensation) = _
                 Library.CResource.GetResource("TreeItem_TimeCompensation", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AuthModeServer) = _
+            FunctionStringArray(TreeItem_AuthModeServer) = _
                 Library.CResource.GetResource("TreeItem_AuthModeServer", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_NetworkFaxSetting) = _
+            FunctionStringArray(TreeItem_NetworkFaxSetting) = _
                 Library.CResource.GetResource("TreeItem_NetworkFaxSetting", "", "")        ' ネットワークFaxノード
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_SmimeSetting) = _
+            FunctionStringArray(TreeItem_SmimeSetting) = _
                 Library.CResource.GetResource("TreeItem_SmimeSetting", "", "")        ' SMIME設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_EmailSmtpSetting) = _
+            FunctionStringArray(TreeItem_EmailSmtpSetting) = _
                 Library.CResource.GetResource("TreeItem_EmailSmtpSetting", "", "")        ' Email/SMTP設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_ReferenceGroupSetting) = _
+            FunctionStringArray(TreeItem_ReferenceGroupSetting) = _
                 Library.CResource.GetResource("TreeItem_ReferenceGroupSetting", "", "")        ' 参照グループ設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_IpV6AddressSetting) = _
+            FunctionStringArray(TreeItem_IpV6AddressSetting) = _
                 Library.CResource.GetResource("TreeItem_IpV6AddressSetting", "", "")        ' IPv6アドレス１
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_IpSecSetting) = _
+            FunctionStringArray(TreeItem_IpSecSetting) = _
                 Library.CResource.GetResource("TreeItem_IpSecSetting", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_WebDavServerSetting) = _
+            FunctionStringArray(TreeItem_WebDavServerSetting) = _
                 Library.CResource.GetResource("TreeItem_WebDavServerSetting", "", "")        ' WebDavサーバー設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_WebDavSetting) = _
+            FunctionStringArray(TreeItem_WebDavSetting) = _
                 Library.CResource.GetResource("TreeItem_WebDavSetting", "", "")
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_WebServiceSetting) = _
+            FunctionStringArray(TreeItem_WebServiceSetting) = _
                 Library.CResource.GetResource("TreeItem_WebServiceSetting", "", "")        ' WebService設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_PrintServiceSetting) = _
+            FunctionStringArray(TreeItem_PrintServiceSetting) = _
                 Library.CResource.GetResource("TreeItem_PrintServiceSetting", "", "")        ' プリント設定
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_ScanServiceSetting) = _
+            FunctionStringArray(TreeItem_ScanServiceSetting) = _
                 Library.CResource.GetResource("TreeItem_ScanServiceSetting", "", "")        ' スキャン設定
             ' The literal 2 is the position of DeviceInOutputType in FunctionValueArray, right
             ' after DeviceSystemType at 1; it has to move with that entry if the list above is
             ' reordered.
             FunctionStringArray(2) = _
                 Library.CResource.GetResource("TreeItem_InOutputDevice_Setting", "", "")       ' オプション装置
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_AuthDeviceInfo) = _
+            FunctionStringArray(TreeItem_AuthDeviceInfo) = _
                 Library.CResource.GetResource("TreeItem_AuthDeviceInfo", "", "")       ' ADFN装置
-            FunctionStringArray(CCtrPh10PluginTypes.TreeItem_BoxSetting) = _
+            FunctionStringArray(TreeItem_BoxSetting) = _
                 Library.CResource.GetResource("TreeItem_Box_Setting", "", "")
 
             ' The node array gets the same 0 to 63 bounds as the node types, so one index serves

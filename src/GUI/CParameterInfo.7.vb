@@ -111,11 +111,11 @@ Namespace GUI
                 ' Error outranks edited. One faulty child marks the whole Authentication node as
                 ' an error even when other children are only edited.
                 If IsAuthSettingError() = True Then
-                    SetNodeText(NodeType.OnError, CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication)
+                    SetNodeText(NodeType.OnError, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType)
                 ElseIf IsAuthSettingEdited() = True Then
-                    SetNodeText(NodeType.Edited, CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication)
+                    SetNodeText(NodeType.Edited, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType)
                 Else
-                    SetNodeText(NodeType.Normal, CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication)
+                    SetNodeText(NodeType.Normal, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType)
                 End If
 
             Catch ex As Exception
@@ -132,13 +132,13 @@ Namespace GUI
 
             ' This checks the Authentication node's own flag as well as its children's. The order
             ' of the tests does not change the result.
-            If myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication) = True Then
+            If myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType) = True Then
                 Return True
             ElseIf myIsErrorNode(TreeItem_AuthModeServer) = True Then
                 Return True
-            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Track) = True Then
+            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthAccountType) = True Then
                 Return True
-            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.User) = True Then
+            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType) = True Then
                 Return True
             ElseIf myIsErrorNode(TreeItem_ProhibitionSetting) = True Then
                 Return True
@@ -155,13 +155,13 @@ Namespace GUI
         '        ''/// <remarks></remarks>
         Private Function IsAuthSettingEdited() As Boolean
 
-            If myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication) = True Then
+            If myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType) = True Then
                 Return True
             ElseIf myIsEditedNode(TreeItem_AuthModeServer) = True Then
                 Return True
-            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Track) = True Then
+            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthAccountType) = True Then
                 Return True
-            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.User) = True Then
+            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType) = True Then
                 Return True
             ElseIf myIsEditedNode(TreeItem_ProhibitionSetting) = True Then
                 Return True
@@ -180,11 +180,11 @@ Namespace GUI
 
             If Utility.CAuthSetting.IsError(objAuthSetting) = True Then
 
-                myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication) = True
+                myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType) = True
 
             ElseIf Utility.CAuthSetting.IsEdited(objAuthSetting) = True Then
 
-                myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Authentication) = True
+                myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType) = True
 
             End If
 
@@ -199,7 +199,7 @@ Namespace GUI
 
             ' The Track node is indexed by its enum value directly, so that value must be a valid
             ' index into every per-node array.
-            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.Track
+            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.AuthAccountType
 
             If Utility.CTrack.IsError(objTrackCollection) = True Then
 
@@ -226,7 +226,7 @@ Namespace GUI
         '        ''/// <remarks></remarks>
         Private Sub CheckUserUpdate(ByVal objUserCollection As CUserInfoCollection)
 
-            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.User
+            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType
 
             If Utility.CUser.IsError(objUserCollection) = True Then
 
@@ -331,11 +331,11 @@ Namespace GUI
                 ' Error outranks edited here as well. A single faulty address-book child makes the
                 ' Address node show the error text.
                 If IsAddressSettingError() = True Then
-                    SetNodeText(NodeType.OnError, CCtrPh10PluginTypes.FunctionTreeNodeType.Address)
+                    SetNodeText(NodeType.OnError, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressRootType)
                 ElseIf IsAddressSettingEdited() = True Then
-                    SetNodeText(NodeType.Edited, CCtrPh10PluginTypes.FunctionTreeNodeType.Address)
+                    SetNodeText(NodeType.Edited, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressRootType)
                 Else
-                    SetNodeText(NodeType.Normal, CCtrPh10PluginTypes.FunctionTreeNodeType.Address)
+                    SetNodeText(NodeType.Normal, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressRootType)
                 End If
 
             Catch ex As Exception
@@ -352,9 +352,9 @@ Namespace GUI
 
             ' Covers every address-book child, including the subject, body and prefix nodes whose
             ' data sit under the permanent scan settings.
-            If myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Abbr) = True Then
+            If myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType) = True Then
                 Return True
-            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.GroupAbbr) = True Then
+            ElseIf myIsErrorNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AddressGroupType) = True Then
                 Return True
             ElseIf myIsErrorNode(TreeItem_ProgramKeySetting) = True Then
                 Return True
@@ -379,9 +379,9 @@ Namespace GUI
         '        ''/// <remarks></remarks>
         Private Function IsAddressSettingEdited() As Boolean
 
-            If myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.Abbr) = True Then
+            If myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType) = True Then
                 Return True
-            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.GroupAbbr) = True Then
+            ElseIf myIsEditedNode(CCtrPh10PluginTypes.FunctionTreeNodeType.AddressGroupType) = True Then
                 Return True
             ElseIf myIsEditedNode(TreeItem_ProgramKeySetting) = True Then
                 Return True
@@ -455,7 +455,7 @@ Namespace GUI
         '        ''/// <remarks></remarks>
         Private Sub CheckAbbrUpdate(ByVal objAbbrCollection As CAbbrCollection)
 
-            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.Abbr
+            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType
 
             If Utility.CAbbr.IsError(objAbbrCollection) = True Then
 
@@ -481,7 +481,7 @@ Namespace GUI
         '        ''/// <param name="objGroupAbbrCollection"></param>
         '        ''/// <remarks></remarks>
         Private Sub CheckGroupAbbrUpdate(ByVal objGroupAbbrCollection As CGroupAbbrCollection)
-            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.GroupAbbr
+            Dim intItemIndex As Integer = CCtrPh10PluginTypes.FunctionTreeNodeType.AddressGroupType
 
             If Utility.CGroupAbbr.IsError(objGroupAbbrCollection) = True Then
 

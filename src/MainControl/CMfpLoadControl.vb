@@ -206,6 +206,19 @@ Namespace MainControl
 
 
     '---------------------------------------------------------------------
+    '概要：ロード処理の振り分け
+    '内容：ローカルファイル管理ならファイルから、それ以外はmfpから読み込む
+    '---------------------------------------------------------------------
+    Private Function executeLoad() As Boolean
+      If m_DeviceManagementInfo.IsLocalFileManagement Then
+        loadLocalMfpInfoV4()
+      Else
+        loadMfpInfo()
+      End If
+      Return m_LoadResult
+    End Function
+
+    '---------------------------------------------------------------------
     '概要：mfpからのロード処理
     '---------------------------------------------------------------------
     Private Sub loadMfpInfo()

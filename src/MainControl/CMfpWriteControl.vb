@@ -89,6 +89,16 @@ Partial Public Class CMfpWriteControl
         Return Nothing
     End Function
 
+    'Write to the local file or to the device
+    Private Function executeWrite() As Boolean
+        If m_DeviceManagementInfo.IsLocalFileManagement Then
+            writeMfpToFile()
+        Else
+            writeMfpInfo()
+        End If
+        Return m_LoadResult
+    End Function
+
     Private Sub writeMfpToFile()
 
         m_LoadResult = CLocalFileConctol.WriteToLocalFile(m_Device, m_DeviceManagementInfo, m_DataFolderPath, m_CryptoKey, Me.m_CreateUserBoxAuto)

@@ -49,7 +49,7 @@ Namespace Utility
         ''' <param name="strErrorResource"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Shared Function Validator(ByVal objAuthSetting As CAuthSetting, _
+        Public Shared Function Validator(ByVal objAuthSetting As DataObjectV511s.Device.UserAuth.CAuthSetting, _
                                          ByVal objSecurity As CSecurity, _
                                          ByRef objTrackInfo As CTrackInfo, _
                                          ByVal intListIndex As Integer, _
@@ -104,7 +104,7 @@ Namespace Utility
         ''' <param name="objSecurity"></param>
         ''' <param name="objTrackCollection"></param>
         ''' <remarks></remarks>
-        Public Shared Sub ImportDataValidator(ByVal objAuthSetting As CAuthSetting, _
+        Public Shared Sub ImportDataValidator(ByVal objAuthSetting As DataObjectV511s.Device.UserAuth.CAuthSetting, _
                                                ByVal objSecurity As CSecurity, _
                                                 ByVal objTrackCollection As CTrackInfoCollection)
 
@@ -142,7 +142,7 @@ Namespace Utility
         ''' <param name="objTrackCollection"></param>
         ''' <param name="objOriginalTrackCollection"></param>
         ''' <remarks></remarks>
-        Public Shared Sub AllValidator(ByVal objAuthSetting As CAuthSetting, _
+        Public Shared Sub AllValidator(ByVal objAuthSetting As DataObjectV511s.Device.UserAuth.CAuthSetting, _
                                        ByVal objSecurity As CSecurity, _
                                        ByVal objTrackCollection As CTrackInfoCollection, _
                                        ByVal objOriginalTrackCollection As CTrackInfoCollection)

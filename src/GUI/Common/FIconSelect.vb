@@ -39,6 +39,20 @@ Partial Public Class FIconSelect
 
 #Region "初期処理"
     '********************************************************************************
+    '*画面の初期処理を行う
+    '********************************************************************************
+    Private Sub myInit()
+        CFormUtility.SetFormStyle(Me, CFormUtility.FormSizeType.Size_480_360, btnOK, btnCancel, Nothing, ToolTip1, HelpProvider1, myParameterInfo.HelpFolderPath, True, False, True)
+        myMessageBox = New CMessageBox(myParameterInfo.MessageBoxTitle)
+
+        ' The icons shown are those the parameter info loaded from the data folder.
+        For Each objImage As Image In myParameterInfo.IconImageLst.Images
+            Me.imglstIcon.Images.Add(objImage)
+        Next
+        initList()
+    End Sub
+
+    '********************************************************************************
     '*ListViewコントロールの初期処理を行い、プロパティの設定を行う
     '********************************************************************************
     Private Sub initList()
@@ -87,9 +101,15 @@ Partial Public Class FIconSelect
 #Region "プロパティ"
 
     ''' <summary>
-    ''' 選択されているアイコンインデックスの設定
+    ''' 選択されているアイコンインデックスの設定、取得(1 から始まる番号)
     ''' </summary>
-    Public WriteOnly Property IconIdx() As String
+    Public Property IconIdx() As String
+        Get
+            If Me.lstvwIcon.SelectedIndices.Count > 0 Then
+                Return CStr(Me.lstvwIcon.SelectedIndices(0) + 1)
+            End If
+            Return Me.myIconIdx
+        End Get
         Set(ByVal value As String)
             Me.myIconIdx = value
             'インデックスによってアイコンを選択する

@@ -58,6 +58,14 @@ Public Class FMsgBoxWithLog
         '2015/10/13 add end CItemman V5.1.1 Single Thread
     End Sub
 
+    ''' <summary>
+    ''' Shows the warning icon and lets Enter press OK.
+    ''' </summary>
+    Private Sub myInit()
+        Me.PictureBox1.Image = Me.ImageList1.Images(0)
+        Me.AcceptButton = Me.btnOK
+    End Sub
+
     Private m_LogFilePath As String
 
     ''' <summary>

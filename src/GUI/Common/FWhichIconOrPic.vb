@@ -29,6 +29,34 @@ Namespace GUI.Common
 
 #End Region
 
+#Region "Constructor"
+        ''' <summary>
+        ''' 宛先のアイコン／写真を選ぶ画面
+        ''' </summary>
+        ''' <param name="_AddressInfo">編集する宛先情報(OK 時に AddressInfo で返す)</param>
+        ''' <param name="_ParameterInfo">パラメータ情報</param>
+        ''' <param name="helpKeyWord">ヘルプキーワード</param>
+        Public Sub New(ByVal _AddressInfo As CAddressInfo, ByVal _ParameterInfo As CParameterInfo, ByVal helpKeyWord As String)
+
+            ' この呼び出しは Windows フォーム デザイナで必要です。
+            InitializeComponent()
+
+            '画面タイトルのヘルプキーワードの設定
+            Me.HelpProvider1.SetHelpKeyword(Me, helpKeyWord)
+
+            myParameterInfo = _ParameterInfo
+            Me.AddressInfo = _AddressInfo
+
+            ' The icons are those the parameter info loaded from the data folder, in the order
+            ' FIconSelect shows them, so an icon number picks the same image in both.
+            For Each objImage As Image In myParameterInfo.IconImageLst.Images
+                Me.imglstIcon.Images.Add(objImage)
+            Next
+
+            myInit()
+        End Sub
+#End Region
+
 #Region "Method"
         ''' -----------------------------------------------------------------------------
         ''' <summary>
@@ -189,6 +217,33 @@ Namespace GUI.Common
             pctImage.Load(myFilePictureName)
         End Sub
 
+        ''' <summary>
+        ''' OK ボタンClickイベント
+        ''' </summary>
+        ''' <remarks>
+        ''' The chosen button decides the image type of the entry. A choice without an icon or a
+        ''' photo picked shows the not-selected message and keeps the dialog open; with neither
+        ''' button chosen the entry keeps the type it came with.
+        ''' </remarks>
+        Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
+            If rdbIcon.Checked Then
+                If Not mySelectIcon Then
+                    myMessageBox.ShowErrorMsg("Message_IconNotSelect", "")
+                    Exit Sub
+                End If
+                myAddressInfo.ImageType = "Icon"
+            ElseIf rdbPic.Checked Then
+                If Not mySelectPic Then
+                    myMessageBox.ShowErrorMsg("Message_IconNotSelect", "")
+                    Exit Sub
+                End If
+                myAddressInfo.ImageType = "Photo"
+            Else
+                myAddressInfo.ImageType = myDefaultImageType
+            End If
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        End Sub
+
         Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
             Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         End Sub
@@ -241,6 +296,14 @@ Namespace GUI.Common
         ''' Switching buttons raises CheckedChanged on both, so enableControls runs twice per
         ''' switch.
         ''' </summary>
+        ''' <summary>
+        ''' 選択されたほうのボタンだけを有効にする
+        ''' </summary>
+        Private Sub enableControls()
+            pnlIcon.Enabled = rdbIcon.Checked
+            pnlPic.Enabled = rdbPic.Checked
+        End Sub
+
         Private Sub rdb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbIcon.CheckedChanged, rdbPic.CheckedChanged
 
             enableControls()
@@ -249,7 +312,7 @@ Namespace GUI.Common
 
 #End Region
 
-        Private Sub FWhichIconOrPic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub FWhichIconOrPic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
             ' Compared case-sensitively; any other ImageType leaves both radio buttons unchecked
             ' and no preview.

@@ -270,6 +270,8 @@ Namespace GUI.Main
             Dim nodeConfirm As System.Windows.Forms.TreeNode = Nothing
             ' The confirmation child is item 1, with image 1.
             nodeConfirm = AddNode(node, 1, 1)
+            nodeConfirm = AddNode(node, 2, 1)
+            nodeConfirm = AddNode(node, 3, 1)
          End With
 
          Return node
@@ -570,7 +572,7 @@ Namespace GUI.Main
          End If
 
          Dim blnClose As Boolean = True    '確認メッセージを出すならTrue
-         Dim objCheckResult As New bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.CCheckResult()
+         Dim objCheckResult As New bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main.CCheckResult()
 
          ' Reset on each attempt, so the flag reflects only the latest close request.
          m_CloseCancel = False

@@ -423,8 +423,8 @@ Partial Public Class FDeviceView
             Me.m_ParameterInfo.SetEnabledWriteButton(False)
 
             ' The device-info branch is refreshed before the auth branch.
-            FormRefrash(DataObject.Device.CCtrPh10PluginTypes.FunctionTreeNodeType.DeviceInfoRootType)
-            FormRefrash(DataObject.Device.CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType)
+            FormRefrash(CCtrPh10PluginTypes.FunctionTreeNodeType.DeviceInfoRootType)
+            FormRefrash(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthRootType)
 
             treFunc.SelectedNode.ExpandAll()
         End If

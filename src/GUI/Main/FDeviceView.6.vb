@@ -105,7 +105,7 @@ Partial Public Class FDeviceView
         ' The import date comes from the B02 buffer's device date setting, and a blank or missing
         ' year means the device sent no date. A year like "2016" with month "5" and day "9" gives
         ' midnight on 9 May 2016. The fallback Now keeps the current time of day.
-        Dim oCommonTime As Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
+        Dim oCommonTime As DataObjectV511s.Device.Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
         If IsNothing(oCommonTime.Year) _
         OrElse oCommonTime.Year.Length = 0 Then
             DefaultDate = Now
@@ -349,7 +349,7 @@ Partial Public Class FDeviceView
         Dim DefaultDate As DateTime
         ' This is the same date rule as the full address import: the device date when a year is
         ' set, and today otherwise. The same exceptions apply to bad month or day text.
-        Dim oCommonTime As Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
+        Dim oCommonTime As DataObjectV511s.Device.Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
         If IsNothing(oCommonTime.Year) _
         OrElse oCommonTime.Year.Length = 0 Then
             DefaultDate = Now()
@@ -416,7 +416,7 @@ Partial Public Class FDeviceView
         Dim DefaultDate As DateTime
         ' This is the same date rule as the file import: the device date when a year is set, and
         ' today otherwise.
-        Dim oCommonTime As Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
+        Dim oCommonTime As DataObjectV511s.Device.Common.CCommonTime = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.DateTimeSetting.ComDateTime
         If IsNothing(oCommonTime.Year) _
         OrElse oCommonTime.Year.Length = 0 Then
             DefaultDate = Now()

@@ -39,7 +39,7 @@ Namespace GUI.Main
             ' otherwise the worker's myAccessStatus.
             Dim accessEventArgs As New DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent.DeviceAccessEventArgs(m_AccessInfoBean)
             accessEventArgs.IsEnd = True
-            RaiseEvent OnAccessEvent(Me, accessEventArgs)
+            RaiseEvent OnAccess(Me, accessEventArgs)
 
             Try
                 btnLoad_AcsD.Enabled = True

@@ -207,10 +207,6 @@ Partial Public Class FDeviceView
     ' イベント
     '***************************************************************************************************
 
-    Public Event OnAccess As EventHandler(Of DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent.DeviceAccessEventArgs) Implements DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction.OnAccess
-    Public Event OnDeviceInfoEditLock As EventHandler(Of DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent.EditLockEventArgs) Implements DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction.OnDeviceInfoEditLock
-    Public Event OnExit As EventHandler(Of DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent.DeviceAccessEventArgs) Implements DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction.OnExit
-    Public Event OnDeviceInfoChanged As EventHandler(Of DRADEVIO.bt.psda.Core.PluginAppInterface.pluginEvent.DeviceInfoChangedEventArgs) Implements DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction.OnDeviceInfoChanged
 
 #End Region
 

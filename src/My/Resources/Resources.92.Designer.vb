@@ -5,7 +5,6 @@ Namespace My.Resources
     '''</summary>
     Friend Module Resources
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
 
         Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_UserControl_FSelectList_pnlList_lblData() As String
             Get

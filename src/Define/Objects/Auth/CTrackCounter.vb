@@ -18,7 +18,7 @@ Namespace Define.Objects.Auth
         ' スキャンカウンター一覧
         Public Property ScanFaxCounterList As New Parameter.TrackCounter.CScanFaxCounterList
         ' 総送信ページ一覧
-        Public Property TotalSizeCounterList As New Parameter.TrackCounter.CTotalSizeCounterList
+        Public Property TotalSizeCounterList As New Parameter.AuthCounter.CTotalSizeCounterList
 
 #End Region '" Property "
 

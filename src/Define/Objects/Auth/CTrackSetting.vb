@@ -14,17 +14,17 @@ Namespace Define.Objects.Auth
         'グループパスワード
         Public Property TrackPassword As New Objects.Defines.Parameter.CDefineItem
         '総印刷
-        Public Property TotalPrint As New Parameter.TrackSetting.CTotalPrint
+        Public Property TotalPrint As New Parameter.AuthUserSetting.CTotalPrint
         '白黒印刷
-        Public Property BwPrint As New Parameter.TrackSetting.CBwPrint
+        Public Property BwPrint As New Parameter.AuthUserSetting.CBwPrint
         'カラー印刷
-        Public Property ColorPrint As New Parameter.TrackSetting.CColorPrint
+        Public Property ColorPrint As New Parameter.AuthUserSetting.CColorPrint
         '白黒送信
-        Public Property BwSend As New Parameter.TrackSetting.CTrackBwSend
+        Public Property BwSend As New Parameter.AuthUserSetting.CTrackBwSend
         'カラー送信
-        Public Property ColorSend As New Parameter.TrackSetting.CTrackColorSend
+        Public Property ColorSend As New Parameter.AuthUserSetting.CTrackColorSend
         'ボックス番号制限
-        Public Property BoxNumberLimit As New Parameter.TrackSetting.CTrackBoxLimit
+        Public Property BoxNumberLimit As New Parameter.AuthUserSetting.CTrackBoxLimit
 
 #End Region
 

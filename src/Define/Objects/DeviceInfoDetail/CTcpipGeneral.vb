@@ -19,7 +19,7 @@ Namespace Define.Objects.DeviceInfoDetail
         Public Property Address As CAddress
         Public Property Dns As CDns
         Public Property Ipv6Address As CIpv6Address
-        Public Property Ipsec As CIpsec
+        Public Property Ipsec As CTcpipIpsec
 
         ''' <summary>
         ''' コンストラクタ
@@ -32,7 +32,7 @@ Namespace Define.Objects.DeviceInfoDetail
             Me.Address = New CAddress
             Me.Dns = New CDns
             Me.Ipv6Address = New CIpv6Address
-            Me.Ipsec = New CIpsec
+            Me.Ipsec = New CTcpipIpsec
         End Sub
 
         ''' <summary>

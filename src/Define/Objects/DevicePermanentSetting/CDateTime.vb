@@ -1,4 +1,5 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DevicePermanentSetting.Parameter.DateTime
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.System
 
 Namespace Define.Objects.DevicePermanentSetting
     ''' <summary>

@@ -24,7 +24,7 @@ Namespace Define.Valid.DeviceInfoDetail
             With objCheckObject
                 '有効
                 If chkDefineItem(.Enable, objDefObject.Enable) = False Then
-                    setErrorItem(BONJOUR.Enable)
+                    setErrorItem(Constant.Fixed.BONJOUR.Enable)
                 End If
 
                 ' Enable is checked in every case, but the name is checked only while Bonjour is
@@ -32,7 +32,7 @@ Namespace Define.Valid.DeviceInfoDetail
                 If .IsEnable Then
                     'Bonjour名
                     If chkDefineItem(.BonjourName, objDefObject.BonjourName) = False Then
-                        setErrorItem(BONJOUR.BonjourName)
+                        setErrorItem(Constant.Fixed.BONJOUR.BonjourName)
                     Else
                         Dim bnjName, bnjName2 As String
 
@@ -53,7 +53,7 @@ Namespace Define.Valid.DeviceInfoDetail
                             ' carries ERR_STATUS.FormatPattern.
                             Dim objError As ErrorListItem = New ErrorListItem
                             objError.ErrorCatecory = CATEGORY.BONJOUR
-                            objError.ErrorItem_BONJOUR = BONJOUR.BonjourName
+                            objError.ErrorItem_BONJOUR = Constant.Fixed.BONJOUR.BonjourName
                             objError.ErrorStatus = ERR_STATUS.FormatPattern
                             Validater.ErrorLists.Add(objError)
                         End If

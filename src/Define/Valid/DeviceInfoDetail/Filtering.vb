@@ -25,14 +25,14 @@ Namespace Define.Valid.DeviceInfoDetail
                 With .Admission
                     '有効
                     If chkDefineItem(.Enable, objDefObject.Admission.Enable) = False Then
-                        setErrorItem(FILTERING.Admission_Enable)
+                        setErrorItem(Constant.Fixed.FILTERING.Admission_Enable)
                     End If
 
                     ' A missing list is treated as zero ranges, so "0" must be allowed by the
                     ' defined ArraySize.
                     If .AddressRangeList Is Nothing = True Then
                         If chkDefineItem("0", objDefObject.Admission.AddressRangeList.ArraySize) = False Then
-                            setErrorItem(FILTERING.Admission_AddressRangeList_ArraySize)
+                            setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_ArraySize)
                         End If
                     Else
                         '範囲設定数
@@ -40,7 +40,7 @@ Namespace Define.Valid.DeviceInfoDetail
                         ' Individual ranges are inspected only when the count fits the definition.
                         ' A count mismatch gives one ArraySize error and no per-range errors.
                         If chkDefineItem(count.ToString, objDefObject.Admission.AddressRangeList.ArraySize) = False Then
-                            setErrorItem(FILTERING.Admission_AddressRangeList_ArraySize)
+                            setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_ArraySize)
                         Else
                             ' Every check below runs on its own, so one range can record several
                             ' errors.
@@ -51,19 +51,19 @@ Namespace Define.Valid.DeviceInfoDetail
                                     ' The index i goes into ErrorArrayPoint before each
                                     ' setErrorItem call for this range.
                                     Validater.ErrorArrayPoint = i
-                                    setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
                                 End If
                                 '終了アドレス
                                 If chkDefineItem(objCheck.EndAddress, objDefObject.Admission.AddressRangeList.AddressRange.EndAddress) = False Then
                                     Validater.ErrorArrayPoint = i
-                                    setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
                                 End If
 
                                 '開始、終了アドレスの書式チェック
                                 If Trim(objCheck.StartAddress.Replace(".", "").Replace("0", "")) = "" AndAlso objCheck.EndAddress = "255.255.255.255" Then
                                     Validater.ErrorArrayPoint = i
                                     Validater.ErrorStatus = ERR_STATUS.FormatPattern
-                                    setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
                                 End If
                                 ' Anchored by chkPattern, this allows only digits and dots, at
                                 ' least one character. It does not count octets or their size, so
@@ -71,12 +71,12 @@ Namespace Define.Valid.DeviceInfoDetail
                                 If chkPattern(objCheck.StartAddress, "[0-9.]+[0-9.]*") = False Then
                                     Validater.ErrorArrayPoint = i
                                     Validater.ErrorStatus = ERR_STATUS.FormatPattern
-                                    setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_StartAddress)
                                 End If
                                 If chkPattern(objCheck.EndAddress, "[0-9.]+[0-9.]*") = False Then
                                     Validater.ErrorArrayPoint = i
                                     Validater.ErrorStatus = ERR_STATUS.FormatPattern
-                                    setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
                                 End If
 
                                 ' The order comparison runs only when both addresses split into
@@ -110,7 +110,7 @@ Namespace Define.Valid.DeviceInfoDetail
                                         Next
                                         If ipBigFlag = False Then
                                             Validater.ErrorArrayPoint = i
-                                            setErrorItem(FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
+                                            setErrorItem(Constant.Fixed.FILTERING.Admission_AddressRangeList_AddressRange_EndAddress)
                                         End If
                                     End If
                                 End If
@@ -123,40 +123,40 @@ Namespace Define.Valid.DeviceInfoDetail
                 With .Rejection
                     '有効
                     If chkDefineItem(.Enable, objDefObject.Rejection.Enable) = False Then
-                        setErrorItem(FILTERING.Rejection_Enable)
+                        setErrorItem(Constant.Fixed.FILTERING.Rejection_Enable)
                     End If
                     If .AddressRangeList Is Nothing = True Then
                         If chkDefineItem("0", objDefObject.Rejection.AddressRangeList.ArraySize) = False Then
-                            setErrorItem(FILTERING.Rejection_AddressRangeList_ArraySize)
+                            setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_ArraySize)
                         End If
                     Else
                         '範囲設定数
                         Dim count As Integer = .AddressRangeList.Count
                         If chkDefineItem(count.ToString, objDefObject.Rejection.AddressRangeList.ArraySize) = False Then
-                            setErrorItem(FILTERING.Rejection_AddressRangeList_ArraySize)
+                            setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_ArraySize)
                         Else
                             For i = 0 To .AddressRangeList.Count - 1
                                 Dim objCheck As DataObjectV511s.Device.AdminSetting.Network.Parameter.CFilteringAddressRange = .AddressRangeList(i)
                                 '開始アドレス
                                 If chkDefineItem(objCheck.StartAddress, objDefObject.Rejection.AddressRangeList.AddressRange.StartAddress) = False Then
                                     Validater.ErrorArrayPoint = i
-                                    setErrorItem(FILTERING.Rejection_AddressRangeList_AddressRange_StartAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_StartAddress)
                                 End If
                                 '終了アドレス
                                 If chkDefineItem(objCheck.EndAddress, objDefObject.Rejection.AddressRangeList.AddressRange.EndAddress) = False Then
                                     Validater.ErrorArrayPoint = i
-                                    setErrorItem(FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
                                 End If
                                 '開始、終了アドレスの書式チェック
                                 If chkPattern(objCheck.StartAddress, "[0-9.]+[0-9.]*") = False Then
                                     Validater.ErrorArrayPoint = i
                                     Validater.ErrorStatus = ERR_STATUS.FormatPattern
-                                    setErrorItem(FILTERING.Rejection_AddressRangeList_AddressRange_StartAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_StartAddress)
                                 End If
                                 If chkPattern(objCheck.EndAddress, "[0-9.]+[0-9.]*") = False Then
                                     Validater.ErrorArrayPoint = i
                                     Validater.ErrorStatus = ERR_STATUS.FormatPattern
-                                    setErrorItem(FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
+                                    setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
                                 End If
 
                                 Dim cutStart() As String = objCheck.StartAddress.Split(CChar("."))
@@ -186,7 +186,7 @@ Namespace Define.Valid.DeviceInfoDetail
                                         Next
                                         If ipBigFlag = False Then
                                             Validater.ErrorArrayPoint = i
-                                            setErrorItem(FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
+                                            setErrorItem(Constant.Fixed.FILTERING.Rejection_AddressRangeList_AddressRange_EndAddress)
                                         End If
                                     End If
                                 End If

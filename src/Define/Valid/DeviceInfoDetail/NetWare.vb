@@ -22,23 +22,23 @@ Namespace Define.Valid.DeviceInfoDetail
             With objCheckObject
                 If chkDefineItem(.EnableIpx, objDefObject.EnableIpx) = False Then
                     'エラーの場合登録
-                    setErrorItem(NETWARE.EnableIpx)
+                    setErrorItem(Constant.Fixed.NETWARE.EnableIpx)
                 End If
                 If chkDefineItem(.FrameType, objDefObject.FrameType) = False Then
                     'エラーの場合登録
-                    setErrorItem(NETWARE.FrameType)
+                    setErrorItem(Constant.Fixed.NETWARE.FrameType)
                 End If
                 If chkDefineItem(.EnableAuthenticationSystem, objDefObject.EnableAuthenticationSystem) = False Then
                     'エラーの場合登録
-                    setErrorItem(NETWARE.EnableAuthenticationSystem)
+                    setErrorItem(Constant.Fixed.NETWARE.EnableAuthenticationSystem)
                 End If
                 If chkDefineItem(.Enable, objDefObject.Enable) = False Then
                     'エラーの場合登録
-                    setErrorItem(NETWARE.Enable)
+                    setErrorItem(Constant.Fixed.NETWARE.Enable)
                 End If
                 If chkDefineItem(.PrintMode, objDefObject.PrintMode) = False Then
                     'エラーの場合登録
-                    setErrorItem(NETWARE.PrintMode)
+                    setErrorItem(Constant.Fixed.NETWARE.PrintMode)
                 End If
                 '印刷モード（PServer） and プリンターサーバーモード有効（true）の場合、
                 If .IsEnable AndAlso .PrintMode = "PServer" Then
@@ -48,14 +48,14 @@ Namespace Define.Valid.DeviceInfoDetail
                     If .PServerList Is Nothing Then
                         If chkDefineItem("0", objDefObject.PServerList.ArraySize) = False Then
                             'エラーの場合登録
-                            setErrorItem(NETWARE.PServerList_ArraySize)
+                            setErrorItem(Constant.Fixed.NETWARE.PServerList_ArraySize)
                         End If
                     Else
                         ' The count is compared as text against ArraySize. On a mismatch only the
                         ' size error is recorded and no entry is examined.
                         If chkDefineItem(.PServerList.Count().ToString(), objDefObject.PServerList.ArraySize) = False Then
                             'エラーの場合登録
-                            setErrorItem(NETWARE.PServerList_ArraySize)
+                            setErrorItem(Constant.Fixed.NETWARE.PServerList_ArraySize)
                         Else
                             ' Entries are reached only when the count matches; an empty list runs
                             ' no iterations.
@@ -69,17 +69,17 @@ Namespace Define.Valid.DeviceInfoDetail
                                     If chkDefineItem(.Index, objDefObject.PServerList.PServer.Index) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_Index)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Index)
                                     End If
                                     If chkDefineItem(.Mode, objDefObject.PServerList.PServer.Mode) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_Mode)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Mode)
                                     End If
                                     If chkDefineItem(.Name, objDefObject.PServerList.PServer.Name) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_Name)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Name)
                                     End If
                                     ' The password is compared only when the device marks it as
                                     ' set.
@@ -87,28 +87,28 @@ Namespace Define.Valid.DeviceInfoDetail
                                         If chkDefineItem(.Password, objDefObject.PServerList.PServer.Password) = False Then
                                             'エラーの場合登録
                                             Validater.ErrorArrayPoint = i
-                                            setErrorItem(NETWARE.PServerList_PServer_Password)
+                                            setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Password)
                                         End If
                                     End If
                                     If chkDefineItem(.FileServer, objDefObject.PServerList.PServer.FileServer) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_FileServer)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_FileServer)
                                     End If
                                     If chkDefineItem(.Tree, objDefObject.PServerList.PServer.Tree) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_Tree)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Tree)
                                     End If
                                     If chkDefineItem(.Context, objDefObject.PServerList.PServer.Context) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_Context)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_Context)
                                     End If
                                     If chkDefineItem(.QueueScanRate, objDefObject.PServerList.PServer.QueueScanRate) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.PServerList_PServer_QueueScanRate)
+                                        setErrorItem(Constant.Fixed.NETWARE.PServerList_PServer_QueueScanRate)
                                     End If
                                 End With
                             Next
@@ -123,29 +123,29 @@ Namespace Define.Valid.DeviceInfoDetail
                     If .NPrinterList Is Nothing Then
                         If chkDefineItem("0", objDefObject.NPrinterList.ArraySize) = False Then
                             'エラーの場合登録
-                            setErrorItem(NETWARE.NPrinterList_ArraySize)
+                            setErrorItem(Constant.Fixed.NETWARE.NPrinterList_ArraySize)
                         End If
                     Else
                         If chkDefineItem(.NPrinterList.Count().ToString(), objDefObject.NPrinterList.ArraySize) = False Then
                             'エラーの場合登録
-                            setErrorItem(NETWARE.NPrinterList_ArraySize)
+                            setErrorItem(Constant.Fixed.NETWARE.NPrinterList_ArraySize)
                         Else
                             For i As Integer = 0 To .NPrinterList.Count() - 1 Step 1
                                 With .NPrinterList(i)
                                     If chkDefineItem(.Index, objDefObject.NPrinterList.NPrinter.Index) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.NPrinterList_NPrinter_Index)
+                                        setErrorItem(Constant.Fixed.NETWARE.NPrinterList_NPrinter_Index)
                                     End If
                                     If chkDefineItem(.Name, objDefObject.NPrinterList.NPrinter.Name) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.NPrinterList_NPrinter_Name)
+                                        setErrorItem(Constant.Fixed.NETWARE.NPrinterList_NPrinter_Name)
                                     End If
                                     If chkDefineItem(.Number, objDefObject.NPrinterList.NPrinter.Number) = False Then
                                         'エラーの場合登録
                                         Validater.ErrorArrayPoint = i
-                                        setErrorItem(NETWARE.NPrinterList_NPrinter_Number)
+                                        setErrorItem(Constant.Fixed.NETWARE.NPrinterList_NPrinter_Number)
                                     End If
                                 End With
                             Next

@@ -1,3 +1,4 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater
 Imports System.Text.RegularExpressions
 
 Namespace Define.Valid.DeviceInfoDetail

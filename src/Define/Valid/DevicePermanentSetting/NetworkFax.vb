@@ -1,3 +1,4 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Valid.Check
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Constant.Fixed
 Namespace Define.Valid.DevicePermanentSetting

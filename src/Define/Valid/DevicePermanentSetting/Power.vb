@@ -1,3 +1,4 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Valid.Check
 Namespace Define.Valid.DevicePermanentSetting
     Public Class Power : Inherits DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Valid.Check.CommonCheck

@@ -1,3 +1,5 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Constant.Fixed
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Constant
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Valid.Check

@@ -202,7 +202,7 @@ Public Class MfpPageNameSetting
     ''' <summary>
     '''     Get object by object index.
     ''' </summary>
-    Default Private Property [GetObject](ByVal intObjectIndex As Integer) As CProgramPageName
+    Default Friend Property [GetObject](ByVal intObjectIndex As Integer) As CProgramPageName
         Get
             Return m_DeviceInfo.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList.Item(intObjectIndex)
         End Get

@@ -1,7 +1,7 @@
 Namespace GUI.MdiChild.AddressSetting
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MfpTextSetting
-    Inherits Setting.AbstractMfpView
+    Inherits GUI.MdiChild.AbstractMfpView
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -11,7 +11,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Paramet
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Namespace GUI.MdiChild.AddressSetting
 Public Class MfpTextSetting
-    Inherits Setting.AbstractMfpView
+    Inherits GUI.MdiChild.AbstractMfpView
 
     ''' <summary>
     ''' These values are image positions in imgState and must follow its image order.

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AuthSetting
 Partial Class MfpServerSetting
-    Inherits Library.AbstractMfpView
+    Inherits GUI.MdiChild.AbstractMfpView
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

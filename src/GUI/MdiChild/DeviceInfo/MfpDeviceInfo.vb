@@ -45,6 +45,36 @@ Public Class MfpDeviceInfo : Inherits AbstractMfpView
     End Sub
 
     ''' <summary>
+    ''' 画面表示処理：基本情報、機能ごとの最終アクセス日時、プリンタ・スキャナのステータスを表示する
+    ''' </summary>
+    Private Sub updateDisplay()
+        '基本情報
+        Me.lstDeviceBasicInfo.Items.Add(CResource.GetResource("Message_RegistName")).SubItems.Add(m_DeviceManagementInfo.RegisterName)
+        Me.lstDeviceBasicInfo.Items.Add(CResource.GetResource("Message_GroupName")).SubItems.Add(m_DeviceManagementInfo.GroupName)
+        Me.lstDeviceBasicInfo.Items.Add(CResource.GetResource("Message_DeviceAddress")).SubItems.Add(m_DeviceManagementInfo.HostAddress)
+        Me.lstDeviceBasicInfo.Items.Add(CResource.GetResource("Message_ModelName")).SubItems.Add(m_DeviceInfo.ModelName)
+
+        '最終アクセス日時
+        With m_DeviceManagementInfo.LoadConfigList
+            SetAccessTime(Me.lstLastAccess.Items.Add(CResource.GetResource("Message_LastAccess_AdminSetting")), .ItemByFunction(v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.Admin))
+            SetAccessTime(Me.lstLastAccess.Items.Add(CResource.GetResource("Message_LastAccess_AuthSetting")), .ItemByFunction(v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.Auth))
+            SetAccessTime(Me.lstLastAccess.Items.Add(CResource.GetResource("Message_LastAccess_AddressSetting")), .ItemByFunction(v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.Address))
+        End With
+
+        'ステータス
+        Dim printerStatus As EDevicePrinterStatus = m_DeviceInfo.AdminDeviceInfo.PrinterStatus
+        Dim scannerStatus As EDeviceScannerStatus = m_DeviceInfo.AdminDeviceInfo.ScannerStatus
+        With Me.lstDeviceStatus.Items.Add(CResource.GetResource("Message_DeviceStatus_Printer"))
+            .SubItems.Add(printerStatus.ToString())
+            .StateImageIndex = getIconIndex(printerStatus)
+        End With
+        With Me.lstDeviceStatus.Items.Add(CResource.GetResource("Message_DeviceStatus_Scanner"))
+            .SubItems.Add(scannerStatus.ToString())
+            .StateImageIndex = getIconIndex(scannerStatus)
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Always adds exactly one sub-item, a message when the device was never accessed, so every
     ''' last-access row keeps the same column count.
     ''' </summary>

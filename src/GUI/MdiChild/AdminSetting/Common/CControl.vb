@@ -370,7 +370,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     strValue = CWeeklyTimerSetting.GetDisplayData(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    strValue = CRunSetting.GetDisplayData(myControl, enmType)
+                    strValue = Process.PowerManage.CRunSetting.GetDisplayData(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     strValue = CNetworkInfo.GetDisplayData(myControl, enmType)
@@ -387,10 +387,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRootType
                     '戻り値なし
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    strValue = Network.IPFiltering.CAdmission.GetDisplayData(myControl, enmType)
+                    strValue = Process.Network.IPFiltering.CAdmission.GetDisplayData(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    strValue = Network.IPFiltering.CRejection.GetDisplayData(myControl, enmType)
+                    strValue = Process.Network.IPFiltering.CRejection.GetDisplayData(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     strValue = CNetwereSetting.GetDisplayData(myControl, enmType)
@@ -508,7 +508,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     strValue = CWeeklyTimerSetting.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    strValue = CRunSetting.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
+                    strValue = Process.PowerManage.CRunSetting.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     strValue = CNetworkInfo.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
@@ -523,10 +523,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     strValue = CIPFilteringInfo.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    strValue = Network.IPFiltering.CAdmission.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
+                    strValue = Process.Network.IPFiltering.CAdmission.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    strValue = Network.IPFiltering.CRejection.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
+                    strValue = Process.Network.IPFiltering.CRejection.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     strValue = CNetwereSetting.GetDefaultData(myOriginalDeviceAdminSetting, enmType, myControl)
@@ -664,7 +664,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     strValue = CWeeklyTimerSetting.GetDisplayValue(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    strValue = CRunSetting.GetDisplayValue(myControl, enmType)
+                    strValue = Process.PowerManage.CRunSetting.GetDisplayValue(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     strValue = CNetworkInfo.GetDisplayValue(myControl, enmType)
@@ -679,10 +679,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     strValue = CIPFilteringInfo.GetDisplayValue(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    strValue = Network.IPFiltering.CAdmission.GetDisplayValue(myControl, enmType)
+                    strValue = Process.Network.IPFiltering.CAdmission.GetDisplayValue(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    strValue = Network.IPFiltering.CRejection.GetDisplayValue(myControl, enmType)
+                    strValue = Process.Network.IPFiltering.CRejection.GetDisplayValue(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     strValue = CNetwereSetting.GetDisplayValue(myControl, enmType)
@@ -800,7 +800,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     Return CWeeklyTimerSetting.GetControl(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    Return CRunSetting.GetControl(myControl, enmType)
+                    Return Process.PowerManage.CRunSetting.GetControl(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     Return CNetworkInfo.GetControl(myControl, enmType)
@@ -815,10 +815,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     Return CIPFilteringInfo.GetControl(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    Return Network.IPFiltering.CAdmission.GetControl(myControl, enmType)
+                    Return Process.Network.IPFiltering.CAdmission.GetControl(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    Return Network.IPFiltering.CRejection.GetControl(myControl, enmType)
+                    Return Process.Network.IPFiltering.CRejection.GetControl(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     Return CNetwereSetting.GetControl(myControl, enmType)
@@ -935,7 +935,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     CWeeklyTimerSetting.VisibleTargetPanel(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    CRunSetting.VisibleTargetPanel(myControl, enmType)
+                    Process.PowerManage.CRunSetting.VisibleTargetPanel(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     CNetworkInfo.VisibleTargetPanel(myControl, enmType)
@@ -950,10 +950,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     CIPFilteringInfo.VisibleTargetPanel(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    Network.IPFiltering.CAdmission.VisibleTargetPanel(myControl, enmType)
+                    Process.Network.IPFiltering.CAdmission.VisibleTargetPanel(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    Network.IPFiltering.CRejection.VisibleTargetPanel(myControl, enmType)
+                    Process.Network.IPFiltering.CRejection.VisibleTargetPanel(myControl, enmType)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     CNetwereSetting.VisibleTargetPanel(myControl, enmType)
@@ -1074,7 +1074,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     CWeeklyTimerSetting.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    CRunSetting.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
+                    Process.PowerManage.CRunSetting.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     CNetworkInfo.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
@@ -1092,10 +1092,10 @@ Namespace GUI.MdiChild.AdminSetting.Common
                     objParameterInfo.UpDateIpfilteringTree(objDeviceData.DeviceAdminSetting)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    Network.IPFiltering.CAdmission.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
+                    Process.Network.IPFiltering.CAdmission.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    Network.IPFiltering.CRejection.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
+                    Process.Network.IPFiltering.CRejection.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     CNetwereSetting.GUIToObject(myControl, objDeviceData.DeviceAdminSetting)
@@ -1697,7 +1697,7 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminWeeklySettingType
                     CWeeklyTimerSetting.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOperatingDaySettingType
-                    CRunSetting.InitControl(myControl, objParameterInfo)
+                    Process.PowerManage.CRunSetting.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetworkRootType
                     CNetworkInfo.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminDnsType
@@ -1707,9 +1707,9 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRootType
                     CIPFilteringInfo.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterAdmissionType
-                    Network.IPFiltering.CAdmission.InitControl(myControl, objParameterInfo)
+                    Process.Network.IPFiltering.CAdmission.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpFilterRejectionType
-                    Network.IPFiltering.CRejection.InitControl(myControl, objParameterInfo)
+                    Process.Network.IPFiltering.CRejection.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminNetWareType
                     CNetwereSetting.InitControl(myControl, objParameterInfo)
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting.Network
 Partial Class MfpEmailPopSetting
-    Inherits DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.AbstractMfpView
+    Inherits DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AbstractMfpView
 
     'Form はコンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

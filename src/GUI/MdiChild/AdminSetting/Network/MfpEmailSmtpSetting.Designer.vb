@@ -24,7 +24,7 @@ Partial Class MfpEmailSmtpSetting
         Me.pnlDetail = New System.Windows.Forms.Panel
         Me.grpSetting = New System.Windows.Forms.GroupBox
         Me.ctlMailSendUserEncryption = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminStartTLS
-        Me.ctlMailSendBinaryDivision = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminBinaryDivisionSL
+        Me.ctlMailSendBinaryDivision = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminBinaryDivision
         Me.ctlMailSendAuthSetting = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminSmtpAuthSetting
         Me.ctlMailSendTimeOut = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo
         Me.ctlMailSendFrom = New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminText
@@ -323,7 +323,7 @@ Partial Class MfpEmailSmtpSetting
     Friend WithEvents ctlMailSendFrom As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminText
     Friend WithEvents ctlMailSendTimeOut As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCombo
     Friend WithEvents ctlMailSendAuthSetting As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminSmtpAuthSetting
-    Friend WithEvents ctlMailSendBinaryDivision As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminBinaryDivisionSL
+    Friend WithEvents ctlMailSendBinaryDivision As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminBinaryDivision
     Friend WithEvents ctlMailSendCheckCertificate As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminCheckCertificate
     Friend WithEvents ctlMailSendUserEncryption As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl.UCtlAdminStartTLS
 End Class

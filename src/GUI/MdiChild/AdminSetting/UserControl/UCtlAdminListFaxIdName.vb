@@ -238,7 +238,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
     ''' <summary>
     ''' Default property, so Me(i) reads or replaces entry i of FaxSenderInfoList.
     ''' </summary>
-    Default Private Property GetObject(ByVal intObjectIndex As Integer) As CFaxSenderInfo
+    Default Friend Property GetObject(ByVal intObjectIndex As Integer) As CFaxSenderInfo
       Get
         Return myFaxSender.FaxSenderInfoList(intObjectIndex)
       End Get

@@ -400,7 +400,7 @@ Public Class UCtlAdminListIpSecSa
     ''' <summary>
     ''' プロパティ: 一覧のオブジェクト
     ''' </summary>
-    Default Private Property [GetObject](ByVal intObjectIndex As Integer) As CIpsecSaInfo
+    Default Friend Property [GetObject](ByVal intObjectIndex As Integer) As CIpsecSaInfo
         Get
             Return myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Item(intObjectIndex)
         End Get

@@ -409,7 +409,7 @@ Public Class UCtlAdminListMailReceiveSmtpAuth
     ''' <summary>
     ''' Default property, so Me(i) reads and writes SmtpAuthSettingList at list position i.
     ''' </summary>
-    Default Private Property GetObject(ByVal intObjectIndex As Integer) As ds_param.CMailReceiveSmtpAuthSetting
+    Default Friend Property GetObject(ByVal intObjectIndex As Integer) As ds_param.CMailReceiveSmtpAuthSetting
         Get
             Return Me.myMailReceiveSmtp.MailReceiveSmtpAuthentication.SmtpAuthSettingList.Item(intObjectIndex)
         End Get

@@ -22,7 +22,7 @@ Public Class UCtlAdminListPfs
     '----------------------------------------------------------------------
     '   メンバー変数定義
     '----------------------------------------------------------------------
-    Private myParameterInfo As Parameter.CParameterInfo
+    Private myParameterInfo As CParameterInfo
     ''' <summary>
     ''' Set by GetDataCount and read only for the counter label.
     ''' </summary>
@@ -360,7 +360,7 @@ Public Class UCtlAdminListPfs
     '----------------------------------------------------------------------
     '   (7) コレクション取得
     '----------------------------------------------------------------------
-    Private Default Property GetObject(ByVal intObjectIndex As Integer) As DataObjectV511s.Device.AdminSetting.Network.Parameter.CPfsInfo
+    Friend Default Property GetObject(ByVal intObjectIndex As Integer) As DataObjectV511s.Device.AdminSetting.Network.Parameter.CPfsInfo
         Get
             '   コレクションインデックスに対応するPfs情報を返す
             Return myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList(intObjectIndex)

@@ -77,7 +77,7 @@ Public Class FFaxNoInputTwice
     ''' <param name="objLabelNecessary">確認用ラベル</param>
     ''' <param name="objToolTip">ツールチップ</param>
     ''' -----------------------------------------------------------------------------
-    Public Sub InitControl(ByVal objDefine As Define.Objects.Address.Parameter.Abbr.CFaxMode, _
+    Public Sub InitControl(ByVal objDefine As Define.Objects.Address.Parameter.ProgramKey.CFaxMode, _
                             ByRef objLabelNecessary As Label, _
                             ByRef objToolTip As ToolTip, _
                             ByVal blnSupportFax2nd As Boolean)

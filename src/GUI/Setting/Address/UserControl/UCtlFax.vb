@@ -84,7 +84,7 @@ Public Class UCtlFax
 
     ''' <summary>初期化処理</summary>
     ''' <remarks>コントロール初期化処理</remarks>
-    Public Sub InitControl(ByVal objDefine As Abbr.CFaxMode, _
+    Public Sub InitControl(ByVal objDefine As Define.Objects.Address.Parameter.ProgramKey.CFaxMode, _
                            ByRef objLabelNecessary As Label, _
                            ByRef objToolTip As ToolTip, _
                            ByVal blnSupportFax2nd As Boolean, _

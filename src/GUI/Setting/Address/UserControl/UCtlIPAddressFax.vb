@@ -81,7 +81,7 @@ Public Class UCtlIPAddressFax
     ''' <summary>
     ''' Both inputs share the caller's required-mark label and tooltip.
     ''' </summary>
-    Public Sub InitControl(ByVal objDefine As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Address.Parameter.Abbr.CIPAddressFaxMode,
+    Public Sub InitControl(ByVal objDefine As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Address.Parameter.ProgramKey.CIPAddressFaxMode,
                            ByRef objLabelNecessary As Label,
                            ByRef objToolTip As ToolTip)
 

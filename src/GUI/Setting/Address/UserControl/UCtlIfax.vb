@@ -169,7 +169,7 @@ Partial Public Class UCtlIfax
     '　　　 ：　[in,out] objToolTip：ツールチップ用オブジェクト
     '===========================================================================
     Public Sub InitControl(ByVal objDefine As _
-                CtrPh10Plugin.Define.Objects.Address.Parameter.Abbr.CIfaxMode, _
+                CtrPh10Plugin.Define.Objects.Address.Parameter.ProgramKey.CIfaxMode, _
                 ByRef objLabelNecessary As System.Windows.Forms.Label, _
                    ByRef objToolTip As System.Windows.Forms.ToolTip)
 

@@ -223,7 +223,7 @@ Namespace GUI.Setting.Address.UserControl
         ''' <param name="objDefine">Address.Parameter.CIfaxModeのインスタンス</param>
         ''' <remarks>
         ''' </remarks>
-        Public Sub InitControl(ByVal objDefine As Define.Objects.Address.Parameter.Abbr.CIfaxMode, _
+        Public Sub InitControl(ByVal objDefine As Define.Objects.Address.Parameter.ProgramKey.CIfaxMode, _
                                ByRef objLabelNecessary As Label, _
                                ByRef objToolTip As ToolTip)
 

@@ -10,7 +10,7 @@ Public Class FEditActiveDirectory
 
 #Region "変数"
 
-    Private myParameterInfo As CtrPh10Plugin.CParameterInfo          ''//Plugin IF
+    Private myParameterInfo As CtrPh10Plugin.GUI.CParameterInfo          ''//Plugin IF
     Private myDeviceInfo As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice   ''//MFP情報
 
     ''' <summary>

@@ -2,6 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Address.Parameter.ProgramKey
 
 Namespace Define.Objects.Address.Parameter.Abbr
 

@@ -1,4 +1,5 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Address.Parameter.Abbr
 
 Namespace Define.Objects.Address.Parameter.ProgramKey
 #Region "CSendConfiguration"

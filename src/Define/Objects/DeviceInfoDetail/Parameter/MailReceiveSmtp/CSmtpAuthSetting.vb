@@ -1,7 +1,8 @@
 Namespace Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
 ''' <summary>
-''' One SMTP authentication account with Index, Entry, User and Password. It has the same fields as
-''' CMailReceiveSmtpAuthSetting, but it is a distinct type, so neither can stand in for the other.
+''' One SMTP authentication account with Index, Entry, User, Password and Realm. It is also the
+''' send-side SMTP authentication of MailSend (User, Password, Realm). It is a distinct type from
+''' CMailReceiveSmtpAuthSetting, so neither can stand in for the other.
 ''' </summary>
 Public Class CSmtpAuthSetting
 #Region "Define"
@@ -44,10 +45,20 @@ Public Class CSmtpAuthSetting
             myPassword = value
         End Set
     End Property
+
+    Private myRealm As New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter.CDefineItem
+    Public Property Realm() As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter.CDefineItem
+        Get
+            Return myRealm
+        End Get
+        Set(ByVal value As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter.CDefineItem)
+            myRealm = value
+        End Set
+    End Property
 #End Region
 #Region "Method"
     ''' <summary>
-    ''' The four items are assigned straight across. Any sharing with Me follows from what
+    ''' The five items are assigned straight across. Any sharing with Me follows from what
     ''' CDefineItem is.
     ''' </summary>
     Public Function Copy() As CSmtpAuthSetting
@@ -57,6 +68,7 @@ Public Class CSmtpAuthSetting
             .Entry = Me.Entry
             .User = Me.User
             .Password = Me.Password
+            .Realm = Me.Realm
         End With
         Return objTemp
     End Function
@@ -70,6 +82,7 @@ Public Class CSmtpAuthSetting
             If Me.Entry.Equals(.Entry) = False Then Return False
             If Me.User.Equals(.User) = False Then Return False
             If Me.Password.Equals(.Password) = False Then Return False
+            If Me.Realm.Equals(.Realm) = False Then Return False
         End With
         Return True
     End Function

@@ -1,3 +1,4 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.MailReceiveSmtp
 Namespace Define.Objects.DeviceInfoDetail.Parameter.MailSend
 ''' <summary>
 ''' Send-side authentication: Type, the POP-before-SMTP item, and a nested CSmtpAuthSetting.

@@ -7,12 +7,12 @@ Namespace Define.Objects.DevicePermanentSetting.Parameter.Fax
     Public Class CMultiLinesSetting
 #Region "Properties"
         ' Fax Circuit Parameter
-        Private myCircuitParameter As New CCircuitParameter
-        Public Property CircuitParameter() As CCircuitParameter
+        Private myCircuitParameter As New CFaxCircuitParameter
+        Public Property CircuitParameter() As CFaxCircuitParameter
             Get
                 Return myCircuitParameter
             End Get
-            Set(ByVal value As CCircuitParameter)
+            Set(ByVal value As CFaxCircuitParameter)
                 myCircuitParameter = value
             End Set
         End Property

@@ -148,157 +148,157 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
                                 ' information and the second-line settings are listed but add no
                                 ' entry.
                                 Select Case .ErrorItem_FAX
-                                    Case FAX.CircuitParameter_AnsweringDevice
+                                    Case Fixed.FAX.CircuitParameter_AnsweringDevice
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlAnsweringDevice)
-                                    Case FAX.CircuitParameter_AutoCircuitChange
+                                    Case Fixed.FAX.CircuitParameter_AutoCircuitChange
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlAutoCircuitChange)
-                                    Case FAX.CircuitParameter_CircuitMonitorSound_Enable
+                                    Case Fixed.FAX.CircuitParameter_CircuitMonitorSound_Enable
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlSoundEnable)
-                                    Case FAX.CircuitParameter_CircuitMonitorSound_Volume
+                                    Case Fixed.FAX.CircuitParameter_CircuitMonitorSound_Volume
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlSoundVolume)
-                                    Case FAX.CircuitParameter_DialType
+                                    Case Fixed.FAX.CircuitParameter_DialType
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlDialType)
-                                    Case FAX.CircuitParameter_IntervalOfReDial
+                                    Case Fixed.FAX.CircuitParameter_IntervalOfReDial
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlIntervalOfRedial)
-                                    Case FAX.CircuitParameter_NumberOfReceive
+                                    Case Fixed.FAX.CircuitParameter_NumberOfReceive
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlNumberOfReceive)
-                                    Case FAX.CircuitParameter_NumberOfReDial
+                                    Case Fixed.FAX.CircuitParameter_NumberOfReDial
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlNumberOfRedial)
                                     ' The outer telephone call time and sound are reported against
                                     ' the auto circuit change control, the same control that
                                     ' AutoCircuitChange uses. That one field can therefore receive
                                     ' up to three entries.
-                                    Case FAX.CircuitParameter_OuterTelephone_CallTime
+                                    Case Fixed.FAX.CircuitParameter_OuterTelephone_CallTime
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlAutoCircuitChange)
-                                    Case FAX.CircuitParameter_OuterTelephone_Sound
+                                    Case Fixed.FAX.CircuitParameter_OuterTelephone_Sound
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlAutoCircuitChange)
-                                    Case FAX.CircuitParameter_ReceiveType
+                                    Case Fixed.FAX.CircuitParameter_ReceiveType
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlReceiveType)
-                                    Case FAX.CloseReceive_CloseOn
+                                    Case Fixed.FAX.CloseReceive_CloseOn
                                         ' Nothing.
-                                    Case FAX.CloseReceive_Password
+                                    Case Fixed.FAX.CloseReceive_Password
                                         ' Nothing.
-                                    Case FAX.DialIn_Enable
+                                    Case Fixed.FAX.DialIn_Enable
                                         ' Nothing.
-                                    Case FAX.DialIn_FaxNo
+                                    Case Fixed.FAX.DialIn_FaxNo
                                         ' Nothing.
-                                    Case FAX.DialIn_PcFaxNo
+                                    Case Fixed.FAX.DialIn_PcFaxNo
                                         ' Nothing.
-                                    Case FAX.DialIn_TelNo
+                                    Case Fixed.FAX.DialIn_TelNo
                                         ' Nothing.
-                                    Case FAX.FaxID_ID
+                                    Case Fixed.FAX.FaxID_ID
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlFaxID)
-                                    Case FAX.FaxID_Name
+                                    Case Fixed.FAX.FaxID_Name
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlFaxIdName)
-                                    Case FAX.Forwarding_Condition
+                                    Case Fixed.FAX.Forwarding_Condition
                                         ' Nothing.
-                                    Case FAX.Forwarding_LineType
+                                    Case Fixed.FAX.Forwarding_LineType
                                         ' Nothing.
-                                    Case FAX.Forwarding_To
+                                    Case Fixed.FAX.Forwarding_To
                                         ' Nothing.
-                                    Case FAX.Function_Bind
+                                    Case Fixed.FAX.Function_Bind
                                         ' Nothing.
-                                    Case FAX.Function_FCode
+                                    Case Fixed.FAX.Function_FCode
                                         ' Nothing.
-                                    Case FAX.Function_NameDisplay
+                                    Case Fixed.FAX.Function_NameDisplay
                                         ' Nothing.
-                                    Case FAX.Function_NumberDisplay
+                                    Case Fixed.FAX.Function_NumberDisplay
                                         ' Nothing.
-                                    Case FAX.Information_Rti
+                                    Case Fixed.FAX.Information_Rti
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlRtiInfo)
-                                    Case FAX.Information_Tti
+                                    Case Fixed.FAX.Information_Tti
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlTtiInfo)
-                                    Case FAX.MemoryReceive_ReceiveOn
+                                    Case Fixed.FAX.MemoryReceive_ReceiveOn
                                         ' Nothing.
-                                    Case FAX.MultiLinesSetting_CircuitParameter_CircuitMonitorSound_Enable
+                                    Case Fixed.FAX.MultiLinesSetting_CircuitParameter_CircuitMonitorSound_Enable
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlSoundEnable2nd)
-                                    Case FAX.MultiLinesSetting_CircuitParameter_DialType
+                                    Case Fixed.FAX.MultiLinesSetting_CircuitParameter_DialType
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlDialType2nd)
-                                    Case FAX.MultiLinesSetting_CircuitParameter_NumberOfReceive
+                                    Case Fixed.FAX.MultiLinesSetting_CircuitParameter_NumberOfReceive
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlNumberOfReceive2nd)
-                                    Case FAX.MultiLinesSetting_Function_NameDisplay
+                                    Case Fixed.FAX.MultiLinesSetting_Function_NameDisplay
                                         ' Nothing.
-                                    Case FAX.MultiLinesSetting_Function_NumberDisplay
+                                    Case Fixed.FAX.MultiLinesSetting_Function_NumberDisplay
                                         ' Nothing.
-                                    Case FAX.MultiLinesSetting_Function_PcFaxSetting
+                                    Case Fixed.FAX.MultiLinesSetting_Function_PcFaxSetting
                                         ' Nothing.
-                                    Case FAX.MultiLinesSetting_LineSetting_Line2Setting
+                                    Case Fixed.FAX.MultiLinesSetting_LineSetting_Line2Setting
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlLine2Setting)
-                                    Case FAX.MultiLinesSetting_MultiLinesFaxID
+                                    Case Fixed.FAX.MultiLinesSetting_MultiLinesFaxID
                                         setErrorItem(objParameterInfo, objErrorListItem, CConst.TypeAdminSetting.ctlFaxIDMulti)
-                                    Case FAX.Pbx_Enable
+                                    Case Fixed.FAX.Pbx_Enable
                                         ' Nothing.
-                                    Case FAX.Pbx_OutlineAccessCode
+                                    Case Fixed.FAX.Pbx_OutlineAccessCode
                                         ' Nothing.
-                                    Case FAX.RemoteOn_Enable
+                                    Case Fixed.FAX.RemoteOn_Enable
                                         ' Nothing.
-                                    Case FAX.RemoteOn_No
+                                    Case Fixed.FAX.RemoteOn_No
                                         ' Nothing.
-                                    Case FAX.Report_Board
+                                    Case Fixed.FAX.Report_Board
                                         ' Nothing.
-                                    Case FAX.Report_Broadcast
+                                    Case Fixed.FAX.Report_Broadcast
                                         ' Nothing.
-                                    Case FAX.Report_CommunicationList
+                                    Case Fixed.FAX.Report_CommunicationList
                                         ' Nothing.
-                                    Case FAX.Report_Confidential
+                                    Case Fixed.FAX.Report_Confidential
                                         ' Nothing.
-                                    Case FAX.Report_PcFaxError
+                                    Case Fixed.FAX.Report_PcFaxError
                                         ' Nothing.
-                                    Case FAX.Report_RelayAccept
+                                    Case Fixed.FAX.Report_RelayAccept
                                         ' Nothing.
-                                    Case FAX.Report_RelayResult
+                                    Case Fixed.FAX.Report_RelayResult
                                         ' Nothing.
-                                    Case FAX.Report_Result
+                                    Case Fixed.FAX.Report_Result
                                         ' Nothing.
-                                    Case FAX.Report_Sequential
+                                    Case Fixed.FAX.Report_Sequential
                                         ' Nothing.
-                                    Case FAX.Report_ShowSendResult
+                                    Case Fixed.FAX.Report_ShowSendResult
                                         ' Nothing.
-                                    Case FAX.Report_TimerReserve
+                                    Case Fixed.FAX.Report_TimerReserve
                                         ' Nothing.
-                                    Case FAX.Resend_Enable
+                                    Case Fixed.FAX.Resend_Enable
                                         ' Nothing.
-                                    Case FAX.Resend_KeepTime
+                                    Case Fixed.FAX.Resend_KeepTime
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_AddressCheckDisplay
+                                    Case Fixed.FAX.SendReceiveMode_AddressCheckDisplay
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_BoxError_Over4Digit
+                                    Case Fixed.FAX.SendReceiveMode_BoxError_Over4Digit
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_BoxError_UnregisteredBox
+                                    Case Fixed.FAX.SendReceiveMode_BoxError_UnregisteredBox
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_Copies
+                                    Case Fixed.FAX.SendReceiveMode_Copies
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_DeleteAfterPolling
+                                    Case Fixed.FAX.SendReceiveMode_DeleteAfterPolling
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_DuplexPrint
+                                    Case Fixed.FAX.SendReceiveMode_DuplexPrint
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_FeedTray
+                                    Case Fixed.FAX.SendReceiveMode_FeedTray
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_InchPaper
+                                    Case Fixed.FAX.SendReceiveMode_InchPaper
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_MinimumMagnification
+                                    Case Fixed.FAX.SendReceiveMode_MinimumMagnification
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_OutputTray
+                                    Case Fixed.FAX.SendReceiveMode_OutputTray
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_PageSplit
+                                    Case Fixed.FAX.SendReceiveMode_PageSplit
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_PaperSelect_SizeCode
+                                    Case Fixed.FAX.SendReceiveMode_PaperSelect_SizeCode
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_PaperSelect_Type
+                                    Case Fixed.FAX.SendReceiveMode_PaperSelect_Type
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_PowerSave
+                                    Case Fixed.FAX.SendReceiveMode_PowerSave
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_ProhibitMultiSend
+                                    Case Fixed.FAX.SendReceiveMode_ProhibitMultiSend
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_ReceiveMode
+                                    Case Fixed.FAX.SendReceiveMode_ReceiveMode
                                         ' Nothing.
-                                    Case FAX.SendReceiveMode_Refuse
+                                    Case Fixed.FAX.SendReceiveMode_Refuse
                                         ' Nothing.
-                                    Case FAX.Information_PrintReceiversName,
-                                         FAX.SendReceiveMode_SendMode,
-                                         FAX.Forwarding_Kind,
-                                         FAX.Forwarding_TargetNo,
-                                         FAX.RemoteOn_NoEx
+                                    Case Fixed.FAX.Information_PrintReceiversName,
+                                         Fixed.FAX.SendReceiveMode_SendMode,
+                                         Fixed.FAX.Forwarding_Kind,
+                                         Fixed.FAX.Forwarding_TargetNo,
+                                         Fixed.FAX.RemoteOn_NoEx
                                         ' Nothing.
                                 End Select
                             Case CATEGORY.POWER

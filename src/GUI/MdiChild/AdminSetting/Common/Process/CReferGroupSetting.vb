@@ -16,11 +16,11 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
         '   引数   objControl                  :対象コントロール
         '   戻値   items = 画面情報
         '################################################################################
-        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As UserControl.MfpReferGroupSetting
+        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As AdminSetting.MfpReferGroupSetting
             ' DirectCast throws InvalidCastException for any control other than the reference
             ' group panel. A Nothing argument comes back as Nothing, so the caller's first member
             ' access then throws NullReferenceException.
-            Return DirectCast(objControl, UserControl.MfpReferGroupSetting)
+            Return DirectCast(objControl, AdminSetting.MfpReferGroupSetting)
         End Function
 
         '################################################################################
@@ -38,7 +38,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' objControl must be the reference group panel itself, not one of its selectors. The
             ' twenty selectors are read as fields of that panel.
-            Dim objMfpReferGroupSetting As UserControl.MfpReferGroupSetting = _
+            Dim objMfpReferGroupSetting As AdminSetting.MfpReferGroupSetting = _
                     GetControlType(objControl)
 
             ' Each ctlReferLevelNN type maps to the panel field of the same name. Adding or
@@ -108,7 +108,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
             ' Gives the same empty-string result as GetDisplayData for a type outside the twenty.
             Dim strValue As String = ""
 
-            Dim objMfpReferGroupSetting As UserControl.MfpReferGroupSetting = _
+            Dim objMfpReferGroupSetting As AdminSetting.MfpReferGroupSetting = _
                     GetControlType(objControl)
             ' Uses the same mapping and order as GetDisplayData; only the getter differs.
             Select Case enmType
@@ -172,7 +172,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
 
             ' The cast runs before enmType is looked at. Even a type outside the twenty throws if
             ' objControl is not the reference group panel.
-            Dim objMfpReferGroupSetting As UserControl.MfpReferGroupSetting = _
+            Dim objMfpReferGroupSetting As AdminSetting.MfpReferGroupSetting = _
                         GetControlType(objControl)
 
             ' Returns the selector control itself, so any change the caller makes to it shows on
@@ -364,7 +364,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                                              ByVal enmType As CConst.TypeAdminSetting)
 
             ' Same cast rule as the other methods. A type outside the twenty changes nothing.
-            Dim objMfpReferGroupSetting As UserControl.MfpReferGroupSetting = GetControlType(objControl)
+            Dim objMfpReferGroupSetting As AdminSetting.MfpReferGroupSetting = GetControlType(objControl)
 
             ' Visible is only ever set to True here. Selectors not named keep the visibility they
             ' had, so a caller that wants one selector alone must hide the others itself.
@@ -442,7 +442,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
             ' shallow copy, so adding or removing entries in one selector's list leaves the others
             ' alone, but the entry objects themselves are shared by all twenty.
             Dim objReferLevelItemList As ArrayList
-            Dim objMfpReferGroupSetting As UserControl.MfpReferGroupSetting = GetControlType(objControl)
+            Dim objMfpReferGroupSetting As AdminSetting.MfpReferGroupSetting = GetControlType(objControl)
 
             '参照レベルリスト作成
             objReferLevelItemList = Utility.CAdmin.GetReferLevelItemList

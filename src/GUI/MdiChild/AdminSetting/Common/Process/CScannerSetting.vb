@@ -46,35 +46,35 @@ Public Class CScannerSetting
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetDisplayData(ByVal objControl As Control, _
-                                          ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As String
+                                          ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As String
 
         ' Returned unchanged for ctlScanToUSB and any other setting without a case below.
         Dim ret As String = ""
-        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.MfpScannerSetting = GetControlType(objControl)
+        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.MfpScannerSetting = GetControlType(objControl)
 
         Select Case enmType
             '   エントリー時間
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlTwainLockTime
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlTwainLockTime
 
                 ret = objControlType.ctlTwainLockTime.GetValue()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressMono
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressMono
 
                 ret = objControlType.ctlCompressMono.GetValue()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressJPEG
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressJPEG
 
                 ret = objControlType.ctlCompressJPEG.GetValue()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressCompactPDF
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressCompactPDF
 
                 ret = objControlType.ctlCompressCompactPDF.GetValue()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlOcrSetting
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlOcrSetting
 
                 ret = objControlType.ctlOcrSetting.GetValue()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlGraphicOutline
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlGraphicOutline
 
                 ret = objControlType.ctlGraphicOutline.GetValue()
 
@@ -93,36 +93,36 @@ Public Class CScannerSetting
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetDisplayValue(ByVal objControl As Control, _
-                                           ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As String
+                                           ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As String
 
         Dim ret As String = ""
-        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.MfpScannerSetting = GetControlType(objControl)
+        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.MfpScannerSetting = GetControlType(objControl)
 
         Select Case enmType
             '   エントリー時間
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlTwainLockTime
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlTwainLockTime
 
                 ' This method returns each control's GetText, while GetDisplayData returns
                 ' GetValue. Keep the case lists of both methods in step.
                 ret = objControlType.ctlTwainLockTime.GetText()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressMono
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressMono
 
                 ret = objControlType.ctlCompressMono.GetText()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressJPEG
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressJPEG
 
                 ret = objControlType.ctlCompressJPEG.GetText()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressCompactPDF
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressCompactPDF
 
                 ret = objControlType.ctlCompressCompactPDF.GetText()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlOcrSetting
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlOcrSetting
 
                 ret = objControlType.ctlOcrSetting.GetText()
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlGraphicOutline
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlGraphicOutline
 
                 ret = objControlType.ctlGraphicOutline.GetText()
 
@@ -141,33 +141,33 @@ Public Class CScannerSetting
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetControl(ByVal objControl As Control, _
-                                      ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As Control
+                                      ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As Control
 
-        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.MfpScannerSetting = GetControlType(objControl)
+        Dim objControlType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.MfpScannerSetting = GetControlType(objControl)
 
         Select Case enmType
             '   エントリー時間
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlTwainLockTime
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlTwainLockTime
 
                 Return objControlType.ctlTwainLockTime
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressMono
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressMono
 
                 Return objControlType.ctlCompressMono
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressJPEG
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressJPEG
 
                 Return objControlType.ctlCompressJPEG
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlCompressCompactPDF
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlCompressCompactPDF
 
                 Return objControlType.ctlCompressCompactPDF
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlOcrSetting
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlOcrSetting
 
                 Return objControlType.ctlOcrSetting
 
-            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting.ctlGraphicOutline
+            Case DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting.ctlGraphicOutline
 
                 Return objControlType.ctlGraphicOutline
 

@@ -49,7 +49,7 @@ Public Class CSecurityInfo
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetDisplayData(ByVal objControl As Control, _
-                                          ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As String
+                                          ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As String
 
         ' Always returned unchanged. No setting type produces a value.
         Dim ret As String = ""
@@ -72,7 +72,7 @@ Public Class CSecurityInfo
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetDisplayValue(ByVal objControl As Control, _
-                                           ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As String
+                                           ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As String
 
         ' Always returned unchanged, whatever the setting type.
         Dim ret As String = ""
@@ -95,7 +95,7 @@ Public Class CSecurityInfo
     ' 引数：(In)     controlType :を識別する
     '----------------------------------------------------------------------------------------------------
     Public Shared Function GetControl(ByVal objControl As Control, _
-                                      ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst.TypeAdminSetting) As Control
+                                      ByVal enmType As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst.TypeAdminSetting) As Control
 
         Dim objControlType As MfpSecurityInfo = GetControlType(objControl)
 

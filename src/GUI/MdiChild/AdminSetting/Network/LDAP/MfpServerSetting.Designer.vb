@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting.Network.LDAP
 Partial Class MfpServerSetting
-    Inherits GUI.MdiChild.AdminSetting.Network.AbstractMfpView
+    Inherits GUI.MdiChild.AbstractMfpView
 
     'Form は dispose をオーバーライドしてコンポーネントリストをクリーンアップします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -16,6 +16,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.ProgramKey.Detail.UserControl
+Imports CConst = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst
 
 #End Region
 

@@ -1,3 +1,4 @@
+Imports CConst = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Common
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 

@@ -1,6 +1,6 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Library
-Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CConst
+Imports CConst = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.[IF].[Function]
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.ProgramKey.Detail.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.ProgramKey.Detail.Common.EditBox

@@ -1,3 +1,4 @@
+Imports CConst = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common.CConst
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Constant
 
 Namespace GUI.Setting.Address.ProgramKey.Detail

@@ -198,7 +198,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' types are mapped; any other type returns Nothing.
         ''' </summary>
         Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting) As Define.Objects.Defines.Parameter.CDefineItem
-            Dim defineIPSec As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CIpsec = Define.Validater.DefDeviceInfoDetail_TcpipGeneral.Ipsec
+            Dim defineIPSec As Define.Objects.DeviceInfoDetail.Parameter.TcpipGeneral.CTcpipIpsec = Define.Validater.DefDeviceInfoDetail_TcpipGeneral.Ipsec
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlIpsecEnable
                     Return defineIPSec.Enable

@@ -1,6 +1,6 @@
 Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
     ''' <summary>
-    ''' Adapter between an admin-setting type and the matching control on the MfpIpV6AddressSetting
+    ''' Adapter between an admin-setting type and the matching control on the MfpIpV6AddressInfo
     ''' screen. All public methods assume objControl is that screen.
     ''' </summary>
     Public Class CIpV6AddressSetting
@@ -10,8 +10,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' CType throws InvalidCastException for any other control type. A Nothing objControl only
         ''' fails at the caller's first member access.
         ''' </summary>
-        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting
-            Return CType(objControl, DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting)
+        Private Shared Function GetControlType(ByVal objControl As System.Windows.Forms.Control) As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo
+            Return CType(objControl, DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo)
         End Function
 #End Region
 
@@ -22,7 +22,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' </summary>
         Public Shared Function GetDisplayData(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting) As String
             Dim strRet As String = ""
-            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting = GetControlType(objControl)
+            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo = GetControlType(objControl)
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlIpv6Auto
                     strRet = ctl.ctlIpv6Auto.GetValue()
@@ -44,7 +44,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' </summary>
         Public Shared Function GetDisplayValue(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting) As String
             Dim strRet As String = ""
-            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting = GetControlType(objControl)
+            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo = GetControlType(objControl)
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlIpv6Auto
                     strRet = ctl.ctlIpv6Auto.GetText()
@@ -66,7 +66,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' handle a missing control.
         ''' </summary>
         Public Shared Function GetControl(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting) As System.Windows.Forms.Control
-            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting = GetControlType(objControl)
+            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo = GetControlType(objControl)
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlIpv6Auto
                     Return ctl.ctlIpv6Auto
@@ -113,7 +113,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' changes nothing.
         ''' </summary>
         Public Shared Sub VisibleTargetPanel(ByVal objControl As System.Windows.Forms.Control, ByVal enmType As CConst.TypeAdminSetting)
-            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting = GetControlType(objControl)
+            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo = GetControlType(objControl)
             Select Case enmType
                 Case CConst.TypeAdminSetting.ctlIpv6Auto
                     ctl.ctlIpv6Auto.Visible = True
@@ -140,7 +140,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
         ''' Sets up all five controls on every call, whatever setting is being shown.
         ''' </summary>
         Public Shared Sub InitControl(ByVal objControl As System.Windows.Forms.Control, ByVal objParameterInfo As CParameterInfo)
-            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressSetting = GetControlType(objControl)
+            Dim ctl As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network.MfpIpV6AddressInfo = GetControlType(objControl)
             ' The auto switch is labelled with the on/off messages from objParameterInfo and uses
             ' no define item.
             ctl.ctlIpv6Auto.InitControl(objParameterInfo.OnMessage, objParameterInfo.OffMessage, ctl.ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)

@@ -4,7 +4,7 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
-Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CParameterInfo
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.CParameterInfo
 Imports DataClass = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater

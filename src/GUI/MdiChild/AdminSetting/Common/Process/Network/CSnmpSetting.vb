@@ -465,7 +465,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                 Utility.CAdmin.GetSnmpReadUserSecurityLevelItemList(), _
                 objTargetPanel.ToolTip1, _
                 objParameterInfo, _
-                MdiChild.AdminSetting.UserControl.UCtlAdminNamePasswordV3.AccessType.AccessRead, _
+                MdiChild.AdminSetting.UserControl.UCtlAdminNamePasswordV3ReInput.AccessType.AccessRead, _
                 CConst.DoDispValueOnSpread.Yes)
 
             ' The write user's security-level choices depend on the device's high-security flag.

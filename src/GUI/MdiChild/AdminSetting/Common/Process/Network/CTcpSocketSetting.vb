@@ -273,7 +273,7 @@ Public Class CTcpSocketSetting
                                                  objParameterInfo.ManageOnMessage, _
                                                  objParameterInfo.ManageOffMessage, _
                                                  CResource.GetResource("ColumnName_AsciiModePortNo", "", ""), _
-                                                 Library.CConst.DoControlEnable.Yes, _
+                                                 CConst.DoControlEnable.Yes, _
                                                  CConst.IsReadOnly.No, _
                                                  CConst.DoDispValueOnSpread.Yes)
 

@@ -295,7 +295,7 @@ Public Class CTimeCompensationSetting
                                                  objParameterInfo.OnMessage, _
                                                  objParameterInfo.OffMessage, _
                                                  CResource.GetResource("ColumnName_NtpPollingTime", "", ""), _
-                                                 Library.CConst.DoControlEnable.Yes, _
+                                                 CConst.DoControlEnable.Yes, _
                                                  CConst.IsReadOnly.No, _
                                                  CConst.DoDispValueOnSpread.Yes)
 

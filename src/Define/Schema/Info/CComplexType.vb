@@ -1,0 +1,34 @@
+Imports System.Xml.Schema
+
+Namespace Define.Schema.Info
+
+    ''' <summary>
+    ''' スキーマの複合型（要素名を持たず、子要素だけを持つ）
+    ''' </summary>
+    Public Class CComplexType
+
+        Private mySchemaComplexType As XmlSchemaComplexType
+        Private mySchemas As New ArrayList
+
+        Public Sub New(ByVal objSchemaComplexType As XmlSchemaComplexType)
+            mySchemaComplexType = objSchemaComplexType
+        End Sub
+
+        Public ReadOnly Property SchemaComplexType() As XmlSchemaComplexType
+            Get
+                Return mySchemaComplexType
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' 子のスキーマ情報（CElement, CComplexType）
+        ''' </summary>
+        Public ReadOnly Property Schemas() As ArrayList
+            Get
+                Return mySchemas
+            End Get
+        End Property
+
+    End Class
+
+End Namespace

@@ -1,0 +1,39 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity (conversion between data format versions): V20toV511s.UserAuth.CTrack.
+Namespace DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity.V20toV511s.UserAuth
+
+   ''' <summary>
+   ''' Converts departments (tracks) from the v2.0 format to the v5.1s format.
+   ''' </summary>
+   Public Class CTrack
+
+      Public Shared Function CreateCollection(ByVal srcCollection As DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CTrackInfoCollection) As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection
+         Dim retCollection As New DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection
+         For Each src As DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CTrackInfo In srcCollection
+            retCollection.Add(ConvertItem(src))
+         Next
+         Return retCollection
+      End Function
+
+      Public Shared Function ConvertItem(ByVal src As DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CTrackInfo, Optional ByVal target As Object = Nothing) As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo
+         Dim ret As New DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo
+         ret.EditFlag = CConvertCommon.ToV511sEditFlag(src.EditFlag)
+         ret.IsEntry = src.IsEntry
+         ret.TrackSetting.TrackName = src.TrackSetting.TrackName
+         ret.TrackSetting.TrackPassword = src.TrackSetting.TrackPassword
+         ret.TrackSetting.TrackInfo = src.TrackSetting.TrackInfo
+         Return ret
+      End Function
+
+      ''' <summary>
+      ''' Copies a v2.0 department setting into a v5.1s one (made when target is Nothing).
+      ''' </summary>
+      Public Shared Sub ConvertTrackSetting(ByVal src As DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth.CTrackInfo.CTrackSetting, ByRef target As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting)
+         If target Is Nothing Then target = New DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting
+         target.TrackName = src.TrackName
+         target.TrackPassword = src.TrackPassword
+         target.TrackInfo = src.TrackInfo
+      End Sub
+
+   End Class
+
+End Namespace

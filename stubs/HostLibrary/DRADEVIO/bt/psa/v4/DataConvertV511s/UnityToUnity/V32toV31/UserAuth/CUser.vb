@@ -1,0 +1,32 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity (conversion between data format versions): V32toV31.UserAuth.CUser.
+Namespace DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity.V32toV31.UserAuth
+
+   ''' <summary>
+   ''' Converts users from the v3.2 format to the v3.1 format.
+   ''' </summary>
+   Public Class CUser
+
+      Public Shared Function CreateCollection(ByVal srcCollection As DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfoCollection) As DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CUserInfoCollection
+         Dim retCollection As New DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CUserInfoCollection
+         For Each src As DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfo In srcCollection
+            retCollection.Add(ConvertItem(src))
+         Next
+         Return retCollection
+      End Function
+
+      Public Shared Function ConvertItem(ByVal src As DRADEVIO.bt.psa.v3.DataObjectV32.Device.UserAuth.CUserInfo) As DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CUserInfo
+         Dim ret As New DRADEVIO.bt.psa.v3.DataObjectV31.Device.UserAuth.CUserInfo
+         ret.EditFlag = src.EditFlag
+         ret.IsEntry = src.IsEntry
+         ret.AuthUserSetting.UserName = src.AuthUserSetting.UserName
+         ret.AuthUserSetting.Password = src.AuthUserSetting.Password
+         ret.AuthUserSetting.Address = src.AuthUserSetting.Address
+         ret.AuthUserSetting.TrackName = src.AuthUserSetting.TrackName
+         ret.AuthUserSetting.ServerName = src.AuthUserSetting.ServerName
+         ret.UserAuthData.AuthData = src.UserAuthData.AuthData
+         Return ret
+      End Function
+
+   End Class
+
+End Namespace

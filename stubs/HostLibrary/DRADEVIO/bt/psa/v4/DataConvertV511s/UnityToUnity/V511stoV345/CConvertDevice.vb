@@ -1,0 +1,32 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity (conversion between data format versions): V511stoV345.CConvertDevice.
+Namespace DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity.V511stoV345
+
+   ''' <summary>
+   ''' Converts a device, or one set of its data, from the v5.1s format to the v3.4.5 format: the
+   ''' speed dials, departments, users and the authentication and department modes.
+   ''' </summary>
+   Public Class CConvertDevice
+
+      ''' <summary>
+      ''' The device in the v3.4.5 format; its DeviceDataB02 is converted from the source's.
+      ''' </summary>
+      Public Shared Function DeviceToV345(ByVal src As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice) As DRADEVIO.bt.psa.v4.DataObjectV345.CDevice
+         Dim ret As New DRADEVIO.bt.psa.v4.DataObjectV345.CDevice
+         ret.DeviceDataB02 = DataDataToV345(src.DeviceDataB02)
+         Return ret
+      End Function
+
+      Public Shared Function DataDataToV345(ByVal src As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData) As DRADEVIO.bt.psa.v4.DataObjectV345.Device.CDeviceData
+         Dim ret As New DRADEVIO.bt.psa.v4.DataObjectV345.Device.CDeviceData
+         ret.Address.AbbrCollection = Address.CAbbr.CreateCollection(src.Address.AbbrCollection)
+         ret.Authentication.TrackCollection = UserAuth.CTrack.CreateCollection(src.Authentication.TrackCollection)
+         ret.Authentication.UserCollection = UserAuth.CUser.CreateCollection(src.Authentication.UserCollection)
+         ret.Authentication.AuthSetting.AuthMode.AuthType = src.Authentication.AuthSetting.AuthMode.AuthType
+         ret.Authentication.AuthSetting.AuthMode.AssignedAuthUser = src.Authentication.AuthSetting.AuthMode.AssignedAuthUser
+         ret.Authentication.AuthSetting.TrackMode.TrackType = src.Authentication.AuthSetting.TrackMode.TrackType
+         Return ret
+      End Function
+
+   End Class
+
+End Namespace

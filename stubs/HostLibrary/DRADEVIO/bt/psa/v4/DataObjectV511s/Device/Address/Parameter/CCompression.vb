@@ -1,0 +1,43 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CCompression.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
+
+   ''' <summary>Device.Address.Parameter.CCompression</summary>
+   <Serializable()>
+   Public Class CCompression
+
+      Public Property IsJpegColor As Boolean
+      Public Property IsJpegGray As Boolean
+      Public Property IsMh() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mh)
+         End Get
+         Set(ByVal value As Boolean)
+            Mh = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsMmr() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mmr)
+         End Get
+         Set(ByVal value As Boolean)
+            Mmr = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsMr() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mr)
+         End Get
+         Set(ByVal value As Boolean)
+            Mr = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property Jbig As String = ""
+      Public Property Mh As String = ""
+      Public Property Mmr As String = ""
+      Public Property Mr As String = ""
+   End Class
+
+End Namespace

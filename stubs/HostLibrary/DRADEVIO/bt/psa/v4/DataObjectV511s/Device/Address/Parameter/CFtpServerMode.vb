@@ -1,0 +1,36 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CFtpServerMode.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
+
+   ''' <summary>Device.Address.Parameter.CFtpServerMode</summary>
+   <Serializable()>
+   Public Class CFtpServerMode
+
+      Public Property Address As String = ""
+      Public Property Anonymous As String = ""
+      Public Property Folder As String = ""
+      Public Property IsPassive() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Passive)
+         End Get
+         Set(ByVal value As Boolean)
+            Passive = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsProxy() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Proxy)
+         End Get
+         Set(ByVal value As Boolean)
+            Proxy = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property Passive As String = ""
+      Public Property Password As String = ""
+      Public Property PortNo As String = ""
+      Public Property Proxy As String = ""
+      Public Property User As String = ""
+   End Class
+
+End Namespace

@@ -1,0 +1,35 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CWebDavMode.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
+
+   ''' <summary>Device.Address.Parameter.CWebDavMode</summary>
+   <Serializable()>
+   Public Class CWebDavMode
+
+      Public Property Address As String = ""
+      Public Property Folder As String = ""
+      Public Property IsProxy() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Proxy)
+         End Get
+         Set(ByVal value As Boolean)
+            Proxy = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsSsl() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Ssl)
+         End Get
+         Set(ByVal value As Boolean)
+            Ssl = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property Password As String = ""
+      Public Property PortNo As String = ""
+      Public Property Proxy As String = ""
+      Public Property Ssl As String = ""
+      Public Property User As String = ""
+   End Class
+
+End Namespace

@@ -1,0 +1,34 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CNtp.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
+
+   ''' <summary>Device.AdminSetting.Network.CNtp</summary>
+   <Serializable()>
+   Public Class CNtp
+
+      Public Property AutoTimeSetting As String = ""
+      Public Property Enable As String = ""
+      Public Property IsAutoTimeSetting() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoTimeSetting)
+         End Get
+         Set(ByVal value As Boolean)
+            AutoTimeSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsEnable() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+         End Get
+         Set(ByVal value As Boolean)
+            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsIpv6ServerAddressAutoObtain As Boolean
+      Public Property PollingTime As String = ""
+      Public Property PortNo As String = ""
+      Public Property ServerAddress As String = ""
+   End Class
+
+End Namespace

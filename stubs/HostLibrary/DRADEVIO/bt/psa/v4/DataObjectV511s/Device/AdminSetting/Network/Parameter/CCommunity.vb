@@ -1,0 +1,13 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CCommunity.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
+
+   ''' <summary>Device.AdminSetting.Network.Parameter.CCommunity</summary>
+   <Serializable()>
+   Public Class CCommunity
+
+      Public Property AccessRight As String = ""
+      Public Property CommunityName As String = ""
+      Public Property Index As String = ""
+   End Class
+
+End Namespace

@@ -1,0 +1,24 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CScanService.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
+
+   ''' <summary>Device.AdminSetting.Network.Parameter.CScanService</summary>
+   <Serializable()>
+   Public Class CScanService
+
+      Public Property Enable As String = ""
+      Public Property IsEnable() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+         End Get
+         Set(ByVal value As Boolean)
+            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property PlaceName As String = ""
+      Public Property ScannerInfo As String = ""
+      Public Property ScannerName As String = ""
+      Public Property TimeOut As String = ""
+   End Class
+
+End Namespace

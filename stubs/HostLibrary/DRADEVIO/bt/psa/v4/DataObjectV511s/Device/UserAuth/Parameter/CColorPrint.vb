@@ -1,0 +1,32 @@
+' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CColorPrint.
+Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
+
+   ''' <summary>Device.UserAuth.Parameter.CColorPrint</summary>
+   <Serializable()>
+   Public Class CColorPrint
+
+      Public Property IsLimitOn() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LimitOn)
+         End Get
+         Set(ByVal value As Boolean)
+            LimitOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property IsPrint() As Boolean
+         Get
+            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Print)
+         End Get
+         Set(ByVal value As Boolean)
+            Print = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      Public Property Limit As String = ""
+      Public Property LimitOn As String = ""
+      Public Property LimitValue As Integer
+      Public Property Print As String = ""
+   End Class
+
+End Namespace

@@ -1,0 +1,190 @@
+' Stand-in for the printer that the host library DRADEVIO.bt.psa.v4.SdkLibV511s talks to: ComSequence.CStandInPrinter.
+'
+' The printer stand-in (a plain device, no network). Each printer is one file,
+' "<host address>.printer", in the folder that the environment variable PRINTER_STANDIN_FOLDER
+' names (when it is unset: "PrinterStandIn" under the user's local application data). The file
+' is this object serialised with BinaryFormatter: the printer's settings (a DataObjectV511s.CDevice
+' whose DeviceData holds them) and its administrator password.
+' A printer met for the first time is made from the data model's defaults (New CDevice), takes
+' its identity from the caller's CDeviceManagementInfo (host, MAC, names, firmware) and, as its
+' administrator password, the AdminInfo.Password of that first access: whoever reaches a new
+' printer first sets it up. From then on its file decides. A test seeds a printer by opening it
+' with the management info it will use (CStandInPrinter.Open), editing Device.DeviceData, and
+' calling Save; or just by a first access with the password it wants.
+' PRINTER_STANDIN_STEP_MS (default 200) is the time the printer takes for each tenth of an access.
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.Serialization
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
+
+Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
+
+   ''' <summary>
+   ''' One stand-in printer: its settings and administrator password, kept in its file.
+   ''' </summary>
+   <Serializable()> _
+   Public Class CStandInPrinter
+
+      Public Const FOLDER_VARIABLE As String = "PRINTER_STANDIN_FOLDER"
+      Public Const STEP_VARIABLE As String = "PRINTER_STANDIN_STEP_MS"
+
+      Private m_Device As CDevice
+      Private m_AdminPassword As String
+      <NonSerialized()> Private m_FileName As String
+
+      ''' <summary>The folder of the printers' files.</summary>
+      Public Shared ReadOnly Property Folder() As String
+         Get
+            Dim value As String = Environment.GetEnvironmentVariable(FOLDER_VARIABLE)
+            If String.IsNullOrEmpty(value) Then
+               value = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "PrinterStandIn")
+            End If
+            Return value
+         End Get
+      End Property
+
+      ''' <summary>Milliseconds the printer takes for each tenth of an access.</summary>
+      Public Shared ReadOnly Property StepTime() As Integer
+         Get
+            Dim value As Integer
+            If Integer.TryParse(Environment.GetEnvironmentVariable(STEP_VARIABLE), value) AndAlso value >= 0 Then
+               Return value
+            End If
+            Return 200
+         End Get
+      End Property
+
+      ''' <summary>The file of the printer at hostAddress.</summary>
+      Public Shared Function FileNameOf(ByVal hostAddress As String) As String
+         Dim name As String = hostAddress
+         For Each c As Char In Path.GetInvalidFileNameChars()
+            name = name.Replace(c, "_"c)
+         Next
+         Return Path.Combine(Folder, name & ".printer")
+      End Function
+
+      ''' <summary>
+      ''' The printer that info names by its host address, read from its file; a printer met for
+      ''' the first time is made and saved (see the top of this file).
+      ''' </summary>
+      Public Shared Function Open(ByVal info As CDeviceManagementInfo) As CStandInPrinter
+         Dim printer As CStandInPrinter
+         Dim fileName As String = FileNameOf(info.HostAddress)
+         If File.Exists(fileName) Then
+            Using stream As FileStream = File.OpenRead(fileName)
+               printer = DirectCast(New BinaryFormatter().Deserialize(stream), CStandInPrinter)
+            End Using
+            printer.m_FileName = fileName
+         Else
+            printer = New CStandInPrinter()
+            printer.m_FileName = fileName
+            printer.m_AdminPassword = info.AdminInfo.Password
+            printer.m_Device = New CDevice()
+            With printer.m_Device
+               .HostAddress = info.HostAddress
+               .MacAddress = info.MacAddress
+               .SysName = info.SysName
+               .SysObjectId = info.SysObjectId
+               .ModelName = info.ModelName
+               .FWVersion = info.FWVersion
+            End With
+            printer.Save()
+         End If
+         Return printer
+      End Function
+
+      ''' <summary>Stores the printer in its file.</summary>
+      Public Sub Save()
+         Directory.CreateDirectory(Path.GetDirectoryName(m_FileName))
+         Using stream As FileStream = File.Create(m_FileName)
+            Dim formatter As New BinaryFormatter()
+            formatter.Serialize(stream, Me)
+         End Using
+      End Sub
+
+      ''' <summary>The printer's settings: DeviceData holds them.</summary>
+      Public ReadOnly Property Device() As CDevice
+         Get
+            Return m_Device
+         End Get
+      End Property
+
+      Public Property AdminPassword() As String
+         Get
+            Return m_AdminPassword
+         End Get
+         Set(ByVal value As String)
+            m_AdminPassword = value
+         End Set
+      End Property
+
+      ''' <summary>
+      ''' What a read of the printer gives: a copy of it whose DeviceData, DeviceDataB01 and
+      ''' DeviceDataB02 are each a copy of its settings.
+      ''' </summary>
+      Public Function Read() As CDevice
+         Dim result As CDevice = m_Device.Copy()
+         result.DeviceDataB01 = m_Device.DeviceData.Copy()
+         result.DeviceDataB02 = m_Device.DeviceData.Copy()
+         Return result
+      End Function
+
+      ''' <summary>
+      ''' Takes what a write sends and saves it: the settings become a copy of sent in which each
+      ''' list entry flagged Delete or AddDelete is gone and every edit flag is back to None, as
+      ''' the printer reads back.
+      ''' </summary>
+      Public Sub Store(ByVal sent As CDeviceData)
+         m_Device.DeviceData = Settled(sent)
+         Save()
+      End Sub
+
+      ''' <summary>A copy of sent as a printer keeps it (see Store).</summary>
+      Public Shared Function Settled(ByVal sent As CDeviceData) As CDeviceData
+         Dim settings As CDeviceData = sent.Copy()
+         settle(settings, New ObjectIDGenerator())
+         Return settings
+      End Function
+
+      Private Shared Sub settle(ByVal item As Object, ByVal seen As ObjectIDGenerator)
+         Dim firstTime As Boolean
+         If item Is Nothing Then
+            Return
+         End If
+         seen.GetId(item, firstTime)
+         If Not firstTime Then
+            Return
+         End If
+         Dim list As IList = TryCast(item, IList)
+         If list IsNot Nothing Then
+            For i As Integer = list.Count - 1 To 0 Step -1
+               Dim flag As PropertyInfo = If(list(i) Is Nothing, Nothing, list(i).GetType().GetProperty("EditFlag"))
+               If flag IsNot Nothing AndAlso flag.PropertyType Is GetType(CEnumDefine.EEditFlag) AndAlso _
+                  (CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag) = CEnumDefine.EEditFlag.Delete OrElse _
+                   CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag) = CEnumDefine.EEditFlag.AddDelete) Then
+                  list.RemoveAt(i)
+               Else
+                  settle(list(i), seen)
+               End If
+            Next
+         End If
+         For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+            If p.GetIndexParameters().Length = 0 AndAlso p.CanRead Then
+               If p.PropertyType Is GetType(CEnumDefine.EEditFlag) Then
+                  If p.CanWrite Then
+                     p.SetValue(item, CEnumDefine.EEditFlag.None, Nothing)
+                  End If
+               ElseIf Not p.PropertyType.IsValueType AndAlso p.PropertyType IsNot GetType(String) Then
+                  settle(p.GetValue(item, Nothing), seen)
+               End If
+            End If
+         Next
+      End Sub
+
+   End Class
+
+End Namespace

@@ -1,0 +1,108 @@
+' Stand-in for the host program: the part of the host that starts a device plug-in. It loads the
+' plug-in's assembly from its own folder, creates the class that inherits AbstractDevicePlugin,
+' sets what the host sets, asks for the device window and shows it as an MDI child of a plain
+' parent with a File menu, then drives it through pluginAction (SetTargetDevice, Init, Execute).
+'
+'   Launcher.exe [host-address | local-file] [market-area]
+'
+' The target is the printer at 127.0.0.1 (the printer stand-in) unless a host address or the name
+' of a local device file (under the data folder) is given.
+Imports System.IO
+Imports System.Reflection
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
+Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
+
+Public Module Program
+
+   Public Const PluginFileName As String = "DRADEVIObtpsav4PluginCtrPh10Plug.dll"
+
+   <STAThread>
+   Public Function Main(args As String()) As Integer
+      Application.EnableVisualStyles()
+      Dim target As String = If(args.Length > 0, args(0), "127.0.0.1")
+      Dim marketArea As String = If(args.Length > 1, args(1), "Japan")
+
+      Dim plugin As AbstractDevicePlugin = LoadPlugin(Path.Combine(Application.StartupPath, PluginFileName))
+      If plugin Is Nothing Then
+         Console.Error.WriteLine("The assembly " & PluginFileName & " holds no plug-in.")
+         Return 1
+      End If
+
+      Dim dataFolder As String = Path.Combine(Application.StartupPath, "Data") & Path.DirectorySeparatorChar
+      plugin.DataFolderPath = dataFolder
+      plugin.LogFolderPath = Path.Combine(dataFolder, "Log")
+      plugin.HelpFolderPath = Path.Combine(Application.StartupPath, "Help")
+      plugin.CryptoKey = If(Environment.GetEnvironmentVariable("LAUNCHER_CRYPTO_KEY"), "launcher")
+      plugin.MessageBoxTitle = "Launcher"
+      plugin.Template = New Template.CTemplate()
+      Directory.CreateDirectory(plugin.LogFolderPath)
+
+      Dim isFile As Boolean = File.Exists(Path.Combine(dataFolder, target)) OrElse File.Exists(target)
+      plugin.TargetDeviceManagementInfo = NewManagementInfo(target, isFile, marketArea)
+      AddHandler plugin.PluginClosed, Sub(s, mac, host) Console.WriteLine("ClosePlugin: " & host)
+      AddHandler plugin.DeviceManagementChanged, Sub(s, info) Console.WriteLine("NotifyChangeDeviceManagement: " & info.HostAddress)
+
+      Dim parent As New Form With {.Text = "Launcher", .IsMdiContainer = True, .Width = 1100, .Height = 800}
+      Dim menu As New MenuStrip()
+      Dim fileMenu As New ToolStripMenuItem("ファイル(&F)")
+      fileMenu.DropDownItems.Add("&Exit", Nothing, Sub(s, e) parent.Close())
+      menu.Items.Add(fileMenu)
+      parent.MainMenuStrip = menu
+      parent.Controls.Add(menu)
+
+      Dim form As Form = plugin.GetDeviceInfoForm()
+      If form Is Nothing Then
+         Console.Error.WriteLine("The plug-in gave no device window.")
+         Return 2
+      End If
+      Dim action As pluginAction = CType(form, pluginAction)
+      AddHandler parent.Shown, Sub()
+                                  form.MdiParent = parent
+                                  form.WindowState = FormWindowState.Maximized
+                                  form.Show()
+                                  Dim device As New Bean()
+                                  device.SetValue("Key", target)
+                                  device.SetValue("RegistrationName", target)
+                                  action.SetTargetDevice(device)
+                                  Dim context As New Bean()
+                                  context.SetValue("pluginid", "CtrPh10Plugin")
+                                  context.SetValue("extensionid", "DeviceSetting")
+                                  context.SetValue("actionid", "Open")
+                                  action.Init(context, New Bean())
+                                  AddHandler action.OnExit, Sub(s, e) parent.Close()
+                                  action.Execute(parent)
+                               End Sub
+      AddHandler parent.FormClosing, Sub(s, e) e.Cancel = Not action.ConfirmQuit()
+      Application.Run(parent)
+      Return 0
+   End Function
+
+   ''' <summary>Loads the plug-in as a host does: by file, the first public class that inherits AbstractDevicePlugin.</summary>
+   Public Function LoadPlugin(fileName As String) As AbstractDevicePlugin
+      If Not File.Exists(fileName) Then Return Nothing
+      For Each t As Type In Assembly.LoadFrom(fileName).GetExportedTypes()
+         If GetType(AbstractDevicePlugin).IsAssignableFrom(t) AndAlso Not t.IsAbstract Then
+            Return CType(Activator.CreateInstance(t), AbstractDevicePlugin)
+         End If
+      Next
+      Return Nothing
+   End Function
+
+   ''' <summary>The target printer as the host's device list describes it.</summary>
+   Public Function NewManagementInfo(target As String, isFile As Boolean, marketArea As String) As CDeviceManagementInfo
+      Dim info As New CDeviceManagementInfo()
+      With info
+         .IsLocalFileManagement = isFile
+         If isFile Then .LocalFileName = Path.GetFileName(target) Else .HostAddress = target
+         .RegisterName = target
+         .MarketArea = marketArea
+         For Each f As CEnumDefine.EFunction In [Enum].GetValues(GetType(CEnumDefine.EFunction))
+            .LoadConfigList.Add(New CLoadConfig With {.FunctionKind = f, .CanOperate = True, .DoLoad = True, .DoWrite = True})
+         Next
+      End With
+      Return info
+   End Function
+
+End Module
