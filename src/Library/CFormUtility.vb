@@ -207,9 +207,11 @@ Namespace Library
             For Each objChild As Control In objParent.Controls
                 Dim strKey As String = strParentKey & "." & objChild.Name
 
-                ' Entry fields and lists show data, not a caption, so only their tool tip is set.
-                If Not (TypeOf objChild Is TextBoxBase OrElse TypeOf objChild Is ListControl _
-                        OrElse TypeOf objChild Is UpDownBase OrElse TypeOf objChild Is System.Windows.Forms.UserControl) Then
+                ' Entry fields and lists show data, not a caption, so only their tool tip is set. A
+                ' read-only text box is a caption (the help text of a setting), so it takes its text.
+                If Not ((TypeOf objChild Is TextBoxBase AndAlso Not CType(objChild, TextBoxBase).ReadOnly) _
+                        OrElse TypeOf objChild Is ListControl OrElse TypeOf objChild Is UpDownBase _
+                        OrElse TypeOf objChild Is System.Windows.Forms.UserControl) Then
                     Dim strText As String = CResource.GetResource(strKey)
                     If Not String.IsNullOrEmpty(strText) Then
                         objChild.Text = strText

@@ -21,7 +21,7 @@ Public Class CAddressSetting
     ''' </summary>
     Private Shared Sub AllClearAbbr(ByVal objAbbrCollection As CAbbrCollection, ByVal objAbbrOriginalCollection As CAbbrCollection)
         Dim iCount As Integer = 0
-        Dim objAbbr As CAbbr
+        Dim objAbbr As Address.CAbbr
 
         For Each objAbbr In objAbbrCollection
             With objAbbr
@@ -59,7 +59,7 @@ Public Class CAddressSetting
     End Sub
     Private Shared Sub AllClearGroupAbbr(ByVal objGroupAbbrCollection As CGroupAbbrCollection, ByVal objGroupAbbrOriginalCollection As CGroupAbbrCollection)
         Dim iCount As Integer = 0
-        Dim objGroupAbbr As CGroupAbbr
+        Dim objGroupAbbr As Address.CGroupAbbr
 
         For Each objGroupAbbr In objGroupAbbrCollection
             With objGroupAbbr
@@ -91,7 +91,7 @@ Public Class CAddressSetting
     End Sub
     Private Shared Sub AllClearProgramKey(ByVal objProgramKeyCollection As CProgramKeyCollection, ByVal objProgramKeyOriginalCollection As CProgramKeyCollection)
         Dim iCount As Integer = 0
-        Dim objProgramKey As CProgramKey
+        Dim objProgramKey As Address.CProgramKey
 
         For Each objProgramKey In objProgramKeyCollection
             With objProgramKey

@@ -307,7 +307,7 @@ Public Class CProgramKey
         ' whose AbbrNoList contains it. A GroupAbbr key whose group GetGroupAbbrFromNo cannot find
         ' is skipped. A non-numeric strAbbrNo gives False.
         Dim objProgramKey As DataAddress.CProgramKey
-        Dim objCheckGroupAbbr As CGroupAbbr
+        Dim objCheckGroupAbbr As DataAddress.CGroupAbbr
         Dim intIdx As Integer
         Dim blnReturnValue As Boolean = False
         ' Any exception in the scan is swallowed by the empty Catch, and the function then returns

@@ -98,8 +98,9 @@ Public Module Program
          If isFile Then .LocalFileName = Path.GetFileName(target) Else .HostAddress = target
          .RegisterName = target
          .MarketArea = marketArea
-         For Each f As CEnumDefine.EFunction In [Enum].GetValues(GetType(CEnumDefine.EFunction))
-            .LoadConfigList.Add(New CLoadConfig With {.FunctionKind = f, .CanOperate = True, .DoLoad = True, .DoWrite = True})
+         For Each f In [Enum].GetValues(GetType(CEnumDefine.EFunction)).Cast(Of CEnumDefine.EFunction)().Distinct()
+            .LoadConfigList.Add(New CLoadConfig With {.FunctionKind = f, .CanOperate = True, .DoLoad = True, .DoWrite = True,
+                                                      .LoadOption = CEnumDefine.ELoadOption.LoadDevice})
          Next
       End With
       Return info

@@ -161,8 +161,8 @@ Public Class FAbbrNoChange
                 ' list.
                 With myEditAbbr
                     '
-                    bolGroup = CGroupAbbr.IsFoundLinkAbbrData(myDeviceInfo.DeviceData.Address.GroupAbbrCollection, .AbbrNo)
-                    bolProgramKey = CProgramKey.IsFoundLinkAbbrData(myDeviceInfo.DeviceData.Address.ProgramKeyCollection, .AbbrNo, myDeviceInfo.DeviceData.Address.GroupAbbrCollection)
+                    bolGroup = Utility.CGroupAbbr.IsFoundLinkAbbrData(myDeviceInfo.DeviceData.Address.GroupAbbrCollection, .AbbrNo)
+                    bolProgramKey = Utility.CProgramKey.IsFoundLinkAbbrData(myDeviceInfo.DeviceData.Address.ProgramKeyCollection, .AbbrNo, myDeviceInfo.DeviceData.Address.GroupAbbrCollection)
                 End With
 
 

@@ -151,7 +151,7 @@ Namespace MainControl.CListView
 
         End Sub
 
-        Default Public Property ItemEx(ByVal index As Integer) As CListColumn
+        Default Public Property Item(ByVal index As Integer) As CListColumn
             Get
                 Return CType(List(index), CListColumn)
             End Get
@@ -201,7 +201,7 @@ Namespace MainControl.CListView
         Public Function Copy() As CListColumnCollection
             Dim objInfo As New CListColumnCollection
             For intCount As Integer = 0 To Me.Count - 1
-                objInfo.Add(Me.ItemEx(intCount))
+                objInfo.Add(Me.Item(intCount))
             Next
             Return objInfo
         End Function
@@ -216,7 +216,7 @@ Namespace MainControl.CListView
             For intCount As Integer = 0 To Me.Count - 1
                 ' Columns are compared position by position, so the same columns in a different
                 ' order are unequal.
-                If Not objInfo.ItemEx(intCount).Equals(Me.ItemEx(intCount)) Then
+                If Not objInfo.Item(intCount).Equals(Me.Item(intCount)) Then
                     Return False
                 End If
             Next

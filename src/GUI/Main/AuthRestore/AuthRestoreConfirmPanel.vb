@@ -77,6 +77,40 @@ Partial Public Class AuthRestoreConfirmPanel
 
     Public Event OnNextEvent As IWizardPanel.OnNextEventEventHandler Implements IWizardPanel.OnNextEvent
 
+    ''' <summary>
+    ''' Lists what the restore writes: the backup's authentication mode, its users and departments,
+    ''' and the choices made on the start page.
+    ''' </summary>
+    Private Sub setListView()
+        lstRestoreData.Items.Clear()
+        lstRestoreData.Columns.Clear()
+        lstRestoreData.Columns.Add(CResource.GetResource("ColumnName_Item", "", ""), 240)
+        lstRestoreData.Columns.Add(CResource.GetResource("ColumnName_Value", "", ""), 300)
+        With m_AuthRestoreSetting
+            Dim objAuthentication As DataObjectV511s.Device.CAuthentication = .Device.DeviceData.Authentication
+            addListItem("ColumnName_UserAuthenticationSetting", CWizardResource.GetAuthModeDisplayExpression(objAuthentication.AuthSetting))
+            If Not IsAuthSettingNone(objAuthentication.AuthSetting) Then
+                addListItem("GUI.Main.AuthRestore.UserCount", CStr(objAuthentication.UserCollection.GetEntryCount()))
+                addListItem("GUI.Main.AuthRestore.TrackCount", CStr(objAuthentication.TrackCollection.GetEntryCount()))
+            End If
+            addListItem("GUI.Main.AuthRestore.AuthRestoreStartPanel.grpCounter", CResource.GetResource(If(.CanRestoreAuthCounter, "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpCounter.rdoBackup", "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpCounter.rdoZero"), "", ""))
+            addListItem("GUI.Main.AuthRestore.AuthRestoreStartPanel.grpReferGroup", CResource.GetResource(If(.CanRestoreReferLicence, "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpReferGroup.rdoDoRestore", "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpReferGroup.rdoNotRestore"), "", ""))
+            addListItem("GUI.Main.AuthRestore.AuthRestoreStartPanel.grpAuthDevice", CResource.GetResource(If(.CanRestoreAuthDevice, "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpAuthDevice.rdoDoRestoreAuthDevice", "GUI.Main.AuthRestore.AuthRestoreStartPanel.grpAuthDevice.rdoNotRestoreAuthDevice"), "", ""))
+            If .CanRestoreAuthDevice Then
+                With .Device.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting
+                    addListItem("GUI.Main.AuthRestore.AuthRestoreStartPanel.grpAuthDevice", CWizardResource.GetAuthMethod(.DeviceAuthMethod) & " " & GetResourceCardTypeName(.CardAuthSetting.CardType))
+                End With
+            End If
+        End With
+    End Sub
+
+    Private Sub addListItem(ByVal strItemResource As String, ByVal strValue As String)
+        Dim item As New ListViewItem(CResource.GetResource(strItemResource, "", ""))
+        item.SubItems.Add(strValue)
+        lstRestoreData.Items.Add(item)
+    End Sub
+
+
     '「認証情報に対しユーザー設定を行う」か？（flase の場合は、処理をスキップする）
     Public Function DoUserSetting(ByVal objAuthSetting As CAuthSetting) As Boolean
 

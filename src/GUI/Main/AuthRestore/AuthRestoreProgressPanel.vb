@@ -147,6 +147,21 @@ Public Class AuthRestoreProgressPanel
     Private m_StepValue As Integer = 0
 
 
+    ''' <summary>
+    ''' Runs once from the start timer: the sequence is started on a worker thread, and the progress
+    ''' timer then moves the bar until the sequence reports its end.
+    ''' </summary>
+    Private Sub startTimer(ByVal sender As Object)
+        m_StartTimer.Change(Threading.Timeout.Infinite, Threading.Timeout.Infinite)
+        m_StartTimer.Dispose()
+        AddHandler ComExecutable.OnNextProgress, AddressOf onNextProgress
+        AddHandler ComExecutable.OnTaskEnd, AddressOf taskEnd
+        myThread = New Threading.Thread(AddressOf ComExecutable.Execute)
+        myThread.IsBackground = True
+        myThread.Start()
+        m_ProgressTimer = New Threading.Timer(AddressOf progressByTimer, Nothing, 0, TIMER_INTERVAL)
+    End Sub
+
     '■処理中プログレスバー制御
     Private Sub progressByTimer(ByVal sender As Object)
         ' Runs on a thread-pool timer thread, so every control update below goes through

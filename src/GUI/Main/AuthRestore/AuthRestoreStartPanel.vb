@@ -167,5 +167,38 @@ Partial Public Class AuthRestoreStartPanel
 #End Region
 
 
+#Region "画面とリストア設定の受け渡し"
+    ''' <summary>
+    ''' ラジオボタンの選択をリストア設定に反映します。
+    ''' </summary>
+    Private Sub dataSetToRestoreSetting()
+        With m_AuthRestoreSetting
+            .CanRestoreAuthCounter = rdoBackup.Checked
+            .CanRestoreReferLicence = rdoDoRestore.Checked
+            .CanRestoreAuthDevice = rdoDoRestoreAuthDevice.Checked
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Shows the warnings for the current choice. The auth device can be restored only when the
+    ''' device supports it and nothing conflicts.
+    ''' </summary>
+    Private Sub AuthRestoreStartPanel_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        grpAuthDevice.Enabled = m_AuthRestoreSetting.EnableAuthDevice AndAlso Not m_AuthRestoreSetting.DeviceConflict
+        txtDescription.Text = GetMessage()
+    End Sub
+
+    ''' <summary>The reference-rights warning follows the choice.</summary>
+    Private Sub rdoDoRestore_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        m_AuthRestoreSetting.CanRestoreReferLicence = rdoDoRestore.Checked
+        txtDescription.Text = GetMessage()
+    End Sub
+
+    Private Sub rdoNotRestore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        m_AuthRestoreSetting.CanRestoreReferLicence = False
+        txtDescription.Text = GetMessage()
+    End Sub
+#End Region
+
 End Class
 End Namespace

@@ -90,8 +90,8 @@ Namespace GUI.Main.ChangeAuthMode
             End Set
         End Property
 
-        Public Property AuthRestoreSetting As AuthRestoreSetting Implements IWizardPanel.AuthRestoreSetting
-        Public Property SuperRestoreSetting As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+        Public Property AuthRestoreSetting As AuthRestore.AuthRestoreSetting
+        Public Property SuperRestoreSetting As SuperRestore.CSuperRestoreSetting
 
         '-----------------------------------------------------------------------
         'ボタン状態変化
@@ -185,6 +185,21 @@ Namespace GUI.Main.ChangeAuthMode
 #End Region
 
 #Region " Form Event"
+        ''' <summary>
+        ''' Shows the device's current mode and lists the system templates that can replace it.
+        ''' m_AuthType records whether the device authenticates users on a server.
+        ''' </summary>
+        Private Sub myInit()
+            m_AuthType = IsAuthTypeServer(m_WizardSetting.Device.DeviceDataB02)
+            txtAuthModeValue.Text = CWizardResource.GetAuthModeDisplayExpression(m_WizardSetting.Device.DeviceDataB02.Authentication.AuthSetting, m_AuthType)
+            lstAuthTemplate.View = View.Details
+            lstAuthTemplate.FullRowSelect = True
+            lstAuthTemplate.MultiSelect = False
+            lstAuthTemplate.HeaderStyle = ColumnHeaderStyle.None
+            If lstAuthTemplate.Columns.Count = 0 Then lstAuthTemplate.Columns.Add("", lstAuthTemplate.ClientSize.Width)
+            Call UpdateList()
+        End Sub
+
         ''' <summary>
         ''' Selects the row whose Tag equals SelectedIndex. Tags are unique, so at most one row gets
         ''' selected. If SelectedIndex names no listed template, nothing is selected.

@@ -70,8 +70,8 @@ Namespace GUI.Main.ChangeAuthMode
             End Set
         End Property
 
-        Public Property AuthRestoreSetting As AuthRestoreSetting Implements IWizardPanel.AuthRestoreSetting
-        Public Property SuperRestoreSetting As CSuperRestoreSetting Implements IWizardPanel.SuperRestoreSetting
+        Public Property AuthRestoreSetting As AuthRestore.AuthRestoreSetting
+        Public Property SuperRestoreSetting As SuperRestore.CSuperRestoreSetting
 
         Public Event OnButtonEnableChanged As IWizardPanel.OnButtonEnableChangedEventHandler Implements IWizardPanel.OnButtonEnableChanged
 

@@ -173,6 +173,21 @@ Public Class ChangeAuthModeWriteProgressPanel : Inherits UserControl : Implement
     End Sub
 
     ''' <summary>
+    ''' Runs once from the start timer: the sequence is started on a worker thread, and the progress
+    ''' timer then moves the bar until the sequence reports its end.
+    ''' </summary>
+    Private Sub startByTimer(ByVal sender As Object)
+        m_StartTimer.Change(Threading.Timeout.Infinite, Threading.Timeout.Infinite)
+        m_StartTimer.Dispose()
+        AddHandler ComExecutable.OnNextProgress, AddressOf OnNextProgress
+        AddHandler ComExecutable.OnTaskEnd, AddressOf TaskEnd
+        myThread = New Threading.Thread(AddressOf ComExecutable.Execute)
+        myThread.IsBackground = True
+        myThread.Start()
+        m_ProgressTimer = New Threading.Timer(AddressOf progressByTimer, Nothing, 0, TIMER_INTERVAL)
+    End Sub
+
+    ''' <summary>
     ''' Runs on a thread-pool thread, so every control update and OnNextEvent goes through Me.Invoke
     ''' to the UI thread.
     ''' </summary>

@@ -1,11 +1,11 @@
-Namespace GUI.Main.ChangeAuthMode
+Namespace GUI
 ''' <summary>
-''' Page contract for the ChangeAuthMode wizard. Unlike the restore wizards, it adds DoNext and
-''' OnButtonEnableChanged.
+''' Page contract for the ChangeAuthMode wizard (GUI.IWizardPanel). Unlike the restore wizards, it
+''' adds DoNext and OnButtonEnableChanged.
 ''' </summary>
 Public Interface IWizardPanel
 
-    Property WizardSetting() As CWizardSetting
+    Property WizardSetting() As Main.ChangeAuthMode.CWizardSetting
 
     ReadOnly Property EnableNext() As Boolean
 

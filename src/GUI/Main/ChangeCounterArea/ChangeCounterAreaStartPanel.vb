@@ -11,7 +11,7 @@ Namespace GUI.Main.ChangeCounterArea
 #Region "メンバー変数"
 
         ''' <summary>ウィザード設定</summary>
-        Private m_WizardSetting As CWizardSetting
+        Private m_WizardSetting As ChangeAuthMode.CWizardSetting
 
 #End Region
 
@@ -96,13 +96,13 @@ Namespace GUI.Main.ChangeCounterArea
             Implements IWizardPanel.OnNextEvent
 
         ''' <summary> Wizard 情報格納クラス </summary>
-        Public Property WizardSetting() As CWizardSetting _
+        Public Property WizardSetting() As ChangeAuthMode.CWizardSetting _
             Implements IWizardPanel.WizardSetting
             Get
                 ' The setting is only held here; this page neither reads nor changes it.
                 Return m_WizardSetting
             End Get
-            Set(ByVal value As CWizardSetting)
+            Set(ByVal value As ChangeAuthMode.CWizardSetting)
                 m_WizardSetting = value
             End Set
         End Property

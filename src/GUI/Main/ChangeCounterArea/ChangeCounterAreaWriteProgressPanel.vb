@@ -38,7 +38,7 @@ Namespace GUI.Main.ChangeCounterArea
         Private m_ProcessingTime As Integer = 30
 
         ''' <summary>ウィザード設定</summary>
-        Private m_WizardSetting As CWizardSetting
+        Private m_WizardSetting As ChangeAuthMode.CWizardSetting
 
         ''' <summary>カルチャー情報</summary>
         Private culture As System.Globalization.CultureInfo
@@ -133,12 +133,12 @@ Namespace GUI.Main.ChangeCounterArea
                 Implements IWizardPanel.OnButtonEnableChanged
 
         ''' <summary> Wizard 情報格納クラス </summary>
-        Public Property WizardSetting() As CWizardSetting _
+        Public Property WizardSetting() As ChangeAuthMode.CWizardSetting _
             Implements IWizardPanel.WizardSetting
             Get
                 Return m_WizardSetting
             End Get
-            Set(ByVal value As CWizardSetting)
+            Set(ByVal value As ChangeAuthMode.CWizardSetting)
                 m_WizardSetting = value
             End Set
         End Property
@@ -235,6 +235,21 @@ Namespace GUI.Main.ChangeCounterArea
             Else
                 m_ProgressTimer.Change(Threading.Timeout.Infinite, Threading.Timeout.Infinite)
             End If
+        End Sub
+
+        ''' <summary>
+        ''' Runs once from the start timer: the sequence is started on a worker thread, and the progress
+        ''' timer then moves the bar until the sequence reports its end.
+        ''' </summary>
+        Private Sub startByTimer(ByVal sender As Object)
+            m_StartTimer.Change(Threading.Timeout.Infinite, Threading.Timeout.Infinite)
+            m_StartTimer.Dispose()
+            AddHandler ComExecutable.OnNextProgress, AddressOf OnNextProgress
+            AddHandler ComExecutable.OnTaskEnd, AddressOf TaskEnd
+            myThread = New Threading.Thread(AddressOf ComExecutable.Execute)
+            myThread.IsBackground = True
+            myThread.Start()
+            m_ProgressTimer = New Threading.Timer(AddressOf progressByTimer, Nothing, 0, TIMER_INTERVAL)
         End Sub
 
         ''' <summary>

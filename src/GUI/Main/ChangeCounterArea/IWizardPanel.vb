@@ -5,7 +5,7 @@ Namespace GUI.Main.ChangeCounterArea
 ''' </summary>
 Public Interface IWizardPanel
 
-    Property WizardSetting() As CWizardSetting
+    Property WizardSetting() As ChangeAuthMode.CWizardSetting
 
     ReadOnly Property EnableNext() As Boolean
 

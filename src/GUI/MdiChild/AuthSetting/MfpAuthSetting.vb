@@ -1685,6 +1685,14 @@ Namespace GUI.MdiChild.AuthSetting
         ''' <summary>
         ''' 各コントロール変更時処理
         ''' </summary>
+        ''' <summary>
+        ''' The mode change button starts the change-authentication-mode wizard, as the window's
+        ''' menu does.
+        ''' </summary>
+        Private Sub btnChangeMode_Acs_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+            m_ParameterInfo.FDeviceView.mnuAuthModeChange.PerformClick()
+        End Sub
+
         Private Sub ctlCounterLimitAction_DataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
             ' Each handler passes its own row index, taken from its Tag, together with its own

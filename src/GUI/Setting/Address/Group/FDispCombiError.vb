@@ -55,5 +55,12 @@ Partial Public Class FDispCombiError
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
+    ''' <summary>
+    ''' Sets the captions of the form and of every cell of the table from the resources.
+    ''' </summary>
+    Private Sub getResource()
+        CFormUtility.SetControlStyle(Me, Nothing)
+    End Sub
+
 End Class
 End Namespace

@@ -137,6 +137,77 @@ Namespace GUI.Setting.Address.ProgramKey
         End Sub
 #End Region
 
+#Region "InitPanel : 各パネルの配置"
+        ''' <summary>
+        ''' Every destination panel fills pnlMain; ChengePanelSetting shows the one for the mode.
+        ''' </summary>
+        Private Sub InitPanel()
+            SetPanelProperty(ctlNoSetting)
+            SetPanelProperty(ctlFax)
+            SetPanelProperty(ctlSmb)
+            SetPanelProperty(ctlFtp)
+            SetPanelProperty(ctlBox)
+            SetPanelProperty(ctlEmail)
+            SetPanelProperty(ctlIfax)
+            SetPanelProperty(ctlGroup)
+            SetPanelProperty(ctlAbbr)
+            SetPanelProperty(ctlIpAddFax)
+            SetPanelProperty(ctlSipFax)
+            SetPanelProperty(ctlWebDav)
+        End Sub
+#End Region
+
+#Region "ObjectToGUI_AddressInfo : 送信設定を画面に設定する"
+        ''' <summary>
+        ''' Fills every destination panel from the program key; only the one for the send mode is
+        ''' shown.
+        ''' </summary>
+        Private Sub ObjectToGUI_AddressInfo()
+            With myEditProgramKey
+                ctlFax.ObjectToGUI(.SendConfiguration.AddressInfo.FaxMode, .FaxConfiguration.FaxCommonMode)
+                ctlSmb.ObjectToGUI(.SendConfiguration.AddressInfo.SmbMode)
+                ctlFtp.ObjectToGUI(.SendConfiguration.AddressInfo.FtpServerMode)
+                ctlBox.ObjectToGUI(.SendConfiguration.AddressInfo.BoxMode, myParameterInfo, myDeviceInfo)
+                ctlEmail.ObjectToGUI(.SendConfiguration.AddressInfo.EmailMode, _
+                                     myDeviceInfo.DeviceDataB02.DeviceAdminSetting.NetworkSetting.Smime.IsEnable AndAlso .SendConfiguration.AddressInfo.SmimeData = "Exist", _
+                                     True, .SendConfiguration.AddressInfo.SmimeSetting, .KeyNo, .SendConfiguration.AddressInfo.SmimeSetting, myDevDate)
+                ctlIfax.ObjectToGUI(.SendConfiguration.AddressInfo.IfaxMode, .FaxConfiguration.IfaxMode.Capability)
+                ctlAbbr.ObjectToGUI(.SendConfiguration.AddressInfo, myParameterInfo, myDeviceInfo)
+                ctlGroup.ObjectToGUI(.SendConfiguration.AddressInfo.GroupAbbrNo, myParameterInfo, myDeviceInfo)
+                ctlSipFax.ObjectToGUI(.SendConfiguration.AddressInfo.SipFaxMode)
+                ctlIpAddFax.ObjectToGUI(.SendConfiguration.AddressInfo.IPAddressFaxMode)
+                ctlWebDav.ObjectToGUI(.SendConfiguration.AddressInfo.WebDavMode)
+            End With
+        End Sub
+#End Region
+
+#Region "SetFocusErrorControl : エラー表示"
+        ''' <summary>
+        ''' Shows the validation error and puts the focus on the visible destination panel, or on
+        ''' the name when the name is in error.
+        ''' </summary>
+        Private Sub SetFocusErrorControl(ByVal strMessage As String)
+            myMessageBox.ShowErrorMsg(strMessage, "")
+            If Define.Validater.ErrorLists.Count > 0 AndAlso _
+               CType(Define.Validater.ErrorLists.Item(0), Define.ErrorListItem).ErrorItem_PROGRAM_KEY = Define.Constant.Fixed.PROGRAM_KEY.Name Then
+                txtName.Focus()
+                Exit Sub
+            End If
+            For Each objControl As Control In pnlMain.Controls
+                If objControl.Visible Then
+                    objControl.Focus()
+                    Exit For
+                End If
+            Next
+        End Sub
+#End Region
+
+#Region "dispReffer : 参照許可の表示"
+        Private Sub dispReffer()
+            lblReferPermissionType.Text = UserControl.FSelectRefer.GetReferName(myDeviceInfo, myEditProgramKey.ReferLicence)
+        End Sub
+#End Region
+
 #Region " GUIコントロールプロパティ設定 "
 #Region "SetPanelProperty : 各パネルプロパティ設定"
         ''' <summary>

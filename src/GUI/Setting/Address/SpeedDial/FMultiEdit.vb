@@ -1,5 +1,5 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
-Imports Define_Addr = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater.DefAddress_Abbr
+
 
 Namespace GUI.Setting.Address.SpeedDial
 Public Class FMultiEdit
@@ -33,7 +33,7 @@ Public Class FMultiEdit
     Private Sub InitControl()
 
         '-- クローム
-        GUI.UserComponent.CComboBox.InitControl(Define_Addr.SearchKey, cmbSearchKey, lblSearchKey_Acs, ToolTip1)
+        GUI.UserComponent.CComboBox.InitControl(Define.Validater.DefAddress_Abbr.SearchKey, cmbSearchKey, lblSearchKey_Acs, ToolTip1)
         GUI.UserComponent.CCheckBox.InitControl(chkWellUse_Acs, ToolTip1)
         GUI.UserComponent.CCheckBox.InitControl(chkSearchKey_Acs, ToolTip1)
         GUI.UserComponent.CCheckBox.InitControl(chkRefer_Acs, ToolTip1)
@@ -105,6 +105,74 @@ Public Class FMultiEdit
             myRefer = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Keeps the parameters, styles the form and fills the search key, reference level and
+    ''' reference group lists.
+    ''' </summary>
+    Private Sub myInit(ByVal _ParameterInfo As CParameterInfo, ByVal _DeviceInfo As DataObjectV511s.CDevice)
+        myParameterInfo = _ParameterInfo
+        myDeviceInfo = _DeviceInfo
+
+        CFormUtility.SetFormStyle(Me, CFormUtility.FormSizeType.Size_400_240, btnOK, btnCancel, Nothing, ToolTip1, HelpProvider1, _
+                                  myParameterInfo.HelpFolderPath, True, False, True)
+        InitControl()
+
+        CFormUtility.SetComboBoxItem(cmbSearchKey, DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CDeviceInfo.GetSearchKeyItemList(myDeviceInfo, False))
+        CFormUtility.SetComboBoxItem(cmbReferLevel_Acs, Utility.CUser.GetReferLevelItemList(False))
+        CFormUtility.SetComboBoxItem(cmbReferGroup, GUI.Setting.Address.UserControl.FSelectRefer.GetReferGroupItemList(myDeviceInfo))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the reference setting handed in through ReferData; the search key and reference
+    ''' choices stay off until their check boxes are ticked.
+    ''' </summary>
+    Private Sub FMultiEdit_Load(ByVal sender As Object, ByVal e As EventArgs)
+        If myRefer Is Nothing Then myRefer = New DataObjectV511s.Device.Address.Parameter.CReferLicence
+        If myRefer.UseReferLicence = "Group" Then
+            rdoReferGroup_Acs.Checked = True
+            cmbReferGroup.SelectedValue = myRefer.ReferGroupNo
+        Else
+            rdoReferLevel_Acs.Checked = True
+            cmbReferLevel_Acs.SelectedValue = myRefer.ReferPossibleLevel
+        End If
+        SetControlEnabled()
+    End Sub
+
+    Private Sub SetControlEnabled()
+        grpSearchKey.Enabled = chkSearchKey_Acs.Checked
+        grpRefer.Enabled = chkRefer_Acs.Checked
+        cmbReferLevel_Acs.Enabled = rdoReferLevel_Acs.Checked
+        cmbReferGroup.Enabled = rdoReferGroup_Acs.Checked
+    End Sub
+
+    Private Sub chkSearchKey_Acs_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSearchKey_Acs.CheckedChanged, chkRefer_Acs.CheckedChanged
+        SetControlEnabled()
+    End Sub
+
+    Private Sub rdoReferLevel_Acs_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SetControlEnabled()
+    End Sub
+
+    Private Sub rdoReferGroup_Acs_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SetControlEnabled()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the chosen reference level or group into ReferData and closes with OK.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim objRefer As DataObjectV511s.Device.Address.Parameter.CReferLicence = myRefer.Copy
+        If rdoReferGroup_Acs.Checked Then
+            objRefer.UseReferLicence = "Group"
+            objRefer.ReferGroupNo = CStr(cmbReferGroup.SelectedValue)
+        Else
+            objRefer.UseReferLicence = "Level"
+            objRefer.ReferPossibleLevel = CStr(cmbReferLevel_Acs.SelectedValue)
+        End If
+        myRefer = objRefer
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+    End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Setting DialogResult closes the form when it is shown modally.

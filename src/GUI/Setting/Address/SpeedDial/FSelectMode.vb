@@ -111,6 +111,23 @@ Public Class FSelectMode
         ctlSendGroup_SetEnable()
 
     End Sub
+    ''' <summary>
+    ''' Only the destination kinds the device supports can be chosen.
+    ''' </summary>
+    Private Sub ctlSendGroup_SetEnable()
+        With Me.ctlSendMode
+            .FaxEnabled = myParameterInfo.IsSupportFax(myDeviceInfo, "")
+            .EmailEnabled = myParameterInfo.IsSupportEmail(myDeviceInfo)
+            .SmbEnabled = myParameterInfo.IsSupportSmb(myDeviceInfo, "")
+            .FtpEnabled = myParameterInfo.IsSupportFtp(myDeviceInfo, "")
+            .WebDavEnabled = myParameterInfo.IsSupportWebDAV(myDeviceInfo)
+            .BoxEnabled = myParameterInfo.IsSupportBox(myDeviceInfo)
+            .IfaxEnabled = myParameterInfo.IsSupportIfax(myDeviceInfo)
+            .SipFaxEnabled = myParameterInfo.IsSupportSipFax(myDeviceInfo)
+            .IPAddressFaxEnabled = myParameterInfo.IsSupportIPAddressFax(myDeviceInfo)
+        End With
+    End Sub
+
 #End Region
 
 #Region "イベント"

@@ -111,6 +111,76 @@ Partial Public Class FSingleEdit
 
     End Sub
 
+    ''' <summary>
+    ''' Sets up the name, the search key, the well-use box and every destination panel from the
+    ''' speed dial definition.
+    ''' </summary>
+    Private Sub InitControl()
+        Dim blnInputFax2nd As Boolean
+
+        txtName.InitControl(Define.Validater.DefAddress_Abbr.Name, UserComponent.PsaInputText.ControlType.Normal, lblName_Acs, lblNecessary, ToolTip1)
+        UserComponent.CComboBox.InitControl(Define.Validater.DefAddress_Abbr.SearchKey, cmbSearchKey, lblSearchKey_Acs, ToolTip1)
+        UserComponent.CCheckBox.InitControl(chkWellUse_Acs, ToolTip1)
+
+        ' A second line set to receive only turns off second-line input for fax.
+        If myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting.LineSetting.Line2Setting.Equals("ReceiveOnly") Then
+            blnInputFax2nd = False
+        Else
+            blnInputFax2nd = myParameterInfo.IsSupportFax2nd(myDeviceInfo, "")
+        End If
+        With Define.Validater.DefAddress_Abbr.SendConfiguration.AddressInfo
+            ctlFax.InitControl(.FaxMode, lblNecessary, ToolTip1, blnInputFax2nd, myParameterInfo.IsSupportPrefixSuffix(myDeviceInfo))
+            ctlSmb.InitControl(.SmbMode, lblNecessary, ToolTip1)
+            ctlFtp.InitControl(.FtpServerMode, lblNecessary, ToolTip1)
+            ctlBox.InitControl(.BoxMode, ToolTip1, UserControl.FSelectList.DataType.SelectBoxFromAbbr, myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security)
+            ctlEmail.InitControl(.EmailMode, lblNecessary, ToolTip1, myParameterInfo.MessageBoxTitle)
+            ctlIfax.InitControl(.IfaxMode, lblNecessary, ToolTip1)
+            ctlSipFax.InitControl(.SipFaxMode, lblNecessary, ToolTip1)
+            ctlIpAddrFax.InitControl(.IPAddressFaxMode, lblNecessary, ToolTip1)
+            ctlWebDav.InitControl(.WebDavMode, lblNecessary, ToolTip1)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Every destination panel fills pnlMain; ChangePanel shows the one for the send mode.
+    ''' </summary>
+    Private Sub InitPanel()
+        SetPanelProperty(ctlNoSetting)
+        SetPanelProperty(ctlFax)
+        SetPanelProperty(ctlSmb)
+        SetPanelProperty(ctlFtp)
+        SetPanelProperty(ctlBox)
+        SetPanelProperty(ctlEmail)
+        SetPanelProperty(ctlIfax)
+        SetPanelProperty(ctlSipFax)
+        SetPanelProperty(ctlIpAddrFax)
+        SetPanelProperty(ctlWebDav)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the validation error and puts the focus on the name or on the destination panel.
+    ''' </summary>
+    Private Sub SetFocusErrorControl(ByVal strMessage As String)
+        myMessageBox.ShowErrorMsg(strMessage, "")
+        Select Case Define.Validater.ErrorItem_ABBR
+            Case Define.Constant.Fixed.ABBR.Name
+                txtName.Focus()
+            Case Define.Constant.Fixed.ABBR.SearchKey
+                cmbSearchKey.Focus()
+            Case Else
+                For Each objControl As Control In pnlMain.Controls
+                    If objControl.Visible Then
+                        objControl.Focus()
+                        Exit For
+                    End If
+                Next
+        End Select
+    End Sub
+
+    Private Sub dispReffer()
+        lblReferName.Text = FSelectRefer.GetReferName(myDeviceInfo, myReferLicence)
+    End Sub
+
     Private Sub SetPanelProperty(ByVal objControl As Control)
         With objControl
             ' Every destination panel fills pnlMain and they overlap. Visibility alone decides

@@ -89,6 +89,19 @@ Public Class FFaxNoInputTwice
 
 #End Region
 
+    ''' <summary>
+    ''' The number typed again must equal the one entered in the edit dialog; otherwise the
+    ''' dialog stays open with an error.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Me.txtNumber.Text <> Me.myPassword Then
+            myMessageBox.ShowErrorMsg("ValidateError_PasswordNotMatch", "")
+            Me.txtNumber.Focus()
+            Exit Sub
+        End If
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Setting DialogResult closes a dialog shown with ShowDialog and returns Cancel to the
         ' caller.

@@ -47,6 +47,83 @@ Public Class FSelectRefer
         End Set
     End Property
 
+    ''' <summary>
+    ''' Fills the level list and the device's reference groups, and shows the entry's current
+    ''' setting: by group when UseReferLicence is "Group", by level otherwise.
+    ''' </summary>
+    Private Sub myInit()
+        CFormUtility.SetComboBoxItem(cmbReferLebel, Utility.CUser.GetReferLevelItemList(False))
+        CFormUtility.SetComboBoxItem(cmbReferGroup, GetReferGroupItemList(devInfo))
+
+        If myRefer.UseReferLicence = "Group" Then
+            rdoGroup_Acs.Checked = True
+            cmbReferGroup.SelectedValue = myRefer.ReferGroupNo
+        Else
+            rdoLevel_Acs.Checked = True
+            cmbReferLebel.SelectedValue = myRefer.ReferPossibleLevel
+        End If
+        SetControlEnabled()
+    End Sub
+
+    ''' <summary>
+    ''' The device's reference groups as "number:name", valued by group number.
+    ''' </summary>
+    Friend Shared Function GetReferGroupItemList(ByVal dev As CDevice) As ArrayList
+        Dim arlItemList As New ArrayList
+        For Each objGroup As Device.AdminSetting.Permanent.Parameter.CReferLicenceGroup In dev.DeviceData.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList
+            arlItemList.Add(New v2.Library.Combo.CComboBoxListItem(objGroup.ReferGroupNo, objGroup.ReferGroupNo & ":" & objGroup.ReferGroupName))
+        Next
+        Return arlItemList
+    End Function
+
+    ''' <summary>
+    ''' The text shown for a reference setting: the group as "number:name", or the level name.
+    ''' </summary>
+    Friend Shared Function GetReferName(ByVal dev As CDevice, ByVal objRefer As CReferLicence) As String
+        Dim arlItemList As ArrayList
+        Dim strValue As String
+        If objRefer.UseReferLicence = "Group" Then
+            arlItemList = GetReferGroupItemList(dev)
+            strValue = objRefer.ReferGroupNo
+        Else
+            arlItemList = Utility.CUser.GetReferLevelItemList(False)
+            strValue = objRefer.ReferPossibleLevel
+        End If
+        For Each objItem As v2.Library.Combo.CComboBoxListItem In arlItemList
+            If CStr(objItem.ValueMember) = strValue Then Return objItem.DisplayMember
+        Next
+        Return ""
+    End Function
+
+    Private Sub SetControlEnabled()
+        cmbReferLebel.Enabled = rdoLevel_Acs.Checked
+        cmbReferGroup.Enabled = rdoGroup_Acs.Checked
+    End Sub
+
+    Private Sub rdoGroup_Acs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoGroup_Acs.CheckedChanged
+        SetControlEnabled()
+    End Sub
+
+    Private Sub rdoLevel_Acs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoLevel_Acs.CheckedChanged
+        SetControlEnabled()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the chosen level or group in ReferData; the other value stays as it was.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Dim objRefer As CReferLicence = myRefer.Copy
+        If rdoGroup_Acs.Checked Then
+            objRefer.UseReferLicence = "Group"
+            objRefer.ReferGroupNo = CStr(cmbReferGroup.SelectedValue)
+        Else
+            objRefer.UseReferLicence = "Level"
+            objRefer.ReferPossibleLevel = CStr(cmbReferLebel.SelectedValue)
+        End If
+        myRefer = objRefer
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Cancel reports No rather than Cancel, so callers test for No.
         Me.DialogResult = System.Windows.Forms.DialogResult.No

@@ -30,6 +30,56 @@ Public Class FSelectReferMulti
         ' myInit runs after the four constructor values are stored.
         myInit()
     End Sub
+    ''' <summary>
+    ''' Fills the level list and the device's reference groups and selects the setting handed in:
+    ''' _TargetRefer says whether it is a group ("Group") or a level, _ReferConfig its value.
+    ''' </summary>
+    Private Sub myInit()
+        CFormUtility.SetComboBoxItem(cmbReferLebel, Utility.CUser.GetReferLevelItemList(False))
+        CFormUtility.SetComboBoxItem(cmbReferGroup, FSelectRefer.GetReferGroupItemList(myDeviceInfo))
+
+        If myTargetRefer = "Group" Then
+            rdoGroup_Acs.Checked = True
+            cmbReferGroup.SelectedValue = myReferConfig
+        Else
+            rdoLevel_Acs.Checked = True
+            cmbReferLebel.SelectedValue = myReferConfig
+        End If
+        SetOkBtnEnable()
+    End Sub
+
+    ''' <summary>
+    ''' Only the list of the chosen kind is usable, and OK needs a value picked in it.
+    ''' </summary>
+    Private Sub SetOkBtnEnable()
+        cmbReferLebel.Enabled = rdoLevel_Acs.Checked
+        cmbReferGroup.Enabled = rdoGroup_Acs.Checked
+        If rdoGroup_Acs.Checked Then
+            btnOK.Enabled = (cmbReferGroup.SelectedIndex >= 0)
+        Else
+            btnOK.Enabled = (cmbReferLebel.SelectedIndex >= 0)
+        End If
+    End Sub
+
+    Private Sub rdoGroup_Acs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoGroup_Acs.CheckedChanged
+        SetOkBtnEnable()
+    End Sub
+
+    Private Sub rdoLevel_Acs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoLevel_Acs.CheckedChanged
+        SetOkBtnEnable()
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If rdoGroup_Acs.Checked Then
+            myTargetRefer = "Group"
+            myReferGroupNo = CStr(cmbReferGroup.SelectedValue)
+        Else
+            myTargetRefer = "Level"
+            myReferPossibleLevel = CStr(cmbReferLebel.SelectedValue)
+        End If
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Cancel reports No rather than Cancel, as in FSelectRefer.
         Me.DialogResult = System.Windows.Forms.DialogResult.No

@@ -95,6 +95,52 @@ Partial Public Class UCtlEmail
 
     End Sub
 
+    ''' <summary>
+    ''' Shows whether a certificate is held. While one is held the address comes from it, so the
+    ''' address box is locked and the certificate can be removed.
+    ''' </summary>
+    Private Sub dispSMimeStatus()
+        Dim blnExist As Boolean = Not (IsNothing(mySmimeSetting.CertData) OrElse mySmimeSetting.CertData.Length = 0)
+
+        If blnExist Then
+            lblSMimeStates.Text = CResource.GetResource("ListColumn_SettingOn", "", "")
+        Else
+            lblSMimeStates.Text = CResource.GetResource("ListColumn_SettingOff", "", "")
+        End If
+        btnSMimeDelete_AcsD.Enabled = blnExist
+        txtAddress.Enabled = Not blnExist
+    End Sub
+
+    ''' <summary>
+    ''' Reads a certificate file for the entry. The address is taken from the certificate's
+    ''' E= field; an unreadable file is refused with an error.
+    ''' </summary>
+    Private Sub btnSMimeLoad_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMimeLoad_AcsD.Click
+        Dim bytCert As Byte()
+        Dim objCert As System.Security.Cryptography.X509Certificates.X509Certificate
+
+        Using dlgOpen As New OpenFileDialog
+            dlgOpen.Filter = "Certificate (*.cer)|*.cer|All files (*.*)|*.*"
+            If dlgOpen.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Try
+                bytCert = System.IO.File.ReadAllBytes(dlgOpen.FileName)
+                objCert = New System.Security.Cryptography.X509Certificates.X509Certificate(bytCert)
+            Catch ex As Exception
+                myMessageBox.ShowErrorMsg("Error_SMime_File", "")
+                Exit Sub
+            End Try
+        End Using
+
+        mySmimeSetting.CertData = bytCert
+        mySmimeSetting.CertSize = bytCert.Length.ToString
+        mySmimeSetting.AddressNo = myAdrNo
+        Dim strMailAddress As String = GetMailAddressFromCertName(objCert.Subject)
+        If strMailAddress <> "" Then
+            txtAddress.Text = strMailAddress
+        End If
+        dispSMimeStatus()
+    End Sub
+
     Private Sub btnSMimeDelete_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSMimeDelete_AcsD.Click
 
         ' Only the panel's copy is cleared; the caller's setting keeps its certificate until

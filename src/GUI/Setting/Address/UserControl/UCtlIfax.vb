@@ -97,6 +97,15 @@ Partial Public Class UCtlIfax
 
     End Sub
 
+    ''' <summary>
+    ''' Makes the capability settings (compression, paper and resolution) usable or not.
+    ''' </summary>
+    Private Sub controlEnabled(ByVal blnEnabled As Boolean)
+        grpCompression.Enabled = blnEnabled
+        grpPaper.Enabled = blnEnabled
+        grpResolution.Enabled = blnEnabled
+    End Sub
+
     '************************************************************
     '　機能　　：　クラス内で使用する、画面表示からデータオブジェクトへの変換関数
     '　引数　　：　[out]objIfaxMode：ジョブモード情報

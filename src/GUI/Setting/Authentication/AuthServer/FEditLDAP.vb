@@ -176,6 +176,70 @@ Public Class FEditLDAP
 
 #End Region
 
+#Region "初期化・データ"
+    ''' <summary>
+    ''' Binds each field to its validation definition and input type; the authentication method
+    ''' list comes from CAuthServerSetting.
+    ''' </summary>
+    Private Sub InitControl()
+        With Define.Validater.DefAuth_AuthSettingServerInfo
+            Call txtServerName.InitControl(.ServerName, GUI.UserComponent.PsaInputText.ControlType.Normal, lblServerName_Acs, lblNecessary, ttlToolTip)
+            With .LdapServerInfo
+                Call txtHost.InitControl(.ServerAddress, GUI.UserComponent.PsaInputText.ControlType.HalfWidth, lblHost_Acs, lblNecessary, ttlToolTip)
+                Call txtPortNumber.InitControl(.PortNo, GUI.UserComponent.PsaInputText.ControlType.Numeric, lblPortNumber_Acs, lblNecessary, ttlToolTip)
+                Call txtSslPortNumber.InitControl(.SslPortNo, GUI.UserComponent.PsaInputText.ControlType.Numeric, lblSslPortNumber_Acs, lblNecessary, ttlToolTip)
+                Call txtTimeOut.InitControl(.TimeOut, GUI.UserComponent.PsaInputText.ControlType.Numeric, lblTimeOut_Acs, lblNecessary, ttlToolTip)
+                Call txtSearchBase.InitControl(.SearchBase, GUI.UserComponent.PsaInputText.ControlType.Normal, lblSearchBase_Acs, lblNecessary, ttlToolTip)
+                Call txtSearchAttribute.InitControl(.SearchAttribute, GUI.UserComponent.PsaInputText.ControlType.HalfWidth, Nothing, lblNecessary, ttlToolTip)
+                Call GUI.UserComponent.CComboBox.InitControl(.AuthenticationMethod, cmbAuthMethod, lblAuthMethod_Acs, ttlToolTip)
+            End With
+        End With
+        Call GUI.UserComponent.CCheckBox.InitControl(chkSslOn_Acs, ttlToolTip)
+        CFormUtility.SetComboBoxItem(cmbAuthMethod, CAuthServerSetting.GetLdapAuthenticationItemList())
+        AddHandler cmbAuthMethod.SelectedIndexChanged, AddressOf cmbAuthMethod_SelectedIndexChanged
+    End Sub
+
+    Private Sub ObjectToGUI()
+        With myEditAuthenticationServerInfo
+            ' Index is numeric text shown with two digits, so "3" is shown as "03".
+            lblNumber.Text = .Index.PadLeft(2, "0"c)
+            txtServerName.Text = .ServerName
+            With .LdapServerInfo
+                txtHost.Text = .ServerAddress
+                chkSslOn_Acs.Checked = String.Equals(.SslOn, Boolean.TrueString, StringComparison.OrdinalIgnoreCase)
+                txtPortNumber.Text = .PortNo
+                txtSslPortNumber.Text = .SslPortNo
+                cmbAuthMethod.SelectedValue = .AuthenticationMethod
+                txtTimeOut.Text = .TimeOut
+                txtSearchBase.Text = .SearchBase
+                txtSearchAttribute.Text = .SearchAttribute
+                SetSearchAttributeEnable(.AuthenticationMethod)
+            End With
+        End With
+    End Sub
+
+    Private Sub GUIToObject(ByVal objAuthenticationServerInfo As CAuthenticationServerInfo)
+        With objAuthenticationServerInfo
+            .ServerName = txtServerName.Text
+            With .LdapServerInfo
+                .ServerAddress = txtHost.Text
+                .SslOn = CStr(chkSslOn_Acs.Checked)
+                .PortNo = txtPortNumber.Text
+                .SslPortNo = txtSslPortNumber.Text
+                .AuthenticationMethod = CStr(cmbAuthMethod.SelectedValue)
+                .TimeOut = txtTimeOut.Text
+                .SearchBase = txtSearchBase.Text
+                .SearchAttribute = txtSearchAttribute.Text
+            End With
+        End With
+    End Sub
+
+    ''' <summary>The search attribute is needed only for SASL.</summary>
+    Private Sub cmbAuthMethod_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetSearchAttributeEnable(CStr(cmbAuthMethod.SelectedValue))
+    End Sub
+#End Region
+
 #Region "サブルーチン共通"
     ''' <summary>
     ''' 指定した条件での設定コントロールの有効・無効と値を行う

@@ -53,6 +53,43 @@ Public Class FSelectMode
         End Set
     End Property
 
+#Region "初期化"
+    Private Sub myInit(ByVal _ParameterInfo As CParameterInfo, ByVal _DeviceInfo As DataObjectV511s.CDevice)
+        paramInfo = _ParameterInfo
+        devInfo = _DeviceInfo
+        msgBox = New Plugin.CtrPh10Plugin.Library.CMessageBox(paramInfo.MessageBoxTitle)
+        Plugin.CtrPh10Plugin.Library.CFormUtility.SetFormStyle(Me, Plugin.CtrPh10Plugin.Library.CFormUtility.FormSizeType.Size_400_240, btnOK, btnCancel, Nothing, ttpServerType, hlpServerType, paramInfo.HelpFolderPath, True, False, True)
+    End Sub
+
+    Private Sub lnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Plugin.CtrPh10Plugin.Library.CFormUtility.DoShowHelp(Me, hlpServerType)
+    End Sub
+#End Region
+
+#Region "データ"
+    ''' <summary>
+    ''' The radio buttons stand for the server type names that MfpServerSetting.CreateForm knows.
+    ''' </summary>
+    Private Function typeButtons() As Object(,)
+        Return New Object(,) {{rdoAD, "ActiveDirectory"}, {rdoSmb, "Ntlm"}, {rdoSmb2, "Ntlmv2"}, _
+                              {rdoNds, "Nds"}, {rdoLdap, "Ldap"}, {rdoNdsTcpip, "NdsOverTcpIp"}}
+    End Function
+
+    Private Sub ObjectToGUI()
+        Dim buttons As Object(,) = typeButtons()
+        For i As Integer = 0 To buttons.GetUpperBound(0)
+            CType(buttons(i, 0), RadioButton).Checked = (CStr(buttons(i, 1)) = serverType)
+        Next
+    End Sub
+
+    Private Sub GUIToObject()
+        Dim buttons As Object(,) = typeButtons()
+        For i As Integer = 0 To buttons.GetUpperBound(0)
+            If CType(buttons(i, 0), RadioButton).Checked Then serverType = CStr(buttons(i, 1))
+        Next
+    End Sub
+#End Region
+
 #Region "未使用UI関連"
     '----------------------------------------------------------------------
     '機能：キー押下時のキーイベント

@@ -528,7 +528,7 @@ Partial Public Class FEdit
 
     '出力許可の設定
     Public Sub SetEnabledData(ByVal strPcData As String, ByVal strPbData As String, ByVal strScData As String, _
-                              ByVal objPcComboBox As CComboBox, ByVal objPbComboBox As CComboBox, ByVal objCsComboBox As CComboBox)
+                              ByVal objPcComboBox As Parameter.CComboBox, ByVal objPbComboBox As Parameter.CComboBox, ByVal objCsComboBox As Parameter.CComboBox)
 
         ObjectToGUI_EnabledData()
 
@@ -624,9 +624,9 @@ Partial Public Class FEdit
     Public Sub GetEnabledData(ByRef strPcData As String,
                               ByRef strPbData As String,
                               ByRef strScData As String,
-                              ByRef objPcComboBox As CComboBox,
-                              ByRef objPbComboBox As CComboBox,
-                              ByRef objCsComboBox As CComboBox)
+                              ByRef objPcComboBox As Parameter.CComboBox,
+                              ByRef objPbComboBox As Parameter.CComboBox,
+                              ByRef objCsComboBox As Parameter.CComboBox)
 
         ' A combo with no selection reports "True", the same string IsVisibleEnabledData returns
         ' for SelectType.All.

@@ -320,9 +320,9 @@ Public Class UCtlLimitSettingAll
         LabelLimitSetting = LabelLimitSetting & "*:"
 
         '' カウンタクリア
-        CCheckBox.InitControl(Me.chkClearCounter_Acs, objToolTip)
+        UserComponent.CCheckBox.InitControl(Me.chkClearCounter_Acs, objToolTip)
         '' 編集する
-        CCheckBox.InitControl(Me.chkEdit_Acs, objToolTip)
+        UserComponent.CCheckBox.InitControl(Me.chkEdit_Acs, objToolTip)
 
     End Sub
     ''' <summary>
@@ -338,9 +338,9 @@ Public Class UCtlLimitSettingAll
         LabelLimitSetting = LabelLimitSetting & "*:"
 
         '' カウンタクリア
-        CCheckBox.InitControl(Me.chkClearCounter_Acs, objToolTip)
+        UserComponent.CCheckBox.InitControl(Me.chkClearCounter_Acs, objToolTip)
         '' 編集する
-        CCheckBox.InitControl(Me.chkEdit_Acs, objToolTip)
+        UserComponent.CCheckBox.InitControl(Me.chkEdit_Acs, objToolTip)
 
     End Sub
 

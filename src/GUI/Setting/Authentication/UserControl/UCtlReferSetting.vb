@@ -62,7 +62,7 @@ Partial Public Class UCtlReferSetting
                 ' Items are paired by position: licence group N goes with setting item N, so both
                 ' lists must be in the same order. The display text comes from myItemList, so
                 ' SetParameter must run first.
-                Call SetCheckList(CStr(myItemList(.Item(intIndex).ReferGroupNo)), CBool(.Item(intIndex).IsEnable), objUserReferSetting.Item(intIndex))
+                Call SetCheckList(CStr(myItemList(.Item(intIndex).ReferGroupNo)), CBool(.Item(intIndex).IsEnable), objUserReferSetting.ReferGroupCheck(intIndex))
             Next
         End With
         ' The ItemCheck handler is attached only after the list is filled.
@@ -126,8 +126,8 @@ Partial Public Class UCtlReferSetting
                 For intIndex As Integer = 0 To .Count - 1
                     ' CInt turns the stored CheckState into its enum value: Unchecked 0, Checked
                     ' 1, Indeterminate 2.
-                    objUserReferSetting.Item(intIndex).CheckState = CInt(Me.myItemState(Me.myItemIndex(intIndex)))
-                    Select Case objUserReferSetting.Item(intIndex).CheckState
+                    objUserReferSetting.ReferGroupCheck(intIndex).CheckState = CInt(Me.myItemState(Me.myItemIndex(intIndex)))
+                    Select Case objUserReferSetting.ReferGroupCheck(intIndex).CheckState
                         ' Indeterminate leaves IsEnable as it was loaded.
                         Case CheckState.Indeterminate
                             '状態を変化させない
@@ -145,7 +145,7 @@ Partial Public Class UCtlReferSetting
 #End Region
 
 #Region "Public Function"
-    Public Sub InitControl(ByVal objDefine As CAuthUserSetting, ByRef objToolTip As ToolTip)
+    Public Sub InitControl(ByVal objDefine As Define.Objects.Auth.CAuthUserSetting, ByRef objToolTip As ToolTip)
         Call UserComponent.CCheckBox.InitControl(Me.chkReferLevelEnable_Acs, objToolTip)
         Call UserComponent.CCheckBox.InitControl(Me.chkReferGroupEnable_Acs, objToolTip)
         With objDefine.ReferLicence

@@ -126,6 +126,11 @@ Partial Public Class FScanSetting
             btnCancel.PerformClick()
         End If
     End Sub
+    Private Sub lnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
+        'ヘルプ呼び出し
+        Library.CFormUtility.DoShowHelp(Me, hlpComSetting)
+    End Sub
+
 
     ''' <summary>
     ''' strListIndex must convert to a valid row index of lstSetting, and that row needs at least

@@ -304,5 +304,28 @@ Namespace GUI.Setting.Address.ProgramKey.Detail
                 .EnsureVisible(CInt(strListIndex))
             End With
         End Sub
+
+        ''' <summary>
+        ''' 結合エラー一覧の表示・非表示
+        ''' </summary>
+        ''' <param name="blnVisible">True で組合せエラーの一覧を表示する</param>
+        Private Sub VisibleCombinationErrorList(ByVal blnVisible As Boolean)
+            txtCombiErrorList.Visible = blnVisible
+            Splitter2.Visible = blnVisible
+        End Sub
+
+        ''' <summary>
+        ''' Selects the first row that SetErrorMessageControl marked with an error and moves the
+        ''' focus to the list, so its setting panel is shown.
+        ''' </summary>
+        Private Sub SetFocusErrorControl()
+            For Each objItem As ListViewItem In lstSetting.Items
+                If objItem.SubItems(COLUMN_RESULT).Text <> "" Then
+                    SelectListRow(objItem.Index.ToString)
+                    lstSetting.Focus()
+                    Exit For
+                End If
+            Next
+        End Sub
     End Class
 End Namespace

@@ -325,13 +325,13 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                 .ctlMlRcvSmtpEnable.InitControl(objParameterInfo.OnMessage, objParameterInfo.OffMessage, .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
                 ' SSL type and maximum connection count are set up read-only. Port numbers and
                 ' timeout are editable.
-                .ctlMlRcvSmtpSslType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), UCtlAdminSslTypeText.ControlType.Read, .ToolTip1, objParameterInfo, CConst.IsReadOnly.Yes, CConst.DoDispValueOnSpread.Yes)
-                .ctlMlRcvSmtpPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpPortNo), UCtlAdminText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
-                .ctlMlRcvSmtpSslPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslPortNo), UCtlAdminText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpSslType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), UserComponent.PsaInputText.ControlType.Read, .ToolTip1, objParameterInfo, CConst.IsReadOnly.Yes, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpPortNo), UserComponent.PsaInputText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpSslPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslPortNo), UserComponent.PsaInputText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpAuthType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), CAdmin.GetMailRcvSmtpAuthTypeItemList(), .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
                 ' The timeout field uses the ReadWriteTel text mode, unlike the two port fields,
                 ' which use ReadWriteNumber.
-                .ctlMlRcvSmtpTimeOut.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpTimeOut), UCtlAdminText.ControlType.ReadWriteTel, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpTimeOut.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpTimeOut), UserComponent.PsaInputText.ControlType.ReadWriteTel, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpLoginUse.InitControl(objParameterInfo.DoUseMessage, objParameterInfo.DoNotUseMessage, .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpPlainUse.InitControl(objParameterInfo.DoUseMessage, objParameterInfo.DoNotUseMessage, .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpCramMd5Use.InitControl(objParameterInfo.DoUseMessage, objParameterInfo.DoNotUseMessage, .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
@@ -344,7 +344,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                 .ctlMlRcvSmtpDomainFilterAdmission.InitControl(.ToolTip1, objParameterInfo, UCtlAdminListMailReceiveSmtpDomainFilter.DomainModeType.Admission, CConst.DoDispValueOnSpread.No)
                 .ctlMlRcvSmtpDomainFilterRejection.InitControl(.ToolTip1, objParameterInfo, UCtlAdminListMailReceiveSmtpDomainFilter.DomainModeType.Rejection, CConst.DoDispValueOnSpread.No)
                 .ctlMlRcvSmtpDsnResult.InitControl(objParameterInfo.DoUseMessage, objParameterInfo.DoNotUseMessage, .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
-                .ctlMlRcvSmtpMaxConnectCount.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpMaxConnectCount), UCtlAdminText.ControlType.ReadNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.Yes, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpMaxConnectCount.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpMaxConnectCount), UserComponent.PsaInputText.ControlType.ReadNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.Yes, CConst.DoDispValueOnSpread.Yes)
 
             End With
 

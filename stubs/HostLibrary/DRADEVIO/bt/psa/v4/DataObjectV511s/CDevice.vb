@@ -1,57 +1,76 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CDevice.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
 
-   ''' <summary>CDevice</summary>
    <Serializable()>
    Public Class CDevice
-      Implements Global.DRADEVIO.bt.psa.v2.DataObject.IDevice
+      Inherits CDataObject
+      Implements v2.DataObject.IDevice
 
-      Public Property AdminDeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property AdminDeviceInfo As New CAdminDeviceInfo()
+      Public Function Copy() As CDevice
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DeviceData As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData()
-      Public Property DeviceDataB01 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData()
-      Public Property DeviceDataB02 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData()
+      Public Property DeviceData As New Device.CDeviceData()
+      Public Property DeviceDataB01 As New Device.CDeviceData()
+      Public Property DeviceDataB02 As New Device.CDeviceData()
       Public Property FWVersion As String = ""
       Public Property HostAddress As String = ""
-      Public Function Key() As String
-         Throw New NotImplementedException()
-      End Function
-
       Public Property MacAddress As String = ""
       Public Property ModelName As String = ""
       Public Property SysName As String = ""
       Public Property SysObjectId As String = ""
-      Public Function WhatIsMyFaxMarketArea() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.FaxMarketAreaType
-         Throw New NotImplementedException()
+      ''' <summary>The key of this data format: the results of a load are filed under it.</summary>
+      Public Function Key() As String
+         Return Me.GetType().FullName
       End Function
 
-      Public Function WhatIsMyMarketArea() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.MarketAreaType
-         Throw New NotImplementedException()
+      ''' <summary>The fax market area the device reports (DeviceGeneralInfo.MarketArea); Other when it names none of them.</summary>
+      Public Function WhatIsMyFaxMarketArea() As Device.Common.CEnumDefine.FaxMarketAreaType
+         Dim result As Device.Common.CEnumDefine.FaxMarketAreaType
+         Dim strArea As String = DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea
+         If strArea <> "" AndAlso [Enum].TryParse(strArea, True, result) Then Return result
+         Return Device.Common.CEnumDefine.FaxMarketAreaType.Other
       End Function
 
+      ''' <summary>The market area the device reports (DeviceGeneralInfo.MarketArea).</summary>
+      Public Function WhatIsMyMarketArea() As Device.Common.CEnumDefine.MarketAreaType
+         Dim strArea As String = DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea.Replace("_", "").ToUpperInvariant()
+         Select Case strArea
+            Case "JAPAN"
+               Return Device.Common.CEnumDefine.MarketAreaType.mJapan
+            Case "NORTHAMERICA", "USA"
+               Return Device.Common.CEnumDefine.MarketAreaType.North_America
+            Case "NONRESTRICTED"
+               Return Device.Common.CEnumDefine.MarketAreaType.NonRestricted
+         End Select
+         Return Device.Common.CEnumDefine.MarketAreaType.Other
+      End Function
 
-      ''' <summary>‹DataObjectV511s.CDevice.AdminDeviceInfo›</summary>
+      ''' <summary>The AdminDeviceInfo part of CDevice.</summary>
       <Serializable()>
       Public Class CAdminDeviceInfo
+         Inherits CDataObject
 
-         Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+         Public Function Copy() As CAdminDeviceInfo
+            Return CDataModelCopy.DeepCopy(Me)
          End Function
 
-         Public Property EnableFunctionInfo2 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo.CEnableFunctionInfo2 = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo.CEnableFunctionInfo2()
+         Public Property EnableFunctionInfo2 As New CEnableFunctionInfo2()
+         Public Property PrinterStatus As Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
+         Public Property ScannerStatus As Device.AdminInfo.Status.CScannerStatus.EDeviceScannerStatus
 
-         ''' <summary>‹DataObjectV511s.CDevice.AdminDeviceInfo.EnableFunctionInfo2›</summary>
+         ''' <summary>The EnableFunctionInfo2 part of AdminDeviceInfo.</summary>
          <Serializable()>
          Public Class CEnableFunctionInfo2
+            Inherits CDataObject
 
-            Public Property FunctionBitStatus As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo.CEnableFunctionInfo2.CFunctionBitStatus = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice.CAdminDeviceInfo.CEnableFunctionInfo2.CFunctionBitStatus()
+            Public Property FunctionBitStatus As New CFunctionBitStatus()
 
-            ''' <summary>‹DataObjectV511s.CDevice.AdminDeviceInfo.EnableFunctionInfo2.FunctionBitStatus›</summary>
+            ''' <summary>The FunctionBitStatus part of EnableFunctionInfo2.</summary>
             <Serializable()>
             Public Class CFunctionBitStatus
+               Inherits CDataObject
 
                Public Property FunctionCode As String = ""
                Public Property IsFEK As Boolean

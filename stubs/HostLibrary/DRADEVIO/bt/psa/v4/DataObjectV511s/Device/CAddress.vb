@@ -1,49 +1,53 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAddress.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
-   ''' <summary>Device.CAddress</summary>
    <Serializable()>
    Public Class CAddress
+      Inherits CDataObject
 
-      Public Property AbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbrCollection()
-      Public Property AbbrConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CAbbrConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CAbbrConfiguration()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property AbbrCollection As New Device.Address.CAbbrCollection()
+      Public Property AbbrConfiguration As New CAbbrConfiguration()
+      Public Function Copy() As CAddress
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property GroupAbbrCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbrCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbrCollection()
-      Public Property GroupAbbrConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CGroupAbbrConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CGroupAbbrConfiguration()
-      Public Property ProgramKeyCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKeyCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKeyCollection()
-      Public Property ProgramKeyConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CProgramKeyConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CProgramKeyConfiguration()
-      Public Property ProgramPageNameInf As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CProgramPageNameInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress.CProgramPageNameInf()
+      Public Property GroupAbbrCollection As New Device.Address.CGroupAbbrCollection()
+      Public Property GroupAbbrConfiguration As New CGroupAbbrConfiguration()
+      Public Property ProgramKeyCollection As New Device.Address.CProgramKeyCollection()
+      Public Property ProgramKeyConfiguration As New CProgramKeyConfiguration()
+      Public Property ProgramPageNameInf As New CProgramPageNameInf()
 
-      ''' <summary>‹Device.CAddress.AbbrConfiguration›</summary>
+      ''' <summary>The AbbrConfiguration part of CAddress.</summary>
       <Serializable()>
       Public Class CAbbrConfiguration
+         Inherits CDataObject
 
          Public Property MaxValue As String = ""
       End Class
 
-      ''' <summary>‹Device.CAddress.GroupAbbrConfiguration›</summary>
+      ''' <summary>The GroupAbbrConfiguration part of CAddress.</summary>
       <Serializable()>
       Public Class CGroupAbbrConfiguration
+         Inherits CDataObject
 
          Public Property MaxValue As String = ""
       End Class
 
-      ''' <summary>‹Device.CAddress.ProgramKeyConfiguration›</summary>
+      ''' <summary>The ProgramKeyConfiguration part of CAddress.</summary>
       <Serializable()>
       Public Class CProgramKeyConfiguration
+         Inherits CDataObject
 
          Public Property MaxValue As String = ""
       End Class
 
-      ''' <summary>‹Device.CAddress.ProgramPageNameInf›</summary>
+      ''' <summary>The ProgramPageNameInf part of CAddress.</summary>
       <Serializable()>
       Public Class CProgramPageNameInf
+         Inherits CDataObject
 
          Public Property ProgramKeyPerPage As String = ""
-         Public Property ProgramPageNameList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CProgramPageNameList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CProgramPageNameList()
+         Public Property ProgramPageNameList As New Device.Address.Parameter.CProgramPageNameList()
       End Class
    End Class
 

@@ -1,30 +1,44 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthentication.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
-   ''' <summary>Device.CAuthentication</summary>
    <Serializable()>
    Public Class CAuthentication
+      Inherits CDataObject
 
-      Public Property AuthCapability As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAuthentication.CAuthCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAuthentication.CAuthCapability()
-      Public Property AuthSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAuthentication
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property AuthCapability As New CAuthCapability()
+      Public Property AuthSetting As New Device.UserAuth.CAuthSetting()
+      Public Function Copy() As CAuthentication
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Function GetTrackMaxEntryCount() As Integer
-         Throw New NotImplementedException()
-      End Function
-
+      Public Property TrackCollection As New Device.UserAuth.CTrackInfoCollection()
+      Public Property UserCollection As New Device.UserAuth.CUserInfoCollection()
+      ''' <summary>The number of user entries allowed: AssignedAuthUser when users and tracks share the entries, else MaxEntry.</summary>
       Public Function GetUserMaxEntryCount() As Integer
-         Throw New NotImplementedException()
+         If AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuthAndTrack Then
+            Return ToCount(AuthSetting.AuthMode.AssignedAuthUser)
+         End If
+         Return ToCount(AuthCapability.MaxEntry)
       End Function
 
-      Public Property TrackCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection()
-      Public Property UserCollection As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfoCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfoCollection()
+      ''' <summary>The number of track entries allowed: what users leave of MaxEntry when they share the entries, else MaxEntry.</summary>
+      Public Function GetTrackMaxEntryCount() As Integer
+         If AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuthAndTrack Then
+            Return ToCount(AuthCapability.MaxEntry) - ToCount(AuthSetting.AuthMode.AssignedAuthUser)
+         End If
+         Return ToCount(AuthCapability.MaxEntry)
+      End Function
 
-      ''' <summary>‹CAuthentication.AuthCapability›</summary>
+      Private Shared Function ToCount(ByVal strValue As String) As Integer
+         Dim intValue As Integer
+         Integer.TryParse(strValue, intValue)
+         Return intValue
+      End Function
+
+      ''' <summary>The AuthCapability part of CAuthentication.</summary>
       <Serializable()>
       Public Class CAuthCapability
+         Inherits CDataObject
 
          Public Property MaxEntry As String = ""
       End Class

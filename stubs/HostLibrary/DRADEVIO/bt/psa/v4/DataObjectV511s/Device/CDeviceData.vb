@@ -1,19 +1,29 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CDeviceData.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
-   ''' <summary>Device.CDeviceData</summary>
    <Serializable()>
    Public Class CDeviceData
+      Inherits CDataObject
 
-      Public Property Address As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAddress()
-      Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CAuthentication()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property Address As New Device.CAddress()
+      Public Property Authentication As New Device.CAuthentication()
+      Public Function Copy() As CDeviceData
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DeviceAdminSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting()
-      Public Property DeviceBox As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceBox = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceBox()
-      Public Property WhatIsMyUnitType As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.UnitType
+      Public Property DeviceAdminSetting As New Device.CDeviceAdminSetting()
+      Public Property DeviceBox As New Device.CDeviceBox()
+      ''' <summary>The unit of lengths the panel uses (PermanentSetting.Panel.Unit: "Metric", "Inch" ...).</summary>
+      Public ReadOnly Property WhatIsMyUnitType() As Device.Common.CEnumDefine.UnitType
+         Get
+            Dim strUnit As String = DeviceAdminSetting.PermanentSetting.Panel.Unit
+            If strUnit.StartsWith("Inch", StringComparison.OrdinalIgnoreCase) Then
+               If strUnit.IndexOf("Decimal", StringComparison.OrdinalIgnoreCase) >= 0 Then Return Device.Common.CEnumDefine.UnitType.INCH_DECIMAL
+               Return Device.Common.CEnumDefine.UnitType.INCH_FRACTIONS
+            End If
+            Return Device.Common.CEnumDefine.UnitType.UnitTypeMetric
+         End Get
+      End Property
    End Class
 
 End Namespace

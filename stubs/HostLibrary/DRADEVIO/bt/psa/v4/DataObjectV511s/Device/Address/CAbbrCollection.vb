@@ -1,18 +1,44 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAbbrCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 
-   ''' <summary>Device.Address.CAbbrCollection</summary>
+   ''' <summary>A list of CAbbr.</summary>
    <Serializable()>
    Public Class CAbbrCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbr)
+      Inherits CDataList(Of Device.Address.CAbbr)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbrCollection
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CAbbrCollection
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property IsEdited As Boolean
-      Public Property IsError As Boolean
-      Public Property VersionKey As String = ""
+      ''' <summary>True when any item was added, edited or deleted.</summary>
+      Public Function IsEdited() As Boolean
+         For Each objItem As CAbbr In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
+      End Function
+
+      ''' <summary>True when any item is in error.</summary>
+      Public Function IsError() As Boolean
+         For Each objItem As CAbbr In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
+      End Function
+
+      ''' <summary>The key this list is filed under on the clipboard: its type, which names the data format.</summary>
+      Public ReadOnly Property VersionKey() As String
+         Get
+            Return Me.GetType().FullName
+         End Get
+      End Property
+
+      ''' <summary>The number of items held.</summary>
+      Public ReadOnly Property DataCount() As Integer
+         Get
+            Return Me.Count
+         End Get
+      End Property
    End Class
 
 End Namespace

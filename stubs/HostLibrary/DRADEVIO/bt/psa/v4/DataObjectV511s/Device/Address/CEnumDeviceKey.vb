@@ -1,15 +1,16 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CEnumDeviceKey.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 
-   ''' <summary>Device.Address.CEnumDeviceKey</summary>
    <Serializable()>
    Public Class CEnumDeviceKey
+      Inherits CDataObject
 
-      Public Shared Property ListColumnItemNo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CEnumDeviceKey.CListColumnItemNo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CEnumDeviceKey.CListColumnItemNo()
+      Public Shared Property ListColumnItemNo As New CListColumnItemNo()
 
-      ''' <summary>‹CEnumDeviceKey.ListColumnItemNo›</summary>
+      ''' <summary>The ListColumnItemNo part of CEnumDeviceKey.</summary>
       <Serializable()>
       Public Class CListColumnItemNo
+         Inherits CDataObject
 
          Public Property ctAbbrEditFlag As Integer
          Public Property ctAbbrName As Integer

@@ -1,92 +1,133 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CProgramKey.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 
-   ''' <summary>Device.Address.CProgramKey</summary>
    <Serializable()>
    Public Class CProgramKey
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CProgramKey
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DispKeyNo As String = ""
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property EnableCommunicationSetting As String = ""
       Public Property EnableScanSetting As String = ""
-      Public Property FaxConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration()
+      Public Property FaxConfiguration As New CFaxConfiguration()
       Public Property IsEnableCommunicationSetting() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableCommunicationSetting)
+            Return CDataModelCopy.IsOn(EnableCommunicationSetting)
          End Get
          Set(ByVal value As Boolean)
-            EnableCommunicationSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableCommunicationSetting = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnableScanSetting() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableScanSetting)
+            Return CDataModelCopy.IsOn(EnableScanSetting)
          End Get
          Set(ByVal value As Boolean)
-            EnableScanSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableScanSetting = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property IsEntry As Boolean
-      Public Property IsError As Boolean
-      Public Function IsExist() As Boolean
-         Throw New NotImplementedException()
-      End Function
-
-      Public Property JobCommonConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration()
+      Public Property JobCommonConfiguration As New CJobCommonConfiguration()
       Public Property KeyNo As String = ""
       Public Property Name As String = ""
-      Public Property PrintConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration()
-      Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CReferLicence()
-      Public Property ScanConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration()
-      Public Property SendConfiguration As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration()
-      Public Sub SetDefault(ByVal arg1 As Boolean)
-         Throw New NotImplementedException()
-      End Sub
+      Public Property PrintConfiguration As New CPrintConfiguration()
+      Public Property ReferLicence As New Device.Address.Parameter.CReferLicence()
+      Public Property ScanConfiguration As New CScanConfiguration()
+      Public Property SendConfiguration As New CSendConfiguration()
+      Public ReadOnly Property DispKeyNo() As String
+         Get
+            Return KeyNo
+         End Get
+      End Property
 
-      Public Property WhatIsMySendGroup As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.SendGroupType
-      Public Function WhatIsMySendMode() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.SendModeType
-         Throw New NotImplementedException()
+      ''' <summary>True when the key holds data (a name or a destination) and its slot is not empty or deleted.</summary>
+      Public Function IsExist() As Boolean
+         If Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) Then Return False
+         Return Name <> "" OrElse SendConfiguration.AddressInfo.SendMode <> ""
       End Function
 
-      Public Property WhatIsMyTargetModel As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.TargetModelType
+      ''' <summary>A registered key: it holds data and is not in error.</summary>
+      Public ReadOnly Property IsEntry() As Boolean
+         Get
+            Return IsExist() AndAlso Not IsError
+         End Get
+      End Property
 
-      ''' <summary>‹CProgramKey.FaxConfiguration›</summary>
+      Public ReadOnly Property IsError() As Boolean
+         Get
+            Return Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
+         End Get
+      End Property
+
+      ''' <summary>Clears the key back to the state of a new one; the number and the edit flag stay.</summary>
+      Public Sub SetDefault(ByVal blnIsEntry As Boolean)
+         Dim objNew As New CProgramKey()
+         Name = objNew.Name
+         EnableCommunicationSetting = objNew.EnableCommunicationSetting
+         EnableScanSetting = objNew.EnableScanSetting
+         FaxConfiguration = objNew.FaxConfiguration
+         JobCommonConfiguration = objNew.JobCommonConfiguration
+         PrintConfiguration = objNew.PrintConfiguration
+         ScanConfiguration = objNew.ScanConfiguration
+         SendConfiguration = objNew.SendConfiguration
+         ReferLicence = objNew.ReferLicence
+      End Sub
+
+      Public ReadOnly Property WhatIsMySendGroup() As Device.Common.CEnumDefine.SendGroupType
+         Get
+            Return Device.Common.CEnumDefine.ToSendGroupType(SendConfiguration.SendGroup)
+         End Get
+      End Property
+
+      Public Function WhatIsMySendMode() As Device.Common.CEnumDefine.SendModeType
+         Return Device.Common.CEnumDefine.ToSendModeType(SendConfiguration.AddressInfo.SendMode)
+      End Function
+
+      Public ReadOnly Property WhatIsMyTargetModel() As Device.Common.CEnumDefine.TargetModelType
+         Get
+            Return Device.Common.CEnumDefine.ToTargetModelType(FaxConfiguration.NetworkFaxMode.Model)
+         End Get
+      End Property
+
+      ''' <summary>The FaxConfiguration part of CProgramKey.</summary>
       <Serializable()>
       Public Class CFaxConfiguration
+         Inherits CDataObject
 
-         Public Property FaxCommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFaxCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFaxCommonMode()
-         Public Property FaxSendMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode()
-         Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CIfaxMode()
-         Public Property NetworkFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CNetworkFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CNetworkFaxMode()
+         Public Property FaxCommonMode As New Device.Address.Parameter.CFaxCommonMode()
+         Public Property FaxSendMode As New CFaxSendMode()
+         Public Property IfaxMode As New CIfaxMode()
+         Public Property NetworkFaxMode As New CNetworkFaxMode()
 
-         ''' <summary>‹CProgramKey.FaxConfiguration.FaxSendMode›</summary>
+         ''' <summary>The FaxSendMode part of FaxConfiguration.</summary>
          <Serializable()>
          Public Class CFaxSendMode
+            Inherits CDataObject
 
             Public Property FCode As String = ""
             Public Property PasswordSend As String = ""
             Public Property PollingSend As String = ""
             Public Property QuickSend As String = ""
-            Public Property Timer As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode.CTimer = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode.CTimer()
+            Public Property Timer As New CTimer()
             Public Property TxPWD As String = ""
             Public Property TxSUB As String = ""
 
-            ''' <summary>‹CProgramKey.FaxConfiguration.FaxSendMode.Timer›</summary>
+            ''' <summary>The Timer part of FaxSendMode.</summary>
             <Serializable()>
             Public Class CTimer
+               Inherits CDataObject
 
                Public Property Enable As String = ""
-               Public Property TimeAccessValue As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode.CTimer.CTimeAccessValue = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CFaxConfiguration.CFaxSendMode.CTimer.CTimeAccessValue()
+               Public Property TimeAccessValue As New CTimeAccessValue()
 
-               ''' <summary>‹CProgramKey.FaxConfiguration.FaxSendMode.Timer.TimeAccessValue›</summary>
+               ''' <summary>The TimeAccessValue part of Timer.</summary>
                <Serializable()>
                Public Class CTimeAccessValue
+                  Inherits CDataObject
 
                   Public Property Hour As String = ""
                   Public Property Minute As String = ""
@@ -94,78 +135,85 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             End Class
          End Class
 
-         ''' <summary>‹CProgramKey.FaxConfiguration.IfaxMode›</summary>
+         ''' <summary>The IfaxMode part of FaxConfiguration.</summary>
          <Serializable()>
          Public Class CIfaxMode
+            Inherits CDataObject
 
-            Public Property Capability As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CCapability = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CCapability()
+            Public Property Capability As New Device.Address.Parameter.CCapability()
          End Class
 
-         ''' <summary>‹CProgramKey.FaxConfiguration.NetworkFaxMode›</summary>
+         ''' <summary>The NetworkFaxMode part of FaxConfiguration.</summary>
          <Serializable()>
          Public Class CNetworkFaxMode
+            Inherits CDataObject
 
             Public Property Model As String = ""
          End Class
       End Class
 
-      ''' <summary>‹CProgramKey.JobCommonConfiguration›</summary>
+      ''' <summary>The JobCommonConfiguration part of CProgramKey.</summary>
       <Serializable()>
       Public Class CJobCommonConfiguration
+         Inherits CDataObject
 
-         Public Property ColorInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo()
-         Public Property ImageAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CImageAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CImageAdjust()
-         Public Property JobInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo()
+         Public Property ColorInfo As New CColorInfo()
+         Public Property ImageAdjust As New CImageAdjust()
+         Public Property JobInfo As New CJobInfo()
 
-         ''' <summary>‹CProgramKey.JobCommonConfiguration.ColorInfo›</summary>
+         ''' <summary>The ColorInfo part of JobCommonConfiguration.</summary>
          <Serializable()>
          Public Class CColorInfo
+            Inherits CDataObject
 
             Public Property AutoInfo As String = ""
-            Public Property BaseColor As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo.CBaseColor = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo.CBaseColor()
+            Public Property BaseColor As New CBaseColor()
             Public Property BiColor As String = ""
-            Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+            Public Function Copy() As CColorInfo
+               Return CDataModelCopy.DeepCopy(Me)
             End Function
 
             Public Property GlossMode As String = ""
             Public Property IsAutoInfo() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoInfo)
+                  Return CDataModelCopy.IsOn(AutoInfo)
                End Get
                Set(ByVal value As Boolean)
-                  AutoInfo = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
 
             Public Property Mode As String = ""
-            Public Property MonoColor As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo.CMonoColor = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CColorInfo.CMonoColor()
+            Public Property MonoColor As New CMonoColor()
             Public Property TextLevel As String = ""
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.ColorInfo.BaseColor›</summary>
+            ''' <summary>The BaseColor part of ColorInfo.</summary>
             <Serializable()>
             Public Class CBaseColor
+               Inherits CDataObject
 
                Public Property Color As String = ""
                Public Property Enable As String = ""
             End Class
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.ColorInfo.MonoColor›</summary>
+            ''' <summary>The MonoColor part of ColorInfo.</summary>
             <Serializable()>
             Public Class CMonoColor
+               Inherits CDataObject
 
                Public Property Color As String = ""
                Public Property Mode As String = ""
             End Class
          End Class
 
-         ''' <summary>‹CProgramKey.JobCommonConfiguration.ImageAdjust›</summary>
+         ''' <summary>The ImageAdjust part of JobCommonConfiguration.</summary>
          <Serializable()>
          Public Class CImageAdjust
+            Inherits CDataObject
 
             Public Property AutoExpo As String = ""
             Public Property BackGroundDensity As String = ""
-            Public Property Balance As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CImageAdjust.CBalance = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CImageAdjust.CBalance()
+            Public Property Balance As New CBalance()
             Public Property Blue As String = ""
             Public Property Brightness As String = ""
             Public Property Contrast As String = ""
@@ -176,10 +224,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             Public Property Hue As String = ""
             Public Property IsAutoExpo() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoExpo)
+                  Return CDataModelCopy.IsOn(AutoExpo)
                End Get
                Set(ByVal value As Boolean)
-                  AutoExpo = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  AutoExpo = CDataModelCopy.OnText(value)
                End Set
             End Property
 
@@ -188,9 +236,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             Public Property Saturation As String = ""
             Public Property Sharpness As String = ""
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.ImageAdjust.Balance›</summary>
+            ''' <summary>The Balance part of ImageAdjust.</summary>
             <Serializable()>
             Public Class CBalance
+               Inherits CDataObject
 
                Public Property Black As String = ""
                Public Property Cyan As String = ""
@@ -199,47 +248,51 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             End Class
          End Class
 
-         ''' <summary>‹CProgramKey.JobCommonConfiguration.JobInfo›</summary>
+         ''' <summary>The JobInfo part of JobCommonConfiguration.</summary>
          <Serializable()>
          Public Class CJobInfo
+            Inherits CDataObject
 
-            Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CBoxAttribute()
+            Public Property BoxAttribute As New CBoxAttribute()
             Public Property BoxID As String = ""
-            Public Property BoxJobIDList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CBoxJobIDList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CBoxJobIDList()
+            Public Property BoxJobIDList As New CBoxJobIDList()
             Public Property JobName As String = ""
             Public Property JobType As String = ""
-            Public Property LockJobInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CLockJobInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CLockJobInfo()
+            Public Property LockJobInfo As New CLockJobInfo()
             Public Property Password As String = ""
             Public Property ProofPrint As String = ""
-            Public Property TrackInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CTrackInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CJobCommonConfiguration.CJobInfo.CTrackInfo()
+            Public Property TrackInfo As New CTrackInfo()
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.JobInfo.BoxAttribute›</summary>
+            ''' <summary>The BoxAttribute part of JobInfo.</summary>
             <Serializable()>
             Public Class CBoxAttribute
+               Inherits CDataObject
 
                Public Property Attribute As String = ""
                Public Property Category As String = ""
                Public Property Type As String = ""
             End Class
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.JobInfo.BoxJobIDList›</summary>
+            ''' <summary>The BoxJobIDList part of JobInfo.</summary>
             <Serializable()>
             Public Class CBoxJobIDList
-               Inherits Global.System.Collections.Generic.List(Of String)
+               Inherits CDataList(Of String)
 
             End Class
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.JobInfo.LockJobInfo›</summary>
+            ''' <summary>The LockJobInfo part of JobInfo.</summary>
             <Serializable()>
             Public Class CLockJobInfo
+               Inherits CDataObject
 
                Public Property LockJobID As String = ""
                Public Property LockPassword As String = ""
             End Class
 
-            ''' <summary>‹CProgramKey.JobCommonConfiguration.JobInfo.TrackInfo›</summary>
+            ''' <summary>The TrackInfo part of JobInfo.</summary>
             <Serializable()>
             Public Class CTrackInfo
+               Inherits CDataObject
 
                Public Property TrackName As String = ""
                Public Property TrackPassword As String = ""
@@ -247,24 +300,27 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          End Class
       End Class
 
-      ''' <summary>‹CProgramKey.PrintConfiguration›</summary>
+      ''' <summary>The PrintConfiguration part of CProgramKey.</summary>
       <Serializable()>
       Public Class CPrintConfiguration
+         Inherits CDataObject
 
-         Public Property TextPrintInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo()
+         Public Property TextPrintInfo As New CTextPrintInfo()
 
-         ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo›</summary>
+         ''' <summary>The TextPrintInfo part of PrintConfiguration.</summary>
          <Serializable()>
          Public Class CTextPrintInfo
+            Inherits CDataObject
 
-            Public Property DateStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp()
-            Public Property HeaderFooterStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp()
-            Public Property PageStamp As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp()
-            Public Property Stamp As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp()
+            Public Property DateStamp As New CDateStamp()
+            Public Property HeaderFooterStamp As New Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp()
+            Public Property PageStamp As New CPageStamp()
+            Public Property Stamp As New CStamp()
 
-            ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.DateStamp›</summary>
+            ''' <summary>The DateStamp part of TextPrintInfo.</summary>
             <Serializable()>
             Public Class CDateStamp
+               Inherits CDataObject
 
                Public Property CharacterPoint As String = ""
                Public Property CharacterSize As String = ""
@@ -274,55 +330,58 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property Enable As String = ""
                Public Property IsEnable() As Boolean
                   Get
-                     Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                     Return CDataModelCopy.IsOn(Enable)
                   End Get
                   Set(ByVal value As Boolean)
-                     Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                     Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
 
                Public Property Only1stPage As String = ""
                Public Property Position As String = ""
-               Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust()
+               Public Property PositionAdjust As New CPositionAdjust()
                Public Property TimeType As String = ""
 
-               ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust›</summary>
+               ''' <summary>The PositionAdjust part of DateStamp.</summary>
                <Serializable()>
                Public Class CPositionAdjust
+                  Inherits CDataObject
 
-                  Public Property Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust.CHorizontal()
-                  Public Property Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CDateStamp.CPositionAdjust.CVertical()
+                  Public Property Horizontal As New CHorizontal()
+                  Public Property Vertical As New CVertical()
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal›</summary>
+                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CHorizontal
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
                      Public Property Value As String = ""
                   End Class
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical›</summary>
+                  ''' <summary>The Vertical part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CVertical
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
@@ -331,9 +390,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                End Class
             End Class
 
-            ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.PageStamp›</summary>
+            ''' <summary>The PageStamp part of TextPrintInfo.</summary>
             <Serializable()>
             Public Class CPageStamp
+               Inherits CDataObject
 
                Public Property CharacterPoint As String = ""
                Public Property CharacterType As String = ""
@@ -341,58 +401,61 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property Enable As String = ""
                Public Property IsEnable() As Boolean
                   Get
-                     Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                     Return CDataModelCopy.IsOn(Enable)
                   End Get
                   Set(ByVal value As Boolean)
-                     Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                     Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
 
                Public Property Position As String = ""
-               Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust()
+               Public Property PositionAdjust As New CPositionAdjust()
                Public Property StampCopyInsert As String = ""
                Public Property StampCover As String = ""
                Public Property StartChapter As String = ""
                Public Property StartPage As String = ""
                Public Property Type As String = ""
 
-               ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust›</summary>
+               ''' <summary>The PositionAdjust part of PageStamp.</summary>
                <Serializable()>
                Public Class CPositionAdjust
+                  Inherits CDataObject
 
-                  Public Property Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust.CHorizontal()
-                  Public Property Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CPageStamp.CPositionAdjust.CVertical()
+                  Public Property Horizontal As New CHorizontal()
+                  Public Property Vertical As New CVertical()
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal›</summary>
+                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CHorizontal
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
                      Public Property Value As String = ""
                   End Class
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical›</summary>
+                  ''' <summary>The Vertical part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CVertical
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
@@ -401,9 +464,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                End Class
             End Class
 
-            ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.Stamp›</summary>
+            ''' <summary>The Stamp part of TextPrintInfo.</summary>
             <Serializable()>
             Public Class CStamp
+               Inherits CDataObject
 
                Public Property CharacterSize As String = ""
                Public Property Color As String = ""
@@ -411,56 +475,59 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property Enable As String = ""
                Public Property IsEnable() As Boolean
                   Get
-                     Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                     Return CDataModelCopy.IsOn(Enable)
                   End Get
                   Set(ByVal value As Boolean)
-                     Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                     Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
 
                Public Property Only1stPage As String = ""
                Public Property Position As String = ""
-               Public Property PositionAdjust As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust()
+               Public Property PositionAdjust As New CPositionAdjust()
                Public Property Type As String = ""
                Public Property TypeSelect As String = ""
 
-               ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust›</summary>
+               ''' <summary>The PositionAdjust part of Stamp.</summary>
                <Serializable()>
                Public Class CPositionAdjust
+                  Inherits CDataObject
 
-                  Public Property Horizontal As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust.CHorizontal = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust.CHorizontal()
-                  Public Property Vertical As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust.CVertical = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CPrintConfiguration.CTextPrintInfo.CStamp.CPositionAdjust.CVertical()
+                  Public Property Horizontal As New CHorizontal()
+                  Public Property Vertical As New CVertical()
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal›</summary>
+                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CHorizontal
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
                      Public Property Value As String = ""
                   End Class
 
-                  ''' <summary>‹CProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical›</summary>
+                  ''' <summary>The Vertical part of PositionAdjust.</summary>
                   <Serializable()>
                   Public Class CVertical
+                     Inherits CDataObject
 
                      Public Property Direction As String = ""
                      Public Property Enable As String = ""
                      Public Property IsEnable() As Boolean
                         Get
-                           Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                           Return CDataModelCopy.IsOn(Enable)
                         End Get
                         Set(ByVal value As Boolean)
-                           Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                           Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
 
@@ -471,116 +538,118 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          End Class
       End Class
 
-      ''' <summary>‹CProgramKey.ScanConfiguration›</summary>
+      ''' <summary>The ScanConfiguration part of CProgramKey.</summary>
       <Serializable()>
       Public Class CScanConfiguration
+         Inherits CDataObject
 
-         Public Property Bind As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CBind = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CBind()
-         Public Property BookCopy As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CBookCopy = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CBookCopy()
+         Public Property Bind As New CBind()
+         Public Property BookCopy As New CBookCopy()
          Public Property CatalogShot As String = ""
-         Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+         Public Function Copy() As CScanConfiguration
+            Return CDataModelCopy.DeepCopy(Me)
          End Function
 
          Public Property CoverAndDuplex As String = ""
          Public Property DividedReading As String = ""
          Public Property DoneStamp As String = ""
          Public Property DuplexMode As String = ""
-         Public Property EncipherPdfSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CEncipherPdfSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CEncipherPdfSetting()
+         Public Property EncipherPdfSetting As New CEncipherPdfSetting()
          Public Property FileFormat As String = ""
          Public Property IsCoverAndDuplex() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(CoverAndDuplex)
+               Return CDataModelCopy.IsOn(CoverAndDuplex)
             End Get
             Set(ByVal value As Boolean)
-               CoverAndDuplex = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               CoverAndDuplex = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsDividedReading() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(DividedReading)
+               Return CDataModelCopy.IsOn(DividedReading)
             End Get
             Set(ByVal value As Boolean)
-               DividedReading = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               DividedReading = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsDoneStamp() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(DoneStamp)
+               Return CDataModelCopy.IsOn(DoneStamp)
             End Get
             Set(ByVal value As Boolean)
-               DoneStamp = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               DoneStamp = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsDuplexMode() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(DuplexMode)
+               Return CDataModelCopy.IsOn(DuplexMode)
             End Get
             Set(ByVal value As Boolean)
-               DuplexMode = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               DuplexMode = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsNegPosReverse() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(NegPosReverse)
+               Return CDataModelCopy.IsOn(NegPosReverse)
             End Get
             Set(ByVal value As Boolean)
-               NegPosReverse = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               NegPosReverse = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsNoImageAreaErase() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(NoImageAreaErase)
+               Return CDataModelCopy.IsOn(NoImageAreaErase)
             End Get
             Set(ByVal value As Boolean)
-               NoImageAreaErase = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               NoImageAreaErase = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsOutlinePdf As Boolean
          Public Property IsThick() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Thick)
+               Return CDataModelCopy.IsOn(Thick)
             End Get
             Set(ByVal value As Boolean)
-               Thick = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Thick = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property Mirror As String = ""
          Public Property NegPosReverse As String = ""
          Public Property NoImageAreaErase As String = ""
-         Public Property OriginalErase As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.COriginalErase = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.COriginalErase()
-         Public Property OriginalImage As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.COriginalImage = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.COriginalImage()
-         Public Property OriginalOrientation As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.COriginalOrientation = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.COriginalOrientation()
-         Public Property OriginalSize As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.COriginalSize = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.COriginalSize()
+         Public Property OriginalErase As New Device.Address.Parameter.COriginalErase()
+         Public Property OriginalImage As New COriginalImage()
+         Public Property OriginalOrientation As New COriginalOrientation()
+         Public Property OriginalSize As New Device.Address.Parameter.COriginalSize()
          Public Property OutputPageMode As String = ""
          Public Property PageUnit As String = ""
          Public Property PdfMergeType As String = ""
-         Public Property Resolution As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CResolution = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CResolution()
-         Public Property SearchablePdf As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CSearchablePdf = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CSearchablePdf()
-         Public Property Smime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CSmimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CSmimeSetting()
+         Public Property Resolution As New CResolution()
+         Public Property SearchablePdf As New CSearchablePdf()
+         Public Property Smime As New Device.AdminSetting.Network.CSmimeSetting()
          Public Property SpecialOriginModeType As String = ""
          Public Property Thick As String = ""
-         Public Property Zoom As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CZoom()
+         Public Property Zoom As New CZoom()
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.Bind›</summary>
+         ''' <summary>The Bind part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CBind
+            Inherits CDataObject
 
             Public Property AutoInfo As String = ""
             Public Property Direction As String = ""
             Public Property IsAutoInfo() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoInfo)
+                  Return CDataModelCopy.IsOn(AutoInfo)
                End Get
                Set(ByVal value As Boolean)
-                  AutoInfo = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
 
@@ -588,35 +657,38 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             Public Property Value As String = ""
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.BookCopy›</summary>
+         ''' <summary>The BookCopy part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CBookCopy
+            Inherits CDataObject
 
             Public Property Bind As String = ""
             Public Property BookCopyType As String = ""
             Public Property Enable As String = ""
             Public Property IsEnable() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                  Return CDataModelCopy.IsOn(Enable)
                End Get
                Set(ByVal value As Boolean)
-                  Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  Enable = CDataModelCopy.OnText(value)
                End Set
             End Property
 
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.EncipherPdfSetting›</summary>
+         ''' <summary>The EncipherPdfSetting part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CEncipherPdfSetting
+            Inherits CDataObject
 
-            Public Property AuthorizeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CEncipherPdfSetting.CAuthorizeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CEncipherPdfSetting.CAuthorizeSetting()
+            Public Property AuthorizeSetting As New CAuthorizeSetting()
             Public Property EncipherLevel As String = ""
             Public Property OpenPassword As String = ""
 
-            ''' <summary>‹CProgramKey.ScanConfiguration.EncipherPdfSetting.AuthorizeSetting›</summary>
+            ''' <summary>The AuthorizeSetting part of EncipherPdfSetting.</summary>
             <Serializable()>
             Public Class CAuthorizeSetting
+               Inherits CDataObject
 
                Public Property ChangeAuthorizePassword As String = ""
                Public Property EnableAuthority As String = ""
@@ -626,64 +698,71 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             End Class
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.OriginalImage›</summary>
+         ''' <summary>The OriginalImage part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class COriginalImage
+            Inherits CDataObject
 
             Public Property Type As String = ""
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.OriginalOrientation›</summary>
+         ''' <summary>The OriginalOrientation part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class COriginalOrientation
+            Inherits CDataObject
 
             Public Property Direction As String = ""
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.Resolution›</summary>
+         ''' <summary>The Resolution part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CResolution
+            Inherits CDataObject
 
-            Public Property Dpi As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CResolution.CDpi = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CResolution.CDpi()
+            Public Property Dpi As New CDpi()
             Public Property Type As String = ""
 
-            ''' <summary>‹CProgramKey.ScanConfiguration.Resolution.Dpi›</summary>
+            ''' <summary>The Dpi part of Resolution.</summary>
             <Serializable()>
             Public Class CDpi
+               Inherits CDataObject
 
                Public Property X As String = ""
                Public Property Y As String = ""
             End Class
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.SearchablePdf›</summary>
+         ''' <summary>The SearchablePdf part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CSearchablePdf
+            Inherits CDataObject
 
             Public Property IsDirectionCorrectionSetting As Boolean
             Public Property IsEnable As Boolean
             Public Property SelectLanguage As String = ""
          End Class
 
-         ''' <summary>‹CProgramKey.ScanConfiguration.Zoom›</summary>
+         ''' <summary>The Zoom part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CZoom
+            Inherits CDataObject
 
             Public Property AutoInfo As String = ""
             Public Property IsAutoInfo() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoInfo)
+                  Return CDataModelCopy.IsOn(AutoInfo)
                End Get
                Set(ByVal value As Boolean)
-                  AutoInfo = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
 
-            Public Property XYZoom As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CZoom.CXYZoom = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CScanConfiguration.CZoom.CXYZoom()
+            Public Property XYZoom As New CXYZoom()
 
-            ''' <summary>‹CProgramKey.ScanConfiguration.Zoom.XYZoom›</summary>
+            ''' <summary>The XYZoom part of Zoom.</summary>
             <Serializable()>
             Public Class CXYZoom
+               Inherits CDataObject
 
                Public Property X As String = ""
                Public Property Y As String = ""
@@ -691,28 +770,31 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          End Class
       End Class
 
-      ''' <summary>‹CProgramKey.SendConfiguration›</summary>
+      ''' <summary>The SendConfiguration part of CProgramKey.</summary>
       <Serializable()>
       Public Class CSendConfiguration
+         Inherits CDataObject
 
-         Public Property AddressInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo()
-         Public Property EmailInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration.CEmailInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration.CEmailInfo()
-         Public Property NotificationMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration.CNotificationMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CProgramKey.CSendConfiguration.CNotificationMode()
+         Public Property AddressInfo As New Device.Address.Parameter.CAddressInfo()
+         Public Property EmailInfo As New CEmailInfo()
+         Public Property NotificationMode As New CNotificationMode()
          Public Property SendGroup As String = ""
 
-         ''' <summary>‹CProgramKey.SendConfiguration.EmailInfo›</summary>
+         ''' <summary>The EmailInfo part of SendConfiguration.</summary>
          <Serializable()>
          Public Class CEmailInfo
+            Inherits CDataObject
 
             Public Property ContentsNo As String = ""
             Public Property SubjectNo As String = ""
          End Class
 
-         ''' <summary>‹CProgramKey.SendConfiguration.NotificationMode›</summary>
+         ''' <summary>The NotificationMode part of SendConfiguration.</summary>
          <Serializable()>
          Public Class CNotificationMode
+            Inherits CDataObject
 
-            Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CEmailMode()
+            Public Property EmailMode As New Device.Address.Parameter.CEmailMode()
             Public Property Notification As String = ""
          End Class
       End Class

@@ -1,34 +1,37 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CBoxInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box
 
-   ''' <summary>Device.Box.CBoxInfo</summary>
    <Serializable()>
    Public Class CBoxInfo
+      Inherits CDataObject
 
       Public Property BoxID As String = ""
-      Public Property ComInf As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CComInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CComInf()
-      Public Property CreateInf As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CCreateInf = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CCreateInf()
+      Public Property ComInf As New CComInf()
+      Public Property CreateInf As New CCreateInf()
       Public Property ServerName As String = ""
       Public Property TrackID As String = ""
 
-      ''' <summary>‹CBoxInfo.ComInf›</summary>
+      ''' <summary>The ComInf part of CBoxInfo.</summary>
       <Serializable()>
       Public Class CComInf
+         Inherits CDataObject
 
-         Public Property BoxAttribute As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CComInf.CBoxAttribute = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo.CComInf.CBoxAttribute()
+         Public Property BoxAttribute As New CBoxAttribute()
          Public Property BoxName As String = ""
 
-         ''' <summary>‹CBoxInfo.ComInf.BoxAttribute›</summary>
+         ''' <summary>The BoxAttribute part of ComInf.</summary>
          <Serializable()>
          Public Class CBoxAttribute
+            Inherits CDataObject
 
             Public Property Attribute As String = ""
          End Class
       End Class
 
-      ''' <summary>‹CBoxInfo.CreateInf›</summary>
+      ''' <summary>The CreateInf part of CBoxInfo.</summary>
       <Serializable()>
       Public Class CCreateInf
+         Inherits CDataObject
 
          Public Property UserName As String = ""
       End Class

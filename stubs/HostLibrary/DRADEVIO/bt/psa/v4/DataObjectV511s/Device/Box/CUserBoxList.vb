@@ -1,10 +1,10 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserBoxList.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box
 
-   ''' <summary>Device.Box.CUserBoxList</summary>
+   ''' <summary>A list of CBoxInfo.</summary>
    <Serializable()>
    Public Class CUserBoxList
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box.CBoxInfo)
+      Inherits CDataList(Of Device.Box.CBoxInfo)
 
    End Class
 

@@ -1,12 +1,92 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CEnumDefine.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 
-   ''' <summary>Device.Common.CEnumDefine</summary>
    <Serializable()>
    Public Class CEnumDefine
 
+      ''' <summary>True for the flags that mark an item as failed validation.</summary>
+      Friend Shared Function IsErrorFlag(ByVal flag As EEditFlag) As Boolean
+         Select Case flag
+            Case EEditFlag.Error, EEditFlag.Errors, EEditFlag.eError, EEditFlag.FieldError, EEditFlag.TrackingError, _
+                 EEditFlag.RegExpError, EEditFlag.LoadFormatError, EEditFlag.Restore_Error, EEditFlag.NG, _
+                 EEditFlag.DUPLICATE, EEditFlag.ChangeFaild, EEditFlag.項番エラー, EEditFlag.項目数不一致エラー
+               Return True
+         End Select
+         Return False
+      End Function
 
-      <Serializable()>
+      ''' <summary>True for the flags that mark an item as deleted.</summary>
+      Friend Shared Function IsDeleteFlag(ByVal flag As EEditFlag) As Boolean
+         Select Case flag
+            Case EEditFlag.Delete, EEditFlag.DELETED, EEditFlag.DEL, EEditFlag.eDEL, EEditFlag.eDelete, _
+                 EEditFlag.EDIT_FLAG_DELETE, EEditFlag.ModifyDelete
+               Return True
+         End Select
+         Return False
+      End Function
+
+      ''' <summary>True for the flags of a slot that holds no entry (empty, not used or deleted).</summary>
+      Friend Shared Function IsEmptyFlag(ByVal flag As EEditFlag) As Boolean
+         Select Case flag
+            Case EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, EEditFlag.Empty, _
+                 EEditFlag.EmptyCanPaste, EEditFlag.eNotUse, EEditFlag.Disuse, EEditFlag.UNDEF, _
+                 EEditFlag.RestoreDelete, EEditFlag.NewDelete, EEditFlag.DeleteByCancel
+               Return True
+         End Select
+         Return IsDeleteFlag(flag)
+      End Function
+
+      ''' <summary>True for the flags of an item that is as it was read (not added, edited or deleted).</summary>
+      Friend Shared Function IsUnchangedFlag(ByVal flag As EEditFlag) As Boolean
+         Select Case flag
+            Case EEditFlag.None, EEditFlag.eNone, EEditFlag.EDIT_FLAG_NONE, EEditFlag.EDIT_FLAG_SHIFTED_NONE, _
+                 EEditFlag.NoEdit, EEditFlag.NoChange, EEditFlag.NoModify, EEditFlag.Unchanged, EEditFlag.NOCHG, _
+                 EEditFlag.Original, EEditFlag.Normal, EEditFlag.eNormal, EEditFlag.Entried, EEditFlag.CURRENT, _
+                 EEditFlag.DoNothing, EEditFlag.Exist, EEditFlag.INIT, EEditFlag.First, EEditFlag.eReadOnly, _
+                 EEditFlag.CanNotEdit, EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, _
+                 EEditFlag.Empty, EEditFlag.EmptyCanPaste, EEditFlag.UNDEF
+               Return True
+         End Select
+         Return False
+      End Function
+
+      ''' <summary>True when any item of the list carries an edit flag other than an unchanged one.</summary>
+      Friend Shared Function AnyEdited(ByVal flags As IEnumerable(Of EEditFlag)) As Boolean
+         For Each flag As EEditFlag In flags
+            If Not IsUnchangedFlag(flag) Then Return True
+         Next
+         Return False
+      End Function
+
+      ''' <summary>True when any item of the list carries an error flag.</summary>
+      Friend Shared Function AnyError(ByVal flags As IEnumerable(Of EEditFlag)) As Boolean
+         For Each flag As EEditFlag In flags
+            If IsErrorFlag(flag) Then Return True
+         Next
+         Return False
+      End Function
+
+      ''' <summary>The send mode a SendMode text names ("Email", "Fax", "Abbr" ...); None when it names none.</summary>
+      Friend Shared Function ToSendModeType(ByVal strSendMode As String) As SendModeType
+         Dim result As SendModeType
+         If strSendMode <> "" AndAlso [Enum].TryParse(strSendMode, True, result) Then Return result
+         Return SendModeType.None
+      End Function
+
+      ''' <summary>The send group a SendGroup text names ("Fax", "Scan" ...); All when it names none.</summary>
+      Friend Shared Function ToSendGroupType(ByVal strSendGroup As String) As SendGroupType
+         Dim result As SendGroupType
+         If strSendGroup <> "" AndAlso [Enum].TryParse(strSendGroup, True, result) Then Return result
+         Return SendGroupType.All
+      End Function
+
+      ''' <summary>The target model a Model text names ("Color", "Monochrome" ...); Common when it names none.</summary>
+      Friend Shared Function ToTargetModelType(ByVal strModel As String) As TargetModelType
+         Dim result As TargetModelType
+         If strModel <> "" AndAlso [Enum].TryParse(strModel, True, result) Then Return result
+         Return TargetModelType.Common
+      End Function
+
       Public Enum AuthServerType
          ActiveDirectory = 0
          LDAP_ACTIVE_DIRECTORY = 1
@@ -18,7 +98,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          NdsOverTcpIp = 7
       End Enum
 
-      <Serializable()>
       Public Enum EEditFlag
          None = 0
          Add = 1
@@ -108,25 +187,24 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          項目数不一致エラー = 85
       End Enum
 
-      <Serializable()>
       Public Enum FaxMarketAreaType
-         Australia = 0
-         ChinaPRC = 1
-         Cnada = 2
-         NewZealand = 3
-         NorthAmerica = 4
-         NorthChina = 5
-         Taiwan = 6
-         TextGermany = 7
-         TextGermanyS = 8
-         TextNorthAmerica = 9
-         TextNorthAmericaS = 10
-         TextSwednish = 11
-         Thailand = 12
-         USA = 13
+         Other = 0
+         Australia = 1
+         ChinaPRC = 2
+         Cnada = 3
+         NewZealand = 4
+         NorthAmerica = 5
+         NorthChina = 6
+         Taiwan = 7
+         TextGermany = 8
+         TextGermanyS = 9
+         TextNorthAmerica = 10
+         TextNorthAmericaS = 11
+         TextSwednish = 12
+         Thailand = 13
+         USA = 14
       End Enum
 
-      <Serializable()>
       Public Enum MarketAreaType
          mJapan = 0
          NonRestricted = 1
@@ -134,12 +212,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          Other = 3
       End Enum
 
-      <Serializable()>
       Public Enum NumericType
          INT = 0
       End Enum
 
-      <Serializable()>
       Public Enum SendGroupType
          All = 0
          Email = 1
@@ -152,45 +228,42 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          ScanGroup = 8
       End Enum
 
-      <Serializable()>
       Public Enum SendModeType
-         Abbr = 0
-         Box = 1
-         BOXFOLDER = 2
-         Email = 3
-         Empty = 4
-         Fax = 5
-         Ftp = 6
+         Email = 0
+         Ftp = 1
+         Smb = 2
+         Fax = 3
+         Box = 4
+         Ifax = 5
+         Abbr = 6
          GroupAbbr = 7
-         Ifax = 8
-         INVALID_IPADDRESSFAX = 9
-         INVALID_JSFAX = 10
-         IP_FAX = 11
-         IPAddressFax = 12
-         NetworkFax = 13
-         None = 14
-         SCAN_TO_LOCAL_HDD = 15
-         SCAN_To_NETWORK_FOLDER = 16
-         SCAN_TO_NETWORK_WebDAV = 17
-         SCANSAVE = 18
-         SendToScanToFax = 19
-         SipFax = 20
-         Smb = 21
-         SpeedDial = 22
-         WebDav = 23
+         NetworkFax = 8
+         None = 9
+         SCANSAVE = 10
+         SendToScanToFax = 11
+         SipFax = 13
+         IPAddressFax = 14
+         WebDav = 15
+         BOXFOLDER = Box
+         SCAN_TO_LOCAL_HDD = Box
+         SCAN_To_NETWORK_FOLDER = Smb
+         SCAN_TO_NETWORK_WebDAV = WebDav
+         SpeedDial = Abbr
+         Empty = None
+         INVALID_JSFAX = SipFax
+         INVALID_IPADDRESSFAX = IPAddressFax
+         IP_FAX = IPAddressFax
       End Enum
 
-      <Serializable()>
       Public Enum TargetModelType
          Common = 0
          Color = 1
-         bizhub = 2
-         BW = 3
+         Monochrome = 2
+         bizhub = 3
          MediumSize = 4
-         Monochrome = 5
+         BW = Monochrome
       End Enum
 
-      <Serializable()>
       Public Enum UnitType
          INCH_DECIMAL = 0
          INCH_FRACTIONS = 1

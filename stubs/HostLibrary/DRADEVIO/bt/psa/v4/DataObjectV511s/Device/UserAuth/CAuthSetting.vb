@@ -1,80 +1,105 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
-   ''' <summary>Device.UserAuth.CAuthSetting</summary>
    <Serializable()>
    Public Class CAuthSetting
+      Inherits CDataObject
 
       Public Property AuthenticateMode As String = ""
-      Public Property AuthMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CAuthMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CAuthMode()
-      Public Property CommonMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CCommonMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CCommonMode()
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
-      Public Property IsEdited As Boolean
-      Public Property IsError As Boolean
-      Public Function IsSameAuthMode(ByVal arg1 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting) As Boolean
-         Throw New NotImplementedException()
+      Public Property AuthMode As New CAuthMode()
+      Public Property CommonMode As New CCommonMode()
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
+      Public Property PublicUserSetting As New Device.UserAuth.Parameter.CAuthUserSetting()
+      Public Property TrackMode As New CTrackMode()
+      Public Property UserAndTrack As New Device.UserAuth.Parameter.CUserAndTrack()
+      Public ReadOnly Property IsEdited() As Boolean
+         Get
+            Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
+         End Get
+      End Property
+
+      Public ReadOnly Property IsError() As Boolean
+         Get
+            Return Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
+         End Get
+      End Property
+
+      ''' <summary>True when the other setting uses the same user authentication and track modes.</summary>
+      Public Function IsSameAuthMode(ByVal objAuthSetting As CAuthSetting) As Boolean
+         Return AuthMode.AuthType = objAuthSetting.AuthMode.AuthType AndAlso TrackMode.TrackType = objAuthSetting.TrackMode.TrackType
       End Function
 
-      Public Property IsTrackWithAuthentication As Boolean
-      Public Property PublicUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting()
-      Public Property SimpleAuthenticateMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.EAuthModeSimple
-      Public Property TrackMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CTrackMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CAuthSetting.CTrackMode()
-      Public Property UserAndTrack As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserAndTrack = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserAndTrack()
+      Public ReadOnly Property IsTrackWithAuthentication() As Boolean
+         Get
+            Return TrackMode.TrackType = "OnWithUserAuthentication"
+         End Get
+      End Property
 
-      ''' <summary>‹DataObjectV511s.Device.UserAuth.CAuthSetting.AuthMode›</summary>
+      ''' <summary>The mode that AuthMode.AuthType and TrackMode.TrackType make together.</summary>
+      Public ReadOnly Property SimpleAuthenticateMode() As EAuthModeSimple
+         Get
+            If AuthMode.AuthType = "MiddleServer" Then Return EAuthModeSimple.MultiServerAuth
+            Dim blnUser As Boolean = AuthMode.AuthType <> "" AndAlso AuthMode.AuthType <> "None"
+            Dim blnTrack As Boolean = TrackMode.TrackType <> "" AndAlso TrackMode.TrackType <> "None"
+            If blnUser Then
+               Return If(blnTrack, EAuthModeSimple.UserAuthAndTrack, EAuthModeSimple.UserAuth)
+            End If
+            If Not blnTrack Then Return EAuthModeSimple.None
+            Return If(TrackMode.TrackType = "Password", EAuthModeSimple.TrackPasswordOnly, EAuthModeSimple.TrackAccount)
+         End Get
+      End Property
+
+      ''' <summary>The AuthMode part of CAuthSetting.</summary>
       <Serializable()>
       Public Class CAuthMode
+         Inherits CDataObject
 
          Public Property AssignedAuthUser As String = ""
          Public Property AuthType As String = ""
          Public Property BoxAdmin As String = ""
          Public Property EnableHomeAddress As String = ""
-         Public Function IsAuthTypeServer() As Boolean
-            Throw New NotImplementedException()
-         End Function
-
          Public Property IsEnableHomeAddress() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableHomeAddress)
+               Return CDataModelCopy.IsOn(EnableHomeAddress)
             End Get
             Set(ByVal value As Boolean)
-               EnableHomeAddress = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               EnableHomeAddress = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsListOn() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ListOn)
+               Return CDataModelCopy.IsOn(ListOn)
             End Get
             Set(ByVal value As Boolean)
-               ListOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               ListOn = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsPublicUser() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PublicUser)
+               Return CDataModelCopy.IsOn(PublicUser)
             End Get
             Set(ByVal value As Boolean)
-               PublicUser = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               PublicUser = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsPublicUserDefaultLogin() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PublicUserDefaultLogin)
+               Return CDataModelCopy.IsOn(PublicUserDefaultLogin)
             End Get
             Set(ByVal value As Boolean)
-               PublicUserDefaultLogin = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               PublicUserDefaultLogin = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsSendAddressLimit() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(SendAddressLimit)
+               Return CDataModelCopy.IsOn(SendAddressLimit)
             End Get
             Set(ByVal value As Boolean)
-               SendAddressLimit = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               SendAddressLimit = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -82,28 +107,33 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Public Property PublicUser As String = ""
          Public Property PublicUserDefaultLogin As String = ""
          Public Property SendAddressLimit As String = ""
-         Public Property ServerSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CServerSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CServerSetting()
+         Public Property ServerSetting As New Device.UserAuth.Parameter.CServerSetting()
+         ''' <summary>True when users are authenticated by an external server rather than by the device.</summary>
+         Public Function IsAuthTypeServer() As Boolean
+            Return AuthType = "Server" OrElse AuthType = "MiddleServer"
+         End Function
       End Class
 
-      ''' <summary>‹DataObjectV511s.Device.UserAuth.CAuthSetting.CommonMode›</summary>
+      ''' <summary>The CommonMode part of CAuthSetting.</summary>
       <Serializable()>
       Public Class CCommonMode
+         Inherits CDataObject
 
          Public Property IsLogoutDisplaySetting() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LogoutDisplaySetting)
+               Return CDataModelCopy.IsOn(LogoutDisplaySetting)
             End Get
             Set(ByVal value As Boolean)
-               LogoutDisplaySetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               LogoutDisplaySetting = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsNoAuthPrintOn() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(NoAuthPrintOn)
+               Return CDataModelCopy.IsOn(NoAuthPrintOn)
             End Get
             Set(ByVal value As Boolean)
-               NoAuthPrintOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               NoAuthPrintOn = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -113,49 +143,49 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Public Property NoAuthPullScanOn As String = ""
       End Class
 
-      ''' <summary>‹DataObjectV511s.Device.UserAuth.CAuthSetting.TrackMode›</summary>
+      ''' <summary>The TrackMode part of CAuthSetting.</summary>
       <Serializable()>
       Public Class CTrackMode
+         Inherits CDataObject
 
          Public Property IsWithUserAuthentication As String = ""
          Public Property TrackType As String = ""
       End Class
 
-      <Serializable()>
       Public Enum EAuthModeSimple
-         ActiveDirectory = 0
-         AD1 = 1
-         Advanced = 2
-         BasicUser = 3
-         BODY = 4
-         CardPrivilege = 5
-         CardUser = 6
-         Cooperate = 7
-         COOPERATION = 8
-         KCN = 9
-         LDAP = 10
-         MultiServerAuth = 11
-         MultiServerAuthForCardOnly = 12
-         None = 13
-         Privilege = 14
-         RegistrationNG = 15
-         RegistrationOK = 16
-         TR_EACLO = 17
-         TR_NFC = 18
-         TR_NONE = 19
-         TR_PNLALO = 20
-         TrackAccount = 21
-         TrackingAccount = 22
-         TrackingNG = 23
-         TrackingPasswordOnly = 24
-         TrackPasswordOnly = 25
+         None = 0
+         TrackAccount = 1
+         TrackPasswordOnly = 2
+         UserAuth = 3
+         UserAuthAndTrack = 4
+         MultiServerAuth = 5
+         MultiServerAuthForCardOnly = 6
+         ActiveDirectory = 7
+         AD1 = 8
+         Advanced = 9
+         BasicUser = 10
+         BODY = 11
+         CardPrivilege = 12
+         CardUser = 13
+         KCN = 14
+         LDAP = 15
+         Privilege = 16
+         RegistrationNG = 17
+         RegistrationOK = 18
+         TR_EACLO = 19
+         TR_NFC = 20
+         TR_NONE = 21
+         TR_PNLALO = 22
+         TrackingAccount = 23
+         TrackingNG = 24
+         TrackingPasswordOnly = 25
          TRTN_NONE = 26
          UATN_NONE = 27
-         UserAuth = 28
-         UserAuthAndTrack = 29
-         UserAuthentication = 30
-         UserTrackingAccount = 31
-         UsingIcCard = 32
+         UserAuthentication = 28
+         UserTrackingAccount = 29
+         UsingIcCard = 30
+         Cooperate = UserAuthAndTrack
+         COOPERATION = UserAuthAndTrack
       End Enum
    End Class
 

@@ -1,30 +1,48 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CTrackInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
-   ''' <summary>Device.UserAuth.CTrackInfo</summary>
    <Serializable()>
    Public Class CTrackInfo
+      Inherits CDataObject
 
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property ExecuteCounterClear As String = ""
-      Public Function IsDeleted() As Boolean
-         Throw New NotImplementedException()
-      End Function
-
       Public Property IsDisplayValue As Boolean
-      Public Property IsEntry As Boolean
-      Public Property IsError As Boolean
       Public Property IsExecuteCounterClear() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ExecuteCounterClear)
+            Return CDataModelCopy.IsOn(ExecuteCounterClear)
          End Get
          Set(ByVal value As Boolean)
-            ExecuteCounterClear = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            ExecuteCounterClear = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property TrackCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackCounter()
-      Public Property TrackSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting()
+      Public Property TrackCounter As New Device.UserAuth.Parameter.CTrackCounter()
+      Public Property TrackSetting As New Device.UserAuth.Parameter.CTrackSetting()
+      ''' <summary>A registered item: not an empty or deleted slot and not in error.</summary>
+      Public Property IsEntry() As Boolean
+         Get
+            Return Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) AndAlso Not IsError
+         End Get
+         Set(ByVal value As Boolean)
+            ' Marks the slot as holding an entry (None) or as empty (AddDelete); other flags stay.
+            If value AndAlso Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) Then
+               EditFlag = Device.Common.CEnumDefine.EEditFlag.None
+            ElseIf Not value AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) Then
+               EditFlag = Device.Common.CEnumDefine.EEditFlag.AddDelete
+            End If
+         End Set
+      End Property
+
+      Public ReadOnly Property IsError() As Boolean
+         Get
+            Return Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
+         End Get
+      End Property
+
+      Public Function IsDeleted() As Boolean
+         Return Device.Common.CEnumDefine.IsDeleteFlag(EditFlag)
+      End Function
    End Class
 
 End Namespace

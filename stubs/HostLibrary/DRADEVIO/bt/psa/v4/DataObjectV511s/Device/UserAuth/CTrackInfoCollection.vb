@@ -1,25 +1,53 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CTrackInfoCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
-   ''' <summary>Device.UserAuth.CTrackInfoCollection</summary>
+   ''' <summary>A list of CTrackInfo.</summary>
    <Serializable()>
    Public Class CTrackInfoCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfo)
+      Inherits CDataList(Of Device.UserAuth.CTrackInfo)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CTrackInfoCollection
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CTrackInfoCollection
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Function GetEntryCount() As Integer
-         Throw New NotImplementedException()
+      ''' <summary>True when any item was added, edited or deleted.</summary>
+      Public Function IsEdited() As Boolean
+         For Each objItem As CTrackInfo In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
-      Public Property IsEdited As Boolean
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CTrackInfo In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
-      Public Property VersionKey As String = ""
+      ''' <summary>The key this list is filed under on the clipboard: its type, which names the data format.</summary>
+      Public ReadOnly Property VersionKey() As String
+         Get
+            Return Me.GetType().FullName
+         End Get
+      End Property
+
+      ''' <summary>The number of items held.</summary>
+      Public ReadOnly Property DataCount() As Integer
+         Get
+            Return Me.Count
+         End Get
+      End Property
+
+      ''' <summary>The number of registered items.</summary>
+      Public Function GetEntryCount() As Integer
+         Dim intCount As Integer = 0
+         For Each objItem As CTrackInfo In Me
+            If objItem.IsEntry Then intCount += 1
+         Next
+         Return intCount
+      End Function
    End Class
 
 End Namespace

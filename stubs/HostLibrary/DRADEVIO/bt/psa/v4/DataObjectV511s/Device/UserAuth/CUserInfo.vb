@@ -1,36 +1,58 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
-   ''' <summary>Device.UserAuth.CUserInfo</summary>
    <Serializable()>
    Public Class CUserInfo
+      Inherits CDataObject
 
-      Public Property AuthCounter As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter()
-      Public Property AuthUserSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property AuthCounter As New Device.UserAuth.Parameter.CAuthCounter()
+      Public Property AuthUserSetting As New Device.UserAuth.Parameter.CAuthUserSetting()
+      Public Function Copy() As CUserInfo
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property ExecuteCounterClear As String = ""
-      Public Property IsDeleted As Boolean
       Public Property IsDisplayValue As Boolean
-      Public Property IsEntry As Boolean
-      Public Property IsError As Boolean
       Public Property IsExecuteCounterClear() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ExecuteCounterClear)
+            Return CDataModelCopy.IsOn(ExecuteCounterClear)
          End Get
          Set(ByVal value As Boolean)
-            ExecuteCounterClear = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            ExecuteCounterClear = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property UserAuthData As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo.CUserAuthData = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo.CUserAuthData()
+      Public Property UserAuthData As New CUserAuthData()
+      ''' <summary>A registered item: not an empty or deleted slot and not in error.</summary>
+      Public Property IsEntry() As Boolean
+         Get
+            Return Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) AndAlso Not IsError
+         End Get
+         Set(ByVal value As Boolean)
+            ' Marks the slot as holding an entry (None) or as empty (AddDelete); other flags stay.
+            If value AndAlso Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) Then
+               EditFlag = Device.Common.CEnumDefine.EEditFlag.None
+            ElseIf Not value AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag) Then
+               EditFlag = Device.Common.CEnumDefine.EEditFlag.AddDelete
+            End If
+         End Set
+      End Property
 
-      ''' <summary>‹CUserInfo.UserAuthData›</summary>
+      Public ReadOnly Property IsError() As Boolean
+         Get
+            Return Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
+         End Get
+      End Property
+
+      Public Function IsDeleted() As Boolean
+         Return Device.Common.CEnumDefine.IsDeleteFlag(EditFlag)
+      End Function
+
+      ''' <summary>The UserAuthData part of CUserInfo.</summary>
       <Serializable()>
       Public Class CUserAuthData
+         Inherits CDataObject
 
          Public Property AuthData As String = ""
          Public Property AuthDataSize As String = ""

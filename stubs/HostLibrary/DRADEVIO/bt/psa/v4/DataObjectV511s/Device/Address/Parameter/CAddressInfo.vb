@@ -1,49 +1,75 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAddressInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CAddressInfo</summary>
    <Serializable()>
    Public Class CAddressInfo
+      Inherits CDataObject
 
       Public Property AbbrNo As String = ""
-      Public Property BoxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CBoxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CBoxMode()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property BoxMode As New Device.Address.Parameter.CBoxMode()
+      Public Function Copy() As CAddressInfo
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DispAbbrNo As String = ""
-      Public Property DispGroupAbbrNo As String = ""
-      Public Property EmailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CEmailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CEmailMode()
-      Public Property FaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFaxMode()
-      Public Property FtpServerMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFtpServerMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CFtpServerMode()
+      Public Property EmailMode As New Device.Address.Parameter.CEmailMode()
+      Public Property FaxMode As New Device.Address.Parameter.CFaxMode()
+      Public Property FtpServerMode As New Device.Address.Parameter.CFtpServerMode()
       Public Property GroupAbbrNo As String = ""
       Public Property IconID As String = ""
-      Public Property IfaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CIfaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CIfaxMode()
+      Public Property IfaxMode As New Device.Address.Parameter.CIfaxMode()
       Public Property ImageType As String = ""
-      Public Property IPAddressFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CIPAddressFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CIPAddressFaxMode()
+      Public Property IPAddressFaxMode As New Device.Address.Parameter.CIPAddressFaxMode()
       Public Property PhotoData As String = ""
-      Public Property PhotoEditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property PhotoEditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property SendMode As String = ""
+      Public Property SipFaxMode As New CSipFaxMode()
+      Public Property SmbMode As New CSmbMode()
+      Public Property SmimeData As String = ""
+      Public Property SmimeSetting As New Device.Address.Parameter.CSMimeSetting()
+      Public Property WebDavMode As New Device.Address.Parameter.CWebDavMode()
+      Public ReadOnly Property DispAbbrNo() As String
+         Get
+            Return AbbrNo
+         End Get
+      End Property
+
+      Public ReadOnly Property DispGroupAbbrNo() As String
+         Get
+            Return GroupAbbrNo
+         End Get
+      End Property
+
+      ''' <summary>Clears the destination back to the state of a new one, send mode included.</summary>
       Public Sub SetDefault()
-         Throw New NotImplementedException()
+         Dim objNew As New CAddressInfo()
+         AbbrNo = objNew.AbbrNo
+         GroupAbbrNo = objNew.GroupAbbrNo
+         SendMode = objNew.SendMode
+         BoxMode = objNew.BoxMode
+         EmailMode = objNew.EmailMode
+         FaxMode = objNew.FaxMode
+         FtpServerMode = objNew.FtpServerMode
+         IfaxMode = objNew.IfaxMode
+         IPAddressFaxMode = objNew.IPAddressFaxMode
+         SipFaxMode = objNew.SipFaxMode
+         SmbMode = objNew.SmbMode
+         WebDavMode = objNew.WebDavMode
+         SmimeSetting = objNew.SmimeSetting
+         SmimeData = objNew.SmimeData
       End Sub
 
-      Public Property SipFaxMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo.CSipFaxMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo.CSipFaxMode()
-      Public Property SmbMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo.CSmbMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CAddressInfo.CSmbMode()
-      Public Property SmimeData As String = ""
-      Public Property SmimeSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CSMimeSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CSMimeSetting()
-      Public Property WebDavMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CWebDavMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CWebDavMode()
-
-      ''' <summary>‹Parameter.CAddressInfo.SipFaxMode›</summary>
+      ''' <summary>The SipFaxMode part of CAddressInfo.</summary>
       <Serializable()>
       Public Class CSipFaxMode
+         Inherits CDataObject
 
          Public Property PhoneNumber As String = ""
       End Class
 
-      ''' <summary>‹Parameter.CAddressInfo.SmbMode›</summary>
+      ''' <summary>The SmbMode part of CAddressInfo.</summary>
       <Serializable()>
       Public Class CSmbMode
+         Inherits CDataObject
 
          Public Property Folder As String = ""
          Public Property Host As String = ""

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CBoxMode.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CBoxMode</summary>
    <Serializable()>
    Public Class CBoxMode
+      Inherits CDataObject
 
       Public Property BoxID As String = ""
       Public Property Name As String = ""

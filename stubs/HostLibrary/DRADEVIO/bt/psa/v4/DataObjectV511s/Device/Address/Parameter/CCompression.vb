@@ -1,36 +1,36 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CCompression.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CCompression</summary>
    <Serializable()>
    Public Class CCompression
+      Inherits CDataObject
 
       Public Property IsJpegColor As Boolean
       Public Property IsJpegGray As Boolean
       Public Property IsMh() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mh)
+            Return CDataModelCopy.IsOn(Mh)
          End Get
          Set(ByVal value As Boolean)
-            Mh = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Mh = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsMmr() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mmr)
+            Return CDataModelCopy.IsOn(Mmr)
          End Get
          Set(ByVal value As Boolean)
-            Mmr = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Mmr = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsMr() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Mr)
+            Return CDataModelCopy.IsOn(Mr)
          End Get
          Set(ByVal value As Boolean)
-            Mr = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Mr = CDataModelCopy.OnText(value)
          End Set
       End Property
 

@@ -1,28 +1,28 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CFtpServerMode.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CFtpServerMode</summary>
    <Serializable()>
    Public Class CFtpServerMode
+      Inherits CDataObject
 
       Public Property Address As String = ""
       Public Property Anonymous As String = ""
       Public Property Folder As String = ""
       Public Property IsPassive() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Passive)
+            Return CDataModelCopy.IsOn(Passive)
          End Get
          Set(ByVal value As Boolean)
-            Passive = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Passive = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsProxy() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Proxy)
+            Return CDataModelCopy.IsOn(Proxy)
          End Get
          Set(ByVal value As Boolean)
-            Proxy = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Proxy = CDataModelCopy.OnText(value)
          End Set
       End Property
 

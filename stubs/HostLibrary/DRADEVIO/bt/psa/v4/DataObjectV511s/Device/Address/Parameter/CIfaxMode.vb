@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CIfaxMode.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CIfaxMode</summary>
    <Serializable()>
    Public Class CIfaxMode
+      Inherits CDataObject
 
       Public Property ToInfo As String = ""
    End Class

@@ -1,19 +1,19 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): COriginalErase.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.COriginalErase</summary>
    <Serializable()>
    Public Class COriginalErase
+      Inherits CDataObject
 
       Public Property Bottom As String = ""
       Public Property Center As String = ""
       Public Property FrameErase As String = ""
       Public Property IsFrameErase() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(FrameErase)
+            Return CDataModelCopy.IsOn(FrameErase)
          End Get
          Set(ByVal value As Boolean)
-            FrameErase = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            FrameErase = CDataModelCopy.OnText(value)
          End Set
       End Property
 

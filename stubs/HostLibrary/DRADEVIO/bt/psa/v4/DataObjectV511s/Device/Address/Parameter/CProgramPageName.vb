@@ -1,26 +1,28 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CProgramPageName.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CProgramPageName</summary>
    <Serializable()>
    Public Class CProgramPageName
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CProgramPageName
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CProgramPageName
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property Index As String = ""
       Public Property IsEntry As Boolean
+      Public Property Name As String = ""
+      ''' <summary>True when the page has a name.</summary>
       Public Function IsExist() As Boolean
-         Throw New NotImplementedException()
+         Return Name <> ""
       End Function
 
-      Public Property Name As String = ""
-      Public Sub SetDefault(ByVal arg1 As Boolean)
-         Throw New NotImplementedException()
+      ''' <summary>Clears the page name; IsEntry takes the given value, the index and the edit flag stay.</summary>
+      Public Sub SetDefault(ByVal blnIsEntry As Boolean)
+         Name = New CProgramPageName().Name
+         IsEntry = blnIsEntry
       End Sub
-
    End Class
 
 End Namespace

@@ -1,23 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CProgramPageNameList.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CProgramPageNameList</summary>
+   ''' <summary>A list of CProgramPageName.</summary>
    <Serializable()>
    Public Class CProgramPageNameList
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CProgramPageName)
+      Inherits CDataList(Of Device.Address.Parameter.CProgramPageName)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter.CProgramPageNameList
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CProgramPageNameList
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
+      ''' <summary>True when any item was added, edited or deleted.</summary>
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CProgramPageName In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CProgramPageName In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
-
    End Class
 
 End Namespace

@@ -1,27 +1,27 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CWebDavMode.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
-   ''' <summary>Device.Address.Parameter.CWebDavMode</summary>
    <Serializable()>
    Public Class CWebDavMode
+      Inherits CDataObject
 
       Public Property Address As String = ""
       Public Property Folder As String = ""
       Public Property IsProxy() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Proxy)
+            Return CDataModelCopy.IsOn(Proxy)
          End Get
          Set(ByVal value As Boolean)
-            Proxy = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Proxy = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsSsl() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Ssl)
+            Return CDataModelCopy.IsOn(Ssl)
          End Get
          Set(ByVal value As Boolean)
-            Ssl = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Ssl = CDataModelCopy.OnText(value)
          End Set
       End Property
 

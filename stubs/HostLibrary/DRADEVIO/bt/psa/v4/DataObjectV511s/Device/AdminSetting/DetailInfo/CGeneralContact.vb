@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CGeneralContact.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
 
-   ''' <summary>Device.AdminSetting.DetailInfo.CGeneralContact</summary>
    <Serializable()>
    Public Class CGeneralContact
+      Inherits CDataObject
 
       Public Property CorpUrl As String = ""
       Public Property Info As String = ""

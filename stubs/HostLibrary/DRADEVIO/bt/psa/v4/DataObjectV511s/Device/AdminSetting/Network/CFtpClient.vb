@@ -1,27 +1,28 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CFtpClient.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CFtpClient</summary>
    <Serializable()>
    Public Class CFtpClient
+      Inherits CDataObject
 
       Public Property Enable As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property PortNo As String = ""
-      Public Property Proxy As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CFtpClient.CProxy = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CFtpClient.CProxy()
+      Public Property Proxy As New CProxy()
       Public Property TimeOut As String = ""
 
-      ''' <summary>‹Network.CFtpClient.Proxy›</summary>
+      ''' <summary>The Proxy part of CFtpClient.</summary>
       <Serializable()>
       Public Class CProxy
+         Inherits CDataObject
 
          Public Property PortNo As String = ""
          Public Property ServerAddress As String = ""

@@ -1,22 +1,23 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CIpp.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CIpp</summary>
    <Serializable()>
    Public Class CIpp
+      Inherits CDataObject
 
       Public Property Info As String = ""
-      Public Property IppAuthentication As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.CIppAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.CIppAuthentication()
+      Public Property IppAuthentication As New CIppAuthentication()
       Public Property IsAcceptingJob As Boolean
       Public Property IsEnable As Boolean
       Public Property Location As String = ""
-      Public Property OperationList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.COperationList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.COperationList()
+      Public Property OperationList As New COperationList()
       Public Property PrinterName As String = ""
-      Public Property PrinterUriList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.CPrinterUriList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CIpp.CPrinterUriList()
+      Public Property PrinterUriList As New CPrinterUriList()
 
-      ''' <summary>‹Network.CIpp.IppAuthentication›</summary>
+      ''' <summary>The IppAuthentication part of CIpp.</summary>
       <Serializable()>
       Public Class CIppAuthentication
+         Inherits CDataObject
 
          Public Property AuthenticationType As String = ""
          Public Property IsEnable As Boolean
@@ -26,24 +27,32 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          Public Property UserName As String = ""
       End Class
 
-      ''' <summary>‹Network.CIpp.OperationList›</summary>
+      ''' <summary>The OperationList part of CIpp.</summary>
       <Serializable()>
       Public Class COperationList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.COperation)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.COperation)
 
-         Public Function GetItemByType(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.COperation
-            Throw New NotImplementedException()
+         ''' <summary>The first item whose Type is the given value; Nothing when none is.</summary>
+         Public Function GetItemByType(ByVal strType As String) As Device.AdminSetting.Network.Parameter.COperation
+            For Each objItem As Device.AdminSetting.Network.Parameter.COperation In Me
+               If objItem.Type = strType Then Return objItem
+            Next
+            Return Nothing
          End Function
 
       End Class
 
-      ''' <summary>‹Network.CIpp.PrinterUriList›</summary>
+      ''' <summary>The PrinterUriList part of CIpp.</summary>
       <Serializable()>
       Public Class CPrinterUriList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CPrinterUri)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CPrinterUri)
 
-         Public Function GetItemByIndex(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CPrinterUri
-            Throw New NotImplementedException()
+         ''' <summary>The first item whose Index is the given value; Nothing when none is.</summary>
+         Public Function GetItemByIndex(ByVal strIndex As String) As Device.AdminSetting.Network.Parameter.CPrinterUri
+            For Each objItem As Device.AdminSetting.Network.Parameter.CPrinterUri In Me
+               If objItem.Index = strIndex Then Return objItem
+            Next
+            Return Nothing
          End Function
 
       End Class

@@ -1,47 +1,47 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CMailReceive.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CMailReceive</summary>
    <Serializable()>
    Public Class CMailReceive
+      Inherits CDataObject
 
       Public Property Apop As String = ""
-      Public Property AutoReceiveCheck As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailReceive.CAutoReceiveCheck = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailReceive.CAutoReceiveCheck()
+      Public Property AutoReceiveCheck As New CAutoReceiveCheck()
       Public Property Enable As String = ""
       Public Property IsApop() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Apop)
+            Return CDataModelCopy.IsOn(Apop)
          End Get
          Set(ByVal value As Boolean)
-            Apop = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Apop = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsMdnResult() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(MdnResult)
+            Return CDataModelCopy.IsOn(MdnResult)
          End Get
          Set(ByVal value As Boolean)
-            MdnResult = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            MdnResult = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsPasswordEnable As Boolean
       Public Property IsUserSslTsl() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(UserSslTsl)
+            Return CDataModelCopy.IsOn(UserSslTsl)
          End Get
          Set(ByVal value As Boolean)
-            UserSslTsl = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            UserSslTsl = CDataModelCopy.OnText(value)
          End Set
       End Property
 
@@ -53,19 +53,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property TimeOut As String = ""
       Public Property User As String = ""
       Public Property UserSslTsl As String = ""
-      Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
 
-      ''' <summary>‹Network.CMailReceive.AutoReceiveCheck›</summary>
+      ''' <summary>The AutoReceiveCheck part of CMailReceive.</summary>
       <Serializable()>
       Public Class CAutoReceiveCheck
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 

@@ -1,49 +1,49 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CMailSend.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CMailSend</summary>
    <Serializable()>
    Public Class CMailSend
+      Inherits CDataObject
 
-      Public Property Authentication As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailSendAuthentication = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailSendAuthentication()
-      Public Property BinaryDivision As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailSend.CBinaryDivision = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailSend.CBinaryDivision()
+      Public Property Authentication As New Device.AdminSetting.Network.Parameter.CMailSendAuthentication()
+      Public Property BinaryDivision As New CBinaryDivision()
       Public Property Enable As String = ""
       Public Property EnableEncryption As Boolean
       Public Property EncryptionSetting As String = ""
       Public Property From As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsScanSending() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ScanSending)
+            Return CDataModelCopy.IsOn(ScanSending)
          End Get
          Set(ByVal value As Boolean)
-            ScanSending = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            ScanSending = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsStatusNotify() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(StatusNotify)
+            Return CDataModelCopy.IsOn(StatusNotify)
          End Get
          Set(ByVal value As Boolean)
-            StatusNotify = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            StatusNotify = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsTotalCounterNotify() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(TotalCounterNotify)
+            Return CDataModelCopy.IsOn(TotalCounterNotify)
          End Get
          Set(ByVal value As Boolean)
-            TotalCounterNotify = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            TotalCounterNotify = CDataModelCopy.OnText(value)
          End Set
       End Property
 
@@ -51,42 +51,44 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property ReplyTo As String = ""
       Public Property ScanSending As String = ""
       Public Property ServerAddress As String = ""
-      Public Property ServerLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailSend.CServerLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CMailSend.CServerLimit()
+      Public Property ServerLimit As New CServerLimit()
       Public Property SslTslPortNo As String = ""
       Public Property StatusNotify As String = ""
       Public Property TimeOut As String = ""
       Public Property TotalCounterNotify As String = ""
-      Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
 
-      ''' <summary>‹CMailSend.BinaryDivision›</summary>
+      ''' <summary>The BinaryDivision part of CMailSend.</summary>
       <Serializable()>
       Public Class CBinaryDivision
+         Inherits CDataObject
 
          Public Property DispDivisionSize As String = ""
          Public Property DivisionSize As String = ""
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
       End Class
 
-      ''' <summary>‹CMailSend.ServerLimit›</summary>
+      ''' <summary>The ServerLimit part of CMailSend.</summary>
       <Serializable()>
       Public Class CServerLimit
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 

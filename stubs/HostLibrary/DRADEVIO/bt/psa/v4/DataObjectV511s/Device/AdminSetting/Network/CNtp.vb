@@ -1,27 +1,27 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CNtp.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CNtp</summary>
    <Serializable()>
    Public Class CNtp
+      Inherits CDataObject
 
       Public Property AutoTimeSetting As String = ""
       Public Property Enable As String = ""
       Public Property IsAutoTimeSetting() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoTimeSetting)
+            Return CDataModelCopy.IsOn(AutoTimeSetting)
          End Get
          Set(ByVal value As Boolean)
-            AutoTimeSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            AutoTimeSetting = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 

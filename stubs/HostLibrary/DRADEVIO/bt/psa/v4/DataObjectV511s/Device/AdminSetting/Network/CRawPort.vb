@@ -1,29 +1,24 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CRawPort.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CRawPort</summary>
    <Serializable()>
    Public Class CRawPort
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CRawPort.CCRawPortItem)
+      Inherits CDataObject
 
-      Public Function GetItemByIndex(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CRawPort.CCRawPortItem
-         Throw New NotImplementedException()
+      ''' <summary>The first item whose Index is the given value; Nothing when none is.</summary>
+      Public Function GetItemByIndex(ByVal strIndex As String) As Device.AdminSetting.Network.Parameter.CPortSetting
+         For Each objItem As Device.AdminSetting.Network.Parameter.CPortSetting In PortSettingList
+            If objItem.Index = strIndex Then Return objItem
+         Next
+         Return Nothing
       End Function
 
-      Public Property PortSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CRawPort.CPortSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CRawPort.CPortSettingList()
+      Public Property PortSettingList As New CPortSettingList()
 
-      ''' <summary>‹CRawPort.GetItemByIndex›</summary>
-      <Serializable()>
-      Public Class CCRawPortItem
-
-         Public Property IsEnable As Boolean
-         Public Property PortNo As String = ""
-      End Class
-
-      ''' <summary>‹CRawPort.PortSettingList›</summary>
+      ''' <summary>The PortSettingList part of CRawPort.</summary>
       <Serializable()>
       Public Class CPortSettingList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CPortSetting)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CPortSetting)
 
       End Class
    End Class

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSmimeSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CSmimeSetting</summary>
    <Serializable()>
    Public Class CSmimeSetting
+      Inherits CDataObject
 
       Public Property AutomaticObtain As String = ""
       Public Property Condition As String = ""
@@ -11,53 +11,53 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property Encryption As String = ""
       Public Property IsAutomaticObtain() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutomaticObtain)
+            Return CDataModelCopy.IsOn(AutomaticObtain)
          End Get
          Set(ByVal value As Boolean)
-            AutomaticObtain = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            AutomaticObtain = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsCondition() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Condition)
+            Return CDataModelCopy.IsOn(Condition)
          End Get
          Set(ByVal value As Boolean)
-            Condition = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Condition = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsPrintInfomation() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PrintInfomation)
+            Return CDataModelCopy.IsOn(PrintInfomation)
          End Get
          Set(ByVal value As Boolean)
-            PrintInfomation = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            PrintInfomation = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsUntrustedMail() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(UntrustedMail)
+            Return CDataModelCopy.IsOn(UntrustedMail)
          End Get
          Set(ByVal value As Boolean)
-            UntrustedMail = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            UntrustedMail = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property PrintInfomation As String = ""
       Public Property Signature As String = ""
       Public Property UntrustedMail As String = ""
-      Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
    End Class
 
 End Namespace

@@ -1,11 +1,11 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSnmp.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CSnmp</summary>
    <Serializable()>
    Public Class CSnmp
+      Inherits CDataObject
 
-      Public Property CommunityList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CCommunityList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CCommunityList()
+      Public Property CommunityList As New Device.AdminSetting.Network.Parameter.CCommunityList()
       Public Property ContextName As String = ""
       Public Property Enable As String = ""
       Public Property EnableDiscoveryUser As String = ""
@@ -14,55 +14,55 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property EnableSnmpV3 As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnableDiscoveryUser() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableDiscoveryUser)
+            Return CDataModelCopy.IsOn(EnableDiscoveryUser)
          End Get
          Set(ByVal value As Boolean)
-            EnableDiscoveryUser = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableDiscoveryUser = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnableSnmpV1() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableSnmpV1)
+            Return CDataModelCopy.IsOn(EnableSnmpV1)
          End Get
          Set(ByVal value As Boolean)
-            EnableSnmpV1 = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableSnmpV1 = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnableSnmpV1V2() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableSnmpV1V2)
+            Return CDataModelCopy.IsOn(EnableSnmpV1V2)
          End Get
          Set(ByVal value As Boolean)
-            EnableSnmpV1V2 = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableSnmpV1V2 = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsEnableSnmpV3() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(EnableSnmpV3)
+            Return CDataModelCopy.IsOn(EnableSnmpV3)
          End Get
          Set(ByVal value As Boolean)
-            EnableSnmpV3 = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            EnableSnmpV3 = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsWriteCommunityPermission() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(WriteCommunityPermission)
+            Return CDataModelCopy.IsOn(WriteCommunityPermission)
          End Get
          Set(ByVal value As Boolean)
-            WriteCommunityPermission = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            WriteCommunityPermission = CDataModelCopy.OnText(value)
          End Set
       End Property
 
@@ -70,7 +70,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property Snmpv3AuthType As String = ""
       Public Property Snmpv3Encryption As String = ""
       Public Property UdpPortNo As String = ""
-      Public Property UserList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CUserList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CUserList()
+      Public Property UserList As New Device.AdminSetting.Network.CUserList()
       Public Property WriteCommunityPermission As String = ""
       Public Property WriteUserSecurityLevel As String = ""
    End Class

@@ -1,17 +1,25 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserList.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CUserList</summary>
+   ''' <summary>A list of CSnmpUser.</summary>
    <Serializable()>
    Public Class CUserList
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CSnmpUser)
+      Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CSnmpUser)
 
-      Public Function GetItemByAccessType(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CSnmpUser
-         Throw New NotImplementedException()
+      ''' <summary>The first item whose AccessType is the given value; Nothing when none is.</summary>
+      Public Function GetItemByAccessType(ByVal strAccessType As String) As Device.AdminSetting.Network.Parameter.CSnmpUser
+         For Each objItem As Device.AdminSetting.Network.Parameter.CSnmpUser In Me
+            If objItem.AccessType = strAccessType Then Return objItem
+         Next
+         Return Nothing
       End Function
 
-      Public Function GetIndexByAccessTypeIndex(ByVal arg1 As String) As Integer
-         Throw New NotImplementedException()
+      ''' <summary>The position of the first item whose AccessType is the given value; -1 when none is.</summary>
+      Public Function GetIndexByAccessTypeIndex(ByVal strAccessType As String) As Integer
+         For i As Integer = 0 To Me.Count - 1
+            If Me(i).AccessType = strAccessType Then Return i
+         Next
+         Return -1
       End Function
 
    End Class

@@ -1,29 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CWebDavSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CWebDavSetting</summary>
    <Serializable()>
    Public Class CWebDavSetting
+      Inherits CDataObject
 
       Public Property CertificationCharSet As String = ""
       Public Property Enable As String = ""
       Public Property IsChunkSendEnable As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property Proxy As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWebDavSetting.CProxy = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWebDavSetting.CProxy()
+      Public Property Proxy As New CProxy()
       Public Property TimeOut As String = ""
-      Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
 
-      ''' <summary>‹CWebDavSetting.Proxy›</summary>
+      ''' <summary>The Proxy part of CWebDavSetting.</summary>
       <Serializable()>
       Public Class CProxy
+         Inherits CDataObject
 
          Public Property IsPasswordEnable As Boolean
          Public Property Password As String = ""

@@ -1,64 +1,66 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CWindowsNetwork.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
-   ''' <summary>Device.AdminSetting.Network.CWindowsNetwork</summary>
    <Serializable()>
    Public Class CWindowsNetwork
+      Inherits CDataObject
 
       Public Property Comment As String = ""
       Public Property DirectHosting As String = ""
       Public Property Host As String = ""
       Public Property IsEnableDirectHosting As String = ""
-      Public Property PrintFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CPrintFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CPrintFunction()
-      Public Property ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CScanFunction()
-      Public Property Wins As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CWins = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CWins()
+      Public Property PrintFunction As New CPrintFunction()
+      Public Property ScanFunction As New CScanFunction()
+      Public Property Wins As New CWins()
       Public Property WorkGroup As String = ""
 
-      ''' <summary>‹CWindowsNetwork.PrintFunction›</summary>
+      ''' <summary>The PrintFunction part of CWindowsNetwork.</summary>
       <Serializable()>
       Public Class CPrintFunction
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
-         Public Property SmbPrinterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CPrintFunction.CSmbPrinterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CPrintFunction.CSmbPrinterList()
+         Public Property SmbPrinterList As New CSmbPrinterList()
 
-         ''' <summary>‹CWindowsNetwork.PrintFunction.SmbPrinterList›</summary>
+         ''' <summary>The SmbPrinterList part of PrintFunction.</summary>
          <Serializable()>
          Public Class CSmbPrinterList
-            Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CSmbPrinter)
+            Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CSmbPrinter)
 
          End Class
       End Class
 
-      ''' <summary>‹CWindowsNetwork.ScanFunction›</summary>
+      ''' <summary>The ScanFunction part of CWindowsNetwork.</summary>
       <Serializable()>
       Public Class CScanFunction
+         Inherits CDataObject
 
          Public Property DfsSetting As String = ""
          Public Property Enable As String = ""
          Public Property IsDfsSetting() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(DfsSetting)
+               Return CDataModelCopy.IsOn(DfsSetting)
             End Get
             Set(ByVal value As Boolean)
-               DfsSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               DfsSetting = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -66,40 +68,45 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          Public Property NtlmSetting As String = ""
       End Class
 
-      ''' <summary>‹CWindowsNetwork.Wins›</summary>
+      ''' <summary>The Wins part of CWindowsNetwork.</summary>
       <Serializable()>
       Public Class CWins
+         Inherits CDataObject
 
          Public Property AutoObtainSetting As String = ""
          Public Property Enable As String = ""
          Public Property IsAutoObtainSetting() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoObtainSetting)
+               Return CDataModelCopy.IsOn(AutoObtainSetting)
             End Get
             Set(ByVal value As Boolean)
-               AutoObtainSetting = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               AutoObtainSetting = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property NodeType As String = ""
-         Public Property WinsServerList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CWins.CWinsServerList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.CWindowsNetwork.CWins.CWinsServerList()
+         Public Property WinsServerList As New CWinsServerList()
 
-         ''' <summary>‹CWindowsNetwork.Wins.WinsServerList›</summary>
+         ''' <summary>The WinsServerList part of Wins.</summary>
          <Serializable()>
          Public Class CWinsServerList
-            Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CWinsServer)
+            Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CWinsServer)
 
-            Public Function GetItemByPriority(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CWinsServer
-               Throw New NotImplementedException()
+            ''' <summary>The first item whose Priority is the given value; Nothing when none is.</summary>
+            Public Function GetItemByPriority(ByVal strPriority As String) As Device.AdminSetting.Network.Parameter.CWinsServer
+               For Each objItem As Device.AdminSetting.Network.Parameter.CWinsServer In Me
+                  If objItem.Priority = strPriority Then Return objItem
+               Next
+               Return Nothing
             End Function
 
          End Class

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAdmin.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CAdmin</summary>
    <Serializable()>
    Public Class CAdmin
+      Inherits CDataObject
 
       Public Property Address As String = ""
       Public Property InternalTelephone As String = ""

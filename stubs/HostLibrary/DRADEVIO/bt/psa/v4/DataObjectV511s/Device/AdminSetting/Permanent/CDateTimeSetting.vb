@@ -1,16 +1,17 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CDateTimeSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CDateTimeSetting</summary>
    <Serializable()>
    Public Class CDateTimeSetting
+      Inherits CDataObject
 
-      Public Property ComDateTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CCommonTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CCommonTime()
-      Public Property SummerTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CDateTimeSetting.CSummerTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CDateTimeSetting.CSummerTime()
+      Public Property ComDateTime As New Device.Common.CCommonTime()
+      Public Property SummerTime As New CSummerTime()
 
-      ''' <summary>‹CDateTimeSetting.SummerTime›</summary>
+      ''' <summary>The SummerTime part of CDateTimeSetting.</summary>
       <Serializable()>
       Public Class CSummerTime
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property Value As String = ""

@@ -1,16 +1,16 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CHeaderFooterInf.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CHeaderFooterInf</summary>
    <Serializable()>
    Public Class CHeaderFooterInf
+      Inherits CDataObject
 
-      Public Property HeaderFooterStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CHeaderFooterInf.CHeaderFooterStampList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CHeaderFooterInf.CHeaderFooterStampList()
+      Public Property HeaderFooterStampList As New CHeaderFooterStampList()
 
-      ''' <summary>‹CHeaderFooterInf.HeaderFooterStampList›</summary>
+      ''' <summary>The HeaderFooterStampList part of CHeaderFooterInf.</summary>
       <Serializable()>
       Public Class CHeaderFooterStampList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
+         Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
 
       End Class
    End Class

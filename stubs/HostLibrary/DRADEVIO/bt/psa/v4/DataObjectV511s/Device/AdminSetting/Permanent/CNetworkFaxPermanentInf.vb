@@ -1,54 +1,62 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CNetworkFaxPermanentInf.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CNetworkFaxPermanentInf</summary>
    <Serializable()>
    Public Class CNetworkFaxPermanentInf
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CNetworkFaxPermanentInf
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property NetworkFaxSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting()
-      Public Property Report As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CReport = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CReport()
+      Public Property NetworkFaxSetting As New CNetworkFaxSetting()
+      Public Property Report As New CReport()
 
-      ''' <summary>‹CNetworkFaxPermanentInf.NetworkFaxSetting›</summary>
+      ''' <summary>The NetworkFaxSetting part of CNetworkFaxPermanentInf.</summary>
       <Serializable()>
       Public Class CNetworkFaxSetting
+         Inherits CDataObject
 
          Public Property CompressMono As String = ""
-         Public Property IPAddressFax As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting.CIPAddressFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting.CIPAddressFax()
-         Public Property IsFaxTypeSipFax As Boolean
-         Public Property SipFax As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting.CSipFax = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CNetworkFaxPermanentInf.CNetworkFaxSetting.CSipFax()
+         Public Property IPAddressFax As New CIPAddressFax()
+         Public Property SipFax As New CSipFax()
          Public Property TypeInfo As String = ""
+         Public ReadOnly Property IsFaxTypeSipFax() As Boolean
+            Get
+               Return TypeInfo = "SipFax"
+            End Get
+         End Property
 
-         ''' <summary>‹CNetworkFaxPermanentInf.NetworkFaxSetting.IPAddressFax›</summary>
+         ''' <summary>The IPAddressFax part of NetworkFaxSetting.</summary>
          <Serializable()>
          Public Class CIPAddressFax
+            Inherits CDataObject
 
             Public Property ColorPermission As String = ""
             Public Property CompatibleSetting As String = ""
          End Class
 
-         ''' <summary>‹CNetworkFaxPermanentInf.NetworkFaxSetting.SipFax›</summary>
+         ''' <summary>The SipFax part of NetworkFaxSetting.</summary>
          <Serializable()>
          Public Class CSipFax
+            Inherits CDataObject
 
             Public Property AdapterIPAddress As String = ""
             Public Property AdapterPortNo As String = ""
          End Class
       End Class
 
-      ''' <summary>‹CNetworkFaxPermanentInf.Report›</summary>
+      ''' <summary>The Report part of CNetworkFaxPermanentInf.</summary>
       <Serializable()>
       Public Class CReport
+         Inherits CDataObject
 
          Public Property IsNetworkFaxError() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(NetworkFaxError)
+               Return CDataModelCopy.IsOn(NetworkFaxError)
             End Get
             Set(ByVal value As Boolean)
-               NetworkFaxError = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               NetworkFaxError = CDataModelCopy.OnText(value)
             End Set
          End Property
 

@@ -1,23 +1,24 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): COperationLevel.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.COperationLevel</summary>
    <Serializable()>
    Public Class COperationLevel
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.COperationLevel
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As COperationLevel
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
       Public Property FromAddressLock2 As String = ""
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
+
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
       End Function
 
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         Return Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
       End Function
-
    End Class
 
 End Namespace

@@ -1,86 +1,89 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CPermanentFax.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CPermanentFax</summary>
    <Serializable()>
    Public Class CPermanentFax
+      Inherits CDataObject
 
-      Public Property CircuitParameter As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter()
-      Public Property CloseReceive As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCloseReceive = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCloseReceive()
-      Public Property DialIn As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CDialIn = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CDialIn()
-      Public Property FaxID As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CFaxID = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CFaxID()
-      Public Property FaxSender As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFaxSender = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFaxSender()
-      Public Property Forwarding As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CForwarding = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CForwarding()
-      Public Property FunctionInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CFunctionInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CFunctionInfo()
-      Public Property Information As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CInformation = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CInformation()
-      Public Property MemoryReceive As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CMemoryReceive = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CMemoryReceive()
-      Public Property MultiLinesSetting As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CMultiLinesSetting = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CMultiLinesSetting()
-      Public Property Pbx As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CPbx = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CPbx()
-      Public Property RemoteOn As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CRemoteOn = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CRemoteOn()
-      Public Property Report As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CReport = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CReport()
-      Public Property Resend As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CResend = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CResend()
-      Public Property SendReceiveMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode()
+      Public Property CircuitParameter As New CCircuitParameter()
+      Public Property CloseReceive As New CCloseReceive()
+      Public Property DialIn As New CDialIn()
+      Public Property FaxID As New CFaxID()
+      Public Property FaxSender As New Device.AdminSetting.Permanent.Parameter.CFaxSender()
+      Public Property Forwarding As New Device.AdminSetting.Permanent.Parameter.CForwarding()
+      Public Property FunctionInfo As New CFunctionInfo()
+      Public Property Information As New CInformation()
+      Public Property MemoryReceive As New CMemoryReceive()
+      Public Property MultiLinesSetting As New Device.AdminSetting.Permanent.Parameter.CMultiLinesSetting()
+      Public Property Pbx As New CPbx()
+      Public Property RemoteOn As New CRemoteOn()
+      Public Property Report As New CReport()
+      Public Property Resend As New CResend()
+      Public Property SendReceiveMode As New CSendReceiveMode()
 
-      ''' <summary>‹CPermanentFax.CircuitParameter›</summary>
+      ''' <summary>The CircuitParameter part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CCircuitParameter
+         Inherits CDataObject
 
          Public Property AnsweringDevice As String = ""
          Public Property AutoCircuitChange As String = ""
-         Public Property CircuitMonitorSound As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter.CCircuitMonitorSound = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter.CCircuitMonitorSound()
+         Public Property CircuitMonitorSound As New CCircuitMonitorSound()
          Public Property DialType As String = ""
          Public Property IntervalOfReDial As String = ""
          Public Property IsAnsweringDevice() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AnsweringDevice)
+               Return CDataModelCopy.IsOn(AnsweringDevice)
             End Get
             Set(ByVal value As Boolean)
-               AnsweringDevice = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               AnsweringDevice = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property IsAutoCircuitChange() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(AutoCircuitChange)
+               Return CDataModelCopy.IsOn(AutoCircuitChange)
             End Get
             Set(ByVal value As Boolean)
-               AutoCircuitChange = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               AutoCircuitChange = CDataModelCopy.OnText(value)
             End Set
          End Property
 
          Public Property NumberOfReceive As String = ""
          Public Property NumberOfReDial As String = ""
-         Public Property OuterTelephone As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter.COuterTelephone = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CCircuitParameter.COuterTelephone()
+         Public Property OuterTelephone As New COuterTelephone()
          Public Property ReceiveType As String = ""
 
-         ''' <summary>‹CPermanentFax.CircuitParameter.CircuitMonitorSound›</summary>
+         ''' <summary>The CircuitMonitorSound part of CircuitParameter.</summary>
          <Serializable()>
          Public Class CCircuitMonitorSound
+            Inherits CDataObject
 
             Public Property Enable As String = ""
             Public Property IsEnable() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+                  Return CDataModelCopy.IsOn(Enable)
                End Get
                Set(ByVal value As Boolean)
-                  Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  Enable = CDataModelCopy.OnText(value)
                End Set
             End Property
 
             Public Property Volume As String = ""
          End Class
 
-         ''' <summary>‹CPermanentFax.CircuitParameter.OuterTelephone›</summary>
+         ''' <summary>The OuterTelephone part of CircuitParameter.</summary>
          <Serializable()>
          Public Class COuterTelephone
+            Inherits CDataObject
 
             Public Property CallTime As String = ""
             Public Property IsSound() As Boolean
                Get
-                  Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Sound)
+                  Return CDataModelCopy.IsOn(Sound)
                End Get
                Set(ByVal value As Boolean)
-                  Sound = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+                  Sound = CDataModelCopy.OnText(value)
                End Set
             End Property
 
@@ -88,17 +91,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          End Class
       End Class
 
-      ''' <summary>‹CPermanentFax.CloseReceive›</summary>
+      ''' <summary>The CloseReceive part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CCloseReceive
+         Inherits CDataObject
 
          Public Property CloseOn As String = ""
          Public Property Password As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.DialIn›</summary>
+      ''' <summary>The DialIn part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CDialIn
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property FaxNo As String = ""
@@ -106,16 +111,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property TelNo As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.FaxID›</summary>
+      ''' <summary>The FaxID part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CFaxID
+         Inherits CDataObject
 
          Public Property ID As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.FunctionInfo›</summary>
+      ''' <summary>The FunctionInfo part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CFunctionInfo
+         Inherits CDataObject
 
          Public Property Bind As String = ""
          Public Property FCode As String = ""
@@ -124,16 +131,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property NumberDisplay As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.Information›</summary>
+      ''' <summary>The Information part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CInformation
+         Inherits CDataObject
 
          Public Property IsPrintReceiversName() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PrintReceiversName)
+               Return CDataModelCopy.IsOn(PrintReceiversName)
             End Get
             Set(ByVal value As Boolean)
-               PrintReceiversName = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               PrintReceiversName = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -142,32 +150,36 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property Tti As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.MemoryReceive›</summary>
+      ''' <summary>The MemoryReceive part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CMemoryReceive
+         Inherits CDataObject
 
          Public Property ReceiveOn As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.Pbx›</summary>
+      ''' <summary>The Pbx part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CPbx
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property OutlineAccessCode As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.RemoteOn›</summary>
+      ''' <summary>The RemoteOn part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CRemoteOn
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property No As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.Report›</summary>
+      ''' <summary>The Report part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CReport
+         Inherits CDataObject
 
          Public Property Board As String = ""
          Public Property Broadcast As String = ""
@@ -182,20 +194,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property TimerReserve As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.Resend›</summary>
+      ''' <summary>The Resend part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CResend
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property KeepTime As String = ""
       End Class
 
-      ''' <summary>‹CPermanentFax.SendReceiveMode›</summary>
+      ''' <summary>The SendReceiveMode part of CPermanentFax.</summary>
       <Serializable()>
       Public Class CSendReceiveMode
+         Inherits CDataObject
 
          Public Property AddressCheckDisplay As String = ""
-         Public Property BoxError As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode.CBoxError = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode.CBoxError()
+         Public Property BoxError As New CBoxError()
          Public Property Copies As String = ""
          Public Property DeleteAfterPolling As String = ""
          Public Property DuplexPrint As String = ""
@@ -204,24 +218,26 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property MinimumMagnification As String = ""
          Public Property OutputTray As String = ""
          Public Property PageSplit As String = ""
-         Public Property PaperSelect As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode.CPaperSelect = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPermanentFax.CSendReceiveMode.CPaperSelect()
+         Public Property PaperSelect As New CPaperSelect()
          Public Property PowerSave As String = ""
          Public Property ProhibitMultiSend As String = ""
          Public Property ReceiveMode As String = ""
          Public Property Refuse As String = ""
          Public Property SendMode As String = ""
 
-         ''' <summary>‹CPermanentFax.SendReceiveMode.BoxError›</summary>
+         ''' <summary>The BoxError part of SendReceiveMode.</summary>
          <Serializable()>
          Public Class CBoxError
+            Inherits CDataObject
 
             Public Property Over4Digit As String = ""
             Public Property UnregisteredBox As String = ""
          End Class
 
-         ''' <summary>‹CPermanentFax.SendReceiveMode.PaperSelect›</summary>
+         ''' <summary>The PaperSelect part of SendReceiveMode.</summary>
          <Serializable()>
          Public Class CPaperSelect
+            Inherits CDataObject
 
             Public Property SizeCode As String = ""
             Public Property Type As String = ""

@@ -1,34 +1,28 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CPower.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CPower</summary>
    <Serializable()>
    Public Class CPower
+      Inherits CDataObject
 
-      Public Property LowPower As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPower.CLowPower = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPower.CLowPower()
+      Public Property LowPower As New CLowPower()
       Public Property SavePowerKey As String = ""
-      Public Property SleepMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPower.CSleepMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CPower.CSleepMode()
+      Public Property SleepMode As New CSleepMode()
 
-      ''' <summary>‹CPower.LowPower›</summary>
+      ''' <summary>The LowPower part of CPower.</summary>
       <Serializable()>
       Public Class CLowPower
+         Inherits CDataObject
 
          Public Property Value As String = ""
       End Class
 
-      ''' <summary>‹CPower.SleepMode›</summary>
+      ''' <summary>The SleepMode part of CPower.</summary>
       <Serializable()>
       Public Class CSleepMode
+         Inherits CDataObject
 
          Public Property Enable As String = ""
-         Public Property IsEnable() As Boolean
-            Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
-            End Get
-            Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
-            End Set
-         End Property
          Public Property Value As String = ""
       End Class
    End Class

@@ -1,43 +1,46 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CScan.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CScan</summary>
    <Serializable()>
    Public Class CScan
+      Inherits CDataObject
 
       Public Property CompactPdfQuality As String = ""
       Public Property CompressJpeg As String = ""
       Public Property CompressMono As String = ""
-      Public Property ContentSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property ContentSettingList As New Device.AdminSetting.Permanent.Parameter.CContentSettingCollection()
+      Public Function Copy() As CScan
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
       Public Property GraphicOutline As String = ""
       Public Property OcrSetting As String = ""
-      Public Property PrefixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection()
-      Public Property ScanDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault()
-      Public Property ScanFunction As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanFunction = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanFunction()
-      Public Property ScanToUsb As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanToUsb = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanToUsb()
-      Public Property SearchablePdfLanguageList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CSearchablePdfLanguageList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CSearchablePdfLanguageList()
-      Public Property SubjectSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection()
-      Public Property SuffixSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection()
+      Public Property PrefixSettingList As New Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection()
+      Public Property ScanDefault As New CScanDefault()
+      Public Property ScanFunction As New CScanFunction()
+      Public Property ScanToUsb As New CScanToUsb()
+      Public Property SearchablePdfLanguageList As New CSearchablePdfLanguageList()
+      Public Property SubjectSettingList As New Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection()
+      Public Property SuffixSettingList As New Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection()
 
-      ''' <summary>‹CScan.ScanDefault›</summary>
+      ''' <summary>The ScanDefault part of CScan.</summary>
       <Serializable()>
       Public Class CScanDefault
+         Inherits CDataObject
 
-         Public Property SendDetailMode As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault.CSendDetailMode = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault.CSendDetailMode()
+         Public Property SendDetailMode As New CSendDetailMode()
 
-         ''' <summary>‹CScan.ScanDefault.SendDetailMode›</summary>
+         ''' <summary>The SendDetailMode part of ScanDefault.</summary>
          <Serializable()>
          Public Class CSendDetailMode
+            Inherits CDataObject
 
-            Public Property Email As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault.CSendDetailMode.CEmail = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanDefault.CSendDetailMode.CEmail()
+            Public Property Email As New CEmail()
 
-            ''' <summary>‹CScan.ScanDefault.SendDetailMode.Email›</summary>
+            ''' <summary>The Email part of SendDetailMode.</summary>
             <Serializable()>
             Public Class CEmail
+               Inherits CDataObject
 
                Public Property ContentNo As String = ""
                Public Property SubjectNo As String = ""
@@ -45,39 +48,43 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          End Class
       End Class
 
-      ''' <summary>‹CScan.ScanFunction›</summary>
+      ''' <summary>The ScanFunction part of CScan.</summary>
       <Serializable()>
       Public Class CScanFunction
+         Inherits CDataObject
 
-         Public Property RealTwainDefault As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanFunction.CRealTwainDefault = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CScan.CScanFunction.CRealTwainDefault()
+         Public Property RealTwainDefault As New CRealTwainDefault()
 
-         ''' <summary>‹CScan.ScanFunction.RealTwainDefault›</summary>
+         ''' <summary>The RealTwainDefault part of ScanFunction.</summary>
          <Serializable()>
          Public Class CRealTwainDefault
+            Inherits CDataObject
 
             Public Property PanelLockTimeOut As String = ""
          End Class
       End Class
 
-      ''' <summary>‹CScan.ScanToUsb›</summary>
+      ''' <summary>The ScanToUsb part of CScan.</summary>
       <Serializable()>
       Public Class CScanToUsb
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
       End Class
 
-      ''' <summary>‹CScan.SearchablePdfLanguageList›</summary>
+      ''' <summary>The SearchablePdfLanguageList part of CScan.</summary>
       <Serializable()>
       Public Class CSearchablePdfLanguageList
+         Inherits CDataObject
 
          Public Property Count As Integer
       End Class

@@ -1,79 +1,75 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CWeeklyTimer.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
-   ''' <summary>Device.AdminSetting.Permanent.CWeeklyTimer</summary>
    <Serializable()>
    Public Class CWeeklyTimer
+      Inherits CDataObject
 
       Public Property Enable As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property LunchTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime()
-      Public Property OverTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.COverTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.COverTime()
-      Public Property WeeklyTimerSettingList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CWeeklyTimerSettingList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CWeeklyTimerSettingList()
+      Public Property LunchTime As New CLunchTime()
+      Public Property OverTime As New COverTime()
+      Public Property WeeklyTimerSettingList As New CWeeklyTimerSettingList()
 
-      ''' <summary>‹Permanent.CWeeklyTimer.LunchTime›</summary>
+      ''' <summary>The LunchTime part of CWeeklyTimer.</summary>
       <Serializable()>
       Public Class CLunchTime
+         Inherits CDataObject
 
          Public Property Enable As String = ""
          Public Property IsEnable() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+               Return CDataModelCopy.IsOn(Enable)
             End Get
             Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
 
-         Public Property OffTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime.COffTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime.COffTime()
-         Public Property OnTime As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime.COnTime = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.CWeeklyTimer.CLunchTime.COnTime()
+         Public Property OffTime As New COffTime()
+         Public Property OnTime As New COnTime()
 
-         ''' <summary>‹Permanent.CWeeklyTimer.LunchTime.OffTime›</summary>
+         ''' <summary>The OffTime part of LunchTime.</summary>
          <Serializable()>
          Public Class COffTime
+            Inherits CDataObject
 
             Public Property Hour As String = ""
             Public Property Minute As String = ""
          End Class
 
-         ''' <summary>‹Permanent.CWeeklyTimer.LunchTime.OnTime›</summary>
+         ''' <summary>The OnTime part of LunchTime.</summary>
          <Serializable()>
          Public Class COnTime
+            Inherits CDataObject
 
             Public Property Hour As String = ""
             Public Property Minute As String = ""
          End Class
       End Class
 
-      ''' <summary>‹Permanent.CWeeklyTimer.OverTime›</summary>
+      ''' <summary>The OverTime part of CWeeklyTimer.</summary>
       <Serializable()>
       Public Class COverTime
+         Inherits CDataObject
 
          Public Property Enable As String = ""
-         Public Property IsEnable() As Boolean
-            Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
-            End Get
-            Set(ByVal value As Boolean)
-               Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
-            End Set
-         End Property
          Public Property IsPasswordEnable As Boolean
          Public Property Password As String = ""
       End Class
 
-      ''' <summary>‹Permanent.CWeeklyTimer.WeeklyTimerSettingList›</summary>
+      ''' <summary>The WeeklyTimerSettingList part of CWeeklyTimer.</summary>
       <Serializable()>
       Public Class CWeeklyTimerSettingList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
+         Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
 
       End Class
    End Class

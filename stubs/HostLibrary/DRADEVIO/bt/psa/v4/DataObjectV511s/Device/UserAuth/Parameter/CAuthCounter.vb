@@ -1,75 +1,109 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthCounter.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CAuthCounter</summary>
    <Serializable()>
    Public Class CAuthCounter
+      Inherits CDataObject
 
       Public Property AuthNo As String = ""
-      Public Function BwCounter(ByVal arg1 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserAndTrack) As String
-         Throw New NotImplementedException()
-      End Function
-
-      Public Function ColorCounter(ByVal arg1 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserAndTrack) As String
-         Throw New NotImplementedException()
-      End Function
-
-      Public Property CopyCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CCopyCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CCopyCounterList()
-      Public Property PrintCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CPrintCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CPrintCounterList()
-      Public Property ScanFaxCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CScanFaxCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CScanFaxCounterList()
+      Public Property CopyCounterList As New CCopyCounterList()
+      Public Property PrintCounterList As New CPrintCounterList()
+      Public Property ScanFaxCounterList As New CScanFaxCounterList()
       Public Property TotalCounter As String = ""
-      Public Property TotalCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CTotalCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CTotalCounterList()
-      Public Property TotalSizeCounterList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CTotalSizeCounterList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter.CTotalSizeCounterList()
+      Public Property TotalCounterList As New CTotalCounterList()
+      Public Property TotalSizeCounterList As New CTotalSizeCounterList()
       Public Property UserType As String = ""
+      ''' <summary>The black-and-white count: the Bw counters, and the counters of single and two colors when colors are managed as black.</summary>
+      Public Function BwCounter(ByVal objColorManage As CUserAndTrack) As String
+         Return SumCounters(objColorManage, False).ToString()
+      End Function
 
-      ''' <summary>‹Parameter.CAuthCounter.CopyCounterList›</summary>
+      ''' <summary>The color count: the full color counters, and the counters of single and two colors unless colors are managed as black.</summary>
+      Public Function ColorCounter(ByVal objColorManage As CUserAndTrack) As String
+         Return SumCounters(objColorManage, True).ToString()
+      End Function
+
+      Private Function SumCounters(ByVal objColorManage As CUserAndTrack, ByVal blnColor As Boolean) As Long
+         Dim blnBlack As Boolean = objColorManage IsNot Nothing AndAlso objColorManage.ColorManage = "Black"
+         Dim lngSum As Long = 0
+         For Each objCounter As CTypeCounter In TotalCounterList
+            Dim blnIsColor As Boolean
+            If objCounter.CounterType.StartsWith("Bw", StringComparison.OrdinalIgnoreCase) Then
+               blnIsColor = False
+            ElseIf objCounter.CounterType.StartsWith("FullColor", StringComparison.OrdinalIgnoreCase) Then
+               blnIsColor = True
+            Else
+               blnIsColor = Not blnBlack
+            End If
+            If blnIsColor = blnColor Then
+               Dim lngCount As Long
+               Long.TryParse(objCounter.Count, lngCount)
+               lngSum += lngCount
+            End If
+         Next
+         Return lngSum
+      End Function
+
+      ''' <summary>The CopyCounterList part of CAuthCounter.</summary>
       <Serializable()>
       Public Class CCopyCounterList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTypeCounter)
+         Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
 
-         Public Function GetCounterValue(ByVal arg1 As String) As String
-            Throw New NotImplementedException()
+         ''' <summary>The count of the counter of the given type; "" when the list holds no such counter.</summary>
+         Public Function GetCounterValue(ByVal strCounterType As String) As String
+            For Each objCounter As CTypeCounter In Me
+               If objCounter.CounterType = strCounterType Then Return objCounter.Count
+            Next
+            Return ""
          End Function
-
       End Class
 
-      ''' <summary>‹Parameter.CAuthCounter.PrintCounterList›</summary>
+      ''' <summary>The PrintCounterList part of CAuthCounter.</summary>
       <Serializable()>
       Public Class CPrintCounterList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTypeCounter)
+         Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
 
-         Public Function GetCounterValue(ByVal arg1 As String) As String
-            Throw New NotImplementedException()
+         ''' <summary>The count of the counter of the given type; "" when the list holds no such counter.</summary>
+         Public Function GetCounterValue(ByVal strCounterType As String) As String
+            For Each objCounter As CTypeCounter In Me
+               If objCounter.CounterType = strCounterType Then Return objCounter.Count
+            Next
+            Return ""
          End Function
-
       End Class
 
-      ''' <summary>‹Parameter.CAuthCounter.ScanFaxCounterList›</summary>
+      ''' <summary>The ScanFaxCounterList part of CAuthCounter.</summary>
       <Serializable()>
       Public Class CScanFaxCounterList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTypeCounter)
+         Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
 
-         Public Function GetCounterValue(ByVal arg1 As String) As String
-            Throw New NotImplementedException()
+         ''' <summary>The count of the counter of the given type; "" when the list holds no such counter.</summary>
+         Public Function GetCounterValue(ByVal strCounterType As String) As String
+            For Each objCounter As CTypeCounter In Me
+               If objCounter.CounterType = strCounterType Then Return objCounter.Count
+            Next
+            Return ""
          End Function
-
       End Class
 
-      ''' <summary>‹Parameter.CAuthCounter.TotalCounterList›</summary>
+      ''' <summary>The TotalCounterList part of CAuthCounter.</summary>
       <Serializable()>
       Public Class CTotalCounterList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTypeCounter)
+         Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
 
-         Public Function GetCounterValue(ByVal arg1 As String) As String
-            Throw New NotImplementedException()
+         ''' <summary>The count of the counter of the given type; "" when the list holds no such counter.</summary>
+         Public Function GetCounterValue(ByVal strCounterType As String) As String
+            For Each objCounter As CTypeCounter In Me
+               If objCounter.CounterType = strCounterType Then Return objCounter.Count
+            Next
+            Return ""
          End Function
-
       End Class
 
-      ''' <summary>‹Parameter.CAuthCounter.TotalSizeCounterList›</summary>
+      ''' <summary>The TotalSizeCounterList part of CAuthCounter.</summary>
       <Serializable()>
       Public Class CTotalSizeCounterList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTypeCounter)
+         Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
 
       End Class
    End Class

@@ -1,43 +1,44 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthUserSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CAuthUserSetting</summary>
    <Serializable()>
    Public Class CAuthUserSetting
+      Inherits CDataObject
 
       Public Property Address As String = ""
       Public Property AuthNo As String = ""
       Public Property BiometricAuthData As String = ""
-      Public Property BoxNumberLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting.CBoxNumberLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting.CBoxNumberLimit()
-      Public Property BwPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CBwPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CBwPrint()
+      Public Property BoxNumberLimit As New CBoxNumberLimit()
+      Public Property BwPrint As New Device.UserAuth.Parameter.CBwPrint()
       Public Property CardAuthData As String = ""
-      Public Property ColorPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CColorPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CColorPrint()
-      Public Property ColorSend As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting.CColorSend = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting.CColorSend()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthUserSetting
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property ColorPrint As New Device.UserAuth.Parameter.CColorPrint()
+      Public Property ColorSend As New CColorSend()
+      Public Function Copy() As CAuthUserSetting
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property FunctionLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CFunctionLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CFunctionLimit()
+      Public Property FunctionLimit As New Device.UserAuth.Parameter.CFunctionLimit()
       Public Property IconID As String = ""
       Public Property Password As String = ""
-      Public Property ReferLicence As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserReferLicence = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserReferLicence()
+      Public Property ReferLicence As New Device.UserAuth.Parameter.CUserReferLicence()
       Public Property ServerName As String = ""
-      Public Property TotalPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTotalPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTotalPrint()
+      Public Property TotalPrint As New Device.UserAuth.Parameter.CTotalPrint()
       Public Property TrackID As String = ""
       Public Property TrackName As String = ""
       Public Property UserName As String = ""
       Public Property UserType As String = ""
 
-      ''' <summary>‹CAuthUserSetting.BoxNumberLimit›</summary>
+      ''' <summary>The BoxNumberLimit part of CAuthUserSetting.</summary>
       <Serializable()>
       Public Class CBoxNumberLimit
+         Inherits CDataObject
 
          Public Property IsLimitOn() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LimitOn)
+               Return CDataModelCopy.IsOn(LimitOn)
             End Get
             Set(ByVal value As Boolean)
-               LimitOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               LimitOn = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -45,16 +46,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          Public Property LimitOn As String = ""
       End Class
 
-      ''' <summary>‹CAuthUserSetting.ColorSend›</summary>
+      ''' <summary>The ColorSend part of CAuthUserSetting.</summary>
       <Serializable()>
       Public Class CColorSend
+         Inherits CDataObject
 
          Public Property IsSend() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Send)
+               Return CDataModelCopy.IsOn(Send)
             End Get
             Set(ByVal value As Boolean)
-               Send = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Send = CDataModelCopy.OnText(value)
             End Set
          End Property
 

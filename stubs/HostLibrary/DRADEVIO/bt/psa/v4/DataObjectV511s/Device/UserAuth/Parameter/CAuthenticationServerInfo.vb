@@ -1,60 +1,89 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthenticationServerInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CAuthenticationServerInfo</summary>
    <Serializable()>
    Public Class CAuthenticationServerInfo
+      Inherits CDataObject
 
-      Public Property ActiveDirectoryInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CActiveDirectoryInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CActiveDirectoryInfo()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property ActiveDirectoryInfo As New CActiveDirectoryInfo()
+      Public Function Copy() As CAuthenticationServerInfo
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property Entry As String = ""
       Public Property Index As String = ""
-      Public Function IsDefault(ByVal arg1 As Object) As Boolean
-         Throw New NotImplementedException()
-      End Function
-
-      Public Property IsDeleted As Boolean
-      Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
-      End Function
-
-      Public Function IsEntry() As Boolean
-         Throw New NotImplementedException()
-      End Function
-
-      Public Property IsEntryInfo As Boolean
-      Public Function IsExist() As Boolean
-         Throw New NotImplementedException()
-      End Function
-
-      Public Property LdapServerInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CLdapServerInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CLdapServerInfo()
-      Public Property NdsInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CNdsInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CNdsInfo()
-      Public Property NtlmInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CNtlmInfo = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo.CNtlmInfo()
+      Public Property LdapServerInfo As New CLdapServerInfo()
+      Public Property NdsInfo As New CNdsInfo()
+      Public Property NtlmInfo As New CNtlmInfo()
       Public Property ServerName As String = ""
       Public Property ServerType As String = ""
-      Public Sub SetDefault()
-         Throw New NotImplementedException()
-      End Sub
-
-      Public Function WhatIsMyServerType() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.AuthServerType
-         Throw New NotImplementedException()
+      ''' <summary>True when this is the server the given default number names.</summary>
+      Public Function IsDefault(ByVal objDefaultNumber As Object) As Boolean
+         Return Index <> "" AndAlso Index = CStr(objDefaultNumber)
       End Function
 
+      Public ReadOnly Property IsDeleted() As Boolean
+         Get
+            Return Device.Common.CEnumDefine.IsDeleteFlag(EditFlag)
+         End Get
+      End Property
 
-      ''' <summary>‹UserAuth.Parameter.CAuthenticationServerInfo.ActiveDirectoryInfo›</summary>
+      Public Function IsEdited() As Boolean
+         Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
+      End Function
+
+      ''' <summary>The registration the device reports (Entry).</summary>
+      Public Property IsEntryInfo() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(Entry)
+         End Get
+         Set(ByVal value As Boolean)
+            Entry = CDataModelCopy.OnText(value)
+         End Set
+      End Property
+
+      ''' <summary>True when the server is registered and its slot is not empty, deleted or in error.</summary>
+      Public Function IsEntry() As Boolean
+         Return IsExist() AndAlso Not Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
+      End Function
+
+      ''' <summary>True when the server is registered and its slot is not empty or deleted.</summary>
+      Public Function IsExist() As Boolean
+         Return IsEntryInfo AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag)
+      End Function
+
+      ''' <summary>Clears the server back to the state of a new one; the index and the edit flag stay.</summary>
+      Public Sub SetDefault()
+         Dim objNew As New CAuthenticationServerInfo()
+         Entry = objNew.Entry
+         ServerName = objNew.ServerName
+         ServerType = objNew.ServerType
+         ActiveDirectoryInfo = objNew.ActiveDirectoryInfo
+         LdapServerInfo = objNew.LdapServerInfo
+         NdsInfo = objNew.NdsInfo
+         NtlmInfo = objNew.NtlmInfo
+      End Sub
+
+      ''' <summary>The server type ServerType names.</summary>
+      Public Function WhatIsMyServerType() As Device.Common.CEnumDefine.AuthServerType
+         Dim result As Device.Common.CEnumDefine.AuthServerType
+         [Enum].TryParse(ServerType, True, result)
+         Return result
+      End Function
+
+      ''' <summary>The ActiveDirectoryInfo part of CAuthenticationServerInfo.</summary>
       <Serializable()>
       Public Class CActiveDirectoryInfo
+         Inherits CDataObject
 
          Public Property ActiveDirectoryDomain As String = ""
       End Class
 
-      ''' <summary>‹UserAuth.Parameter.CAuthenticationServerInfo.LdapServerInfo›</summary>
+      ''' <summary>The LdapServerInfo part of CAuthenticationServerInfo.</summary>
       <Serializable()>
       Public Class CLdapServerInfo
+         Inherits CDataObject
 
          Public Property AuthenticationMethod As String = ""
          Public Property PortNo As String = ""
@@ -66,17 +95,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          Public Property TimeOut As String = ""
       End Class
 
-      ''' <summary>‹UserAuth.Parameter.CAuthenticationServerInfo.NdsInfo›</summary>
+      ''' <summary>The NdsInfo part of CAuthenticationServerInfo.</summary>
       <Serializable()>
       Public Class CNdsInfo
+         Inherits CDataObject
 
          Public Property NdsContext As String = ""
          Public Property NdsTree As String = ""
       End Class
 
-      ''' <summary>‹UserAuth.Parameter.CAuthenticationServerInfo.NtlmInfo›</summary>
+      ''' <summary>The NtlmInfo part of CAuthenticationServerInfo.</summary>
       <Serializable()>
       Public Class CNtlmInfo
+         Inherits CDataObject
 
          Public Property NtlmDomain As String = ""
       End Class

@@ -1,23 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthenticationServerInfoList.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CAuthenticationServerInfoList</summary>
+   ''' <summary>A list of CAuthenticationServerInfo.</summary>
    <Serializable()>
    Public Class CAuthenticationServerInfoList
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo)
+      Inherits CDataList(Of Device.UserAuth.Parameter.CAuthenticationServerInfo)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfoList
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CAuthenticationServerInfoList
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
+      ''' <summary>True when any item was added, edited or deleted.</summary>
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CAuthenticationServerInfo In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CAuthenticationServerInfo In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
-
    End Class
 
 End Namespace

@@ -1,25 +1,25 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CColorPrint.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CColorPrint</summary>
    <Serializable()>
    Public Class CColorPrint
+      Inherits CDataObject
 
       Public Property IsLimitOn() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LimitOn)
+            Return CDataModelCopy.IsOn(LimitOn)
          End Get
          Set(ByVal value As Boolean)
-            LimitOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            LimitOn = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsPrint() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Print)
+            Return CDataModelCopy.IsOn(Print)
          End Get
          Set(ByVal value As Boolean)
-            Print = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Print = CDataModelCopy.OnText(value)
          End Set
       End Property
 

@@ -1,16 +1,16 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CTotalPrint.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CTotalPrint</summary>
    <Serializable()>
    Public Class CTotalPrint
+      Inherits CDataObject
 
       Public Property IsLimitOn() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LimitOn)
+            Return CDataModelCopy.IsOn(LimitOn)
          End Get
          Set(ByVal value As Boolean)
-            LimitOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            LimitOn = CDataModelCopy.OnText(value)
          End Set
       End Property
 

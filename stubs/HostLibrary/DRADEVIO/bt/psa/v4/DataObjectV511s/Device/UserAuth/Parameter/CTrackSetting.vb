@@ -1,34 +1,35 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CTrackSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CTrackSetting</summary>
    <Serializable()>
    Public Class CTrackSetting
+      Inherits CDataObject
 
-      Public Property BoxNumberLimit As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting.CBoxNumberLimit = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting.CBoxNumberLimit()
-      Public Property BwPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CBwPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CBwPrint()
-      Public Property ColorPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CColorPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CColorPrint()
-      Public Property ColorSend As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting.CColorSend = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting.CColorSend()
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTrackSetting
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Property BoxNumberLimit As New CBoxNumberLimit()
+      Public Property BwPrint As New Device.UserAuth.Parameter.CBwPrint()
+      Public Property ColorPrint As New Device.UserAuth.Parameter.CColorPrint()
+      Public Property ColorSend As New CColorSend()
+      Public Function Copy() As CTrackSetting
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property TotalPrint As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTotalPrint = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CTotalPrint()
+      Public Property TotalPrint As New Device.UserAuth.Parameter.CTotalPrint()
       Public Property TrackID As String = ""
       Public Property TrackInfo As String = ""
       Public Property TrackName As String = ""
       Public Property TrackPassword As String = ""
 
-      ''' <summary>‹CTrackSetting.BoxNumberLimit›</summary>
+      ''' <summary>The BoxNumberLimit part of CTrackSetting.</summary>
       <Serializable()>
       Public Class CBoxNumberLimit
+         Inherits CDataObject
 
          Public Property IsLimitOn() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LimitOn)
+               Return CDataModelCopy.IsOn(LimitOn)
             End Get
             Set(ByVal value As Boolean)
-               LimitOn = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               LimitOn = CDataModelCopy.OnText(value)
             End Set
          End Property
 
@@ -37,16 +38,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          Public Property LimitValue As Integer
       End Class
 
-      ''' <summary>‹CTrackSetting.ColorSend›</summary>
+      ''' <summary>The ColorSend part of CTrackSetting.</summary>
       <Serializable()>
       Public Class CColorSend
+         Inherits CDataObject
 
          Public Property IsSend() As Boolean
             Get
-               Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Send)
+               Return CDataModelCopy.IsOn(Send)
             End Get
             Set(ByVal value As Boolean)
-               Send = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+               Send = CDataModelCopy.OnText(value)
             End Set
          End Property
 

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CTypeCounter.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CTypeCounter</summary>
    <Serializable()>
    Public Class CTypeCounter
+      Inherits CDataObject
 
       Public Property Count As String = ""
       Public Property CounterType As String = ""

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserBoxLimit.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CUserBoxLimit</summary>
    <Serializable()>
    Public Class CUserBoxLimit
+      Inherits CDataObject
 
       Public Property IsLimitOn As Boolean
    End Class

@@ -1,10 +1,10 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserReferGroupCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CUserReferGroupCollection</summary>
+   ''' <summary>A list of CUserReferLicenceGroup.</summary>
    <Serializable()>
    Public Class CUserReferGroupCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CUserReferLicenceGroup)
+      Inherits CDataList(Of Device.UserAuth.Parameter.CUserReferLicenceGroup)
 
    End Class
 

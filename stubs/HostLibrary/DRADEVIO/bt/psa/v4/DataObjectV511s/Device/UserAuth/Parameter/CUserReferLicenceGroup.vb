@@ -1,18 +1,18 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUserReferLicenceGroup.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
-   ''' <summary>Device.UserAuth.Parameter.CUserReferLicenceGroup</summary>
    <Serializable()>
    Public Class CUserReferLicenceGroup
+      Inherits CDataObject
 
       Public Property ReferGroupNo As String = ""
       Public Property Enable As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 

@@ -1,31 +1,34 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAdmission.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CAdmission</summary>
    <Serializable()>
    Public Class CAdmission
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CFilteringAddressRange)
+      Inherits CDataObject
 
-      Public Property AddressRangeList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CAdmission.CAddressRangeList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CAdmission.CAddressRangeList()
+      Public Property AddressRangeList As New CAddressRangeList()
       Public Property Enable As String = ""
-      Public Function GetItemByIndex(ByVal arg1 As String) As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CFilteringAddressRange
-         Throw New NotImplementedException()
+      ''' <summary>The first item whose Index is the given value; Nothing when none is.</summary>
+      Public Function GetItemByIndex(ByVal strIndex As String) As Device.AdminSetting.Network.Parameter.CFilteringAddressRange
+         For Each objItem As Device.AdminSetting.Network.Parameter.CFilteringAddressRange In AddressRangeList
+            If objItem.Index = strIndex Then Return objItem
+         Next
+         Return Nothing
       End Function
 
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
 
-      ''' <summary>‹Parameter.CAdmission.AddressRangeList›</summary>
+      ''' <summary>The AddressRangeList part of CAdmission.</summary>
       <Serializable()>
       Public Class CAddressRangeList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CFilteringAddressRange)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CFilteringAddressRange)
 
       End Class
    End Class

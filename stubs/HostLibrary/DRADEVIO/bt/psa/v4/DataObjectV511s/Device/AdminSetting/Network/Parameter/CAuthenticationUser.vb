@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAuthenticationUser.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CAuthenticationUser</summary>
    <Serializable()>
    Public Class CAuthenticationUser
+      Inherits CDataObject
 
       Public Property Index As String = ""
       Public Property DomainName As String = ""

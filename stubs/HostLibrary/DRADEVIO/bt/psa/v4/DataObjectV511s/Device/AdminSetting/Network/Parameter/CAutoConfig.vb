@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CAutoConfig.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CAutoConfig</summary>
    <Serializable()>
    Public Class CAutoConfig
+      Inherits CDataObject
 
       Public Property Enable As String = ""
       Public Property Index As String = ""

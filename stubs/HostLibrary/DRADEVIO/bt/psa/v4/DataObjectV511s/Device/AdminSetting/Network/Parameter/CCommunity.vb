@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CCommunity.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CCommunity</summary>
    <Serializable()>
    Public Class CCommunity
+      Inherits CDataObject
 
       Public Property AccessRight As String = ""
       Public Property CommunityName As String = ""

@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CDnsServer.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CDnsServer</summary>
    <Serializable()>
    Public Class CDnsServer
+      Inherits CDataObject
 
       Public Property IpAddress As String = ""
       Public Property Priority As String = ""

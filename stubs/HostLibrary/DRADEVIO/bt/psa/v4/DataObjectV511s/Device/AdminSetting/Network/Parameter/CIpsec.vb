@@ -1,51 +1,56 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CIpsec.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CIpsec</summary>
    <Serializable()>
    Public Class CIpsec
+      Inherits CDataObject
 
-      Public Property CorrespondencePartAddress As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CCorrespondencePartAddress = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CCorrespondencePartAddress()
+      Public Property CorrespondencePartAddress As New CCorrespondencePartAddress()
       Public Property Enable As String = ""
-      Public Property Ike As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIke = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIke()
-      Public Property IpsecSa As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIpsecSa = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIpsecSa()
+      Public Property Ike As New CIke()
+      Public Property IpsecSa As New CIpsecSa()
       Public Function IsEnable() As Boolean
-         Throw New NotImplementedException()
+         Return CDataModelCopy.IsOn(Enable)
       End Function
 
-
-      ''' <summary>‹Parameter.CIpsec.CorrespondencePartAddress›</summary>
+      ''' <summary>The CorrespondencePartAddress part of CIpsec.</summary>
       <Serializable()>
       Public Class CCorrespondencePartAddress
+         Inherits CDataObject
 
-         Public Property PfsInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CPfsInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CPfsInfoList()
+         Public Property PfsInfoList As New Device.AdminSetting.Network.Parameter.CPfsInfoList()
       End Class
 
-      ''' <summary>‹Parameter.CIpsec.Ike›</summary>
+      ''' <summary>The Ike part of CIpsec.</summary>
       <Serializable()>
       Public Class CIke
+         Inherits CDataObject
 
          Public Property DiffieHellmanGroup As String = ""
          Public Property EffectiveTime As String = ""
-         Public Property IkeInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIke.CIkeInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsec.CIke.CIkeInfoList()
+         Public Property IkeInfoList As New CIkeInfoList()
 
-         ''' <summary>‹Parameter.CIpsec.Ike.IkeInfoList›</summary>
+         ''' <summary>The IkeInfoList part of Ike.</summary>
          <Serializable()>
          Public Class CIkeInfoList
-            Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIkeInfo)
+            Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CIkeInfo)
 
+            ''' <summary>True when at least one IKE entry is registered.</summary>
             Public Function IsEnable() As Boolean
-               Throw New NotImplementedException()
+               For Each objItem As Device.AdminSetting.Network.Parameter.CIkeInfo In Me
+                  If objItem.IsEntry Then Return True
+               Next
+               Return False
             End Function
-
          End Class
       End Class
 
-      ''' <summary>‹Parameter.CIpsec.IpsecSa›</summary>
+      ''' <summary>The IpsecSa part of CIpsec.</summary>
       <Serializable()>
       Public Class CIpsecSa
+         Inherits CDataObject
 
-         Public Property IpsecSaInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfoList()
+         Public Property IpsecSaInfoList As New Device.AdminSetting.Network.Parameter.CIpsecSaInfoList()
          Public Property ScrapTime As String = ""
       End Class
    End Class

@@ -1,13 +1,13 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CIpsecSaInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CIpsecSaInfo</summary>
    <Serializable()>
    Public Class CIpsecSaInfo
+      Inherits CDataObject
 
       Public Property AhAuthAlgorithm As String = ""
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfo
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CIpsecSaInfo
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
       Public Property Entry As String = ""
@@ -16,10 +16,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Entry)
+            Return CDataModelCopy.IsOn(Entry)
          End Get
          Set(ByVal value As Boolean)
-            Entry = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
 

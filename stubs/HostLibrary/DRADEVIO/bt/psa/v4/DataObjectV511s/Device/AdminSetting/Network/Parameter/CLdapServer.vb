@@ -1,19 +1,19 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CLdapServer.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CLdapServer</summary>
    <Serializable()>
    Public Class CLdapServer
+      Inherits CDataObject
 
       Public Property AuthenticationMethod As String = ""
-      Public Property AuthenticationUserList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CLdapServer.CAuthenticationUserList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CLdapServer.CAuthenticationUserList()
+      Public Property AuthenticationUserList As New CAuthenticationUserList()
       Public Property Index As String = ""
       Public Property IsReferral() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Referral)
+            Return CDataModelCopy.IsOn(Referral)
          End Get
          Set(ByVal value As Boolean)
-            Referral = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Referral = CDataModelCopy.OnText(value)
          End Set
       End Property
 
@@ -28,12 +28,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Public Property ServerName As String = ""
       Public Property SslPortNo As String = ""
       Public Property TimeOut As String = ""
-      Public Property VerificationStrength As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CVerificationStrength()
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
 
-      ''' <summary>‹CLdapServer.AuthenticationUserList›</summary>
+      ''' <summary>The AuthenticationUserList part of CLdapServer.</summary>
       <Serializable()>
       Public Class CAuthenticationUserList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CAuthenticationUser)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CAuthenticationUser)
 
       End Class
    End Class

@@ -1,31 +1,31 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CMailReceiveSmtpAuthSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting</summary>
    <Serializable()>
    Public Class CMailReceiveSmtpAuthSetting
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CMailReceiveSmtpAuthSetting
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
       Public Property Entry As String = ""
       Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Entry)
+            Return CDataModelCopy.IsOn(Entry)
          End Get
          Set(ByVal value As Boolean)
-            Entry = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsPasswordEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PasswordEnable)
+            Return CDataModelCopy.IsOn(PasswordEnable)
          End Get
          Set(ByVal value As Boolean)
-            PasswordEnable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            PasswordEnable = CDataModelCopy.OnText(value)
          End Set
       End Property
 

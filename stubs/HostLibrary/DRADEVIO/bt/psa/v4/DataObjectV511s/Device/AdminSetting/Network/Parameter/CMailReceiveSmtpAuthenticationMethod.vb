@@ -1,45 +1,45 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CMailReceiveSmtpAuthenticationMethod.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthenticationMethod</summary>
    <Serializable()>
    Public Class CMailReceiveSmtpAuthenticationMethod
+      Inherits CDataObject
 
       Public Property CramMd5Use As String = ""
       Public Property DigestMd5Use As String = ""
       Public Property IsCramMd5Use() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(CramMd5Use)
+            Return CDataModelCopy.IsOn(CramMd5Use)
          End Get
          Set(ByVal value As Boolean)
-            CramMd5Use = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            CramMd5Use = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsDigestMd5Use() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(DigestMd5Use)
+            Return CDataModelCopy.IsOn(DigestMd5Use)
          End Get
          Set(ByVal value As Boolean)
-            DigestMd5Use = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            DigestMd5Use = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsLoginUse() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LoginUse)
+            Return CDataModelCopy.IsOn(LoginUse)
          End Get
          Set(ByVal value As Boolean)
-            LoginUse = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            LoginUse = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsPlainUse() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(PlainUse)
+            Return CDataModelCopy.IsOn(PlainUse)
          End Get
          Set(ByVal value As Boolean)
-            PlainUse = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            PlainUse = CDataModelCopy.OnText(value)
          End Set
       End Property
 

@@ -1,30 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CMailReceiveSmtpDomain.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain</summary>
    <Serializable()>
    Public Class CMailReceiveSmtpDomain
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CMailReceiveSmtpDomain
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DomainInfoList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain.CDomainInfoList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomain.CDomainInfoList()
+      Public Property DomainInfoList As New CDomainInfoList()
       Public Property Enable As String = ""
       Public Property IsEnable() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Enable)
+            Return CDataModelCopy.IsOn(Enable)
          End Get
          Set(ByVal value As Boolean)
-            Enable = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
 
 
-      ''' <summary>‹CMailReceiveSmtpDomain.DomainInfoList›</summary>
+      ''' <summary>The DomainInfoList part of CMailReceiveSmtpDomain.</summary>
       <Serializable()>
       Public Class CDomainInfoList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
+         Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
 
       End Class
    End Class

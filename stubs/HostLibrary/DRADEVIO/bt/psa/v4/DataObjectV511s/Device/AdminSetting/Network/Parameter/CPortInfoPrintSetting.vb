@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CPortInfoPrintSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CPortInfoPrintSetting</summary>
    <Serializable()>
    Public Class CPortInfoPrintSetting
+      Inherits CDataObject
 
       Public Property Binding As String = ""
       Public Property Duplex As String = ""

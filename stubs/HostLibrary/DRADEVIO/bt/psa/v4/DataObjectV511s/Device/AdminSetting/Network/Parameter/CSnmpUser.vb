@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSnmpUser.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CSnmpUser</summary>
    <Serializable()>
    Public Class CSnmpUser
+      Inherits CDataObject
 
       Public Property AccessType As String = ""
       Public Property Index As String = ""

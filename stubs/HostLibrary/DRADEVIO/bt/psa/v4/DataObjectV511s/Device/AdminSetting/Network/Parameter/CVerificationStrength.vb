@@ -1,55 +1,55 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CVerificationStrength.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 
-   ''' <summary>Device.AdminSetting.Network.Parameter.CVerificationStrength</summary>
    <Serializable()>
    Public Class CVerificationStrength
+      Inherits CDataObject
 
       Public Property Chain As String = ""
       Public Property CN As String = ""
       Public Property ExpirationDate As String = ""
       Public Property IsChain() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Chain)
+            Return CDataModelCopy.IsOn(Chain)
          End Get
          Set(ByVal value As Boolean)
-            Chain = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Chain = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsCN() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(CN)
+            Return CDataModelCopy.IsOn(CN)
          End Get
          Set(ByVal value As Boolean)
-            CN = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            CN = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsExpirationDate() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ExpirationDate)
+            Return CDataModelCopy.IsOn(ExpirationDate)
          End Get
          Set(ByVal value As Boolean)
-            ExpirationDate = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            ExpirationDate = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsKeyDirections() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(KeyDirections)
+            Return CDataModelCopy.IsOn(KeyDirections)
          End Get
          Set(ByVal value As Boolean)
-            KeyDirections = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            KeyDirections = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsLapseConfirmation() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(LapseConfirmation)
+            Return CDataModelCopy.IsOn(LapseConfirmation)
          End Get
          Set(ByVal value As Boolean)
-            LapseConfirmation = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            LapseConfirmation = CDataModelCopy.OnText(value)
          End Set
       End Property
 

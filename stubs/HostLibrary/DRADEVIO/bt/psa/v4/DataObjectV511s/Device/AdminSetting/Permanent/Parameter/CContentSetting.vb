@@ -1,36 +1,45 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CContentSetting.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CContentSetting</summary>
    <Serializable()>
    Public Class CContentSetting
-
-      Public Sub ClearData()
-         Throw New NotImplementedException()
-      End Sub
+      Inherits CDataObject
 
       Public Property Content As String = ""
       Public Property ContentNo As String = ""
-      Public Property EditFlag As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property Entry As String = ""
-      Public Function IsDefault(ByVal arg1 As String) As Boolean
-         Throw New NotImplementedException()
-      End Function
-
       Public Property IsEntry() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Entry)
+            Return CDataModelCopy.IsOn(Entry)
          End Get
          Set(ByVal value As Boolean)
-            Entry = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
 
-      Public Property IsExist As Boolean
-      Public Sub SetDefault(ByVal arg1 As Boolean)
-         Throw New NotImplementedException()
+      ''' <summary>True when this is the item the given default number names.</summary>
+      Public Function IsDefault(ByVal strDefaultNo As String) As Boolean
+         Return ContentNo <> "" AndAlso ContentNo = strDefaultNo
+      End Function
+
+      ''' <summary>True when the item is registered and is not marked for deletion.</summary>
+      Public ReadOnly Property IsExist() As Boolean
+         Get
+            Return IsEntry AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag)
+         End Get
+      End Property
+
+      ''' <summary>Clears the text; IsEntry takes the given value, the number and the edit flag stay.</summary>
+      Public Sub SetDefault(ByVal blnIsEntry As Boolean)
+         Content = New CContentSetting().Content
+         IsEntry = blnIsEntry
       End Sub
 
+      ''' <summary>Clears the text and the registration; the number stays.</summary>
+      Public Sub ClearData()
+         SetDefault(False)
+      End Sub
    End Class
 
 End Namespace

@@ -1,23 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CContentSettingCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CContentSettingCollection</summary>
+   ''' <summary>A list of CContentSetting.</summary>
    <Serializable()>
    Public Class CContentSettingCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CContentSetting)
+      Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CContentSetting)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CContentSettingCollection
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CContentSettingCollection
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
+      ''' <summary>True when any item was added, edited or deleted.</summary>
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CContentSetting In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CContentSetting In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
-
    End Class
 
 End Namespace

@@ -1,14 +1,29 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CDeviceInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CDeviceInfo</summary>
    <Serializable()>
    Public Class CDeviceInfo
+      Inherits CDataObject
 
-      Public Shared Function GetSearchKeyItemList(ByVal arg1 As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, ByVal arg2 As Boolean) As String
-         Throw New NotImplementedException()
+      ''' <summary>
+      ''' The search keys of the address book for a combo box (value and text are the key): the kana
+      ''' rows for a device of the Japanese market, the letter groups otherwise. blnAddNoSetting puts
+      ''' an empty choice first.
+      ''' </summary>
+      Public Shared Function GetSearchKeyItemList(ByVal objDevice As CDevice, ByVal blnAddNoSetting As Boolean) As ArrayList
+         Dim aryItems As New ArrayList()
+         If blnAddNoSetting Then aryItems.Add(New v2.Library.Combo.CComboBoxListItem("", ""))
+         Dim strKeys As String()
+         If objDevice.WhatIsMyMarketArea() = Device.Common.CEnumDefine.MarketAreaType.mJapan Then
+            strKeys = New String() {"Aa", "Ka", "Sa", "Ta", "Na", "Ha", "Ma", "Ya", "RaWa", "Ascii"}
+         Else
+            strKeys = New String() {"Abc", "Def", "Ghi", "Jkl", "Mno", "Pqrs", "Tuv", "Wxyz", "Other"}
+         End If
+         For Each strKey As String In strKeys
+            aryItems.Add(New v2.Library.Combo.CComboBoxListItem(strKey, strKey))
+         Next
+         Return aryItems
       End Function
-
    End Class
 
 End Namespace

@@ -1,34 +1,37 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CFaxSenderInfo.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CFaxSenderInfo</summary>
    <Serializable()>
    Public Class CFaxSenderInfo
+      Inherits CDataObject
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFaxSenderInfo
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CFaxSenderInfo
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
       Public Property Entry As String = ""
       Public Property Index As String = ""
-      Public Function IsDefault(ByVal arg1 As String) As Boolean
-         Throw New NotImplementedException()
-      End Function
-
       Public Property IsEntry() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(Entry)
+            Return CDataModelCopy.IsOn(Entry)
          End Get
          Set(ByVal value As Boolean)
-            Entry = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property Name As String = ""
-      Public Sub SetDefault()
-         Throw New NotImplementedException()
-      End Sub
+      ''' <summary>True when this is the entry the given default index names.</summary>
+      Public Function IsDefault(ByVal strDefaultIndex As String) As Boolean
+         Return Index <> "" AndAlso Index = strDefaultIndex
+      End Function
 
+      ''' <summary>Clears the sender name and the registration; the index stays.</summary>
+      Public Sub SetDefault()
+         Dim objNew As New CFaxSenderInfo()
+         Name = objNew.Name
+         Entry = objNew.Entry
+      End Sub
    End Class
 
 End Namespace

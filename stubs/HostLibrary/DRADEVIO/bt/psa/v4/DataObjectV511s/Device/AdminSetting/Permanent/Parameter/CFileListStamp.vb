@@ -1,21 +1,22 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CFileListStamp.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CFileListStamp</summary>
    <Serializable()>
    Public Class CFileListStamp
+      Inherits CDataObject
 
-      Public Property RegistFileStampList As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFileListStamp.CRegistFileStampList = New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFileListStamp.CRegistFileStampList()
+      Public Property RegistFileStampList As New CRegistFileStampList()
 
-      ''' <summary>‹CFileListStamp.RegistFileStampList›</summary>
+      ''' <summary>The RegistFileStampList part of CFileListStamp.</summary>
       <Serializable()>
       Public Class CRegistFileStampList
-         Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CFileListStamp.CRegistFileStampList.CRegistFileStampListItem)
+         Inherits CDataList(Of CRegistFileStampListItem)
 
 
-         ''' <summary>‹CFileListStamp.RegistFileStampList.Item()›</summary>
+         ''' <summary>The Item() part of RegistFileStampList.</summary>
          <Serializable()>
          Public Class CRegistFileStampListItem
+            Inherits CDataObject
 
             Public Property DownloadFileID As String = ""
             Public Property Entry As Boolean

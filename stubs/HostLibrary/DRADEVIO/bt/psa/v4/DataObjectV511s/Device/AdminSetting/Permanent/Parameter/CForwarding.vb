@@ -1,9 +1,9 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CForwarding.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CForwarding</summary>
    <Serializable()>
    Public Class CForwarding
+      Inherits CDataObject
 
       Public Property Condition As String = ""
       Public Property Kind As String = ""

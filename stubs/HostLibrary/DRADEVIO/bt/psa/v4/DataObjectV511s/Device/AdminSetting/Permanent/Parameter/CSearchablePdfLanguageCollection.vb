@@ -1,10 +1,10 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSearchablePdfLanguageCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguageCollection</summary>
+   ''' <summary>A list of CSearchablePdfLanguage.</summary>
    <Serializable()>
    Public Class CSearchablePdfLanguageCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
+      Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
 
    End Class
 

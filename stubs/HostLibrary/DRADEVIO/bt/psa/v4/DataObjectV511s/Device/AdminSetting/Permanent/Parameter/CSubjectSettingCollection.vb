@@ -1,23 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSubjectSettingCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection</summary>
+   ''' <summary>A list of CSubjectSetting.</summary>
    <Serializable()>
    Public Class CSubjectSettingCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSubjectSetting)
+      Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CSubjectSetting)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CSubjectSettingCollection
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
+      ''' <summary>True when any item was added, edited or deleted.</summary>
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CSubjectSetting In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CSubjectSetting In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
-
    End Class
 
 End Namespace

@@ -1,23 +1,30 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CSuffixSettingCollection.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection</summary>
+   ''' <summary>A list of CSuffixSetting.</summary>
    <Serializable()>
    Public Class CSuffixSettingCollection
-      Inherits Global.System.Collections.Generic.List(Of Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSuffixSetting)
+      Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CSuffixSetting)
 
-      Public Function Copy() As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection
-         Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.DeepCopy(Me)
+      Public Function Copy() As CSuffixSettingCollection
+         Return CDataModelCopy.DeepCopy(Me)
       End Function
 
+      ''' <summary>True when any item was added, edited or deleted.</summary>
       Public Function IsEdited() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CSuffixSetting In Me
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
 
+      ''' <summary>True when any item is in error.</summary>
       Public Function IsError() As Boolean
-         Throw New NotImplementedException()
+         For Each objItem As CSuffixSetting In Me
+            If Device.Common.CEnumDefine.IsErrorFlag(objItem.EditFlag) Then Return True
+         Next
+         Return False
       End Function
-
    End Class
 
 End Namespace

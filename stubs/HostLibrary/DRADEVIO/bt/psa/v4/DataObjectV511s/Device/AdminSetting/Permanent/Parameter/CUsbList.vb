@@ -1,34 +1,34 @@
 ' Stand-in for the host library DRADEVIO.bt.psa.v4.DataObjectV511s (device data model): CUsbList.
 Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
 
-   ''' <summary>Device.AdminSetting.Permanent.Parameter.CUsbList</summary>
    <Serializable()>
    Public Class CUsbList
+      Inherits CDataObject
 
       Public Property IsScanToUsb() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(ScanToUsb)
+            Return CDataModelCopy.IsOn(ScanToUsb)
          End Get
          Set(ByVal value As Boolean)
-            ScanToUsb = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            ScanToUsb = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsUsbPrint() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(UsbPrint)
+            Return CDataModelCopy.IsOn(UsbPrint)
          End Get
          Set(ByVal value As Boolean)
-            UsbPrint = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            UsbPrint = CDataModelCopy.OnText(value)
          End Set
       End Property
 
       Public Property IsUsbToBox() As Boolean
          Get
-            Return Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.IsOn(UsbToBox)
+            Return CDataModelCopy.IsOn(UsbToBox)
          End Get
          Set(ByVal value As Boolean)
-            UsbToBox = Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDataModelCopy.OnText(value)
+            UsbToBox = CDataModelCopy.OnText(value)
          End Set
       End Property
 

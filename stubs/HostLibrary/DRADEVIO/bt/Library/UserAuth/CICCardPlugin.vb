@@ -1,0 +1,38 @@
+' Stand-in for the host library DRADEVIO.bt.Library.UserAuth (card readers): CICCardPlugin.
+Namespace DRADEVIO.bt.Library.UserAuth
+
+   ''' <summary>The IC card reader: the card id is typed into FCardIDInput.</summary>
+   Public Class CICCardPlugin
+
+      Public Enum ReadResultEnum
+         Success
+         Cancel
+         ReadCardError
+      End Enum
+
+      ''' <summary>TypeA or TypeC, as the caller sets it.</summary>
+      Public Property CardType As String = ""
+      Public Property CardID As String = ""
+      Public Property ReadResult As ReadResultEnum = ReadResultEnum.Cancel
+
+      ''' <summary>The stand-in reader is always there.</summary>
+      Public Function IsInstalled() As Boolean
+         Return True
+      End Function
+
+      ''' <summary>True when an id was read; an empty id is a read error.</summary>
+      Public Function ShowDialog(ByVal owner As Object) As Boolean
+         Dim id As String = FCardIDInput.Read(owner, "IC card")
+         If id Is Nothing Then
+            ReadResult = ReadResultEnum.Cancel
+         ElseIf id = "" Then
+            ReadResult = ReadResultEnum.ReadCardError
+         Else
+            CardID = id
+            ReadResult = ReadResultEnum.Success
+         End If
+         Return ReadResult = ReadResultEnum.Success
+      End Function
+   End Class
+
+End Namespace
