@@ -137,6 +137,33 @@ Namespace Utility
 
 
 		''' <summary>
+		''' The destination kinds that the table of FDispCombiError lets one group mix.
+		''' </summary>
+		Private Shared ReadOnly MIXABLE_SEND_MODES As String() = {"Fax", "Ifax", "IPAddressFax", "SipFax", "Box", "Email"}
+
+		''' <summary>
+		''' A group may mix only the kinds of the FDispCombiError table (fax, internet fax, IP
+		''' address fax, SIP fax, box and e-mail); a member of another kind (SMB, FTP, WebDAV) may
+		''' only be grouped with members of its own kind. Members are looked up by number in
+		''' objAbbrCollection.
+		''' </summary>
+		Public Shared Function IsCombinationError(ByVal objGroupAbbr As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbr, ByVal objAbbrCollection As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbrCollection) As Boolean
+			Dim arlSendModes As New ArrayList
+			For Each strAbbrNo As String In objGroupAbbr.AbbrNoList
+				For Each objAbbr As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CAbbr In objAbbrCollection
+					If objAbbr.AbbrNo = strAbbrNo AndAlso Not arlSendModes.Contains(objAbbr.SendConfiguration.AddressInfo.SendMode) Then
+						arlSendModes.Add(objAbbr.SendConfiguration.AddressInfo.SendMode)
+					End If
+				Next
+			Next
+			If arlSendModes.Count <= 1 Then Return False
+			For Each strSendMode As String In arlSendModes
+				If Array.IndexOf(MIXABLE_SEND_MODES, strSendMode) < 0 Then Return True
+			Next
+			Return False
+		End Function
+
+		''' <summary>
 		''' True when any group lists strAbbrNo as a member. Non-numeric input gives False. Members
 		''' are compared as integers, so "007" matches 7.
 		''' </summary>

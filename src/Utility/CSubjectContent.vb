@@ -21,6 +21,13 @@ Namespace Utility
         ''' <summary>件名・本文リストの件名~列のサブアイテムインデックス</summary>
         Public Const SUBITEM_NAME As Integer = 2
 
+        ''' <summary>件名・本文リストの列(ListColumn の ItemNo)</summary>
+        Public Enum ITEMINFO
+            EDITFLAG = SUBITEM_EDIT_MODE
+            TITLE = SUBITEM_NUMBER
+            SUBJECT = SUBITEM_NAME
+        End Enum
+
 #End Region
 
         ''' <summary>

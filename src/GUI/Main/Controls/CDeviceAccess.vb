@@ -126,7 +126,7 @@ Public Class CDeviceAccess
                 End Select
 
                 '短縮登録を行う
-                addedRowCount = CAbbr.AddressAbbr(objDeviceImportController.Result.DataObject.DeviceData.Address.AbbrCollection, objDeviceInfo.DeviceData.Address.AbbrCollection, intListSelect, myParameterInfo.IsSupportPrefixSuffix(objDeviceInfo))
+                addedRowCount = Utility.CAbbr.AddressAbbr(objDeviceImportController.Result.DataObject.DeviceData.Address.AbbrCollection, objDeviceInfo.DeviceData.Address.AbbrCollection, intListSelect, myParameterInfo.IsSupportPrefixSuffix(objDeviceInfo))
                 ' Zero added rows is reported as a failure even when the import status was
                 ' NoError.
                 If addedRowCount > 0 Then

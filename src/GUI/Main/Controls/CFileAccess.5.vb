@@ -9,12 +9,6 @@ Imports LdapLib = DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
 Namespace GUI.Main.Controls
     Partial Public Class CFileAccess
         ''' <summary>
-        ''' Certificate size limit checked against CertSize in LoadAbbrFromLDAP. A certificate whose
-        ''' size is above it, or not numeric, is dropped.
-        ''' </summary>
-        Private Const SMIME_MAX_SIZE As Double = 8192
-
-        ''' <summary>
         ''' FileパスはBINIフォルダまでのパス
         ''' </summary>
         ''' <param name="enmFileClass"></param>

@@ -415,6 +415,19 @@ Public Class MfpTextSetting
 
     End Sub
 
+#Region "[Method]選択行の状態設定"
+    ''' <summary>
+    ''' Makes the reselected row the focused one and scrolls it into view, so the buttons and the
+    ''' Edit menu act on it even when the row it replaced was empty.
+    ''' </summary>
+    Private Sub setListViewItemStatus()
+        If Me.lstTitle.SelectedItems.Count > 0 Then
+            Me.lstTitle.SelectedItems(0).Focused = True
+            Me.lstTitle.SelectedItems(0).EnsureVisible()
+        End If
+    End Sub
+#End Region
+
     Private Function isEnableDeleteButton() As Boolean
         For i As Integer = 0 To lstTitle.SelectedItems.Count - 1
             ' This returns True at the first registered text. If none is registered, the function

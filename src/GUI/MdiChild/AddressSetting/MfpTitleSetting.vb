@@ -529,6 +529,19 @@ Partial Public Class MfpTitleSetting
 	End Sub
 
 #End Region
+#Region "[Method]選択行の状態設定"
+	''' <summary>
+	''' Makes the reselected row the focused one and scrolls it into view, so the buttons and the
+	''' Edit menu act on it even when the row it replaced was empty.
+	''' </summary>
+	Private Sub setListViewItemStatus()
+		If Me.lstTitle.SelectedItems.Count > 0 Then
+			Me.lstTitle.SelectedItems(0).Focused = True
+			Me.lstTitle.SelectedItems(0).EnsureVisible()
+		End If
+	End Sub
+#End Region
+
 	'件名一覧において、削除できるものがあればTrueを返す
 #Region "[Method]件名一覧において、削除できるものがあればTrueを返す"
 	Private Function isEnableDeleteButton() As Boolean

@@ -458,6 +458,219 @@ Partial Public Class FEdit
 
 #End Region
 
+#Region "OK・表示・格納"
+
+    ''' <summary>
+    ''' フォーム表示
+    ''' </summary>
+    Private Sub FEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        'GUI表示
+        ObjectToGUI()
+    End Sub
+
+    ''' <summary>
+    ''' The form values are written into myEditUserInfo before validation, so a rejected OK leaves
+    ''' the rejected input in the object while the dialog stays open.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim strErrorResource As String = ""
+
+        '入力編集情報の格納
+        GUIToObject(myEditUserInfo)
+
+        'チェック
+        If Not Utility.CUser.Validator(myEditUserInfo, _
+                                       myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
+                                       myDeviceInfo.DeviceData.Authentication.AuthSetting, _
+                                       myListIndex, _
+                                       myDeviceInfo.DeviceData.Authentication.UserCollection, _
+                                       myDeviceInfo.DeviceData.Authentication.TrackCollection, _
+                                       CUser.IsVisibleTrackSetting(myDeviceInfo), _
+                                       strErrorResource, _
+                                       myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting) Then
+            SetFocusErrorControl(strErrorResource)
+            Exit Sub
+        End If
+
+        DialogResult = System.Windows.Forms.DialogResult.OK
+    End Sub
+
+    ''' <summary>
+    ''' 格納処理
+    ''' </summary>
+    ''' <param name="objUserInfo">設定値格納用オブジェクト</param>
+    Private Sub GUIToObject(ByVal objUserInfo As CUserInfo)
+
+        With objUserInfo
+            With .AuthUserSetting
+                ' Server authentication shows the name read-only, so it is not taken back.
+                If mySingleEdit = True AndAlso txtName.Visible Then
+                    .UserName = txtName.Text
+                End If
+                'パスワード・メールアドレス
+                txtPassword.GetData(.Password, myEditState.PasswordText)
+                txtMailAddress.GetData(.Address, myEditState.MailAddressText)
+
+                '機能制限
+                With .FunctionLimit
+                    clbEnabled.GetData("ListColumn_CopyEnabled", .IsEnableCopy, myEditState.CopyEnabledCheck)
+                    clbEnabled.GetData("ListColumn_ScanEnabled", .IsEnableScan, myEditState.ScanEnabledCheck)
+                    clbEnabled.GetData("ListColumn_FaxEnabled", .IsEnableFaxSend, myEditState.FaxEnabledCheck)
+                    clbEnabled.GetData("ListColumn_BoxEnabled", .IsEnableBox, myEditState.BoxEnabledCheck)
+                    clbEnabled.GetData("ListColumn_PrintEnabled", .IsEnablePrint, myEditState.PrintEnabledCheck)
+                    clbEnabled.GetData("ListColumn_PrinterSendEnabled", .IsEnablePrintSend, myEditState.PrintSendEnabledCheck)
+                    clbEnabled.GetData("ListColumn_ScanToUSBSendEnabled", .IsEnableScanToUsb, myEditState.ScanToUSBEnabledCheck)
+                    clbEnabled.GetData("ListColumn_ScanAddressManualInput", .IsEnableAddressManualInput, myEditState.AddressManualInputEnabledCheck)
+                End With
+
+                '出力許可
+                If mySingleEdit Then
+                    .ColorPrint.Print = IsVisibleEnabledData(cmbEnableColorPrint.SelectedIndex)
+                    .BwPrint.Print = IsVisibleEnabledData(cmbEnableMonoPrint.SelectedIndex)
+                    .ColorSend.Send = IsVisibleEnabledData(cmbEnableColorSend.SelectedIndex)
+                Else
+                    GetEnabledData(.ColorPrint.Print, .BwPrint.Print, .ColorSend.Send, myEditState.EnableColorPrint, myEditState.EnableBwPrint, myEditState.EnableColorSend)
+                End If
+
+                '所属部門
+                If CUser.IsVisibleTrackSetting(myDeviceInfo) = True Then
+                    cmbTrackName.GetData(.TrackName, myEditState.TrackCombo)
+                End If
+            End With
+
+            'カウンタ上限値設定
+            ctlLimit.GetData(.AuthUserSetting, .IsExecuteCounterClear, myEditState.LimitSetting)
+
+            'ボックス上限値設定
+            If IsVisibleBoxLimitSetting() Then
+                ctlBoxLimit.GetData(.AuthUserSetting, myEditState.BoxLimitSetting)
+            End If
+
+            '参照許可設定
+            ctlRefer.GetData(.AuthUserSetting.ReferLicence, myEditState.ReferSetting)
+        End With
+
+        '一括編集の場合、チェックボックスのチェック状態を変更
+        If mySingleEdit = False Then
+            ctlLimit.CheckIndeterminate(objUserInfo.AuthUserSetting)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' 条件NGの設定コントロールに対するフォーカスと、エラーメッセージの表示
+    ''' The control to focus is chosen from Define.Validater.ErrorItem_AUTH_USER_SETTING; the
+    ''' resource only selects the message text.
+    ''' </summary>
+    Private Sub SetFocusErrorControl(ByVal strErrorResource As String)
+
+        Select Case Define.Validater.ErrorItem_AUTH_USER_SETTING
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.UserName
+                tbFuncLimit.SelectedTab = tabBasicInformation
+                txtName.Focus()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.Password
+                tbFuncLimit.SelectedTab = tabBasicInformation
+                txtPassword.Focus()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.Address
+                tbFuncLimit.SelectedTab = tabBasicInformation
+                txtMailAddress.Focus()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.TrackID, Define.Constant.Fixed.AUTH_USER_SETTING.TrackName
+                tbFuncLimit.SelectedTab = tabBasicInformation
+                cmbTrackName.Focus()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.TotalPrint_LimitOn
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlTotalSetting.SetFocusDoSetting()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.TotalPrint_Limit
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlTotalSetting.SetFocusLimitValue()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.ColorPrint_LimitOn
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlColorSetting.SetFocusDoSetting()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.ColorPrint_Limit
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlColorSetting.SetFocusLimitValue()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.BwPrint_LimitOn
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlBwSetting.SetFocusDoSetting()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.BwPrint_Limit
+                tbFuncLimit.SelectedTab = tabCounterLimit
+                ctlLimit.ControlBwSetting.SetFocusLimitValue()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.BoxNumberLimit_LimitOn, Define.Constant.Fixed.AUTH_USER_SETTING.BoxNumberLimit_Limit
+                ctlBoxLimit.ControlBoxSetting.SetFocusLimitValue()
+            Case Define.Constant.Fixed.AUTH_USER_SETTING.IcCard_ID_Input_Error
+                If tbFuncLimit.TabPages.Contains(tabICAuth) Then tbFuncLimit.SelectedTab = tabICAuth
+                txtInput.Focus()
+        End Select
+
+        myMessageBox.ShowErrorMsgBackDetail(strErrorResource, Define.Validater.ErrorFormatPatternValue)
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the user's finger-vein or card data: registered or not, the card ID and type, and
+    ''' which of reading and typing in is chosen.
+    ''' </summary>
+    Private Sub ObjectToGUI_UserAuthData()
+        With myEditUserInfo.UserAuthData
+            Dim blnRegistered As Boolean = Not String.IsNullOrEmpty(.AuthData)
+            Dim strState As String = CResource.GetResource(If(blnRegistered, "EditMode_Registered", "EditMode_Unregistered"), "", "")
+
+            '指静脈
+            lblLoadResultAu101.Text = strState
+            lblLoadResultAu102.Text = strState
+            btnDeleteAu101.Enabled = blnRegistered
+            btnDeleteAu102.Enabled = blnRegistered
+
+            'ICカード
+            lblICLoadResult.Text = strState
+            txtCardID.Text = .AuthData
+            btnICDelete.Enabled = blnRegistered
+            Select Case myDeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType
+                Case "Felica"
+                    lblICTypeResult.Text = CResource.GetResource("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Authentication.User.FEdit.tbFuncLimit.tabICAuth.lblICTypeResult1", "", "")
+                Case "Mifare"
+                    lblICTypeResult.Text = CResource.GetResource("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Authentication.User.FEdit.tbFuncLimit.tabICAuth.lblICTypeResult2", "", "")
+                Case "Hid"
+                    lblICTypeResult.Text = CResource.GetResource("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Authentication.User.FEdit.tbFuncLimit.tabICAuth.lblICTypeResult3", "", "")
+            End Select
+            If Not rdoICInput_asc.Checked Then rdoICLoad_asc.Checked = True
+            txtInput.Enabled = rdoICInput_asc.Checked
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Reading from the reader or typing the ID in: only the chosen way is usable.
+    ''' </summary>
+    Private Sub rdoICInput_asc_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        txtInput.Enabled = rdoICInput_asc.Checked
+        btnICLoad.Enabled = rdoICLoad_asc.Checked AndAlso IsInstalledAuthPlugin()
+    End Sub
+
+    ''' <summary>A typed ID replaces the card data once it is left (Validated).</summary>
+    Private Sub txtInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        txtCardID.Text = txtInput.Text
+    End Sub
+
+    ''' <summary>
+    ''' The typed ID becomes the user's card data with the device's method and card type; an ID
+    ''' another user holds is refused.
+    ''' </summary>
+    Private Sub txtInput_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+        If txtInput.Text = myEditUserInfo.UserAuthData.AuthData Then Return
+        If cardCheck(txtInput.Text) = False Then
+            txtInput.Text = myEditUserInfo.UserAuthData.AuthData
+            Return
+        End If
+        With myEditUserInfo.UserAuthData
+            .AuthData = txtInput.Text
+            .DeviceAuthMethod = myDeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod
+            .CardType = myDeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType
+        End With
+        ObjectToGUI_UserAuthData()
+    End Sub
+
+#End Region
+
 #Region "   ショートカットキー "
 
     Private Sub FEdit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown

@@ -7,10 +7,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
       Implements v2.DataObject.IDevice
 
       Public Property AdminDeviceInfo As New CAdminDeviceInfo()
-      Public Function Copy() As CDevice
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property DeviceData As New Device.CDeviceData()
       Public Property DeviceDataB01 As New Device.CDeviceData()
       Public Property DeviceDataB02 As New Device.CDeviceData()
@@ -20,6 +16,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
       Public Property ModelName As String = ""
       Public Property SysName As String = ""
       Public Property SysObjectId As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CDevice
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       ''' <summary>The key of this data format: the results of a load are filed under it.</summary>
       Public Function Key() As String
          Return Me.GetType().FullName
@@ -52,13 +54,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
       Public Class CAdminDeviceInfo
          Inherits CDataObject
 
-         Public Function Copy() As CAdminDeviceInfo
-            Return CDataModelCopy.DeepCopy(Me)
-         End Function
-
          Public Property EnableFunctionInfo2 As New CEnableFunctionInfo2()
          Public Property PrinterStatus As Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
          Public Property ScannerStatus As Device.AdminInfo.Status.CScannerStatus.EDeviceScannerStatus
+
+         ''' <summary>A deep copy: it shares no object with this one.</summary>
+         Public Function Copy() As CAdminDeviceInfo
+            Return CDataModelCopy.DeepCopy(Me)
+         End Function
 
          ''' <summary>The EnableFunctionInfo2 part of AdminDeviceInfo.</summary>
          <Serializable()>

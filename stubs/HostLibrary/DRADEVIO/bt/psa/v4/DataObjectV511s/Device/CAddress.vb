@@ -7,15 +7,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
       Public Property AbbrCollection As New Device.Address.CAbbrCollection()
       Public Property AbbrConfiguration As New CAbbrConfiguration()
-      Public Function Copy() As CAddress
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property GroupAbbrCollection As New Device.Address.CGroupAbbrCollection()
       Public Property GroupAbbrConfiguration As New CGroupAbbrConfiguration()
       Public Property ProgramKeyCollection As New Device.Address.CProgramKeyCollection()
       Public Property ProgramKeyConfiguration As New CProgramKeyConfiguration()
       Public Property ProgramPageNameInf As New CProgramPageNameInf()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CAddress
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
 
       ''' <summary>The AbbrConfiguration part of CAddress.</summary>
       <Serializable()>

@@ -7,12 +7,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
       Public Property AuthCapability As New CAuthCapability()
       Public Property AuthSetting As New Device.UserAuth.CAuthSetting()
+      Public Property TrackCollection As New Device.UserAuth.CTrackInfoCollection()
+      Public Property UserCollection As New Device.UserAuth.CUserInfoCollection()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CAuthentication
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property TrackCollection As New Device.UserAuth.CTrackInfoCollection()
-      Public Property UserCollection As New Device.UserAuth.CUserInfoCollection()
       ''' <summary>The number of user entries allowed: AssignedAuthUser when users and tracks share the entries, else MaxEntry.</summary>
       Public Function GetUserMaxEntryCount() As Integer
          If AuthSetting.SimpleAuthenticateMode = Device.UserAuth.CAuthSetting.EAuthModeSimple.UserAuthAndTrack Then

@@ -5,13 +5,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
    Public Class CDeviceAdminSetting
       Inherits CDataObject
 
-      Public Function Copy() As CDeviceAdminSetting
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property DeviceDetailInfo As New CDeviceDetailInfo()
       Public Property NetworkSetting As New Device.AdminSetting.CDeviceNetworkSetting()
       Public Property PermanentSetting As New Device.AdminSetting.CDevicePermanentSetting()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CDeviceAdminSetting
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
 
       ''' <summary>The DeviceDetailInfo part of CDeviceAdminSetting.</summary>
       <Serializable()>

@@ -5,11 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
    Public Class CDeviceBox
       Inherits CDataObject
 
+      Public Property UserBoxList As New Device.Box.CUserBoxList()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CDeviceBox
          Return CDataModelCopy.DeepCopy(Me)
       End Function
-
-      Public Property UserBoxList As New Device.Box.CUserBoxList()
    End Class
 
 End Namespace

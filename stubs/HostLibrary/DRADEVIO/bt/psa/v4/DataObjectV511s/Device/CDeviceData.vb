@@ -7,12 +7,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 
       Public Property Address As New Device.CAddress()
       Public Property Authentication As New Device.CAuthentication()
+      Public Property DeviceAdminSetting As New Device.CDeviceAdminSetting()
+      Public Property DeviceBox As New Device.CDeviceBox()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CDeviceData
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DeviceAdminSetting As New Device.CDeviceAdminSetting()
-      Public Property DeviceBox As New Device.CDeviceBox()
       ''' <summary>The unit of lengths the panel uses (PermanentSetting.Panel.Unit: "Metric", "Inch" ...).</summary>
       Public ReadOnly Property WhatIsMyUnitType() As Device.Common.CEnumDefine.UnitType
          Get

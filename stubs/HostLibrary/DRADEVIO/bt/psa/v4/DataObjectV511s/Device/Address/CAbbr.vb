@@ -6,17 +6,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
       Inherits CDataObject
 
       Public Property AbbrNo As String = ""
-      Public Function Copy() As CAbbr
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property FaxConfiguration As New CFaxConfiguration()
       Public Property Name As String = ""
       Public Property ReferLicence As New Device.Address.Parameter.CReferLicence()
       Public Property SearchKey As String = ""
       Public Property SendConfiguration As New CSendConfiguration()
-      Public Property WellUse As String = ""
+      Public Property WellUse As String = Boolean.FalseString
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CAbbr
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       Public ReadOnly Property DispAbbrNo() As String
          Get
             Return AbbrNo

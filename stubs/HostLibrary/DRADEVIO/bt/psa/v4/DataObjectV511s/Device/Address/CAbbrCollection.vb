@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
    Public Class CAbbrCollection
       Inherits CDataList(Of Device.Address.CAbbr)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CAbbrCollection
          Return CDataModelCopy.DeepCopy(Me)
       End Function

@@ -3,23 +3,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 
    <Serializable()>
    Public Class CEnumDeviceKey
-      Inherits CDataObject
 
-      Public Shared Property ListColumnItemNo As New CListColumnItemNo()
-
-      ''' <summary>The ListColumnItemNo part of CEnumDeviceKey.</summary>
-      <Serializable()>
-      Public Class CListColumnItemNo
-         Inherits CDataObject
-
-         Public Property ctAbbrEditFlag As Integer
-         Public Property ctAbbrName As Integer
-         Public Property ctAbbrNo As Integer
-         Public Property ctAbbrPhoneNumber As Integer
-         Public Property ctAbbrSearchKey As Integer
-         Public Property ctAbbrSendMode As Integer
-         Public Property ctAbbrWellUse As Integer
-      End Class
+      Public Enum ListColumnItemNo
+         ctAbbrEditFlag = 0
+         ctAbbrNo = 1
+         ctAbbrName = 2
+         ctAbbrSendMode = 3
+         ctAbbrPhoneNumber = 4
+         ctAbbrWellUse = 5
+         ctAbbrSearchKey = 6
+      End Enum
    End Class
 
 End Namespace

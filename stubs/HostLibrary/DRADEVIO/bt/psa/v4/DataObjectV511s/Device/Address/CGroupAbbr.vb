@@ -6,14 +6,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
       Inherits CDataObject
 
       Public Property AbbrNoList As New CAbbrNoList()
-      Public Function Copy() As CGroupAbbr
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property GroupAbbrNo As String = ""
       Public Property Name As String = ""
       Public Property SendGroup As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CGroupAbbr
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       Public ReadOnly Property DispGroupAbbrNo() As String
          Get
             Return GroupAbbrNo
@@ -52,7 +54,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
       <Serializable()>
       Public Class CAbbrNoList
          Inherits CDataList(Of String)
-
       End Class
    End Class
 

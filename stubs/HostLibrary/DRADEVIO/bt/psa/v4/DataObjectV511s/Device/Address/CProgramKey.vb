@@ -5,14 +5,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
    Public Class CProgramKey
       Inherits CDataObject
 
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
+      Public Property EnableCommunicationSetting As String = Boolean.FalseString
+      Public Property EnableScanSetting As String = Boolean.FalseString
+      Public Property FaxConfiguration As New CFaxConfiguration()
+      Public Property JobCommonConfiguration As New CJobCommonConfiguration()
+      Public Property KeyNo As String = ""
+      Public Property Name As String = ""
+      Public Property PrintConfiguration As New CPrintConfiguration()
+      Public Property ReferLicence As New Device.Address.Parameter.CReferLicence()
+      Public Property ScanConfiguration As New CScanConfiguration()
+      Public Property SendConfiguration As New CSendConfiguration()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CProgramKey
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property EnableCommunicationSetting As String = ""
-      Public Property EnableScanSetting As String = ""
-      Public Property FaxConfiguration As New CFaxConfiguration()
       Public Property IsEnableCommunicationSetting() As Boolean
          Get
             Return CDataModelCopy.IsOn(EnableCommunicationSetting)
@@ -31,13 +40,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          End Set
       End Property
 
-      Public Property JobCommonConfiguration As New CJobCommonConfiguration()
-      Public Property KeyNo As String = ""
-      Public Property Name As String = ""
-      Public Property PrintConfiguration As New CPrintConfiguration()
-      Public Property ReferLicence As New Device.Address.Parameter.CReferLicence()
-      Public Property ScanConfiguration As New CScanConfiguration()
-      Public Property SendConfiguration As New CSendConfiguration()
       Public ReadOnly Property DispKeyNo() As String
          Get
             Return KeyNo
@@ -166,14 +168,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          Public Class CColorInfo
             Inherits CDataObject
 
-            Public Property AutoInfo As String = ""
+            Public Property AutoInfo As String = Boolean.FalseString
             Public Property BaseColor As New CBaseColor()
             Public Property BiColor As String = ""
+            Public Property GlossMode As String = ""
+            Public Property Mode As String = ""
+            Public Property MonoColor As New CMonoColor()
+            Public Property TextLevel As String = ""
+
+            ''' <summary>A deep copy: it shares no object with this one.</summary>
             Public Function Copy() As CColorInfo
                Return CDataModelCopy.DeepCopy(Me)
             End Function
 
-            Public Property GlossMode As String = ""
             Public Property IsAutoInfo() As Boolean
                Get
                   Return CDataModelCopy.IsOn(AutoInfo)
@@ -182,10 +189,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                   AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property Mode As String = ""
-            Public Property MonoColor As New CMonoColor()
-            Public Property TextLevel As String = ""
 
             ''' <summary>The BaseColor part of ColorInfo.</summary>
             <Serializable()>
@@ -211,7 +214,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          Public Class CImageAdjust
             Inherits CDataObject
 
-            Public Property AutoExpo As String = ""
+            Public Property AutoExpo As String = Boolean.FalseString
             Public Property BackGroundDensity As String = ""
             Public Property Balance As New CBalance()
             Public Property Blue As String = ""
@@ -222,6 +225,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             Public Property Green As String = ""
             Public Property GroundAdjustmentMode As String = ""
             Public Property Hue As String = ""
+            Public Property MonochromeDensity As String = ""
+            Public Property Red As String = ""
+            Public Property Saturation As String = ""
+            Public Property Sharpness As String = ""
+
             Public Property IsAutoExpo() As Boolean
                Get
                   Return CDataModelCopy.IsOn(AutoExpo)
@@ -230,11 +238,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                   AutoExpo = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property MonochromeDensity As String = ""
-            Public Property Red As String = ""
-            Public Property Saturation As String = ""
-            Public Property Sharpness As String = ""
 
             ''' <summary>The Balance part of ImageAdjust.</summary>
             <Serializable()>
@@ -277,7 +280,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             <Serializable()>
             Public Class CBoxJobIDList
                Inherits CDataList(Of String)
-
             End Class
 
             ''' <summary>The LockJobInfo part of JobInfo.</summary>
@@ -327,7 +329,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property CharacterType As String = ""
                Public Property Color As String = ""
                Public Property DateType As String = ""
-               Public Property Enable As String = ""
+               Public Property Enable As String = Boolean.FalseString
+               Public Property Only1stPage As String = ""
+               Public Property Position As String = ""
+               Public Property PositionAdjust As New CPositionAdjust()
+               Public Property TimeType As String = ""
+
                Public Property IsEnable() As Boolean
                   Get
                      Return CDataModelCopy.IsOn(Enable)
@@ -336,11 +343,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
-
-               Public Property Only1stPage As String = ""
-               Public Property Position As String = ""
-               Public Property PositionAdjust As New CPositionAdjust()
-               Public Property TimeType As String = ""
 
                ''' <summary>The PositionAdjust part of DateStamp.</summary>
                <Serializable()>
@@ -356,7 +358,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -365,8 +369,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
 
                   ''' <summary>The Vertical part of PositionAdjust.</summary>
@@ -375,7 +377,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -384,8 +388,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
                End Class
             End Class
@@ -398,7 +400,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property CharacterPoint As String = ""
                Public Property CharacterType As String = ""
                Public Property Color As String = ""
-               Public Property Enable As String = ""
+               Public Property Enable As String = Boolean.FalseString
+               Public Property Position As String = ""
+               Public Property PositionAdjust As New CPositionAdjust()
+               Public Property StampCopyInsert As String = ""
+               Public Property StampCover As String = ""
+               Public Property StartChapter As String = ""
+               Public Property StartPage As String = ""
+               Public Property Type As String = ""
+
                Public Property IsEnable() As Boolean
                   Get
                      Return CDataModelCopy.IsOn(Enable)
@@ -407,14 +417,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
-
-               Public Property Position As String = ""
-               Public Property PositionAdjust As New CPositionAdjust()
-               Public Property StampCopyInsert As String = ""
-               Public Property StampCover As String = ""
-               Public Property StartChapter As String = ""
-               Public Property StartPage As String = ""
-               Public Property Type As String = ""
 
                ''' <summary>The PositionAdjust part of PageStamp.</summary>
                <Serializable()>
@@ -430,7 +432,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -439,8 +443,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
 
                   ''' <summary>The Vertical part of PositionAdjust.</summary>
@@ -449,7 +451,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -458,8 +462,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
                End Class
             End Class
@@ -472,7 +474,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                Public Property CharacterSize As String = ""
                Public Property Color As String = ""
                Public Property DownloadFileID As String = ""
-               Public Property Enable As String = ""
+               Public Property Enable As String = Boolean.FalseString
+               Public Property Only1stPage As String = ""
+               Public Property Position As String = ""
+               Public Property PositionAdjust As New CPositionAdjust()
+               Public Property Type As String = ""
+               Public Property TypeSelect As String = ""
+
                Public Property IsEnable() As Boolean
                   Get
                      Return CDataModelCopy.IsOn(Enable)
@@ -481,12 +489,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
-
-               Public Property Only1stPage As String = ""
-               Public Property Position As String = ""
-               Public Property PositionAdjust As New CPositionAdjust()
-               Public Property Type As String = ""
-               Public Property TypeSelect As String = ""
 
                ''' <summary>The PositionAdjust part of Stamp.</summary>
                <Serializable()>
@@ -502,7 +504,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -511,8 +515,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
 
                   ''' <summary>The Vertical part of PositionAdjust.</summary>
@@ -521,7 +523,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Inherits CDataObject
 
                      Public Property Direction As String = ""
-                     Public Property Enable As String = ""
+                     Public Property Enable As String = Boolean.FalseString
+                     Public Property Value As String = ""
+
                      Public Property IsEnable() As Boolean
                         Get
                            Return CDataModelCopy.IsOn(Enable)
@@ -530,8 +534,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                            Enable = CDataModelCopy.OnText(value)
                         End Set
                      End Property
-
-                     Public Property Value As String = ""
                   End Class
                End Class
             End Class
@@ -546,16 +548,35 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          Public Property Bind As New CBind()
          Public Property BookCopy As New CBookCopy()
          Public Property CatalogShot As String = ""
+         Public Property CoverAndDuplex As String = Boolean.FalseString
+         Public Property DividedReading As String = Boolean.FalseString
+         Public Property DoneStamp As String = Boolean.FalseString
+         Public Property DuplexMode As String = Boolean.FalseString
+         Public Property EncipherPdfSetting As New CEncipherPdfSetting()
+         Public Property FileFormat As String = ""
+         Public Property IsOutlinePdf As Boolean
+         Public Property Mirror As String = ""
+         Public Property NegPosReverse As String = Boolean.FalseString
+         Public Property NoImageAreaErase As String = Boolean.FalseString
+         Public Property OriginalErase As New Device.Address.Parameter.COriginalErase()
+         Public Property OriginalImage As New COriginalImage()
+         Public Property OriginalOrientation As New COriginalOrientation()
+         Public Property OriginalSize As New Device.Address.Parameter.COriginalSize()
+         Public Property OutputPageMode As String = ""
+         Public Property PageUnit As String = ""
+         Public Property PdfMergeType As String = ""
+         Public Property Resolution As New CResolution()
+         Public Property SearchablePdf As New CSearchablePdf()
+         Public Property Smime As New Device.AdminSetting.Network.CSmimeSetting()
+         Public Property SpecialOriginModeType As String = ""
+         Public Property Thick As String = Boolean.FalseString
+         Public Property Zoom As New CZoom()
+
+         ''' <summary>A deep copy: it shares no object with this one.</summary>
          Public Function Copy() As CScanConfiguration
             Return CDataModelCopy.DeepCopy(Me)
          End Function
 
-         Public Property CoverAndDuplex As String = ""
-         Public Property DividedReading As String = ""
-         Public Property DoneStamp As String = ""
-         Public Property DuplexMode As String = ""
-         Public Property EncipherPdfSetting As New CEncipherPdfSetting()
-         Public Property FileFormat As String = ""
          Public Property IsCoverAndDuplex() As Boolean
             Get
                Return CDataModelCopy.IsOn(CoverAndDuplex)
@@ -610,7 +631,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             End Set
          End Property
 
-         Public Property IsOutlinePdf As Boolean
          Public Property IsThick() As Boolean
             Get
                Return CDataModelCopy.IsOn(Thick)
@@ -620,30 +640,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
             End Set
          End Property
 
-         Public Property Mirror As String = ""
-         Public Property NegPosReverse As String = ""
-         Public Property NoImageAreaErase As String = ""
-         Public Property OriginalErase As New Device.Address.Parameter.COriginalErase()
-         Public Property OriginalImage As New COriginalImage()
-         Public Property OriginalOrientation As New COriginalOrientation()
-         Public Property OriginalSize As New Device.Address.Parameter.COriginalSize()
-         Public Property OutputPageMode As String = ""
-         Public Property PageUnit As String = ""
-         Public Property PdfMergeType As String = ""
-         Public Property Resolution As New CResolution()
-         Public Property SearchablePdf As New CSearchablePdf()
-         Public Property Smime As New Device.AdminSetting.Network.CSmimeSetting()
-         Public Property SpecialOriginModeType As String = ""
-         Public Property Thick As String = ""
-         Public Property Zoom As New CZoom()
-
          ''' <summary>The Bind part of ScanConfiguration.</summary>
          <Serializable()>
          Public Class CBind
             Inherits CDataObject
 
-            Public Property AutoInfo As String = ""
+            Public Property AutoInfo As String = Boolean.FalseString
             Public Property Direction As String = ""
+            Public Property IsEnable As Boolean
+            Public Property Value As String = ""
+
             Public Property IsAutoInfo() As Boolean
                Get
                   Return CDataModelCopy.IsOn(AutoInfo)
@@ -652,9 +658,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                   AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property IsEnable As Boolean
-            Public Property Value As String = ""
          End Class
 
          ''' <summary>The BookCopy part of ScanConfiguration.</summary>
@@ -664,7 +667,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 
             Public Property Bind As String = ""
             Public Property BookCopyType As String = ""
-            Public Property Enable As String = ""
+            Public Property Enable As String = Boolean.FalseString
+
             Public Property IsEnable() As Boolean
                Get
                   Return CDataModelCopy.IsOn(Enable)
@@ -673,7 +677,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                   Enable = CDataModelCopy.OnText(value)
                End Set
             End Property
-
          End Class
 
          ''' <summary>The EncipherPdfSetting part of ScanConfiguration.</summary>
@@ -747,7 +750,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
          Public Class CZoom
             Inherits CDataObject
 
-            Public Property AutoInfo As String = ""
+            Public Property AutoInfo As String = Boolean.FalseString
+            Public Property XYZoom As New CXYZoom()
+
             Public Property IsAutoInfo() As Boolean
                Get
                   Return CDataModelCopy.IsOn(AutoInfo)
@@ -756,8 +761,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                   AutoInfo = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property XYZoom As New CXYZoom()
 
             ''' <summary>The XYZoom part of Zoom.</summary>
             <Serializable()>

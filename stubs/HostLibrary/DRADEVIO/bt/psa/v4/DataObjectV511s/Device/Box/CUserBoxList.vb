@@ -5,7 +5,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Box
    <Serializable()>
    Public Class CUserBoxList
       Inherits CDataList(Of Device.Box.CBoxInfo)
-
    End Class
 
 End Namespace

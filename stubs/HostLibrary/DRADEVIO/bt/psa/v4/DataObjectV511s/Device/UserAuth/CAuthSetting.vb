@@ -12,6 +12,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Property PublicUserSetting As New Device.UserAuth.Parameter.CAuthUserSetting()
       Public Property TrackMode As New CTrackMode()
       Public Property UserAndTrack As New Device.UserAuth.Parameter.CUserAndTrack()
+
       Public ReadOnly Property IsEdited() As Boolean
          Get
             Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
@@ -57,7 +58,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Public Property AssignedAuthUser As String = ""
          Public Property AuthType As String = ""
          Public Property BoxAdmin As String = ""
-         Public Property EnableHomeAddress As String = ""
+         Public Property EnableHomeAddress As String = Boolean.FalseString
+         Public Property ListOn As String = Boolean.FalseString
+         Public Property PublicUser As String = Boolean.FalseString
+         Public Property PublicUserDefaultLogin As String = Boolean.FalseString
+         Public Property SendAddressLimit As String = Boolean.FalseString
+         Public Property ServerSetting As New Device.UserAuth.Parameter.CServerSetting()
+
          Public Property IsEnableHomeAddress() As Boolean
             Get
                Return CDataModelCopy.IsOn(EnableHomeAddress)
@@ -103,11 +110,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
             End Set
          End Property
 
-         Public Property ListOn As String = ""
-         Public Property PublicUser As String = ""
-         Public Property PublicUserDefaultLogin As String = ""
-         Public Property SendAddressLimit As String = ""
-         Public Property ServerSetting As New Device.UserAuth.Parameter.CServerSetting()
          ''' <summary>True when users are authenticated by an external server rather than by the device.</summary>
          Public Function IsAuthTypeServer() As Boolean
             Return AuthType = "Server" OrElse AuthType = "MiddleServer"
@@ -118,6 +120,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       <Serializable()>
       Public Class CCommonMode
          Inherits CDataObject
+
+         Public Property LimitAction As String = ""
+         Public Property LogoutDisplaySetting As String = Boolean.FalseString
+         Public Property NoAuthPrintOn As String = Boolean.FalseString
+         Public Property NoAuthPullScanOn As String = ""
 
          Public Property IsLogoutDisplaySetting() As Boolean
             Get
@@ -136,11 +143,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
                NoAuthPrintOn = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property LimitAction As String = ""
-         Public Property LogoutDisplaySetting As String = ""
-         Public Property NoAuthPrintOn As String = ""
-         Public Property NoAuthPullScanOn As String = ""
       End Class
 
       ''' <summary>The TrackMode part of CAuthSetting.</summary>

@@ -6,8 +6,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Inherits CDataObject
 
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property ExecuteCounterClear As String = ""
+      Public Property ExecuteCounterClear As String = Boolean.FalseString
       Public Property IsDisplayValue As Boolean
+      Public Property TrackCounter As New Device.UserAuth.Parameter.CTrackCounter()
+      Public Property TrackSetting As New Device.UserAuth.Parameter.CTrackSetting()
+
       Public Property IsExecuteCounterClear() As Boolean
          Get
             Return CDataModelCopy.IsOn(ExecuteCounterClear)
@@ -17,8 +20,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          End Set
       End Property
 
-      Public Property TrackCounter As New Device.UserAuth.Parameter.CTrackCounter()
-      Public Property TrackSetting As New Device.UserAuth.Parameter.CTrackSetting()
       ''' <summary>A registered item: not an empty or deleted slot and not in error.</summary>
       Public Property IsEntry() As Boolean
          Get

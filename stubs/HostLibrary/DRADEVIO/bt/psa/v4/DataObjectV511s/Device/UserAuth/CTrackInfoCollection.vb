@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
    Public Class CTrackInfoCollection
       Inherits CDataList(Of Device.UserAuth.CTrackInfo)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CTrackInfoCollection
          Return CDataModelCopy.DeepCopy(Me)
       End Function

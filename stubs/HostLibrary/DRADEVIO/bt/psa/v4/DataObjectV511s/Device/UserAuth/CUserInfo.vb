@@ -7,13 +7,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
       Public Property AuthCounter As New Device.UserAuth.Parameter.CAuthCounter()
       Public Property AuthUserSetting As New Device.UserAuth.Parameter.CAuthUserSetting()
+      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
+      Public Property ExecuteCounterClear As String = Boolean.FalseString
+      Public Property IsDisplayValue As Boolean
+      Public Property UserAuthData As New CUserAuthData()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CUserInfo
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property ExecuteCounterClear As String = ""
-      Public Property IsDisplayValue As Boolean
       Public Property IsExecuteCounterClear() As Boolean
          Get
             Return CDataModelCopy.IsOn(ExecuteCounterClear)
@@ -23,7 +26,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          End Set
       End Property
 
-      Public Property UserAuthData As New CUserAuthData()
       ''' <summary>A registered item: not an empty or deleted slot and not in error.</summary>
       Public Property IsEntry() As Boolean
          Get

@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
    Public Class CUserInfoCollection
       Inherits CDataList(Of Device.UserAuth.CUserInfo)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CUserInfoCollection
          Return CDataModelCopy.DeepCopy(Me)
       End Function

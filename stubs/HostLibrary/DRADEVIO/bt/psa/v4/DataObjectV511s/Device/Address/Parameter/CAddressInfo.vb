@@ -7,10 +7,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
       Public Property AbbrNo As String = ""
       Public Property BoxMode As New Device.Address.Parameter.CBoxMode()
-      Public Function Copy() As CAddressInfo
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property EmailMode As New Device.Address.Parameter.CEmailMode()
       Public Property FaxMode As New Device.Address.Parameter.CFaxMode()
       Public Property FtpServerMode As New Device.Address.Parameter.CFtpServerMode()
@@ -27,6 +23,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
       Public Property SmimeData As String = ""
       Public Property SmimeSetting As New Device.Address.Parameter.CSMimeSetting()
       Public Property WebDavMode As New Device.Address.Parameter.CWebDavMode()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CAddressInfo
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       Public ReadOnly Property DispAbbrNo() As String
          Get
             Return AbbrNo

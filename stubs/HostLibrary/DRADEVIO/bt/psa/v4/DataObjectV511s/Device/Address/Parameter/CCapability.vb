@@ -6,7 +6,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
       Inherits CDataObject
 
       Public Property Compression As New Device.Address.Parameter.CCompression()
-      Public Property IfaxCapability As String = ""
+      Public Property IfaxCapability As String = Boolean.FalseString
+      Public Property PaperCapability As New Device.Address.Parameter.CPaperCapability()
+      Public Property ResolutionCapability As New Device.Address.Parameter.CResolutionCapability()
+
       Public Property IsIfaxCapability() As Boolean
          Get
             Return CDataModelCopy.IsOn(IfaxCapability)
@@ -15,9 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             IfaxCapability = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PaperCapability As New Device.Address.Parameter.CPaperCapability()
-      Public Property ResolutionCapability As New Device.Address.Parameter.CResolutionCapability()
    End Class
 
 End Namespace

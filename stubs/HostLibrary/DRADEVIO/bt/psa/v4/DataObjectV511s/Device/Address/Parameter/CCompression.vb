@@ -7,6 +7,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
       Public Property IsJpegColor As Boolean
       Public Property IsJpegGray As Boolean
+      Public Property Jbig As String = ""
+      Public Property Mh As String = Boolean.FalseString
+      Public Property Mmr As String = Boolean.FalseString
+      Public Property Mr As String = Boolean.FalseString
+
       Public Property IsMh() As Boolean
          Get
             Return CDataModelCopy.IsOn(Mh)
@@ -33,11 +38,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             Mr = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Jbig As String = ""
-      Public Property Mh As String = ""
-      Public Property Mmr As String = ""
-      Public Property Mr As String = ""
    End Class
 
 End Namespace

@@ -5,11 +5,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CFaxCommonMode
       Inherits CDataObject
 
-      Public Property Check As String = ""
+      Public Property Check As String = Boolean.FalseString
       Public Property CommLine As New CCommLine()
-      Public Property Ecm As String = ""
-      Public Property FaxCapability As String = ""
+      Public Property Ecm As String = Boolean.FalseString
+      Public Property FaxCapability As String = Boolean.FalseString
       Public Property InOutSide As New CInOutSide()
+      Public Property NumberOfOriginal As String = ""
+      Public Property Overseas As String = Boolean.FalseString
+      Public Property V34Modem As String = Boolean.FalseString
+
       Public Property IsCheck() As Boolean
          Get
             Return CDataModelCopy.IsOn(Check)
@@ -55,9 +59,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
          End Set
       End Property
 
-      Public Property NumberOfOriginal As String = ""
-      Public Property Overseas As String = ""
-      Public Property V34Modem As String = ""
       ''' <summary>Clears the fax settings back to the state of a new object.</summary>
       Public Sub SetDefault()
          Dim objNew As New CFaxCommonMode()
@@ -76,8 +77,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
       Public Class CCommLine
          Inherits CDataObject
 
-         Public Property AutoInfo As String = ""
+         Public Property AutoInfo As String = Boolean.FalseString
          Public Property CommLine As String = ""
+         Public Property Line As String = ""
+
          Public Property IsAutoInfo() As Boolean
             Get
                Return CDataModelCopy.IsOn(AutoInfo)
@@ -86,8 +89,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
                AutoInfo = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property Line As String = ""
       End Class
 
       ''' <summary>The InOutSide part of CFaxCommonMode.</summary>

@@ -8,6 +8,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
       Public Property Address As String = ""
       Public Property Anonymous As String = ""
       Public Property Folder As String = ""
+      Public Property Passive As String = Boolean.FalseString
+      Public Property Password As String = ""
+      Public Property PortNo As String = ""
+      Public Property Proxy As String = Boolean.FalseString
+      Public Property User As String = ""
+
       Public Property IsPassive() As Boolean
          Get
             Return CDataModelCopy.IsOn(Passive)
@@ -25,12 +31,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             Proxy = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Passive As String = ""
-      Public Property Password As String = ""
-      Public Property PortNo As String = ""
-      Public Property Proxy As String = ""
-      Public Property User As String = ""
    End Class
 
 End Namespace

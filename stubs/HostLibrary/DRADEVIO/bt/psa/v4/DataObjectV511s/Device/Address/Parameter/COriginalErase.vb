@@ -7,7 +7,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
       Public Property Bottom As String = ""
       Public Property Center As String = ""
-      Public Property FrameErase As String = ""
+      Public Property FrameErase As String = Boolean.FalseString
+      Public Property Left As String = ""
+      Public Property Right As String = ""
+      Public Property Top As String = ""
+
       Public Property IsFrameErase() As Boolean
          Get
             Return CDataModelCopy.IsOn(FrameErase)
@@ -16,10 +20,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             FrameErase = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Left As String = ""
-      Public Property Right As String = ""
-      Public Property Top As String = ""
    End Class
 
 End Namespace

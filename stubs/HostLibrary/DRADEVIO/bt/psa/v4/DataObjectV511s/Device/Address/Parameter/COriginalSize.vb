@@ -5,9 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class COriginalSize
       Inherits CDataObject
 
-      Public Property AutoInfo As String = ""
+      Public Property AutoInfo As String = Boolean.FalseString
       Public Property Dimension As New CDimension()
       Public Property FeedDirection As String = ""
+      Public Property SizeCode As String = ""
+
       Public Property IsAutoInfo() As Boolean
          Get
             Return CDataModelCopy.IsOn(AutoInfo)
@@ -16,8 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             AutoInfo = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property SizeCode As String = ""
 
       ''' <summary>The Dimension part of COriginalSize.</summary>
       <Serializable()>

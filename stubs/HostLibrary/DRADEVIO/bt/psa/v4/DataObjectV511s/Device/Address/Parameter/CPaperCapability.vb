@@ -5,9 +5,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CPaperCapability
       Inherits CDataObject
 
-      Public Property FaxOriginalWidth1 As String = ""
-      Public Property FaxOriginalWidth2 As String = ""
-      Public Property FaxOriginalWidth3 As String = ""
+      Public Property FaxOriginalWidth1 As String = Boolean.FalseString
+      Public Property FaxOriginalWidth2 As String = Boolean.FalseString
+      Public Property FaxOriginalWidth3 As String = Boolean.FalseString
+
       Public Property IsFaxOriginalWidth1() As Boolean
          Get
             Return CDataModelCopy.IsOn(FaxOriginalWidth1)
@@ -34,7 +35,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             FaxOriginalWidth3 = CDataModelCopy.OnText(value)
          End Set
       End Property
-
    End Class
 
 End Namespace

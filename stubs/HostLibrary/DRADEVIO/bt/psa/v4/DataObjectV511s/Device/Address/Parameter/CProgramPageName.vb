@@ -5,14 +5,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CProgramPageName
       Inherits CDataObject
 
-      Public Function Copy() As CProgramPageName
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property Index As String = ""
       Public Property IsEntry As Boolean
       Public Property Name As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CProgramPageName
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       ''' <summary>True when the page has a name.</summary>
       Public Function IsExist() As Boolean
          Return Name <> ""

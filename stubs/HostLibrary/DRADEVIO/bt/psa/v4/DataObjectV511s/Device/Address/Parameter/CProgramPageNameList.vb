@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CProgramPageNameList
       Inherits CDataList(Of Device.Address.Parameter.CProgramPageName)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CProgramPageNameList
          Return CDataModelCopy.DeepCopy(Me)
       End Function

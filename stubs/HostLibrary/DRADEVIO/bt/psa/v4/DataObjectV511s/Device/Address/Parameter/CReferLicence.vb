@@ -5,13 +5,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CReferLicence
       Inherits CDataObject
 
+      Public Property ReferGroupNo As String = ""
+      Public Property ReferPossibleLevel As String = ""
+      Public Property UseReferLicence As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CReferLicence
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property ReferGroupNo As String = ""
-      Public Property ReferPossibleLevel As String = ""
-      Public Property UseReferLicence As String = ""
       ''' <summary>Clears the reference licence back to the state of a new object.</summary>
       Public Sub SetDefault()
          Dim objNew As New CReferLicence()

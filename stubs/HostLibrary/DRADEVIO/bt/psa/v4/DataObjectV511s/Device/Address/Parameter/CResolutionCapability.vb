@@ -5,6 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
    Public Class CResolutionCapability
       Inherits CDataObject
 
+      Public Property Resol200_100 As String = Boolean.FalseString
+      Public Property Resol200_200 As String = Boolean.FalseString
+      Public Property Resol300_300 As String = Boolean.FalseString
+      Public Property Resol400_400 As String = Boolean.FalseString
+      Public Property Resol600_600 As String = Boolean.FalseString
+
       Public Property IsResol200_100() As Boolean
          Get
             Return CDataModelCopy.IsOn(Resol200_100)
@@ -49,12 +55,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             Resol600_600 = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Resol200_100 As String = ""
-      Public Property Resol200_200 As String = ""
-      Public Property Resol300_300 As String = ""
-      Public Property Resol400_400 As String = ""
-      Public Property Resol600_600 As String = ""
    End Class
 
 End Namespace

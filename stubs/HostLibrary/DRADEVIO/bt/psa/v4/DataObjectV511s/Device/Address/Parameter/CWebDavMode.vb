@@ -7,6 +7,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
 
       Public Property Address As String = ""
       Public Property Folder As String = ""
+      Public Property Password As String = ""
+      Public Property PortNo As String = ""
+      Public Property Proxy As String = Boolean.FalseString
+      Public Property Ssl As String = Boolean.FalseString
+      Public Property User As String = ""
+
       Public Property IsProxy() As Boolean
          Get
             Return CDataModelCopy.IsOn(Proxy)
@@ -24,12 +30,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.Parameter
             Ssl = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Password As String = ""
-      Public Property PortNo As String = ""
-      Public Property Proxy As String = ""
-      Public Property Ssl As String = ""
-      Public Property User As String = ""
    End Class
 
 End Namespace

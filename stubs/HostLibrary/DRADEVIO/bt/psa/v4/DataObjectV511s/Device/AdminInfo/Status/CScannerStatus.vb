@@ -4,7 +4,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
    <Serializable()>
    Public Class CScannerStatus
 
-
       Public Enum EDeviceScannerStatus
          Unknown = 0
          Normal = 1

@@ -14,7 +14,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
       Public Class CHdd
          Inherits CDataObject
 
-         Public Property Installed As String = ""
+         Public Property Installed As String = Boolean.FalseString
+
          Public Property IsInstalled() As Boolean
             Get
                Return CDataModelCopy.IsOn(Installed)
@@ -23,7 +24,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
                Installed = CDataModelCopy.OnText(value)
             End Set
          End Property
-
       End Class
 
       ''' <summary>The InputUnit part of CLoadingOption.</summary>
@@ -37,7 +37,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
          <Serializable()>
          Public Class CTrayList
             Inherits CDataList(Of CTrayListItem)
-
 
             ''' <summary>The Item() part of TrayList.</summary>
             <Serializable()>

@@ -12,6 +12,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
       Public Property IsSupportSipAdapter As Boolean
       Public Property Print As String = ""
       Public Property Scan As String = ""
+
       Public ReadOnly Property IsSupportFax() As Boolean
          Get
             Return CDataModelCopy.IsOn(Fax)

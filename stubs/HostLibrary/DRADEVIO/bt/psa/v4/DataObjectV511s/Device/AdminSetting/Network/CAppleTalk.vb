@@ -5,7 +5,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CAppleTalk
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property PrinterName As String = ""
+      Public Property Zone As New CZone()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -14,9 +17,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PrinterName As String = ""
-      Public Property Zone As New CZone()
 
       ''' <summary>The Zone part of CAppleTalk.</summary>
       <Serializable()>

@@ -5,7 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CFtpClient
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property PortNo As String = ""
+      Public Property Proxy As New CProxy()
+      Public Property TimeOut As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -14,10 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PortNo As String = ""
-      Public Property Proxy As New CProxy()
-      Public Property TimeOut As String = ""
 
       ''' <summary>The Proxy part of CFtpClient.</summary>
       <Serializable()>

@@ -39,7 +39,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Next
             Return Nothing
          End Function
-
       End Class
 
       ''' <summary>The PrinterUriList part of CIpp.</summary>
@@ -54,7 +53,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Next
             Return Nothing
          End Function
-
       End Class
    End Class
 

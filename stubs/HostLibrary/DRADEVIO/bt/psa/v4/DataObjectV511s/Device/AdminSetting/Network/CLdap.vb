@@ -13,7 +13,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       <Serializable()>
       Public Class CServerList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CLdapServer)
-
       End Class
    End Class
 

@@ -5,9 +5,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CMailReceive
       Inherits CDataObject
 
-      Public Property Apop As String = ""
+      Public Property Apop As String = Boolean.FalseString
       Public Property AutoReceiveCheck As New CAutoReceiveCheck()
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property IsPasswordEnable As Boolean
+      Public Property MdnResult As String = Boolean.FalseString
+      Public Property Password As String = ""
+      Public Property PortNo As String = ""
+      Public Property ServerAddress As String = ""
+      Public Property SslTslPortNo As String = ""
+      Public Property TimeOut As String = ""
+      Public Property User As String = ""
+      Public Property UserSslTsl As String = Boolean.FalseString
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsApop() As Boolean
          Get
             Return CDataModelCopy.IsOn(Apop)
@@ -35,7 +46,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          End Set
       End Property
 
-      Public Property IsPasswordEnable As Boolean
       Public Property IsUserSslTsl() As Boolean
          Get
             Return CDataModelCopy.IsOn(UserSslTsl)
@@ -45,22 +55,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          End Set
       End Property
 
-      Public Property MdnResult As String = ""
-      Public Property Password As String = ""
-      Public Property PortNo As String = ""
-      Public Property ServerAddress As String = ""
-      Public Property SslTslPortNo As String = ""
-      Public Property TimeOut As String = ""
-      Public Property User As String = ""
-      Public Property UserSslTsl As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
-
       ''' <summary>The AutoReceiveCheck part of CMailReceive.</summary>
       <Serializable()>
       Public Class CAutoReceiveCheck
          Inherits CDataObject
 
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+         Public Property PollingInterval As String = ""
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -69,8 +71,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property PollingInterval As String = ""
       End Class
    End Class
 

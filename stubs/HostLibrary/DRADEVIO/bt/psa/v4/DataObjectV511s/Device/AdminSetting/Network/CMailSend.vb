@@ -7,10 +7,21 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
       Public Property Authentication As New Device.AdminSetting.Network.Parameter.CMailSendAuthentication()
       Public Property BinaryDivision As New CBinaryDivision()
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property EnableEncryption As Boolean
       Public Property EncryptionSetting As String = ""
       Public Property From As String = ""
+      Public Property PortNo As String = ""
+      Public Property ReplyTo As String = ""
+      Public Property ScanSending As String = Boolean.FalseString
+      Public Property ServerAddress As String = ""
+      Public Property ServerLimit As New CServerLimit()
+      Public Property SslTslPortNo As String = ""
+      Public Property StatusNotify As String = Boolean.FalseString
+      Public Property TimeOut As String = ""
+      Public Property TotalCounterNotify As String = Boolean.FalseString
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -47,17 +58,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          End Set
       End Property
 
-      Public Property PortNo As String = ""
-      Public Property ReplyTo As String = ""
-      Public Property ScanSending As String = ""
-      Public Property ServerAddress As String = ""
-      Public Property ServerLimit As New CServerLimit()
-      Public Property SslTslPortNo As String = ""
-      Public Property StatusNotify As String = ""
-      Public Property TimeOut As String = ""
-      Public Property TotalCounterNotify As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
-
       ''' <summary>The BinaryDivision part of CMailSend.</summary>
       <Serializable()>
       Public Class CBinaryDivision
@@ -65,7 +65,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
          Public Property DispDivisionSize As String = ""
          Public Property DivisionSize As String = ""
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -74,7 +75,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
       End Class
 
       ''' <summary>The ServerLimit part of CMailSend.</summary>
@@ -82,7 +82,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Class CServerLimit
          Inherits CDataObject
 
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+         Public Property LimitSize As String = ""
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -91,8 +93,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property LimitSize As String = ""
       End Class
    End Class
 

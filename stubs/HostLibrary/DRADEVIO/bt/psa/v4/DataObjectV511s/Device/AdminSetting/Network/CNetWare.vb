@@ -5,10 +5,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CNetWare
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property EnableAuthenticationSystem As String = ""
       Public Property EnableIpx As String = ""
       Public Property FrameType As String = ""
+      Public Property NPrinterList As New CNPrinterList()
+      Public Property PrintMode As String = ""
+      Public Property PServerList As New CPServerList()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -18,22 +22,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          End Set
       End Property
 
-      Public Property NPrinterList As New CNPrinterList()
-      Public Property PrintMode As String = ""
-      Public Property PServerList As New CPServerList()
-
       ''' <summary>The NPrinterList part of CNetWare.</summary>
       <Serializable()>
       Public Class CNPrinterList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CNPrinter)
-
       End Class
 
       ''' <summary>The PServerList part of CNetWare.</summary>
       <Serializable()>
       Public Class CPServerList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CPServer)
-
       End Class
    End Class
 

@@ -5,8 +5,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CNtp
       Inherits CDataObject
 
-      Public Property AutoTimeSetting As String = ""
-      Public Property Enable As String = ""
+      Public Property AutoTimeSetting As String = Boolean.FalseString
+      Public Property Enable As String = Boolean.FalseString
+      Public Property IsIpv6ServerAddressAutoObtain As Boolean
+      Public Property PollingTime As String = ""
+      Public Property PortNo As String = ""
+      Public Property ServerAddress As String = ""
+
       Public Property IsAutoTimeSetting() As Boolean
          Get
             Return CDataModelCopy.IsOn(AutoTimeSetting)
@@ -24,11 +29,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property IsIpv6ServerAddressAutoObtain As Boolean
-      Public Property PollingTime As String = ""
-      Public Property PortNo As String = ""
-      Public Property ServerAddress As String = ""
    End Class
 
 End Namespace

@@ -5,6 +5,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CRawPort
       Inherits CDataObject
 
+      Public Property PortSettingList As New CPortSettingList()
+
       ''' <summary>The first item whose Index is the given value; Nothing when none is.</summary>
       Public Function GetItemByIndex(ByVal strIndex As String) As Device.AdminSetting.Network.Parameter.CPortSetting
          For Each objItem As Device.AdminSetting.Network.Parameter.CPortSetting In PortSettingList
@@ -13,13 +15,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          Return Nothing
       End Function
 
-      Public Property PortSettingList As New CPortSettingList()
-
       ''' <summary>The PortSettingList part of CRawPort.</summary>
       <Serializable()>
       Public Class CPortSettingList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CPortSetting)
-
       End Class
    End Class
 

@@ -5,10 +5,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CSmimeSetting
       Inherits CDataObject
 
-      Public Property AutomaticObtain As String = ""
-      Public Property Condition As String = ""
-      Public Property Enable As String = ""
+      Public Property AutomaticObtain As String = Boolean.FalseString
+      Public Property Condition As String = Boolean.FalseString
+      Public Property Enable As String = Boolean.FalseString
       Public Property Encryption As String = ""
+      Public Property PrintInfomation As String = Boolean.FalseString
+      Public Property Signature As String = ""
+      Public Property UntrustedMail As String = Boolean.FalseString
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsAutomaticObtain() As Boolean
          Get
             Return CDataModelCopy.IsOn(AutomaticObtain)
@@ -53,11 +58,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             UntrustedMail = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PrintInfomation As String = ""
-      Public Property Signature As String = ""
-      Public Property UntrustedMail As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
    End Class
 
 End Namespace

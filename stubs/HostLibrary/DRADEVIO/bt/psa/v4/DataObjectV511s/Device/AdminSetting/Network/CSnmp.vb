@@ -7,11 +7,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
       Public Property CommunityList As New Device.AdminSetting.Network.Parameter.CCommunityList()
       Public Property ContextName As String = ""
-      Public Property Enable As String = ""
-      Public Property EnableDiscoveryUser As String = ""
-      Public Property EnableSnmpV1 As String = ""
-      Public Property EnableSnmpV1V2 As String = ""
-      Public Property EnableSnmpV3 As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property EnableDiscoveryUser As String = Boolean.FalseString
+      Public Property EnableSnmpV1 As String = Boolean.FalseString
+      Public Property EnableSnmpV1V2 As String = Boolean.FalseString
+      Public Property EnableSnmpV3 As String = Boolean.FalseString
+      Public Property ReadUserSecurityLevel As String = ""
+      Public Property Snmpv3AuthType As String = ""
+      Public Property Snmpv3Encryption As String = ""
+      Public Property UdpPortNo As String = ""
+      Public Property UserList As New Device.AdminSetting.Network.CUserList()
+      Public Property WriteCommunityPermission As String = Boolean.FalseString
+      Public Property WriteUserSecurityLevel As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -65,14 +73,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             WriteCommunityPermission = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property ReadUserSecurityLevel As String = ""
-      Public Property Snmpv3AuthType As String = ""
-      Public Property Snmpv3Encryption As String = ""
-      Public Property UdpPortNo As String = ""
-      Public Property UserList As New Device.AdminSetting.Network.CUserList()
-      Public Property WriteCommunityPermission As String = ""
-      Public Property WriteUserSecurityLevel As String = ""
    End Class
 
 End Namespace

@@ -5,9 +5,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
    Public Class CTcpSocket
       Inherits CDataObject
 
-      Public Property AsciiMode As String = ""
+      Public Property AsciiMode As String = Boolean.FalseString
       Public Property AsciiModePortNo As String = ""
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property PortNo As String = ""
+      Public Property SslPortNo As String = ""
+      Public Property UserSslTsl As String = Boolean.FalseString
+
       Public Property IsAsciiMode() As Boolean
          Get
             Return CDataModelCopy.IsOn(AsciiMode)
@@ -34,10 +38,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             UserSslTsl = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PortNo As String = ""
-      Public Property SslPortNo As String = ""
-      Public Property UserSslTsl As String = ""
    End Class
 
 End Namespace

@@ -6,15 +6,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Inherits CDataObject
 
       Public Property Address As New CAddress()
-      Public Function Copy() As CTcpipGeneral
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property Dns As New Device.AdminSetting.Network.Parameter.CDns()
       Public Property Enable As String = ""
       Public Property Ipsec As New Device.AdminSetting.Network.Parameter.CIpsec()
       Public Property Ipv6Address As New Device.AdminSetting.Network.Parameter.CIpv6Address()
-      Public Property Ipv6Enable As String = ""
+      Public Property Ipv6Enable As String = Boolean.FalseString
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CTcpipGeneral
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       Public Property IsIpv6Enable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Ipv6Enable)
@@ -23,7 +25,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Ipv6Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
 
       ''' <summary>The Address part of CTcpipGeneral.</summary>
       <Serializable()>
@@ -40,7 +41,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          <Serializable()>
          Public Class CAutoConfigList
             Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CAutoConfig)
-
          End Class
       End Class
    End Class

@@ -21,7 +21,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
          Next
          Return -1
       End Function
-
    End Class
 
 End Namespace

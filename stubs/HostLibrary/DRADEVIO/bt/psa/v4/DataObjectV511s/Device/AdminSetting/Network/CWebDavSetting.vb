@@ -6,8 +6,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Inherits CDataObject
 
       Public Property CertificationCharSet As String = ""
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property IsChunkSendEnable As String = ""
+      Public Property Proxy As New CProxy()
+      Public Property TimeOut As String = ""
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -16,10 +20,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Proxy As New CProxy()
-      Public Property TimeOut As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
 
       ''' <summary>The Proxy part of CWebDavSetting.</summary>
       <Serializable()>

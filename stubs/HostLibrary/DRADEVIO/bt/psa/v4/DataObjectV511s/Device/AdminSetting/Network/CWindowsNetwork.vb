@@ -19,7 +19,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Class CPrintFunction
          Inherits CDataObject
 
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+         Public Property SmbPrinterList As New CSmbPrinterList()
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -29,13 +31,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             End Set
          End Property
 
-         Public Property SmbPrinterList As New CSmbPrinterList()
-
          ''' <summary>The SmbPrinterList part of PrintFunction.</summary>
          <Serializable()>
          Public Class CSmbPrinterList
             Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CSmbPrinter)
-
          End Class
       End Class
 
@@ -44,8 +43,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Class CScanFunction
          Inherits CDataObject
 
-         Public Property DfsSetting As String = ""
-         Public Property Enable As String = ""
+         Public Property DfsSetting As String = Boolean.FalseString
+         Public Property Enable As String = Boolean.FalseString
+         Public Property IsNtlmUserAuthentication As Boolean
+         Public Property NtlmSetting As String = ""
+
          Public Property IsDfsSetting() As Boolean
             Get
                Return CDataModelCopy.IsOn(DfsSetting)
@@ -63,9 +65,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property IsNtlmUserAuthentication As Boolean
-         Public Property NtlmSetting As String = ""
       End Class
 
       ''' <summary>The Wins part of CWindowsNetwork.</summary>
@@ -73,8 +72,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Class CWins
          Inherits CDataObject
 
-         Public Property AutoObtainSetting As String = ""
-         Public Property Enable As String = ""
+         Public Property AutoObtainSetting As String = Boolean.FalseString
+         Public Property Enable As String = Boolean.FalseString
+         Public Property NodeType As String = ""
+         Public Property WinsServerList As New CWinsServerList()
+
          Public Property IsAutoObtainSetting() As Boolean
             Get
                Return CDataModelCopy.IsOn(AutoObtainSetting)
@@ -93,9 +95,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
             End Set
          End Property
 
-         Public Property NodeType As String = ""
-         Public Property WinsServerList As New CWinsServerList()
-
          ''' <summary>The WinsServerList part of Wins.</summary>
          <Serializable()>
          Public Class CWinsServerList
@@ -108,7 +107,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
                Next
                Return Nothing
             End Function
-
          End Class
       End Class
    End Class

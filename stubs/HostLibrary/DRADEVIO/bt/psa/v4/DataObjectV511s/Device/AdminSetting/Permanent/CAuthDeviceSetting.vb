@@ -8,12 +8,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Property AuthDataType As String = ""
       Public Property BiometricAuthSetting As New CBiometricAuthSetting()
       Public Property CardAuthSetting As New CCardAuthSetting()
+      Public Property DeviceAuthMethod As String = ""
+      Public Property IsPrinterJobStoreMode As Boolean
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CAuthDeviceSetting
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DeviceAuthMethod As String = ""
-      Public Property IsPrinterJobStoreMode As Boolean
       ''' <summary>True when the device authenticates users by card.</summary>
       Public Function IsCardAuth() As Boolean
          Return DeviceAuthMethod = "CardAuth"
@@ -95,6 +97,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property CardActionSetting As String = ""
          Public Property CardAuthAttributeSetting As New CCardAuthAttributeSetting()
          Public Property CardType As String = ""
+
          ''' <summary>True when CardType names the given card type (any case).</summary>
          Friend Function IsCardType(ByVal strCardType As String) As Boolean
             Return String.Equals(CardType, strCardType, StringComparison.OrdinalIgnoreCase)

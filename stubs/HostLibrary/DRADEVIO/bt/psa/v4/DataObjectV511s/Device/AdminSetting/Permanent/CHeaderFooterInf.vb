@@ -11,7 +11,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       <Serializable()>
       Public Class CHeaderFooterStampList
          Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CHeaderFooterStamp)
-
       End Class
    End Class
 

@@ -5,12 +5,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
    Public Class CNetworkFaxPermanentInf
       Inherits CDataObject
 
+      Public Property NetworkFaxSetting As New CNetworkFaxSetting()
+      Public Property Report As New CReport()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CNetworkFaxPermanentInf
          Return CDataModelCopy.DeepCopy(Me)
       End Function
-
-      Public Property NetworkFaxSetting As New CNetworkFaxSetting()
-      Public Property Report As New CReport()
 
       ''' <summary>The NetworkFaxSetting part of CNetworkFaxPermanentInf.</summary>
       <Serializable()>
@@ -21,6 +22,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Public Property IPAddressFax As New CIPAddressFax()
          Public Property SipFax As New CSipFax()
          Public Property TypeInfo As String = ""
+
          Public ReadOnly Property IsFaxTypeSipFax() As Boolean
             Get
                Return TypeInfo = "SipFax"
@@ -51,6 +53,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Class CReport
          Inherits CDataObject
 
+         Public Property NetworkFaxError As String = Boolean.FalseString
+
          Public Property IsNetworkFaxError() As Boolean
             Get
                Return CDataModelCopy.IsOn(NetworkFaxError)
@@ -59,8 +63,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                NetworkFaxError = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property NetworkFaxError As String = ""
       End Class
    End Class
 

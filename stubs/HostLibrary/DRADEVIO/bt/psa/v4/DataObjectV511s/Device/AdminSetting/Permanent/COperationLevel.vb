@@ -5,11 +5,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
    Public Class COperationLevel
       Inherits CDataObject
 
+      Public Property FromAddressLock2 As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As COperationLevel
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property FromAddressLock2 As String = ""
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
 
       Public Function IsEdited() As Boolean

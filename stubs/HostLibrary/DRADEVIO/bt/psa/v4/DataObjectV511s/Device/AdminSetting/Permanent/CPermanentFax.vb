@@ -26,11 +26,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Class CCircuitParameter
          Inherits CDataObject
 
-         Public Property AnsweringDevice As String = ""
-         Public Property AutoCircuitChange As String = ""
+         Public Property AnsweringDevice As String = Boolean.FalseString
+         Public Property AutoCircuitChange As String = Boolean.FalseString
          Public Property CircuitMonitorSound As New CCircuitMonitorSound()
          Public Property DialType As String = ""
          Public Property IntervalOfReDial As String = ""
+         Public Property NumberOfReceive As String = ""
+         Public Property NumberOfReDial As String = ""
+         Public Property OuterTelephone As New COuterTelephone()
+         Public Property ReceiveType As String = ""
+
          Public Property IsAnsweringDevice() As Boolean
             Get
                Return CDataModelCopy.IsOn(AnsweringDevice)
@@ -49,17 +54,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
             End Set
          End Property
 
-         Public Property NumberOfReceive As String = ""
-         Public Property NumberOfReDial As String = ""
-         Public Property OuterTelephone As New COuterTelephone()
-         Public Property ReceiveType As String = ""
-
          ''' <summary>The CircuitMonitorSound part of CircuitParameter.</summary>
          <Serializable()>
          Public Class CCircuitMonitorSound
             Inherits CDataObject
 
-            Public Property Enable As String = ""
+            Public Property Enable As String = Boolean.FalseString
+            Public Property Volume As String = ""
+
             Public Property IsEnable() As Boolean
                Get
                   Return CDataModelCopy.IsOn(Enable)
@@ -68,8 +70,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                   Enable = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property Volume As String = ""
          End Class
 
          ''' <summary>The OuterTelephone part of CircuitParameter.</summary>
@@ -78,6 +78,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
             Inherits CDataObject
 
             Public Property CallTime As String = ""
+            Public Property Sound As String = Boolean.FalseString
+
             Public Property IsSound() As Boolean
                Get
                   Return CDataModelCopy.IsOn(Sound)
@@ -86,8 +88,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                   Sound = CDataModelCopy.OnText(value)
                End Set
             End Property
-
-            Public Property Sound As String = ""
          End Class
       End Class
 
@@ -136,6 +136,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Class CInformation
          Inherits CDataObject
 
+         Public Property PrintReceiversName As String = Boolean.FalseString
+         Public Property Rti As String = ""
+         Public Property Tti As String = ""
+
          Public Property IsPrintReceiversName() As Boolean
             Get
                Return CDataModelCopy.IsOn(PrintReceiversName)
@@ -144,10 +148,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                PrintReceiversName = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property PrintReceiversName As String = ""
-         Public Property Rti As String = ""
-         Public Property Tti As String = ""
       End Class
 
       ''' <summary>The MemoryReceive part of CPermanentFax.</summary>

@@ -5,11 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
    Public Class CReferLicenceSetting
       Inherits CDataObject
 
+      Public Property ReferLicenceGroupList As New Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CReferLicenceSetting
          Return CDataModelCopy.DeepCopy(Me)
       End Function
-
-      Public Property ReferLicenceGroupList As New Device.AdminSetting.Permanent.Parameter.CReferLicenceGroupList()
    End Class
 
 End Namespace

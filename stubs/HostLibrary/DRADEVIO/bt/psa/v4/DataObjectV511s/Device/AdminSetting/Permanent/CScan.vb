@@ -9,10 +9,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Property CompressJpeg As String = ""
       Public Property CompressMono As String = ""
       Public Property ContentSettingList As New Device.AdminSetting.Permanent.Parameter.CContentSettingCollection()
-      Public Function Copy() As CScan
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property GraphicOutline As String = ""
       Public Property OcrSetting As String = ""
       Public Property PrefixSettingList As New Device.AdminSetting.Permanent.Parameter.CPrefixSettingCollection()
@@ -22,6 +18,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Property SearchablePdfLanguageList As New CSearchablePdfLanguageList()
       Public Property SubjectSettingList As New Device.AdminSetting.Permanent.Parameter.CSubjectSettingCollection()
       Public Property SuffixSettingList As New Device.AdminSetting.Permanent.Parameter.CSuffixSettingCollection()
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CScan
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
 
       ''' <summary>The ScanDefault part of CScan.</summary>
       <Serializable()>
@@ -69,7 +70,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       Public Class CScanToUsb
          Inherits CDataObject
 
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -78,7 +80,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
       End Class
 
       ''' <summary>The SearchablePdfLanguageList part of CScan.</summary>

@@ -7,6 +7,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
 
       Public Property IsSslCertificate As Boolean
       Public Property SecurityLevel As String = ""
+
       ''' <summary>On when the device requires passwords to agree with its password rules.</summary>
       Public Property PasswordAgreement As String = ""
 

@@ -12,7 +12,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       <Serializable()>
       Public Class CTsiList
          Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CTsiSetting)
-
       End Class
    End Class
 

@@ -5,7 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
    Public Class CWeeklyTimer
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property LunchTime As New CLunchTime()
+      Public Property OverTime As New COverTime()
+      Public Property WeeklyTimerSettingList As New CWeeklyTimerSettingList()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -15,16 +19,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          End Set
       End Property
 
-      Public Property LunchTime As New CLunchTime()
-      Public Property OverTime As New COverTime()
-      Public Property WeeklyTimerSettingList As New CWeeklyTimerSettingList()
-
       ''' <summary>The LunchTime part of CWeeklyTimer.</summary>
       <Serializable()>
       Public Class CLunchTime
          Inherits CDataObject
 
-         Public Property Enable As String = ""
+         Public Property Enable As String = Boolean.FalseString
+         Public Property OffTime As New COffTime()
+         Public Property OnTime As New COnTime()
+
          Public Property IsEnable() As Boolean
             Get
                Return CDataModelCopy.IsOn(Enable)
@@ -33,9 +36,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
                Enable = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property OffTime As New COffTime()
-         Public Property OnTime As New COnTime()
 
          ''' <summary>The OffTime part of LunchTime.</summary>
          <Serializable()>
@@ -70,7 +70,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       <Serializable()>
       Public Class CWeeklyTimerSettingList
          Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CWeeklyTimerSetting)
-
       End Class
    End Class
 

@@ -13,7 +13,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
       <Serializable()>
       Public Class CWorkingDaySettingList
          Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CWorkingDay)
-
       End Class
    End Class
 

@@ -13,6 +13,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property TotalCounterList As New CTotalCounterList()
       Public Property TotalSizeCounterList As New CTotalSizeCounterList()
       Public Property UserType As String = ""
+
       ''' <summary>The black-and-white count: the Bw counters, and the counters of single and two colors when colors are managed as black.</summary>
       Public Function BwCounter(ByVal objColorManage As CUserAndTrack) As String
          Return SumCounters(objColorManage, False).ToString()
@@ -104,7 +105,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       <Serializable()>
       Public Class CTotalSizeCounterList
          Inherits CDataList(Of Device.UserAuth.Parameter.CTypeCounter)
-
       End Class
    End Class
 

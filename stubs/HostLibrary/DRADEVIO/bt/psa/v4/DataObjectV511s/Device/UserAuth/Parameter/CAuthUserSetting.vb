@@ -13,10 +13,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property CardAuthData As String = ""
       Public Property ColorPrint As New Device.UserAuth.Parameter.CColorPrint()
       Public Property ColorSend As New CColorSend()
-      Public Function Copy() As CAuthUserSetting
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property FunctionLimit As New Device.UserAuth.Parameter.CFunctionLimit()
       Public Property IconID As String = ""
       Public Property Password As String = ""
@@ -28,10 +24,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property UserName As String = ""
       Public Property UserType As String = ""
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CAuthUserSetting
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       ''' <summary>The BoxNumberLimit part of CAuthUserSetting.</summary>
       <Serializable()>
       Public Class CBoxNumberLimit
          Inherits CDataObject
+
+         Public Property Limit As String = ""
+         Public Property LimitOn As String = Boolean.FalseString
 
          Public Property IsLimitOn() As Boolean
             Get
@@ -41,15 +45,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                LimitOn = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property Limit As String = ""
-         Public Property LimitOn As String = ""
       End Class
 
       ''' <summary>The ColorSend part of CAuthUserSetting.</summary>
       <Serializable()>
       Public Class CColorSend
          Inherits CDataObject
+
+         Public Property Send As String = Boolean.FalseString
 
          Public Property IsSend() As Boolean
             Get
@@ -59,8 +62,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                Send = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property Send As String = ""
       End Class
    End Class
 

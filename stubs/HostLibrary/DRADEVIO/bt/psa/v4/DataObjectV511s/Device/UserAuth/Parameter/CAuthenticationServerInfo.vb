@@ -6,18 +6,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Inherits CDataObject
 
       Public Property ActiveDirectoryInfo As New CActiveDirectoryInfo()
-      Public Function Copy() As CAuthenticationServerInfo
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property Entry As String = ""
+      Public Property Entry As String = Boolean.FalseString
       Public Property Index As String = ""
       Public Property LdapServerInfo As New CLdapServerInfo()
       Public Property NdsInfo As New CNdsInfo()
       Public Property NtlmInfo As New CNtlmInfo()
       Public Property ServerName As String = ""
       Public Property ServerType As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CAuthenticationServerInfo
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       ''' <summary>True when this is the server the given default number names.</summary>
       Public Function IsDefault(ByVal objDefaultNumber As Object) As Boolean
          Return Index <> "" AndAlso Index = CStr(objDefaultNumber)

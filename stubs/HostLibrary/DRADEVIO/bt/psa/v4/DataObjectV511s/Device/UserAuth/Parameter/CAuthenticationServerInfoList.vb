@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
    Public Class CAuthenticationServerInfoList
       Inherits CDataList(Of Device.UserAuth.Parameter.CAuthenticationServerInfo)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CAuthenticationServerInfoList
          Return CDataModelCopy.DeepCopy(Me)
       End Function

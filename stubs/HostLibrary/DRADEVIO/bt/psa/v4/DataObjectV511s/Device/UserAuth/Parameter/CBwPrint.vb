@@ -5,6 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
    Public Class CBwPrint
       Inherits CDataObject
 
+      Public Property Limit As String = ""
+      Public Property LimitOn As String = Boolean.FalseString
+      Public Property LimitValue As Integer
+      Public Property Print As String = Boolean.FalseString
+
       Public Property IsLimitOn() As Boolean
          Get
             Return CDataModelCopy.IsOn(LimitOn)
@@ -22,11 +27,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
             Print = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Limit As String = ""
-      Public Property LimitOn As String = ""
-      Public Property LimitValue As Integer
-      Public Property Print As String = ""
    End Class
 
 End Namespace

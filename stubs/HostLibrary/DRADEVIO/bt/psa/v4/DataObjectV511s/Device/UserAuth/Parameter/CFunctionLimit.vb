@@ -5,8 +5,20 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
    Public Class CFunctionLimit
       Inherits CDataObject
 
-      Public Property EnableScanToUsb As String = ""
+      Public Property EnableScanToUsb As String = Boolean.FalseString
       Public Property IsEnableAddressManualInput As Boolean
+      Public Property ModifyFlag As Boolean
+      Public Property EnableBox As String = Boolean.FalseString
+      Public Property EnableCopy As String = Boolean.FalseString
+      Public Property EnableFaxSend As String = Boolean.FalseString
+      Public Property EnablePrint As String = Boolean.FalseString
+      Public Property EnablePrintSend As String = Boolean.FalseString
+      Public Property EnableScan As String = Boolean.FalseString
+      Public Property IsEnableAuthDevice As Boolean
+      Public Property IsEnableMobilePrint As Boolean
+      Public Property IsEnableUsbRead As Boolean
+      Public Property IsEnableWebBrowser As Boolean
+
       Public Property IsEnableBox() As Boolean
          Get
             Return CDataModelCopy.IsOn(EnableBox)
@@ -70,17 +82,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          End Set
       End Property
 
-      Public Property ModifyFlag As Boolean
-      Public Property EnableBox As String = ""
-      Public Property EnableCopy As String = ""
-      Public Property EnableFaxSend As String = ""
-      Public Property EnablePrint As String = ""
-      Public Property EnablePrintSend As String = ""
-      Public Property EnableScan As String = ""
-      Public Property IsEnableAuthDevice As Boolean
-      Public Property IsEnableMobilePrint As Boolean
-      Public Property IsEnableUsbRead As Boolean
-      Public Property IsEnableWebBrowser As Boolean
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
 
       Public Function IsError() As Boolean

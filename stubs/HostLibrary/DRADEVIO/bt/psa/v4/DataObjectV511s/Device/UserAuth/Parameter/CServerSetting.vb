@@ -11,6 +11,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property DefaultServerModifyFlag As Boolean
       Public Property FunctionLimit As New Device.UserAuth.Parameter.CFunctionLimit()
       Public Property NtlmDomain As String = ""
+
       ''' <summary>The number of the default server (DefaultServer); 0 when none is set.</summary>
       Public Function DefaultServerNumber() As Integer
          Dim intNumber As Integer

@@ -5,6 +5,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
    Public Class CTotalPrint
       Inherits CDataObject
 
+      Public Property Limit As String = ""
+      Public Property LimitOn As String = Boolean.FalseString
+      Public Property LimitValue As Integer
+
       Public Property IsLimitOn() As Boolean
          Get
             Return CDataModelCopy.IsOn(LimitOn)
@@ -13,10 +17,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
             LimitOn = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Limit As String = ""
-      Public Property LimitOn As String = ""
-      Public Property LimitValue As Integer
    End Class
 
 End Namespace

@@ -9,20 +9,25 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property BwPrint As New Device.UserAuth.Parameter.CBwPrint()
       Public Property ColorPrint As New Device.UserAuth.Parameter.CColorPrint()
       Public Property ColorSend As New CColorSend()
-      Public Function Copy() As CTrackSetting
-         Return CDataModelCopy.DeepCopy(Me)
-      End Function
-
       Public Property TotalPrint As New Device.UserAuth.Parameter.CTotalPrint()
       Public Property TrackID As String = ""
       Public Property TrackInfo As String = ""
       Public Property TrackName As String = ""
       Public Property TrackPassword As String = ""
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CTrackSetting
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       ''' <summary>The BoxNumberLimit part of CTrackSetting.</summary>
       <Serializable()>
       Public Class CBoxNumberLimit
          Inherits CDataObject
+
+         Public Property Limit As String = ""
+         Public Property LimitOn As String = Boolean.FalseString
+         Public Property LimitValue As Integer
 
          Public Property IsLimitOn() As Boolean
             Get
@@ -32,16 +37,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                LimitOn = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property Limit As String = ""
-         Public Property LimitOn As String = ""
-         Public Property LimitValue As Integer
       End Class
 
       ''' <summary>The ColorSend part of CTrackSetting.</summary>
       <Serializable()>
       Public Class CColorSend
          Inherits CDataObject
+
+         Public Property Send As String = Boolean.FalseString
 
          Public Property IsSend() As Boolean
             Get
@@ -51,8 +54,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                Send = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property Send As String = ""
       End Class
    End Class
 

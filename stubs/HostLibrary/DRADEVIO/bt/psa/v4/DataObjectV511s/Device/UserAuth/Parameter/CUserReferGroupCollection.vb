@@ -5,7 +5,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
    <Serializable()>
    Public Class CUserReferGroupCollection
       Inherits CDataList(Of Device.UserAuth.Parameter.CUserReferLicenceGroup)
-
    End Class
 
 End Namespace

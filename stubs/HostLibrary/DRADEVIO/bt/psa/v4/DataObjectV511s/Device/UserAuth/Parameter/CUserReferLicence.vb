@@ -13,7 +13,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Class CReferGroupSetting
          Inherits CDataObject
 
-         Public Property EnableReferGroup As String = ""
+         Public Property EnableReferGroup As String = Boolean.FalseString
+         Public Property ReferGroupList As New Device.UserAuth.Parameter.CUserReferGroupCollection()
+
          Public Property IsEnableReferGroup() As Boolean
             Get
                Return CDataModelCopy.IsOn(EnableReferGroup)
@@ -22,8 +24,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                EnableReferGroup = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property ReferGroupList As New Device.UserAuth.Parameter.CUserReferGroupCollection()
       End Class
 
       ''' <summary>The ReferLevelSetting part of CUserReferLicence.</summary>
@@ -31,7 +31,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Class CReferLevelSetting
          Inherits CDataObject
 
-         Public Property EnableReferLevel As String = ""
+         Public Property EnableReferLevel As String = Boolean.FalseString
+         Public Property ReferLevel As String = ""
+
          Public Property IsEnableReferLevel() As Boolean
             Get
                Return CDataModelCopy.IsOn(EnableReferLevel)
@@ -40,8 +42,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
                EnableReferLevel = CDataModelCopy.OnText(value)
             End Set
          End Property
-
-         Public Property ReferLevel As String = ""
       End Class
    End Class
 

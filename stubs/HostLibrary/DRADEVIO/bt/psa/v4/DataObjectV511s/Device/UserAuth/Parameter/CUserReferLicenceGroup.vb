@@ -6,7 +6,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Inherits CDataObject
 
       Public Property ReferGroupNo As String = ""
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -15,7 +16,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
    End Class
 
 End Namespace

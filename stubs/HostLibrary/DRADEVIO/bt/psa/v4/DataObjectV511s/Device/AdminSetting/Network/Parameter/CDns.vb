@@ -5,13 +5,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CDns
       Inherits CDataObject
 
-      Public Property DnsDomainAutoObtain As String = ""
+      Public Property DnsDomainAutoObtain As String = Boolean.FalseString
       Public Property DnsSearchDomainList As New CDnsSearchDomainList()
-      Public Property DnsServerAutoObtain As String = ""
+      Public Property DnsServerAutoObtain As String = Boolean.FalseString
       Public Property DNSServerList As New CDNSServerList()
       Public Property DomainName As String = ""
-      Public Property DynamicDnsSetting As String = ""
+      Public Property DynamicDnsSetting As String = Boolean.FalseString
       Public Property HostName As String = ""
+      Public Property IsDnsSearchDomainAutoObtain As Boolean
+      Public Property IsIpv6DnsServerAutoObtain As Boolean
+      Public Property IsLlmnr As Boolean
+
       Public Property IsDnsDomainAutoObtain() As Boolean
          Get
             Return CDataModelCopy.IsOn(DnsDomainAutoObtain)
@@ -21,7 +25,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-      Public Property IsDnsSearchDomainAutoObtain As Boolean
       Public Property IsDnsServerAutoObtain() As Boolean
          Get
             Return CDataModelCopy.IsOn(DnsServerAutoObtain)
@@ -40,21 +43,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-      Public Property IsIpv6DnsServerAutoObtain As Boolean
-      Public Property IsLlmnr As Boolean
-
       ''' <summary>The DNSServerList part of CDns.</summary>
       <Serializable()>
       Public Class CDNSServerList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CDnsServer)
-
       End Class
 
       ''' <summary>The DnsSearchDomainList part of CDns.</summary>
       <Serializable()>
       Public Class CDnsSearchDomainList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CDnsSearchDomain)
-
       End Class
    End Class
 

@@ -6,13 +6,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Inherits CDataObject
 
       Public Property AuthenticationAlgorithm As String = ""
+      Public Property EncryptionAlgorithm As String = ""
+      Public Property Entry As String = Boolean.FalseString
+      Public Property Index As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CIkeInfo
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property EncryptionAlgorithm As String = ""
-      Public Property Entry As String = ""
-      Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -21,7 +23,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
-
    End Class
 
 End Namespace

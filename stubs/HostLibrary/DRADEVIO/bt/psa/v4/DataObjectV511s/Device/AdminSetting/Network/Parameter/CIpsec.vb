@@ -6,12 +6,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Inherits CDataObject
 
       Public Property CorrespondencePartAddress As New CCorrespondencePartAddress()
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property Ike As New CIke()
       Public Property IpsecSa As New CIpsecSa()
-      Public Function IsEnable() As Boolean
-         Return CDataModelCopy.IsOn(Enable)
-      End Function
+
+      Public Property IsEnable() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(Enable)
+         End Get
+         Set(ByVal value As Boolean)
+            Enable = CDataModelCopy.OnText(value)
+         End Set
+      End Property
 
       ''' <summary>The CorrespondencePartAddress part of CIpsec.</summary>
       <Serializable()>

@@ -6,14 +6,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Inherits CDataObject
 
       Public Property AhAuthAlgorithm As String = ""
+      Public Property Entry As String = Boolean.FalseString
+      Public Property EspAuthAlgorithm As String = ""
+      Public Property EspEncryptionAlgorithm As String = ""
+      Public Property Index As String = ""
+      Public Property SecurityProtocol As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CIpsecSaInfo
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property Entry As String = ""
-      Public Property EspAuthAlgorithm As String = ""
-      Public Property EspEncryptionAlgorithm As String = ""
-      Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -22,8 +25,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             Entry = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property SecurityProtocol As String = ""
    End Class
 
 End Namespace

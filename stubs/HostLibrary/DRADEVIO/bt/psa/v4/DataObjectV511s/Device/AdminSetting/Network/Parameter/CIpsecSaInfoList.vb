@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CIpsecSaInfoList
       Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CIpsecSaInfo)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CIpsecSaInfoList
          Return CDataModelCopy.DeepCopy(Me)
       End Function

@@ -10,6 +10,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Public Property GlobalAddress As String = ""
       Public Property LinkLocalAddress As String = ""
       Public Property PrefixLength As String = ""
+
       Public ReadOnly Property IsAuto() As Boolean
          Get
             Return CDataModelCopy.IsOn(AutoInfo)

@@ -8,6 +8,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Public Property AuthenticationMethod As String = ""
       Public Property AuthenticationUserList As New CAuthenticationUserList()
       Public Property Index As String = ""
+      Public Property IsSslOn As Boolean
+      Public Property LdapSearch As String = ""
+      Public Property MaxResult As String = ""
+      Public Property PortNo As String = ""
+      Public Property Referral As String = Boolean.FalseString
+      Public Property SearchBase As String = ""
+      Public Property ServerAddress As String = ""
+      Public Property ServerAuthenticationMethod As String = ""
+      Public Property ServerName As String = ""
+      Public Property SslPortNo As String = ""
+      Public Property TimeOut As String = ""
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsReferral() As Boolean
          Get
             Return CDataModelCopy.IsOn(Referral)
@@ -17,24 +30,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-      Public Property IsSslOn As Boolean
-      Public Property LdapSearch As String = ""
-      Public Property MaxResult As String = ""
-      Public Property PortNo As String = ""
-      Public Property Referral As String = ""
-      Public Property SearchBase As String = ""
-      Public Property ServerAddress As String = ""
-      Public Property ServerAuthenticationMethod As String = ""
-      Public Property ServerName As String = ""
-      Public Property SslPortNo As String = ""
-      Public Property TimeOut As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
-
       ''' <summary>The AuthenticationUserList part of CLdapServer.</summary>
       <Serializable()>
       Public Class CAuthenticationUserList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CAuthenticationUser)
-
       End Class
    End Class
 

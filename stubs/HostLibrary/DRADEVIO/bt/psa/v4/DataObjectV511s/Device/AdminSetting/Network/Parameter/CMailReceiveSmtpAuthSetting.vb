@@ -5,12 +5,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CMailReceiveSmtpAuthSetting
       Inherits CDataObject
 
+      Public Property Entry As String = Boolean.FalseString
+      Public Property Index As String = ""
+      Public Property Password As String = ""
+      Public Property PasswordEnable As String = Boolean.FalseString
+      Public Property User As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CMailReceiveSmtpAuthSetting
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property Entry As String = ""
-      Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -28,10 +33,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             PasswordEnable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property Password As String = ""
-      Public Property PasswordEnable As String = ""
-      Public Property User As String = ""
    End Class
 
 End Namespace

@@ -13,7 +13,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       <Serializable()>
       Public Class CSmtpAuthSettingList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CMailReceiveSmtpAuthSetting)
-
       End Class
    End Class
 

@@ -5,8 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CMailReceiveSmtpAuthenticationMethod
       Inherits CDataObject
 
-      Public Property CramMd5Use As String = ""
-      Public Property DigestMd5Use As String = ""
+      Public Property CramMd5Use As String = Boolean.FalseString
+      Public Property DigestMd5Use As String = Boolean.FalseString
+      Public Property LoginUse As String = Boolean.FalseString
+      Public Property PlainUse As String = Boolean.FalseString
+
       Public Property IsCramMd5Use() As Boolean
          Get
             Return CDataModelCopy.IsOn(CramMd5Use)
@@ -42,9 +45,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             PlainUse = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property LoginUse As String = ""
-      Public Property PlainUse As String = ""
    End Class
 
 End Namespace

@@ -5,12 +5,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CMailReceiveSmtpDomain
       Inherits CDataObject
 
+      Public Property DomainInfoList As New CDomainInfoList()
+      Public Property Enable As String = Boolean.FalseString
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CMailReceiveSmtpDomain
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property DomainInfoList As New CDomainInfoList()
-      Public Property Enable As String = ""
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -20,12 +22,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-
       ''' <summary>The DomainInfoList part of CMailReceiveSmtpDomain.</summary>
       <Serializable()>
       Public Class CDomainInfoList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CMailReceiveSmtpDomainInfo)
-
       End Class
    End Class
 

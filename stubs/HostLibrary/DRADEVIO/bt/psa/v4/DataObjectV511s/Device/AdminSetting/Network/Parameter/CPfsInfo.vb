@@ -7,12 +7,16 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
 
       Public Property Address As String = ""
       Public Property CapsuleMode As String = ""
+      Public Property Entry As String = Boolean.FalseString
+      Public Property Index As String = ""
+      Public Property PerfectForwardSecrecy As String = Boolean.FalseString
+      Public Property PreSharedKey As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CPfsInfo
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property Entry As String = ""
-      Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -30,9 +34,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             PerfectForwardSecrecy = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PerfectForwardSecrecy As String = ""
-      Public Property PreSharedKey As String = ""
    End Class
 
 End Namespace

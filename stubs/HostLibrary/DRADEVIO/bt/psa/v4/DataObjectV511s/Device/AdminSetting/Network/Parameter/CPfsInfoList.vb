@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CPfsInfoList
       Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CPfsInfo)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CPfsInfoList
          Return CDataModelCopy.DeepCopy(Me)
       End Function

@@ -5,10 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CPortSetting
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property Index As String = ""
       Public Property PortNo As String = ""
       Public Property PrintSetting As New Device.AdminSetting.Network.Parameter.CPortInfoPrintSetting()
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -17,7 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
    End Class
 
 End Namespace

@@ -5,7 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CPrintService
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property PlaceName As String = ""
+      Public Property PrinterInfo As String = ""
+      Public Property PrinterName As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -14,10 +18,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PlaceName As String = ""
-      Public Property PrinterInfo As String = ""
-      Public Property PrinterName As String = ""
    End Class
 
 End Namespace

@@ -6,7 +6,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Inherits CDataObject
 
       Public Property AddressRangeList As New CAddressRangeList()
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+
       ''' <summary>The first item whose Index is the given value; Nothing when none is.</summary>
       Public Function GetItemByIndex(ByVal strIndex As String) As Device.AdminSetting.Network.Parameter.CFilteringAddressRange
          For Each objItem As Device.AdminSetting.Network.Parameter.CFilteringAddressRange In AddressRangeList
@@ -24,12 +25,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-
       ''' <summary>The AddressRangeList part of CRejection.</summary>
       <Serializable()>
       Public Class CAddressRangeList
          Inherits CDataList(Of Device.AdminSetting.Network.Parameter.CFilteringAddressRange)
-
       End Class
    End Class
 

@@ -5,7 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CScanService
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property PlaceName As String = ""
+      Public Property ScannerInfo As String = ""
+      Public Property ScannerName As String = ""
+      Public Property TimeOut As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -14,11 +19,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PlaceName As String = ""
-      Public Property ScannerInfo As String = ""
-      Public Property ScannerName As String = ""
-      Public Property TimeOut As String = ""
    End Class
 
 End Namespace

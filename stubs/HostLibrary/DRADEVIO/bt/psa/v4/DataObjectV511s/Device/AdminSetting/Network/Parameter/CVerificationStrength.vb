@@ -5,9 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CVerificationStrength
       Inherits CDataObject
 
-      Public Property Chain As String = ""
-      Public Property CN As String = ""
-      Public Property ExpirationDate As String = ""
+      Public Property Chain As String = Boolean.FalseString
+      Public Property CN As String = Boolean.FalseString
+      Public Property ExpirationDate As String = Boolean.FalseString
+      Public Property KeyDirections As String = Boolean.FalseString
+      Public Property LapseConfirmation As String = Boolean.FalseString
+
       Public Property IsChain() As Boolean
          Get
             Return CDataModelCopy.IsOn(Chain)
@@ -52,9 +55,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             LapseConfirmation = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property KeyDirections As String = ""
-      Public Property LapseConfirmation As String = ""
    End Class
 
 End Namespace

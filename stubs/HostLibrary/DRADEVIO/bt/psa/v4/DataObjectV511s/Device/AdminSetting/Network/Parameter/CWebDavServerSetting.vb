@@ -7,7 +7,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
 
       Public Property CounterPassword As String = ""
       Public Property CurrentCounterPassword As String = ""
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
+      Public Property IsInitialPasswordCheck As Boolean
+      Public Property ReinputPass As String = ""
+      Public Property Ssl As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -17,9 +21,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
          End Set
       End Property
 
-      Public Property IsInitialPasswordCheck As Boolean
-      Public Property ReinputPass As String = ""
-      Public Property Ssl As String = ""
       ''' <summary>True when a new counter password is to be written: one is entered and it differs from the current one.</summary>
       Public Function IsCounterPasswordWrite() As Boolean
          Return CounterPassword <> "" AndAlso CounterPassword <> CurrentCounterPassword

@@ -5,8 +5,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CWebService
       Inherits CDataObject
 
-      Public Property EnableSsl As String = ""
+      Public Property EnableSsl As String = Boolean.FalseString
       Public Property FriendlyName As String = ""
+      Public Property PublicationService As String = Boolean.FalseString
+      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
+
       Public Property IsEnableSsl() As Boolean
          Get
             Return CDataModelCopy.IsOn(EnableSsl)
@@ -24,9 +27,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
             PublicationService = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property PublicationService As String = ""
-      Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
    End Class
 
 End Namespace

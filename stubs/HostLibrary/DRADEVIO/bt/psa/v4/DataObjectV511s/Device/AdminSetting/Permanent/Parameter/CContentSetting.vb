@@ -8,7 +8,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Public Property Content As String = ""
       Public Property ContentNo As String = ""
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property Entry As String = ""
+      Public Property Entry As String = Boolean.FalseString
+
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)

@@ -5,12 +5,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
    Public Class CFaxSenderInfo
       Inherits CDataObject
 
+      Public Property Entry As String = Boolean.FalseString
+      Public Property Index As String = ""
+      Public Property Name As String = ""
+
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CFaxSenderInfo
          Return CDataModelCopy.DeepCopy(Me)
       End Function
 
-      Public Property Entry As String = ""
-      Public Property Index As String = ""
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -20,7 +23,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
          End Set
       End Property
 
-      Public Property Name As String = ""
       ''' <summary>True when this is the entry the given default index names.</summary>
       Public Function IsDefault(ByVal strDefaultIndex As String) As Boolean
          Return Index <> "" AndAlso Index = strDefaultIndex

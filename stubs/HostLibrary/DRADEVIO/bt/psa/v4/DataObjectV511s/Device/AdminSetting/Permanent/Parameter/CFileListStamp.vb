@@ -12,7 +12,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Public Class CRegistFileStampList
          Inherits CDataList(Of CRegistFileStampListItem)
 
-
          ''' <summary>The Item() part of RegistFileStampList.</summary>
          <Serializable()>
          Public Class CRegistFileStampListItem

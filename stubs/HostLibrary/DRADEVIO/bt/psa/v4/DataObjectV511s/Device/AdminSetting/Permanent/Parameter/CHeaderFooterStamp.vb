@@ -5,11 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
    Public Class CHeaderFooterStamp
       Inherits CDataObject
 
-      Public Property Enable As String = ""
+      Public Property Enable As String = Boolean.FalseString
       Public Property Footer As New CFooter()
       Public Property Header As New CHeader()
       Public Property HeaderFooterID As String = ""
       Public Property HeaderFooterName As String = ""
+
       Public Property IsEnable() As Boolean
          Get
             Return CDataModelCopy.IsOn(Enable)
@@ -18,7 +19,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
             Enable = CDataModelCopy.OnText(value)
          End Set
       End Property
-
 
       ''' <summary>The Footer part of CHeaderFooterStamp.</summary>
       <Serializable()>

@@ -8,6 +8,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
       Public Property Index As String = ""
       Public Property Prefix As String = ""
+
       ''' <summary>Clears the prefix; the index and the edit flag stay.</summary>
       Public Sub ClearData()
          Prefix = New CPrefixSetting().Prefix

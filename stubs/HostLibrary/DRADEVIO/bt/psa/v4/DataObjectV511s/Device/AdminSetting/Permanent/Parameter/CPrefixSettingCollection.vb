@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
    Public Class CPrefixSettingCollection
       Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CPrefixSetting)
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CPrefixSettingCollection
          Return CDataModelCopy.DeepCopy(Me)
       End Function

@@ -13,7 +13,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
          Next
          Return Nothing
       End Function
-
    End Class
 
 End Namespace

@@ -5,7 +5,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
    <Serializable()>
    Public Class CSearchablePdfLanguageCollection
       Inherits CDataList(Of Device.AdminSetting.Permanent.Parameter.CSearchablePdfLanguage)
-
    End Class
 
 End Namespace

@@ -6,7 +6,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Inherits CDataObject
 
       Public Property EditFlag As Device.Common.CEnumDefine.EEditFlag
-      Public Property Entry As String = ""
+      Public Property Entry As String = Boolean.FalseString
+      Public Property SubjectNo As String = ""
+      Public Property SubjectTitle As String = ""
+
       Public Property IsEntry() As Boolean
          Get
             Return CDataModelCopy.IsOn(Entry)
@@ -16,8 +19,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
          End Set
       End Property
 
-      Public Property SubjectNo As String = ""
-      Public Property SubjectTitle As String = ""
       ''' <summary>True when this is the item the given default number names.</summary>
       Public Function IsDefault(ByVal strDefaultNo As String) As Boolean
          Return SubjectNo <> "" AndAlso SubjectNo = strDefaultNo

@@ -10,6 +10,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Public Property Destination As String = ""
       Public Property GroupAbbrNo As String = ""
       Public Property TsiInfo As String = ""
+
       Public Function IsDestinationAbbr() As Boolean
          Return Destination = "Abbr"
       End Function

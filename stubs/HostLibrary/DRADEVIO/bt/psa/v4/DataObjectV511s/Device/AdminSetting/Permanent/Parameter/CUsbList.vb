@@ -5,6 +5,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
    Public Class CUsbList
       Inherits CDataObject
 
+      Public Property ScanToUsb As String = Boolean.FalseString
+      Public Property UsbPrint As String = Boolean.FalseString
+      Public Property UsbToBox As String = Boolean.FalseString
+
       Public Property IsScanToUsb() As Boolean
          Get
             Return CDataModelCopy.IsOn(ScanToUsb)
@@ -31,10 +35,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
             UsbToBox = CDataModelCopy.OnText(value)
          End Set
       End Property
-
-      Public Property ScanToUsb As String = ""
-      Public Property UsbPrint As String = ""
-      Public Property UsbToBox As String = ""
    End Class
 
 End Namespace
