@@ -71,5 +71,30 @@ Namespace Auth
          Assert.Equal(CEnumDefine.EEditFlag.ERROR, objUser.EditFlag)
       End Sub
 
+
+      ''' <summary>The flags the user list leaves after an add, an edit and a delete (CUser.AllValidator against the read data).</summary>
+      <Fact>
+      Public Sub AddedEditedAndDeletedUsersCarryTheirFlags()
+         Dim objRead As New DevUserAuth.CUserInfoCollection
+         objRead.Add(NewUser("alice", "0123456789ABCDEF"))
+         objRead.Add(NewUser("carol", "1111111111111111"))
+         objRead.Add(NewUser("dave", "2222222222222222"))
+         Utility.CUser.SettingDefaultCollection(objRead)
+         Dim objEdited As New DevUserAuth.CUserInfoCollection
+         For Each objUser As DevUserAuth.CUserInfo In objRead
+            objEdited.Add(objUser.Copy())
+         Next
+         objEdited(1).AuthUserSetting.Address = "carol@example.com"
+         objEdited(2).EditFlag = CEnumDefine.EEditFlag.DELETE
+         objEdited.Add(NewUser("bob", "3333333333333333"))
+
+         Utility.CUser.AllValidator(myAuthSetting, mySecurity, New DevUserAuth.CTrackInfoCollection, False, objEdited, objRead, myAuthDevice)
+
+         Assert.Equal(CEnumDefine.EEditFlag.REFER, objEdited(0).EditFlag)
+         Assert.Equal(CEnumDefine.EEditFlag.CHANGE, objEdited(1).EditFlag)
+         Assert.Equal(CEnumDefine.EEditFlag.DELETE, objEdited(2).EditFlag)
+         Assert.Equal(CEnumDefine.EEditFlag.NORMAL, objEdited(3).EditFlag)
+      End Sub
+
    End Class
 End Namespace

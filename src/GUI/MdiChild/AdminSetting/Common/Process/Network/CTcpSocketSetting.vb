@@ -252,9 +252,9 @@ Public Class CTcpSocketSetting
                                               CConst.DoDispValueOnSpread.Yes)
 
         ' SSL/TSL许可/随时端口文本输入框控件初期化
-        objCtl.ctlTcpSocketUserSslTsl.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlTcpSocketSslPortNo), _
-                                                  objParameterInfo.ManageOnMessage, _
+        objCtl.ctlTcpSocketUserSslTsl.InitControl(objParameterInfo.ManageOnMessage, _
                                                   objParameterInfo.ManageOffMessage, _
+                                                  objCtl.ToolTip1, _
                                                   objParameterInfo, _
                                                   CConst.DoDispValueOnSpread.Yes)
 

@@ -11,6 +11,11 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Property TrackCounter As New Device.UserAuth.Parameter.CTrackCounter()
       Public Property TrackSetting As New Device.UserAuth.Parameter.CTrackSetting()
 
+      ''' <summary>A deep copy: it shares no object with this one.</summary>
+      Public Function Copy() As CTrackInfo
+         Return CDataModelCopy.DeepCopy(Me)
+      End Function
+
       Public Property IsExecuteCounterClear() As Boolean
          Get
             Return CDataModelCopy.IsOn(ExecuteCounterClear)

@@ -50,12 +50,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Return intCount
       End Function
 
-      ''' <summary>True when a registered user other than the one at intIndex holds the card ID.</summary>
+      ''' <summary>
+      ''' The card ID check of the user dialog: True when no registered user other than the one at
+      ''' intIndex holds the card ID, False when another does.
+      ''' </summary>
       Public Function IsCardIdDuplicate(ByVal intIndex As Integer, ByVal strCardId As String) As Boolean
          For i As Integer = 0 To Me.Count - 1
-            If i <> intIndex AndAlso Me(i).IsEntry AndAlso Me(i).UserAuthData.AuthData = strCardId Then Return True
+            If i <> intIndex AndAlso Me(i).IsEntry AndAlso Me(i).UserAuthData.AuthData = strCardId Then Return False
          Next
-         Return False
+         Return True
       End Function
    End Class
 

@@ -5,7 +5,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
    Public Class COperationLevel
       Inherits CDataObject
 
+      Public Property AddressLock As String = Boolean.FalseString
+      Public Property AuthDataRegisterLock As String = Boolean.FalseString
+      Public Property DeleteJobLock As String = Boolean.FalseString
       Public Property FromAddressLock2 As String = ""
+      Public Property MagnificationLock As String = Boolean.FalseString
+      Public Property OverlayLock As String = Boolean.FalseString
+      Public Property PriorityJobChangeLock As String = Boolean.FalseString
 
       ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As COperationLevel

@@ -7,7 +7,17 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
       Public Property Limit As String = ""
       Public Property LimitOn As String = Boolean.FalseString
+      ''' <summary>The limit as a number (0 when Limit is not one); setting it sets Limit.</summary>
       Public Property LimitValue As Integer
+         Get
+            Dim intValue As Integer
+            Integer.TryParse(Limit, intValue)
+            Return intValue
+         End Get
+         Set(ByVal value As Integer)
+            Limit = value.ToString()
+         End Set
+      End Property
       Public Property Print As String = Boolean.FalseString
 
       Public Property IsLimitOn() As Boolean

@@ -6,6 +6,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Inherits CDataObject
 
       Public Property IsLimitOn As Boolean
+      Public Property Limit As String = ""
    End Class
 
 End Namespace

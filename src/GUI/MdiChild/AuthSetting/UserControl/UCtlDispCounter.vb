@@ -1,0 +1,62 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AuthSetting.UserControl
+''' <summary>
+''' Shows, read only, how many users and departments the device can hold ("users / departments").
+''' </summary>
+Public Class UCtlDispCounter
+    Inherits System.Windows.Forms.UserControl
+
+    Friend lblTitle_Acs As New Label()
+    Friend lblData_No As New Label()
+    Friend lblDetail As New TextBox()
+
+    Public Sub New()
+        lblTitle_Acs.Name = "lblTitle_Acs"
+        lblData_No.Name = "lblData_No"
+        lblDetail.Name = "lblDetail"
+        lblTitle_Acs.SetBounds(16, 12, 200, 20)
+        lblData_No.SetBounds(220, 12, 260, 20)
+        lblDetail.SetBounds(16, 48, 464, 140)
+        lblDetail.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
+        lblDetail.Multiline = True
+        lblDetail.ReadOnly = True
+        lblDetail.BorderStyle = BorderStyle.None
+        lblDetail.BackColor = SystemColors.Control
+        Me.Controls.AddRange(New Control() {lblTitle_Acs, lblData_No, lblDetail})
+        Me.Size = New Size(496, 204)
+    End Sub
+
+    ''' <summary>タイトル</summary>
+    Public Property TitleText() As String
+        Get
+            Return lblTitle_Acs.Text
+        End Get
+        Set(ByVal value As String)
+            lblTitle_Acs.Text = value
+        End Set
+    End Property
+
+    ''' <summary>説明文</summary>
+    Public Property HelpText() As String
+        Get
+            Return lblDetail.Text
+        End Get
+        Set(ByVal value As String)
+            lblDetail.Text = value
+        End Set
+    End Property
+
+    Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo)
+        CTitle.DispToolTip(lblData_No, objToolTip, CTitle.GetItemName(lblTitle_Acs.Text), "")
+    End Sub
+
+    Public Sub SetData(ByVal objAuthentication As DataObjectV511s.Device.CAuthentication)
+        lblData_No.Text = Main.AuthRestore.CWizardResource.GetUSerCounter(objAuthentication)
+    End Sub
+
+    Public Function GetText() As String
+        Return lblData_No.Text
+    End Function
+End Class
+End Namespace
