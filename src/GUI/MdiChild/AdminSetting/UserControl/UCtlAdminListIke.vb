@@ -439,6 +439,33 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             End If
         End Function
 
+        ''' <summary>
+        ''' 初期化処理。SetData より前に呼ぶ（DispListView が列と myParameterInfo を読むため）。
+        ''' </summary>
+        Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo, _
+                               Optional ByVal enmDispSpread As CConst.DoDispValueOnSpread = CConst.DoDispValueOnSpread.Yes)
+            Me.myParameterInfo = objParameterInfo
+            Me.myDispSpread = enmDispSpread
+
+            Call Me.CreateListColumns()
+            Call Me.InitListView()
+
+            Me.myMessageBox = New CMessageBox(objParameterInfo.MessageBoxTitle)
+
+            'リソース取得
+            Me.myDispCounterResource = CResource.GetResource("Disp_Counter", "", "")
+            Me.myEncryptionAlgorithm_Off = CResource.GetResource("Ike_EncryptionAlgorithm_Off", "", "")
+            Me.myEncryptionAlgorithm_DesCbc = CResource.GetResource("Ike_EncryptionAlgorithm_DesCbc", "", "")
+            Me.myEncryptionAlgorithm_3DesCbc = CResource.GetResource("Ike_EncryptionAlgorithm_3DesCbc", "", "")
+            Me.myAuthenticationAlgorithm_Off = CResource.GetResource("Ike_AuthenticationAlgorithm_Off", "", "")
+            Me.myAuthenticationAlgorithm_Md5 = CResource.GetResource("Ike_AuthenticationAlgorithm_Md5", "", "")
+            Me.myAuthenticationAlgorithm_Sha1 = CResource.GetResource("Ike_AuthenticationAlgorithm_Sha1", "", "")
+
+            Me.ctmAppend_AcsD.Text = CResource.GetResource(GetNameSpace() & "ctmAppend_AcsD", "", "")
+            Me.ctmEdit_AcsD.Text = CResource.GetResource(GetNameSpace() & "ctmEdit_AcsD", "", "")
+            Me.ctmRemove.Text = CResource.GetResource(GetNameSpace() & "ctmRemove", "", "")
+        End Sub
+
 #End Region
 
 #Region " Private Method "

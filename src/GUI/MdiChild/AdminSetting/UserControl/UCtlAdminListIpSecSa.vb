@@ -499,6 +499,43 @@ Public Class UCtlAdminListIpSecSa
 
 #End Region
 
+    ''' <summary>
+    ''' 初期化処理。SetData より前に呼ぶ（DispListView が列と myParameterInfo を読むため）。
+    ''' </summary>
+    Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo, _
+                           Optional ByVal enmDispSpread As DoDispValueOnSpread = DoDispValueOnSpread.Yes)
+        myParameterInfo = objParameterInfo
+        myDispSpread = enmDispSpread
+
+        Call CreateListColumns()
+        Call InitListView()
+
+        myMessageBox = New Library.CMessageBox(objParameterInfo.MessageBoxTitle)
+
+        'リソース取得
+        myDispCounterResource = Library.CResource.GetResource("Disp_Counter", "", "")
+        mySecurityProtocol_Off = Library.CResource.GetResource("IpsecSa_SecurityProtocol_Off", "", "")
+        mySecurityProtocol_Ah = Library.CResource.GetResource("IpsecSa_SecurityProtocol_Ah", "", "")
+        mySecurityProtocol_Esp = Library.CResource.GetResource("IpsecSa_SecurityProtocol_Esp", "", "")
+        mySecurityProtocol_EspAh = Library.CResource.GetResource("IpsecSa_SecurityProtocol_EspAh", "", "")
+        myEspEncryptionAlgorithm_Off = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_Off", "", "")
+        myEspEncryptionAlgorithm_DesCbc = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_DesCbc", "", "")
+        myEspEncryptionAlgorithm_3DesCbc = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_3DesCbc", "", "")
+        myEspEncryptionAlgorithm_AesCbc = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_AesCbc", "", "")
+        myEspEncryptionAlgorithm_AesCtr = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_AesCtr", "", "")
+        myEspEncryptionAlgorithm_EspNull = Library.CResource.GetResource("IpsecSa_EspEncryptionAlgorithm_EspNull", "", "")
+        myEspAuthAlgorithm_Off = Library.CResource.GetResource("IpsecSa_EspAuthAlgorithm_Off", "", "")
+        myEspAuthAlgorithm_Md5 = Library.CResource.GetResource("IpsecSa_EspAuthAlgorithm_Md5", "", "")
+        myEspAuthAlgorithm_Sha1 = Library.CResource.GetResource("IpsecSa_EspAuthAlgorithm_Sha1", "", "")
+        myAhAuthAlgorithm_Off = Library.CResource.GetResource("IpsecSa_AhAuthAlgorithm_Off", "", "")
+        myAhAuthAlgorithm_Md5 = Library.CResource.GetResource("IpsecSa_AhAuthAlgorithm_Md5", "", "")
+        myAhAuthAlgorithm_Sha1 = Library.CResource.GetResource("IpsecSa_AhAuthAlgorithm_Sha1", "", "")
+
+        ctmAppend_AcsD.Text = Library.CResource.GetResource(GetNameSpace() & "ctmAppend_AcsD", "", "")
+        ctmEdit_AcsD.Text = Library.CResource.GetResource(GetNameSpace() & "ctmEdit_AcsD", "", "")
+        ctmRemove.Text = Library.CResource.GetResource(GetNameSpace() & "ctmRemove", "", "")
+    End Sub
+
 #Region " GetNameSpace "
     ''' <summary>
     ''' 名前空間を取得する

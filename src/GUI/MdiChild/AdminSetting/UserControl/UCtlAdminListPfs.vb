@@ -470,6 +470,30 @@ Public Class UCtlAdminListPfs
     End Function
 
 
+    ''' <summary>
+    ''' 初期化処理。SetData より前に呼ぶ（DispListView が列と myParameterInfo を読むため）。
+    ''' </summary>
+    Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo, _
+                           Optional ByVal enmDispSpread As Common.CConst.DoDispValueOnSpread = Common.CConst.DoDispValueOnSpread.Yes)
+        myParameterInfo = objParameterInfo
+        myDispSpread = enmDispSpread
+
+        Call CreateListColumns()
+        Call InitListView()
+
+        myMessageBox = New Library.CMessageBox(objParameterInfo.MessageBoxTitle)
+
+        'リソース取得
+        myDispCounterResource = CResource.GetResource("Disp_Counter", "", "")
+        myCapsuleMode_Off = CResource.GetResource("Pfs_CapsuleMode_Off", "", "")
+        myCapsuleMode_Tunnel = CResource.GetResource("Pfs_CapsuleMode_Tunnel", "", "")
+        myCapsuleMode_TransPort = CResource.GetResource("Pfs_CapsuleMode_TransPort", "", "")
+
+        ctmAppend_AcsD.Text = CResource.GetResource(GetNameSpace() & "ctmAppend_AcsD", "", "")
+        ctmEdit_AcsD.Text = CResource.GetResource(GetNameSpace() & "ctmEdit_AcsD", "", "")
+        ctmRemove.Text = CResource.GetResource(GetNameSpace() & "ctmRemove", "", "")
+    End Sub
+
     '----------------------------------------------------------------------
     '   名前空間定義
     '----------------------------------------------------------------------

@@ -18,7 +18,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
             Inherits CDataObject
 
             Public Property DownloadFileID As String = ""
-            Public Property Entry As Boolean
+            Public Property Entry As String = ""
             Public Property Name As String = ""
          End Class
       End Class
