@@ -56,6 +56,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
 
          Public Property EnableFunctionInfo2 As New CEnableFunctionInfo2()
          Public Property PrinterStatus As Device.AdminInfo.Status.CPrinterStatus.EDevicePrinterStatus
+         ''' <summary>The device's own counters by counter type (total, copy, print, scan/fax), as MfpCounterInfo shows them.</summary>
+         Public Property Counter As New Global.DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter.CAuthCounter()
          Public Property ScannerStatus As Device.AdminInfo.Status.CScannerStatus.EDeviceScannerStatus
 
          ''' <summary>A deep copy: it shares no object with this one.</summary>

@@ -219,7 +219,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network.IPFiltering
 		Private Shared Function GetDefineItem(ByVal enmType As CConst.TypeAdminSetting, Optional ByVal blnFrom As Boolean = True) As CDefineItem
 			' blnFrom defaults to True, so a range lookup without it gets the start address
 			' definition.
-			Dim objInfo As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.Filtering.CAdmission = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater.DefDeviceInfoDetail_Filtering.Admission
+			Dim objInfo As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.Filtering.CAddressFilter = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Validater.DefDeviceInfoDetail_Filtering.Admission
 			' Item types not listed, including any range beyond the fifth, leave the Select and
 			' return Nothing.
 			Select Case enmType

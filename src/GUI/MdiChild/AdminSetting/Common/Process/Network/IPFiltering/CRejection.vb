@@ -250,7 +250,7 @@ Public Class CRejection
                                           Optional ByVal blnFrom As Boolean = True) As CDefineItem
         ' Qualified for the same name clash as in GetDefaultData; this CRejection is the
         ' device-info definition type.
-        Dim refInfoDev As Global.DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.Filtering.CRejection = DefDeviceInfoDetail_Filtering.Rejection
+        Dim refInfoDev As Global.DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.Filtering.CAddressFilter = DefDeviceInfoDetail_Filtering.Rejection
         Select Case enmType
             Case CConst.TypeAdminSetting.ctlIPFilteringRejectionEnable
                 Return refInfoDev.Enable

@@ -24,6 +24,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
                      ByVal canRestoreAuthDevice As Boolean, ByVal canUseAuthDevice As Boolean)
          MyBase.New(logFolderPath, dataFolderPath, cryptoKey)
          m_Source = device
+         m_Device = device
          m_CanRestoreAuthCounter = canRestoreAuthCounter
          m_CanRestoreReferLicence = canRestoreReferLicence
          m_CanRestoreAuthDevice = canRestoreAuthDevice

@@ -11,17 +11,15 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
    Public Class CChangeAuthModeWriteLocal
       Inherits CSdkSequence
 
-      Private m_Source As CDevice
-
       Public Sub New(ByVal device As CDevice, ByVal logFolderPath As String, ByVal dataFolderPath As String, ByVal cryptoKey As String)
          MyBase.New(logFolderPath, dataFolderPath, cryptoKey)
-         m_Source = device
+         m_Device = device
       End Sub
 
       Public Overrides Sub Execute()
          Local(Function()
-                  m_Device = m_Source.Copy()
-                  m_Device.DeviceDataB01 = CStandInPrinter.Settled(m_Source.DeviceData)
+                  m_Device = m_Device.Copy()
+                  m_Device.DeviceDataB01 = CStandInPrinter.Settled(m_Device.DeviceData)
                   m_Device.DeviceDataB02 = m_Device.DeviceDataB01.Copy()
                   Return True
                End Function)

@@ -10,17 +10,15 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
    Public Class CChangeCounterWriteSequence
       Inherits CSdkSequence
 
-      Private m_Source As CDevice
-
       Public Sub New(ByVal device As CDevice, ByVal logFolderPath As String, ByVal dataFolderPath As String, ByVal cryptoKey As String)
          MyBase.New(logFolderPath, dataFolderPath, cryptoKey)
-         m_Source = device
+         m_Device = device
       End Sub
 
       Public Overrides Sub Execute()
          Access(Function(printer As CStandInPrinter)
-                   printer.Store(m_Source.DeviceData)
-                   m_Device = m_Source.Copy()
+                   printer.Store(m_Device.DeviceData)
+                   m_Device = m_Device.Copy()
                    m_Device.DeviceDataB01 = printer.Device.DeviceData.Copy()
                    m_Device.DeviceDataB02 = printer.Device.DeviceData.Copy()
                    Return True

@@ -6,7 +6,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
    ''' <summary>
    ''' A write sequence a wizard runs on a worker thread: Execute, progress through
-   ''' OnNextProgress, the end through OnTaskEnd, then the results.
+   ''' OnNextProgress, the end (success or not) through OnTaskEnd, then the results. Device is the
+   ''' device the sequence was given until a write succeeds.
    ''' </summary>
    Public Interface IComExecutable
 

@@ -7,7 +7,23 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
       Public Property Enable As String = Boolean.FalseString
       Public Property EnableAuthenticationSystem As String = ""
+      Public Property IsEnableAuthenticationSystem() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(EnableAuthenticationSystem)
+         End Get
+         Set(ByVal value As Boolean)
+            EnableAuthenticationSystem = CDataModelCopy.OnText(value)
+         End Set
+      End Property
       Public Property EnableIpx As String = ""
+      Public Property IsEnableIpx() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(EnableIpx)
+         End Get
+         Set(ByVal value As Boolean)
+            EnableIpx = CDataModelCopy.OnText(value)
+         End Set
+      End Property
       Public Property FrameType As String = ""
       Public Property NPrinterList As New CNPrinterList()
       Public Property PrintMode As String = ""

@@ -23,6 +23,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent
          Inherits CDataObject
 
          Public Property Enable As String = ""
+         Public Property IsEnable() As Boolean
+            Get
+               Return CDataModelCopy.IsOn(Enable)
+            End Get
+            Set(ByVal value As Boolean)
+               Enable = CDataModelCopy.OnText(value)
+            End Set
+         End Property
          Public Property Value As String = ""
       End Class
    End Class

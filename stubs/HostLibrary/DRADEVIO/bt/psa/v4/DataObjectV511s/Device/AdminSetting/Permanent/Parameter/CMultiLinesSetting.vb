@@ -25,6 +25,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
             Inherits CDataObject
 
             Public Property Enable As String = ""
+            Public Property IsEnable() As Boolean
+               Get
+                  Return CDataModelCopy.IsOn(Enable)
+               End Get
+               Set(ByVal value As Boolean)
+                  Enable = CDataModelCopy.OnText(value)
+               End Set
+            End Property
          End Class
       End Class
 

@@ -6,6 +6,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Param
       Inherits CDataObject
 
       Public Property Enable As String = ""
+      Public Property IsEnable() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(Enable)
+         End Get
+         Set(ByVal value As Boolean)
+            Enable = CDataModelCopy.OnText(value)
+         End Set
+      End Property
       Public Property OffTime As New COffTime()
       Public Property OnTime As New COnTime()
       Public Property Week As String = ""

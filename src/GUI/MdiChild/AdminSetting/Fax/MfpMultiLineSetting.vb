@@ -1,0 +1,193 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AdminSetting.Fax
+''' <summary>
+''' Second fax line page: line use, dial type, rings, monitor sound and the multi-line fax ID.
+''' </summary>
+Public Class MfpMultiLineSetting
+    Inherits AbstractMfpView
+
+    Private myMessageBox As CMessageBox
+
+    Private myControl As CControl
+    ''' <summary>
+    ''' Read by the selection handler with the selected row's index, in the order of the
+    ''' CreateViewSubItem calls in InitForm.
+    ''' </summary>
+    Private myTypeList() As CConst.TypeAdminSetting
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+        ByVal _DeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, _
+        ByVal _ParameterInfo As CParameterInfo)
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        Me.InitializeComponent()
+        Me.myInit()
+    End Sub
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Private Sub myInit()
+        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
+
+        ' コントロールクラスのインスタンス生成
+        Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
+                                     Me.lstSetting, Me.m_ParameterInfo, -1)
+
+        ' フォームにスタイルを適用
+        CFormUtility.SetControlStyle(Me, Me.ToolTip1)
+
+        ' フォームコントロールの初期化
+        CTitle.InitPanel(Me.lblName, Me.lblTitle_Acs, Me.lblDetail)
+
+        ' 各コントロールを定義情報で初期化する
+        Me.myControl.InitControl(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxMultiLineType, m_ParameterInfo, m_DeviceInfo)
+
+        ' 各種コントロールの初期位置を合わせる
+        Me.AllInitialize()
+
+        Me.myControl.InitListView(22, False)
+
+    End Sub
+
+    ''' <summary>
+    ''' リストビューのアイテムを初期化
+    ''' </summary>
+    Private Sub InitForm()
+        With Me.myControl
+            .BeginUpdateListView()
+
+            .CreateViewSubItem("ColumnName_Line2Setting", CConst.TypeAdminSetting.ctlLine2Setting, myTypeList)
+            .CreateViewSubItem("ColumnName_DialType", CConst.TypeAdminSetting.ctlDialType2nd, myTypeList)
+            .CreateViewSubItem("ColumnName_NumberOfReceive", CConst.TypeAdminSetting.ctlNumberOfReceive2nd, myTypeList)
+            .CreateViewSubItem("ColumnName_CircuitMonitorSound_Enable", CConst.TypeAdminSetting.ctlSoundEnable2nd, myTypeList)
+            .CreateViewSubItem("ColumnName_AdminFaxIDMulti", CConst.TypeAdminSetting.ctlFaxIDMulti, myTypeList)
+
+            .EndUpdateListView()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 機器情報を表示
+    ''' </summary>
+    Private Sub ObjectToGUI()
+        With m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting
+            ctlLine2Setting.SetData(.LineSetting.Line2Setting)
+            ctlDialType2nd.SetData(.CircuitParameter.DialType)
+            ctlNumberOfReceive2nd.SetData(.CircuitParameter.NumberOfReceive)
+            ctlSoundEnable2nd.SetData(.CircuitParameter.CircuitMonitorSound.IsEnable)
+            ctlFaxIDMulti.SetData(.MultiLinesFaxID)
+        End With
+        ' Values are loaded before the handlers are attached, so loading flags nothing as edited.
+        InitForm()
+
+        AddHandlerProcess()
+    End Sub
+
+    ''' <summary>
+    ''' GUIの情報を機器情報に変換して返す
+    ''' </summary>
+    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
+        With objDeviceAdminSetting.PermanentSetting.Fax.MultiLinesSetting
+            ctlLine2Setting.GetData(.LineSetting.Line2Setting)
+            ctlDialType2nd.GetData(.CircuitParameter.DialType)
+            ctlNumberOfReceive2nd.GetData(.CircuitParameter.NumberOfReceive)
+            ctlSoundEnable2nd.GetData(.CircuitParameter.CircuitMonitorSound.IsEnable)
+            ctlFaxIDMulti.GetData(.MultiLinesFaxID)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' ListView内で選択中の項目が変わったときの処理を行う
+    ''' </summary>
+    Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles lstSetting.SelectedIndexChanged
+
+        If Me.lstSetting.SelectedIndices.Count > 0 Then
+            ' 全てのユーザコントロールを非表示にする
+            AllOff()
+            ' リストが選択されたのでユーザコントロールを表示する処理を実行
+            Me.myControl.VisibleTargetPanel(Me.myTypeList(Me.lstSetting.SelectedIndices(0)))
+
+        End If
+    End Sub
+
+#Region " GUIの値が変わった時に機器情報に値を設定する処理 "
+
+    ''' <summary>
+    ''' ユーザコントロール表示OFF
+    ''' </summary>
+    Private Sub AllOff()
+        Me.ctlLine2Setting.Visible = False
+        Me.ctlDialType2nd.Visible = False
+        Me.ctlNumberOfReceive2nd.Visible = False
+        Me.ctlSoundEnable2nd.Visible = False
+        Me.ctlFaxIDMulti.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロール初期位置設定
+    ''' </summary>
+    Private Sub AllInitialize()
+        Me.ctlLine2Setting.Dock = DockStyle.Fill
+        Me.ctlDialType2nd.Dock = DockStyle.Fill
+        Me.ctlNumberOfReceive2nd.Dock = DockStyle.Fill
+        Me.ctlSoundEnable2nd.Dock = DockStyle.Fill
+        Me.ctlFaxIDMulti.Dock = DockStyle.Fill
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロールのイベントをハンドリングするイベントハンドラをアドオン
+    ''' </summary>
+    Private Sub AddHandlerProcess()
+        AddHandler ctlLine2Setting.DataChanged, AddressOf ctlLine2Setting_DataChanged
+        AddHandler ctlDialType2nd.DataChanged, AddressOf ctlDialType2nd_DataChanged
+        AddHandler ctlNumberOfReceive2nd.DataChanged, AddressOf ctlNumberOfReceive2nd_DataChanged
+        AddHandler ctlSoundEnable2nd.DataChanged, AddressOf ctlSoundEnable2nd_DataChanged
+        AddHandler ctlFaxIDMulti.DataChanged, AddressOf ctlFaxIDMulti_DataChanged
+    End Sub
+
+    Private Sub ctlLine2Setting_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlLine2Setting, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlDialType2nd_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlDialType2nd, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlNumberOfReceive2nd_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlNumberOfReceive2nd, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlSoundEnable2nd_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlSoundEnable2nd, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlFaxIDMulti_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlFaxIDMulti, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The device values are loaded when the control is loaded.
+    ''' </summary>
+    Private Sub MfpMultiLineSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Me.ObjectToGUI()
+    End Sub
+
+    Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+        Return Me.myControl.ReviewSubItem(-1)
+    End Function
+
+End Class
+End Namespace

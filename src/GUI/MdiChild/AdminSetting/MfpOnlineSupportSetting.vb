@@ -1,0 +1,203 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AdminSetting
+''' <summary>
+''' Online support page: the general contact entries of the device.
+''' </summary>
+Public Class MfpOnlineSupportSetting
+    Inherits AbstractMfpView
+
+    Private myMessageBox As CMessageBox
+
+    Private myControl As CControl
+    ''' <summary>
+    ''' Read by the selection handler with the selected row's index, in the order of the
+    ''' CreateViewSubItem calls in InitForm.
+    ''' </summary>
+    Private myTypeList() As CConst.TypeAdminSetting
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+        ByVal _DeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, _
+        ByVal _ParameterInfo As CParameterInfo)
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        Me.InitializeComponent()
+        Me.myInit()
+    End Sub
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Private Sub myInit()
+        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
+
+        ' コントロールクラスのインスタンス生成
+        Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
+                                     Me.lstSetting, Me.m_ParameterInfo, -1)
+
+        ' フォームにスタイルを適用
+        CFormUtility.SetControlStyle(Me, Me.ToolTip1)
+
+        ' フォームコントロールの初期化
+        CTitle.InitPanel(Me.lblName, Me.lblTitle_Acs, Me.lblDetail)
+
+        ' 各コントロールを定義情報で初期化する
+        Me.myControl.InitControl(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminOnLineSupportType, m_ParameterInfo, Nothing)
+
+        ' 各種コントロールの初期位置を合わせる
+        Me.AllInitialize()
+
+        Me.myControl.InitListView(22, False)
+
+    End Sub
+
+    ''' <summary>
+    ''' リストビューのアイテムを初期化
+    ''' </summary>
+    Private Sub InitForm()
+        With Me.myControl
+            .BeginUpdateListView()
+
+            .CreateViewSubItem("ColumnName_SiteName", CConst.TypeAdminSetting.ctlSiteName, myTypeList)
+            .CreateViewSubItem("ColumnName_SiteInfo", CConst.TypeAdminSetting.ctlSiteInfo, myTypeList)
+            .CreateViewSubItem("ColumnName_ProductURL", CConst.TypeAdminSetting.ctlProductURL, myTypeList)
+            .CreateViewSubItem("ColumnName_CorpURL", CConst.TypeAdminSetting.ctlCorpURL, myTypeList)
+            .CreateViewSubItem("ColumnName_SupplyInfo", CConst.TypeAdminSetting.ctlSupplyInfo, myTypeList)
+            .CreateViewSubItem("ColumnName_OnlineURL", CConst.TypeAdminSetting.ctlOnlineURL, myTypeList)
+
+            .EndUpdateListView()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 機器情報を表示
+    ''' </summary>
+    Private Sub ObjectToGUI()
+        With m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact
+            ctlSiteName.SetData(.SiteName)
+            ctlSiteInfo.SetData(.Info)
+            ctlProductURL.SetData(.ProductHelpUrl)
+            ctlCorpURL.SetData(.CorpUrl)
+            ctlSupplyInfo.SetData(.SupplyInfo)
+            ctlOnlineURL.SetData(.OnlineHelpUrl)
+        End With
+        ' Values are loaded before the handlers are attached, so loading flags nothing as edited.
+        InitForm()
+
+        AddHandlerProcess()
+    End Sub
+
+    ''' <summary>
+    ''' GUIの情報を機器情報に変換して返す
+    ''' </summary>
+    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
+        With objDeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.GeneralContact
+            ctlSiteName.GetData(.SiteName)
+            ctlSiteInfo.GetData(.Info)
+            ctlProductURL.GetData(.ProductHelpUrl)
+            ctlCorpURL.GetData(.CorpUrl)
+            ctlSupplyInfo.GetData(.SupplyInfo)
+            ctlOnlineURL.GetData(.OnlineHelpUrl)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' ListView内で選択中の項目が変わったときの処理を行う
+    ''' </summary>
+    Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles lstSetting.SelectedIndexChanged
+
+        If Me.lstSetting.SelectedIndices.Count > 0 Then
+            ' 全てのユーザコントロールを非表示にする
+            AllOff()
+            ' リストが選択されたのでユーザコントロールを表示する処理を実行
+            Me.myControl.VisibleTargetPanel(Me.myTypeList(Me.lstSetting.SelectedIndices(0)))
+
+        End If
+    End Sub
+
+#Region " GUIの値が変わった時に機器情報に値を設定する処理 "
+
+    ''' <summary>
+    ''' ユーザコントロール表示OFF
+    ''' </summary>
+    Private Sub AllOff()
+        Me.ctlSiteName.Visible = False
+        Me.ctlSiteInfo.Visible = False
+        Me.ctlProductURL.Visible = False
+        Me.ctlCorpURL.Visible = False
+        Me.ctlSupplyInfo.Visible = False
+        Me.ctlOnlineURL.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロール初期位置設定
+    ''' </summary>
+    Private Sub AllInitialize()
+        Me.ctlSiteName.Dock = DockStyle.Fill
+        Me.ctlSiteInfo.Dock = DockStyle.Fill
+        Me.ctlProductURL.Dock = DockStyle.Fill
+        Me.ctlCorpURL.Dock = DockStyle.Fill
+        Me.ctlSupplyInfo.Dock = DockStyle.Fill
+        Me.ctlOnlineURL.Dock = DockStyle.Fill
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロールのイベントをハンドリングするイベントハンドラをアドオン
+    ''' </summary>
+    Private Sub AddHandlerProcess()
+        AddHandler ctlSiteName.DataChanged, AddressOf ctlSiteName_DataChanged
+        AddHandler ctlSiteInfo.DataChanged, AddressOf ctlSiteInfo_DataChanged
+        AddHandler ctlProductURL.DataChanged, AddressOf ctlProductURL_DataChanged
+        AddHandler ctlCorpURL.DataChanged, AddressOf ctlCorpURL_DataChanged
+        AddHandler ctlSupplyInfo.DataChanged, AddressOf ctlSupplyInfo_DataChanged
+        AddHandler ctlOnlineURL.DataChanged, AddressOf ctlOnlineURL_DataChanged
+    End Sub
+
+    Private Sub ctlSiteName_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlSiteName, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlSiteInfo_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlSiteInfo, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlProductURL_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlProductURL, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlCorpURL_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlCorpURL, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlSupplyInfo_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlSupplyInfo, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlOnlineURL_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlOnlineURL, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The device values are loaded when the control is loaded.
+    ''' </summary>
+    Private Sub MfpOnlineSupportSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Me.ObjectToGUI()
+    End Sub
+
+    Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+        Return Me.myControl.ReviewSubItem(-1)
+    End Function
+
+End Class
+End Namespace

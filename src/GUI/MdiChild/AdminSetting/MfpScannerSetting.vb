@@ -1,0 +1,203 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AdminSetting
+''' <summary>
+''' Scanner page: TWAIN lock time, compression and OCR settings of the permanent scan settings.
+''' </summary>
+Public Class MfpScannerSetting
+    Inherits AbstractMfpView
+
+    Private myMessageBox As CMessageBox
+
+    Private myControl As CControl
+    ''' <summary>
+    ''' Read by the selection handler with the selected row's index, in the order of the
+    ''' CreateViewSubItem calls in InitForm.
+    ''' </summary>
+    Private myTypeList() As CConst.TypeAdminSetting
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+        ByVal _DeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, _
+        ByVal _ParameterInfo As CParameterInfo)
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        Me.InitializeComponent()
+        Me.myInit()
+    End Sub
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Private Sub myInit()
+        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
+
+        ' コントロールクラスのインスタンス生成
+        Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
+                                     Me.lstSetting, Me.m_ParameterInfo, -1)
+
+        ' フォームにスタイルを適用
+        CFormUtility.SetControlStyle(Me, Me.ToolTip1)
+
+        ' フォームコントロールの初期化
+        CTitle.InitPanel(Me.lblName, Me.lblTitle_Acs, Me.lblDetail)
+
+        ' 各コントロールを定義情報で初期化する
+        Me.myControl.InitControl(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminScanType, m_ParameterInfo, Nothing)
+
+        ' 各種コントロールの初期位置を合わせる
+        Me.AllInitialize()
+
+        Me.myControl.InitListView(22, False)
+
+    End Sub
+
+    ''' <summary>
+    ''' リストビューのアイテムを初期化
+    ''' </summary>
+    Private Sub InitForm()
+        With Me.myControl
+            .BeginUpdateListView()
+
+            .CreateViewSubItem("ColumnName_TwainLockTime", CConst.TypeAdminSetting.ctlTwainLockTime, myTypeList)
+            .CreateViewSubItem("ColumnName_CompressMono", CConst.TypeAdminSetting.ctlCompressMono, myTypeList)
+            .CreateViewSubItem("ColumnName_CompressJPEG", CConst.TypeAdminSetting.ctlCompressJPEG, myTypeList)
+            .CreateViewSubItem("ColumnName_CompressCompactPDF", CConst.TypeAdminSetting.ctlCompressCompactPDF, myTypeList)
+            .CreateViewSubItem("ColumnName_OcrSetting", CConst.TypeAdminSetting.ctlOcrSetting, myTypeList)
+            .CreateViewSubItem("ColumnName_GraphicOutline", CConst.TypeAdminSetting.ctlGraphicOutline, myTypeList)
+
+            .EndUpdateListView()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 機器情報を表示
+    ''' </summary>
+    Private Sub ObjectToGUI()
+        With m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan
+            ctlTwainLockTime.SetData(.ScanFunction.RealTwainDefault.PanelLockTimeOut)
+            ctlCompressMono.SetData(.CompressMono)
+            ctlCompressJPEG.SetData(.CompressJpeg)
+            ctlCompressCompactPDF.SetData(.CompactPdfQuality)
+            ctlOcrSetting.SetData(.OcrSetting)
+            ctlGraphicOutline.SetData(.GraphicOutline)
+        End With
+        ' Values are loaded before the handlers are attached, so loading flags nothing as edited.
+        InitForm()
+
+        AddHandlerProcess()
+    End Sub
+
+    ''' <summary>
+    ''' GUIの情報を機器情報に変換して返す
+    ''' </summary>
+    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
+        With objDeviceAdminSetting.PermanentSetting.Scan
+            ctlTwainLockTime.GetData(.ScanFunction.RealTwainDefault.PanelLockTimeOut)
+            ctlCompressMono.GetData(.CompressMono)
+            ctlCompressJPEG.GetData(.CompressJpeg)
+            ctlCompressCompactPDF.GetData(.CompactPdfQuality)
+            ctlOcrSetting.GetData(.OcrSetting)
+            ctlGraphicOutline.GetData(.GraphicOutline)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' ListView内で選択中の項目が変わったときの処理を行う
+    ''' </summary>
+    Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles lstSetting.SelectedIndexChanged
+
+        If Me.lstSetting.SelectedIndices.Count > 0 Then
+            ' 全てのユーザコントロールを非表示にする
+            AllOff()
+            ' リストが選択されたのでユーザコントロールを表示する処理を実行
+            Me.myControl.VisibleTargetPanel(Me.myTypeList(Me.lstSetting.SelectedIndices(0)))
+
+        End If
+    End Sub
+
+#Region " GUIの値が変わった時に機器情報に値を設定する処理 "
+
+    ''' <summary>
+    ''' ユーザコントロール表示OFF
+    ''' </summary>
+    Private Sub AllOff()
+        Me.ctlTwainLockTime.Visible = False
+        Me.ctlCompressMono.Visible = False
+        Me.ctlCompressJPEG.Visible = False
+        Me.ctlCompressCompactPDF.Visible = False
+        Me.ctlOcrSetting.Visible = False
+        Me.ctlGraphicOutline.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロール初期位置設定
+    ''' </summary>
+    Private Sub AllInitialize()
+        Me.ctlTwainLockTime.Dock = DockStyle.Fill
+        Me.ctlCompressMono.Dock = DockStyle.Fill
+        Me.ctlCompressJPEG.Dock = DockStyle.Fill
+        Me.ctlCompressCompactPDF.Dock = DockStyle.Fill
+        Me.ctlOcrSetting.Dock = DockStyle.Fill
+        Me.ctlGraphicOutline.Dock = DockStyle.Fill
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロールのイベントをハンドリングするイベントハンドラをアドオン
+    ''' </summary>
+    Private Sub AddHandlerProcess()
+        AddHandler ctlTwainLockTime.DataChanged, AddressOf ctlTwainLockTime_DataChanged
+        AddHandler ctlCompressMono.DataChanged, AddressOf ctlCompressMono_DataChanged
+        AddHandler ctlCompressJPEG.DataChanged, AddressOf ctlCompressJPEG_DataChanged
+        AddHandler ctlCompressCompactPDF.DataChanged, AddressOf ctlCompressCompactPDF_DataChanged
+        AddHandler ctlOcrSetting.DataChanged, AddressOf ctlOcrSetting_DataChanged
+        AddHandler ctlGraphicOutline.DataChanged, AddressOf ctlGraphicOutline_DataChanged
+    End Sub
+
+    Private Sub ctlTwainLockTime_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlTwainLockTime, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlCompressMono_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlCompressMono, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlCompressJPEG_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlCompressJPEG, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlCompressCompactPDF_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlCompressCompactPDF, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlOcrSetting_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlOcrSetting, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlGraphicOutline_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlGraphicOutline, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The device values are loaded when the control is loaded.
+    ''' </summary>
+    Private Sub MfpScannerSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Me.ObjectToGUI()
+    End Sub
+
+    Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+        Return Me.myControl.ReviewSubItem(-1)
+    End Function
+
+End Class
+End Namespace

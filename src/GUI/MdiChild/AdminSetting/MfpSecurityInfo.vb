@@ -1,0 +1,90 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AdminSetting
+''' <summary>
+''' Security root page. CSecurityInfo handles no setting, so the list stays empty.
+''' </summary>
+Public Class MfpSecurityInfo
+    Inherits AbstractMfpView
+
+    Private myMessageBox As CMessageBox
+
+    Private myControl As CControl
+    ''' <summary>
+    ''' Read by the selection handler with the selected row's index, in the order of the
+    ''' CreateViewSubItem calls in InitForm.
+    ''' </summary>
+    Private myTypeList() As CConst.TypeAdminSetting
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+        ByVal _DeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, _
+        ByVal _ParameterInfo As CParameterInfo)
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        Me.InitializeComponent()
+        Me.myInit()
+    End Sub
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Private Sub myInit()
+        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
+
+        ' コントロールクラスのインスタンス生成
+        Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
+                                     Me.lstSetting, Me.m_ParameterInfo, -1)
+
+        ' フォームにスタイルを適用
+        CFormUtility.SetControlStyle(Me, Me.ToolTip1)
+
+        ' フォームコントロールの初期化
+        CTitle.InitPanel(Me.lblName, Me.lblTitle_Acs, Me.lblDetail)
+
+        ' 各コントロールを定義情報で初期化する
+        Me.myControl.InitControl(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSecurityRootType, m_ParameterInfo, Nothing)
+
+        Me.myControl.InitListView(22, True)
+
+    End Sub
+
+    ''' <summary>
+    ''' リストビューのアイテムを初期化
+    ''' </summary>
+    Private Sub InitForm()
+    End Sub
+
+    ''' <summary>
+    ''' 機器情報を表示
+    ''' </summary>
+    Private Sub ObjectToGUI()
+        InitForm()
+    End Sub
+
+    ''' <summary>
+    ''' GUIの情報を機器情報に変換して返す
+    ''' </summary>
+    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
+    End Sub
+
+    ''' <summary>
+    ''' The device values are loaded when the control is loaded.
+    ''' </summary>
+    Private Sub MfpSecurityInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Me.ObjectToGUI()
+    End Sub
+
+    Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+        Return Me.myControl.ReviewSubItem(-1)
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,213 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
+Namespace GUI.MdiChild.AdminSetting.Network
+''' <summary>
+''' IPsec page: enable, IKE times and group, and the IKE, IPsec SA and PFS entry lists.
+''' </summary>
+Public Class MfpIpSecSetting
+    Inherits AbstractMfpView
+
+    Private myMessageBox As CMessageBox
+
+    Private myControl As CControl
+    ''' <summary>
+    ''' Read by the selection handler with the selected row's index, in the order of the
+    ''' CreateViewSubItem calls in InitForm.
+    ''' </summary>
+    Private myTypeList() As CConst.TypeAdminSetting
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Public Sub New(ByVal _DeviceManagementInfo As Global.DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, _
+        ByVal _DeviceInfo As Global.DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice, _
+        ByVal _ParameterInfo As CParameterInfo)
+        MyBase.New(_DeviceManagementInfo, _DeviceInfo, _ParameterInfo)
+
+        Me.InitializeComponent()
+        Me.myInit()
+    End Sub
+
+    ''' <summary>
+    ''' イニシャライズ処理
+    ''' </summary>
+    Private Sub myInit()
+        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
+
+        ' コントロールクラスのインスタンス生成
+        Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
+                                     Me.lstSetting, Me.m_ParameterInfo, -1)
+
+        ' フォームにスタイルを適用
+        CFormUtility.SetControlStyle(Me, Me.ToolTip1)
+
+        ' フォームコントロールの初期化
+        CTitle.InitPanel(Me.lblName, Me.lblTitle_Acs, Me.lblDetail)
+
+        ' 各コントロールを定義情報で初期化する
+        Me.myControl.InitControl(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpSecSettingType, m_ParameterInfo, Nothing)
+
+        ' 各種コントロールの初期位置を合わせる
+        Me.AllInitialize()
+
+        Me.myControl.InitListView(22, False)
+
+    End Sub
+
+    ''' <summary>
+    ''' リストビューのアイテムを初期化
+    ''' </summary>
+    Private Sub InitForm()
+        With Me.myControl
+            .BeginUpdateListView()
+
+            .CreateViewSubItem("ColumnName_IpsecEnable", CConst.TypeAdminSetting.ctlIpsecEnable, myTypeList)
+            .CreateViewSubItem("ColumnName_IpsecEffectiveTime", CConst.TypeAdminSetting.ctlIpsecEffectiveTime, myTypeList)
+            .CreateViewSubItem("ColumnName_IpsecDiffieHellmanGroup", CConst.TypeAdminSetting.ctlIpsecDiffieHellmanGroup, myTypeList)
+            .CreateViewSubItem("ColumnName_IpsecScrapTime", CConst.TypeAdminSetting.ctlIpsecScrapTime, myTypeList)
+            .CreateViewSubItem("ColumnName_IpsecIke", CConst.TypeAdminSetting.ctlIpsecIke, myTypeList)
+            .CreateViewSubItem("ColumnName_IpSecSa", CConst.TypeAdminSetting.ctlIpsecSa, myTypeList)
+            .CreateViewSubItem("ColumnName_IpSecPfs", CConst.TypeAdminSetting.ctlIpsecPfs, myTypeList)
+
+            .EndUpdateListView()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 機器情報を表示
+    ''' </summary>
+    Private Sub ObjectToGUI()
+        With m_DeviceInfo.DeviceData.DeviceAdminSetting.NetworkSetting
+            ctlIpsecEnable.SetData(.TcpipGeneral.Ipsec.IsEnable)
+            ctlIpsecEffectiveTime.SetData(.TcpipGeneral.Ipsec.Ike.EffectiveTime)
+            ctlIpsecDiffieHellmanGroup.SetData(.TcpipGeneral.Ipsec.Ike.DiffieHellmanGroup)
+            ctlIpsecScrapTime.SetData(.TcpipGeneral.Ipsec.IpsecSa.ScrapTime)
+            ctlIpsecIke.SetData(.TcpipGeneral)
+            ctlIpsecSa.SetData(.TcpipGeneral)
+            ctlIpsecPfs.SetData(.TcpipGeneral)
+        End With
+        ' Values are loaded before the handlers are attached, so loading flags nothing as edited.
+        InitForm()
+
+        AddHandlerProcess()
+    End Sub
+
+    ''' <summary>
+    ''' GUIの情報を機器情報に変換して返す
+    ''' </summary>
+    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
+        With objDeviceAdminSetting.NetworkSetting
+            ctlIpsecEnable.GetData(.TcpipGeneral.Ipsec.IsEnable)
+            ctlIpsecEffectiveTime.GetData(.TcpipGeneral.Ipsec.Ike.EffectiveTime)
+            ctlIpsecDiffieHellmanGroup.GetData(.TcpipGeneral.Ipsec.Ike.DiffieHellmanGroup)
+            ctlIpsecScrapTime.GetData(.TcpipGeneral.Ipsec.IpsecSa.ScrapTime)
+            ctlIpsecIke.GetData(.TcpipGeneral)
+            ctlIpsecSa.GetData(.TcpipGeneral)
+            ctlIpsecPfs.GetData(.TcpipGeneral)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' ListView内で選択中の項目が変わったときの処理を行う
+    ''' </summary>
+    Private Sub lstSetting_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles lstSetting.SelectedIndexChanged
+
+        If Me.lstSetting.SelectedIndices.Count > 0 Then
+            ' 全てのユーザコントロールを非表示にする
+            AllOff()
+            ' リストが選択されたのでユーザコントロールを表示する処理を実行
+            Me.myControl.VisibleTargetPanel(Me.myTypeList(Me.lstSetting.SelectedIndices(0)))
+
+        End If
+    End Sub
+
+#Region " GUIの値が変わった時に機器情報に値を設定する処理 "
+
+    ''' <summary>
+    ''' ユーザコントロール表示OFF
+    ''' </summary>
+    Private Sub AllOff()
+        Me.ctlIpsecEnable.Visible = False
+        Me.ctlIpsecEffectiveTime.Visible = False
+        Me.ctlIpsecDiffieHellmanGroup.Visible = False
+        Me.ctlIpsecScrapTime.Visible = False
+        Me.ctlIpsecIke.Visible = False
+        Me.ctlIpsecSa.Visible = False
+        Me.ctlIpsecPfs.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロール初期位置設定
+    ''' </summary>
+    Private Sub AllInitialize()
+        Me.ctlIpsecEnable.Dock = DockStyle.Fill
+        Me.ctlIpsecEffectiveTime.Dock = DockStyle.Fill
+        Me.ctlIpsecDiffieHellmanGroup.Dock = DockStyle.Fill
+        Me.ctlIpsecScrapTime.Dock = DockStyle.Fill
+        Me.ctlIpsecIke.Dock = DockStyle.Fill
+        Me.ctlIpsecSa.Dock = DockStyle.Fill
+        Me.ctlIpsecPfs.Dock = DockStyle.Fill
+    End Sub
+
+    ''' <summary>
+    ''' ユーザコントロールのイベントをハンドリングするイベントハンドラをアドオン
+    ''' </summary>
+    Private Sub AddHandlerProcess()
+        AddHandler ctlIpsecEnable.DataChanged, AddressOf ctlIpsecEnable_DataChanged
+        AddHandler ctlIpsecEffectiveTime.DataChanged, AddressOf ctlIpsecEffectiveTime_DataChanged
+        AddHandler ctlIpsecDiffieHellmanGroup.DataChanged, AddressOf ctlIpsecDiffieHellmanGroup_DataChanged
+        AddHandler ctlIpsecScrapTime.DataChanged, AddressOf ctlIpsecScrapTime_DataChanged
+        AddHandler ctlIpsecIke.DataChanged, AddressOf ctlIpsecIke_DataChanged
+        AddHandler ctlIpsecSa.DataChanged, AddressOf ctlIpsecSa_DataChanged
+        AddHandler ctlIpsecPfs.DataChanged, AddressOf ctlIpsecPfs_DataChanged
+    End Sub
+
+    Private Sub ctlIpsecEnable_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecEnable, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecEffectiveTime_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecEffectiveTime, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecDiffieHellmanGroup_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecDiffieHellmanGroup, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecScrapTime_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecScrapTime, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecIke_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecIke, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecSa_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecSa, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+    Private Sub ctlIpsecPfs_DataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.myControl.DataChengedProcess(CConst.TypeAdminSetting.ctlIpsecPfs, m_ParameterInfo, m_DeviceInfo)
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The device values are loaded when the control is loaded.
+    ''' </summary>
+    Private Sub MfpIpSecSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Me.ObjectToGUI()
+    End Sub
+
+    Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+        Return Me.myControl.ReviewSubItem(-1)
+    End Function
+
+End Class
+End Namespace
