@@ -126,7 +126,7 @@ Public Class MfpSnmpSetting
             ctlSnmpWriteCommunityName.GetData(.CommunityList.GetItemByAccessRight("ReadWrite").CommunityName)
             ctlSnmpContextName.GetData(.ContextName)
             ctlSnmpDiscoveryUser.GetData(.IsEnableDiscoveryUser, .UserList.GetItemByAccessType("Discovery").UserName)
-            ctlSnmpReadUserName.GetData(.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, .UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword)
+            ctlSnmpReadUserName.GetData(.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, strOldPassword, strRePassword, .UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword, strOldPassword, strRePassword)
             ctlSnmpWriteUserName.GetData(.WriteUserSecurityLevel, .UserList.GetItemByAccessType("ReadWrite").UserName, .UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, strOldPassword, strRePassword, .UserList.GetItemByAccessType("ReadWrite").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword, strOldPassword, strRePassword)
             ctlV3AuthType.GetData(.Snmpv3AuthType)
             ctlV3Encryption.GetData(.Snmpv3Encryption)

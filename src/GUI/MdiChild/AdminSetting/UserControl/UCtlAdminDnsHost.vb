@@ -1,3 +1,7 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+
 Namespace GUI.MdiChild.AdminSetting.UserControl
 
     ''' <summary>
@@ -76,6 +80,10 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 #Region " Member "
         ' Update対象外の場合の値を保持する
         Private myInitValue(4) As String
+        ' パラメータ情報
+        Private myParameterInfo As CParameterInfo
+        ' スプレッド表示の変更
+        Private myDispSpread As CConst.DoDispValueOnSpread
 #End Region
 
 #Region " 公開メソッド "
@@ -111,6 +119,64 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                 _SearchDomain2 = myInitValue(3)
                 _SearchDomain3 = myInitValue(4)
             End If
+        End Sub
+
+        ''' <summary>
+        ''' テキスト取得処理
+        ''' </summary>
+        ''' <returns>表示用テキスト 例: "ホスト名=mfp, ドメイン名=example.local, ..."</returns>
+        Public Function GetText() As String
+            If Me.Enabled Or CConst.GetDoDispValueOnSpread(myDispSpread) Then
+                Dim strValue() As String = {"", "", "", "", ""}
+                GetData(strValue(0), strValue(1), strValue(2), strValue(3), strValue(4))
+                Dim strTitle() As String = {lblHostName_Acs.Text, lblDefaultDomain_Acs.Text, lblSearchDomain1_Acs.Text, lblSearchDomain2_Acs.Text, lblSearchDomain3_Acs.Text}
+                Dim strResult As String = ""
+                For i As Integer = 0 To 4
+                    If i > 0 Then strResult &= ", "
+                    strResult &= strTitle(i) & "=" & strValue(i)
+                Next
+                Return strResult
+            Else
+                ' 無効時
+                Return myParameterInfo.GetNoSettingMessage()
+            End If
+        End Function
+
+        ''' <summary>
+        ''' 一覧画面に格納する値の作成
+        ''' </summary>
+        ''' <returns>例: "mfp,example.local,a.local,,c.local"</returns>
+        Public Function CreateValueList(ByVal _HostName As String, ByVal _DefaultDomain As String, _
+                                        ByVal _SearchDomain1 As String, ByVal _SearchDomain2 As String, ByVal _SearchDomain3 As String) As String
+            Return _HostName & "," & _DefaultDomain & "," & _SearchDomain1 & "," & _SearchDomain2 & "," & _SearchDomain3
+        End Function
+
+        ''' <summary>
+        ''' 値の取得処理
+        ''' </summary>
+        Public Function GetValue() As String
+            Dim strValue() As String = {"", "", "", "", ""}
+            GetData(strValue(0), strValue(1), strValue(2), strValue(3), strValue(4))
+            Return CreateValueList(strValue(0), strValue(1), strValue(2), strValue(3), strValue(4))
+        End Function
+
+        ''' <summary>
+        ''' 初期化処理。三つの検索ドメインは一つの定義を使う。
+        ''' </summary>
+        Public Sub InitControl(ByVal objDefineHostName As CDefineItem, _
+                               ByVal objDefineDomainName As CDefineItem, _
+                               ByVal objDefineSearchDomain As CDefineItem, _
+                               ByRef objToolTip As ToolTip, _
+                               ByVal objParameterInfo As CParameterInfo, _
+                               Optional ByVal enmDispSpread As CConst.DoDispValueOnSpread = CConst.DoDispValueOnSpread.Yes)
+            myParameterInfo = objParameterInfo
+            myDispSpread = enmDispSpread
+
+            Me.txtHostName.InitControl(objDefineHostName, PsaInputText.ControlType.Normal, Me.lblHostName_Acs, Nothing, objToolTip)
+            Me.txtDefaultDomain.InitControl(objDefineDomainName, PsaInputText.ControlType.Normal, Me.lblDefaultDomain_Acs, Nothing, objToolTip)
+            Me.txtSearchDomain1.InitControl(objDefineSearchDomain, PsaInputText.ControlType.Normal, Me.lblSearchDomain1_Acs, Nothing, objToolTip)
+            Me.txtSearchDomain2.InitControl(objDefineSearchDomain, PsaInputText.ControlType.Normal, Me.lblSearchDomain2_Acs, Nothing, objToolTip)
+            Me.txtSearchDomain3.InitControl(objDefineSearchDomain, PsaInputText.ControlType.Normal, Me.lblSearchDomain3_Acs, Nothing, objToolTip)
         End Sub
 #End Region
 

@@ -143,7 +143,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
                    Return False
                 End Try
                 Try
-                   printer = CStandInPrinter.Open(m_DeviceManagementInfo)
+                   printer = CStandInPrinter.Open(m_DeviceManagementInfo, m_CryptoKey)
                 Catch ex As IOException
                    Fail(ESDKLIBERROR.ERROR_CANT_ACCESS_LOCALWORKDIR, ex)
                    Return False

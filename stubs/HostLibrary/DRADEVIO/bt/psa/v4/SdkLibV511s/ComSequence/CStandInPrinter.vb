@@ -5,12 +5,15 @@
 ' names (when it is unset: "PrinterStandIn" under the user's local application data). The file
 ' is this object serialised with BinaryFormatter: the printer's settings (a DataObjectV511s.CDevice
 ' whose DeviceData holds them) and its administrator password.
-' A printer met for the first time is made from the data model's defaults (New CDevice), takes
-' its identity from the caller's CDeviceManagementInfo (host, MAC, names, firmware) and, as its
-' administrator password, the AdminInfo.Password of that first access: whoever reaches a new
-' printer first sets it up. From then on its file decides. A test seeds a printer by opening it
-' with the management info it will use (CStandInPrinter.Open), editing Device.DeviceData, and
-' calling Save; or just by a first access with the password it wants.
+' A printer met for the first time comes with its factory settings: the device settings of the
+' local-management file "factory.bin" in that folder when there is one (a file such as the
+' plug-in's SaveLocalFile makes for a new device, read with the access's crypto key), else the
+' data model's defaults (New CDevice). It takes its identity from the caller's
+' CDeviceManagementInfo (host, MAC, names, firmware) and, as its administrator password, the
+' AdminInfo.Password of that first access: whoever reaches a new printer first sets it up. From
+' then on its file decides. A test seeds a printer by opening it with the management info it will
+' use (CStandInPrinter.Open), editing Device.DeviceData (or AdminPassword), and calling Save; or
+' just by a first access with the password it wants.
 ' PRINTER_STANDIN_STEP_MS (default 200) is the time the printer takes for each tenth of an access.
 Imports System.IO
 Imports System.Reflection
@@ -31,6 +34,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
       Public Const FOLDER_VARIABLE As String = "PRINTER_STANDIN_FOLDER"
       Public Const STEP_VARIABLE As String = "PRINTER_STANDIN_STEP_MS"
+      Public Const FACTORY_FILE As String = "factory.bin"
 
       Private m_Device As CDevice
       Private m_AdminPassword As String
@@ -71,7 +75,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       ''' The printer that info names by its host address, read from its file; a printer met for
       ''' the first time is made and saved (see the top of this file).
       ''' </summary>
-      Public Shared Function Open(ByVal info As CDeviceManagementInfo) As CStandInPrinter
+      Public Shared Function Open(ByVal info As CDeviceManagementInfo, Optional ByVal cryptoKey As String = "") As CStandInPrinter
          Dim printer As CStandInPrinter
          Dim fileName As String = FileNameOf(info.HostAddress)
          If File.Exists(fileName) Then
@@ -84,6 +88,10 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             printer.m_FileName = fileName
             printer.m_AdminPassword = info.AdminInfo.Password
             printer.m_Device = New CDevice()
+            If File.Exists(Path.Combine(Folder, FACTORY_FILE)) Then
+               printer.m_Device = BackupV511s.CBackupDataFactory.LoadFromFileWithCrypto(Path.Combine(Folder, FACTORY_FILE), cryptoKey).MfpDataList(0).IntegratedMfpData.Device
+               printer.m_Device.DeviceData = printer.m_Device.DeviceDataB02
+            End If
             With printer.m_Device
                .HostAddress = info.HostAddress
                .MacAddress = info.MacAddress
@@ -134,16 +142,19 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       End Function
 
       ''' <summary>
-      ''' Takes what a write sends and saves it: the settings become a copy of sent in which each
-      ''' list entry flagged Delete or AddDelete is gone and every edit flag is back to None, as
-      ''' the printer reads back.
+      ''' Takes what a write sends and saves it: the settings become a copy of sent as the printer
+      ''' reads back (see Settled).
       ''' </summary>
       Public Sub Store(ByVal sent As CDeviceData)
          m_Device.DeviceData = Settled(sent)
          Save()
       End Sub
 
-      ''' <summary>A copy of sent as a printer keeps it (see Store).</summary>
+      ''' <summary>
+      ''' A copy of sent as a printer keeps it: an entry flagged for deletion becomes an empty slot
+      ''' that keeps only its number (AbbrNo, KeyNo, Index and the like) and the flag AddDelete, or
+      ''' leaves its list when it has no number; every other edit flag goes back to None.
+      ''' </summary>
       Public Shared Function Settled(ByVal sent As CDeviceData) As CDeviceData
          Dim settings As CDeviceData = sent.Copy()
          settle(settings, New ObjectIDGenerator())
@@ -164,9 +175,21 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             For i As Integer = list.Count - 1 To 0 Step -1
                Dim flag As PropertyInfo = If(list(i) Is Nothing, Nothing, list(i).GetType().GetProperty("EditFlag"))
                If flag IsNot Nothing AndAlso flag.PropertyType Is GetType(CEnumDefine.EEditFlag) AndAlso _
-                  (CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag) = CEnumDefine.EEditFlag.Delete OrElse _
-                   CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag) = CEnumDefine.EEditFlag.AddDelete) Then
-                  list.RemoveAt(i)
+                  CEnumDefine.IsDeleteFlag(CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag)) Then
+                  Dim slot As Object = Activator.CreateInstance(list(i).GetType())
+                  Dim numbered As Boolean = False
+                  For Each p As PropertyInfo In slot.GetType().GetProperties()
+                     If p.PropertyType Is GetType(String) AndAlso p.CanWrite AndAlso (p.Name.EndsWith("No") OrElse p.Name = "Index") Then
+                        p.SetValue(slot, p.GetValue(list(i), Nothing), Nothing)
+                        numbered = True
+                     End If
+                  Next
+                  If numbered Then
+                     flag.SetValue(slot, CEnumDefine.EEditFlag.AddDelete, Nothing)
+                     list(i) = slot
+                  Else
+                     list.RemoveAt(i)
+                  End If
                Else
                   settle(list(i), seen)
                End If
@@ -175,7 +198,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
          For Each p As PropertyInfo In item.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
             If p.GetIndexParameters().Length = 0 AndAlso p.CanRead Then
                If p.PropertyType Is GetType(CEnumDefine.EEditFlag) Then
-                  If p.CanWrite Then
+                  If p.CanWrite AndAlso Not CEnumDefine.IsUnchangedFlag(CType(p.GetValue(item, Nothing), CEnumDefine.EEditFlag)) Then
                      p.SetValue(item, CEnumDefine.EEditFlag.None, Nothing)
                   End If
                ElseIf Not p.PropertyType.IsValueType AndAlso p.PropertyType IsNot GetType(String) Then

@@ -1,0 +1,188 @@
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserControl
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DefMailSend = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.MailSend
+Imports ComboItem = DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+
+Namespace Gui
+   ''' <summary>
+   ''' The setting controls of the administrator panels, as the panels and their process classes
+   ''' use them: a value given to SetData comes back from GetValue and GetData and shows in
+   ''' GetText (the settings list), and DataChanged tells the panel of an edit.
+   ''' </summary>
+   Public Class AdminControlTests
+
+      ''' <summary>The parameter info as the device window creates it.</summary>
+      Private Shared Function ParameterInfo() As CParameterInfo
+         Return New CParameterInfo(New CDeviceManagementInfo(), "Title", Path.GetTempPath(), Path.GetTempPath(),
+                                   New DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice())
+      End Function
+
+      ''' <summary>A part of a control, found by its name as a user's click would find it.</summary>
+      Private Shared Function Part(Of T As Control)(ctl As Control, name As String) As T
+         Return CType(ctl.Controls(name), T)
+      End Function
+
+      Private Shared Function ItemList(ParamArray values() As String) As ArrayList
+         Dim list As New ArrayList
+         For Each v In values
+            list.Add(New ComboItem(v, v & " text"))
+         Next
+         Return list
+      End Function
+
+      <Fact>
+      Public Sub ACheckGivesItsValueAndItsOnOffText()
+         Using ctl As New UCtlAdminCheck()
+            ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo(), CConst.DoDispValueOnSpread.Yes)
+            ctl.SetData(True)
+            Assert.Equal("True", ctl.GetValue())
+            Assert.Equal("On", ctl.GetText())
+            Part(Of CheckBox)(ctl, "chkData_Acs").Checked = False
+            Dim value As Boolean = True
+            ctl.GetData(value)
+            Assert.False(value)
+            Assert.Equal("Off", ctl.GetText())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ACheckTellsThePanelWhenItIsClicked()
+         Using ctl As New UCtlAdminCheck()
+            ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo())
+            Dim raised As Integer = 0
+            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
+            Part(Of CheckBox)(ctl, "chkData_Acs").Checked = True
+            Assert.Equal(1, raised)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ADisabledCheckKeepsTheValueItWasGiven()
+         Using ctl As New UCtlAdminCheck()
+            ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo())
+            ctl.SetData(True)
+            Part(Of CheckBox)(ctl, "chkData_Acs").Checked = False
+            ctl.Enabled = False
+            Assert.Equal("True", ctl.GetValue())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ATextGivesItsValueAndShowsIt()
+         Using ctl As New UCtlAdminText()
+            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
+            ctl.SetData("mail.example")
+            Assert.Equal("mail.example", ctl.GetValue())
+            Assert.Equal("mail.example", ctl.GetText())
+            Part(Of PsaInputText)(ctl, "txtData").Text = "pop.example"
+            Dim value As String = ""
+            ctl.GetData(value)
+            Assert.Equal("pop.example", value)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ATextTellsThePanelOfEveryEdit()
+         Using ctl As New UCtlAdminText()
+            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
+            Dim raised As Integer = 0
+            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
+            Part(Of PsaInputText)(ctl, "txtData").Text = "a"
+            Part(Of PsaInputText)(ctl, "txtData").Text = "ab"
+            Assert.Equal(2, raised)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub AMaskedTextIsNotShownInTheList()
+         Using ctl As New UCtlAdminText()
+            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
+            ctl.PasswordChar = "*"c
+            ctl.SetData("pass")
+            Assert.Equal("****", ctl.GetText())
+            Assert.Equal("pass", ctl.GetValue())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub AComboGivesTheChosenValueAndShowsItsText()
+         Using frm As New Form(), ctl As New UCtlAdminCombo()
+            frm.Controls.Add(ctl)
+            frm.Show()
+            ctl.InitControl(New CDefineItem(), ItemList("30", "60", "90"), New ToolTip(), ParameterInfo())
+            ctl.SetData("60")
+            Assert.Equal("60", ctl.GetValue())
+            Assert.Equal("60 text", ctl.GetText())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub AComboTellsThePanelOfAnotherChoice()
+         Using frm As New Form(), ctl As New UCtlAdminCombo()
+            frm.Controls.Add(ctl)
+            frm.Show()
+            ctl.InitControl(New CDefineItem(), ItemList("30", "60"), New ToolTip(), ParameterInfo())
+            ctl.SetData("30")
+            Dim raised As Integer = 0
+            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
+            Part(Of ComboBox)(ctl, "cmbData").SelectedIndex = 1
+            Assert.Equal(1, raised)
+            Assert.Equal("60", ctl.GetValue())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ANameAndPasswordListsThePasswordOnlyWhenItIsSet()
+         Using ctl As New UCtlAdminNamePassword()
+            ctl.InitControl(New CDefineItem(), New CDefineItem(), New ToolTip(), ParameterInfo(), "User")
+            ctl.SetData("admin", True, "s3cr3t")
+            Assert.Equal("admin,True,s3cr3t", ctl.GetValue())
+            ctl.SetData("admin", False, "s3cr3t")
+            Assert.Equal("admin,False", ctl.GetValue())
+            Assert.StartsWith("User=admin, ", ctl.GetText())
+            Assert.DoesNotContain("s3cr3t", ctl.GetText())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ABoolTextShowsTheTextOfItsValue()
+         Using ctl As New UCtlAdminBoolText()
+            ctl.InitControl(New CDefineItem(), "Changeable", "Fixed", ParameterInfo())
+            ctl.SetData(False)
+            Assert.Equal("False", ctl.GetValue())
+            Assert.Equal("Fixed", ctl.GetText())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub TheSmtpAuthenticationListsWhatItsTypeUses()
+         Using frm As New Form(), ctl As New UCtlAdminSmtpAuthSetting()
+            frm.Controls.Add(ctl)
+            frm.Show()
+            ctl.InitControl(New DefMailSend.CAuthentication(), ItemList("Off", "PopBeforeSmtp", "SmtpAuthentication", "Both"), ParameterInfo(), New ToolTip())
+            Dim auth As New CMailSendAuthentication With {.Type = "SmtpAuthentication", .PopBeforeSmtpSetting = "5"}
+            auth.SmtpAuthSetting.User = "u"
+            auth.SmtpAuthSetting.Realm = "r"
+            ctl.SetData(auth)
+            Assert.Equal("SmtpAuthentication,u,r,False", ctl.GetValue())
+            Assert.False(Part(Of PsaInputText)(ctl, "txtSmtpTime").Enabled)
+
+            Dim raised As Integer = 0
+            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
+            Part(Of ComboBox)(ctl, "cmbAuthMode").SelectedValue = "Off"
+            Assert.True(raised > 0)
+            Dim result As New CMailSendAuthentication
+            ctl.GetData(result)
+            Assert.Equal("Off", result.Type)
+            Assert.Equal("Off", ctl.GetValue())
+         End Using
+      End Sub
+
+   End Class
+End Namespace
