@@ -41,6 +41,11 @@ Namespace Files
          myAnswers.Enqueue(Function(objForm As Form) Press(objForm, strText))
       End Sub
 
+      ''' <summary>Answers the top dialog with fnAnswer, which returns False while that dialog is not yet the one it answers.</summary>
+      Public Sub Act(ByVal fnAnswer As Func(Of Form, Boolean))
+         myAnswers.Enqueue(fnAnswer)
+      End Sub
+
       Public ReadOnly Property AllAnswered() As Boolean
          Get
             Return myAnswers.Count = 0

@@ -124,7 +124,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' <summary>
         ''' テキスト取得処理
         ''' </summary>
-        ''' <returns>表示用テキスト 例: "ホスト名=mfp, ドメイン名=example.local, ..."</returns>
+        ''' <returns>表示用テキスト 例: "ホスト名=mfp, ドメイン名=example.local, ..."(タイトル末尾のコロンは除く)</returns>
         Public Function GetText() As String
             If Me.Enabled Or CConst.GetDoDispValueOnSpread(myDispSpread) Then
                 Dim strValue() As String = {"", "", "", "", ""}
@@ -133,7 +133,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                 Dim strResult As String = ""
                 For i As Integer = 0 To 4
                     If i > 0 Then strResult &= ", "
-                    strResult &= strTitle(i) & "=" & strValue(i)
+                    strResult &= strTitle(i).TrimEnd(":"c, "："c) & "=" & strValue(i)
                 Next
                 Return strResult
             Else

@@ -546,6 +546,24 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             End If
         End Sub
 
+        ''' <summary>
+        ''' 追加ボタン押下処理。ダイアログで入力した新しいエントリーを、OKのときリストの末尾に追加する
+        ''' </summary>
+        Private Sub btnAdd_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
+            Dim fIKeSetting As New FIkeSettingRdo(Me.myParameterInfo)
+            Try
+                fIKeSetting.EditIkeInfo = New CIkeInfo With {.EncryptionAlgorithm = "Off", .AuthenticationAlgorithm = "Off"}
+                fIKeSetting.EditIkeInfo.Index = (Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Count + 1).ToString
+                If fIKeSetting.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Add(fIKeSetting.EditIkeInfo)
+                    Me.DispListView()
+                    RaiseEvent DataChanged(Me, e)
+                End If
+            Finally
+                fIKeSetting.Dispose()
+            End Try
+        End Sub
+
         Private Sub btnEdit_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
             ' The dialog edits a copy, and the list entry is replaced only when OK is returned.
             ' Cancel leaves the entry unchanged.

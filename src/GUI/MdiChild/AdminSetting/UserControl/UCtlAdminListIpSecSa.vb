@@ -620,6 +620,25 @@ Public Class UCtlAdminListIpSecSa
     ''' </summary>
     ''' <param name="sender">呼び出し元</param>
     ''' <param name="e">イベントハンドラ</param>
+    ''' <summary>
+    ''' 追加ボタン押下処理。ダイアログで入力した新しいエントリーを、OKのときリストの末尾に追加する
+    ''' </summary>
+    Private Sub btnAdd_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
+        Dim EditDlg As New Network.Ipsec.FIpsecSaSettingRdo(Me.myParameterInfo)
+        Try
+            EditDlg.EditIpsecSaInfo = New DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfo With {.SecurityProtocol = "Off", .EspEncryptionAlgorithm = "Off", .EspAuthAlgorithm = "Off", .AhAuthAlgorithm = "Off"}
+            EditDlg.EditIpsecSaInfo.Index = (myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Count + 1).ToString
+            EditDlg.EditIpsecSaInfoList = myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Copy()
+            If EditDlg.ShowDialog() = DialogResult.OK Then
+                myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Add(EditDlg.EditIpsecSaInfo)
+                Call DispListView()
+                RaiseEvent DataChanged(Me, e)
+            End If
+        Finally
+            EditDlg.Dispose()
+        End Try
+    End Sub
+
     Private Sub btnEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
         Dim EditDlg As Network.Ipsec.FIpsecSaSettingRdo
         Dim intIndex As Integer

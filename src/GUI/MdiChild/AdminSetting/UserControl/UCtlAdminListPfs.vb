@@ -624,6 +624,28 @@ Public Class UCtlAdminListPfs
         End If
     End Sub
 
+    ''' <summary>
+    ''' 追加ボタン押下処理。ダイアログで入力した新しいエントリーを、OKのときリストの末尾に追加する
+    ''' </summary>
+    Private Sub btnAdd_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
+        Dim objForm As New GUI.MdiChild.AdminSetting.Network.Ipsec.FPfsSetting(myParameterInfo)
+        With objForm
+            Try
+                .EditIpsecPfsInfo = New DataObjectV511s.Device.AdminSetting.Network.Parameter.CPfsInfo()
+                .EditIpsecPfsInfo.Index = (myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Count + 1).ToString
+                .EditPfsInfoList = myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Copy()
+                .IPsecOn = myTcpipGeneral.Ipsec.IsEnable()
+                If .ShowDialog = Windows.Forms.DialogResult.OK Then
+                    myTcpipGeneral.Ipsec.CorrespondencePartAddress.PfsInfoList.Add(.EditIpsecPfsInfo)
+                    Call DispListView()
+                    RaiseEvent DataChanged(Me, e)
+                End If
+            Finally
+                .Dispose()
+            End Try
+        End With
+    End Sub
+
     Private Sub btnEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
         Dim objForm As GUI.MdiChild.AdminSetting.Network.Ipsec.FPfsSetting
         Dim lngAddressIndex As Integer

@@ -232,6 +232,7 @@ Partial Public Class FEdit
 
         'キー：参照許可設定
         ctlRefer.InitControl(DefAuth_AuthUserSetting, ttpUserEdit)
+        ctlRefer.SetParameter(myDeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList, mySingleEdit)
 
         ' Only BiometricAuth and CardAuth adjust the reader controls. Any other method leaves the
         ' buttons as the Designer created them.

@@ -68,13 +68,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
          Return False
       End Function
 
-      ''' <summary>True when both objects are of one type and hold the same data.</summary>
+      ''' <summary>True when both objects are of one type and hold the same data (an edit flag is no data).</summary>
       Public Function SameData(ByVal a As Object, ByVal b As Object) As Boolean
          If a Is b Then Return True
          If a Is Nothing OrElse b Is Nothing OrElse a.GetType() IsNot b.GetType() Then Return False
          If TypeOf a Is String OrElse a.GetType().IsValueType Then Return a.Equals(b)
          If TypeOf a Is CDataObject Then
             For Each field As Reflection.FieldInfo In FieldsOf(a.GetType())
+               If field.FieldType Is GetType(Device.Common.CEnumDefine.EEditFlag) Then Continue For
                If Not SameData(field.GetValue(a), field.GetValue(b)) Then Return False
             Next
             Return True
@@ -98,6 +99,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s
          Dim hash As Integer = a.GetType().FullName.GetHashCode()
          If TypeOf a Is CDataObject Then
             For Each field As Reflection.FieldInfo In FieldsOf(a.GetType())
+               If field.FieldType Is GetType(Device.Common.CEnumDefine.EEditFlag) Then Continue For
                hash = (hash * 31) Xor DataHash(field.GetValue(a))
             Next
          ElseIf TypeOf a Is IList Then

@@ -41,7 +41,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          Select Case flag
             Case EEditFlag.None, EEditFlag.eNone, EEditFlag.EDIT_FLAG_NONE, EEditFlag.EDIT_FLAG_SHIFTED_NONE, _
                  EEditFlag.NoEdit, EEditFlag.NoChange, EEditFlag.NoModify, EEditFlag.Unchanged, EEditFlag.NOCHG, _
-                 EEditFlag.Original, EEditFlag.Normal, EEditFlag.eNormal, EEditFlag.Entried, EEditFlag.CURRENT, _
+                 EEditFlag.Original, EEditFlag.REFER, EEditFlag.eNormal, EEditFlag.Entried, EEditFlag.CURRENT, _
                  EEditFlag.DoNothing, EEditFlag.Exist, EEditFlag.INIT, EEditFlag.First, EEditFlag.eReadOnly, _
                  EEditFlag.CanNotEdit, EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, _
                  EEditFlag.Empty, EEditFlag.EmptyCanPaste, EEditFlag.UNDEF

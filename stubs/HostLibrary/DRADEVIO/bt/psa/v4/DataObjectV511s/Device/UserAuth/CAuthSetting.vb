@@ -150,7 +150,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Class CTrackMode
          Inherits CDataObject
 
-         Public Property IsWithUserAuthentication As String = ""
+         Public Property IsWithUserAuthentication As Boolean
          Public Property TrackType As String = ""
       End Class
 

@@ -1,0 +1,52 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
+Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
+Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
+
+Namespace Admin
+   ''' <summary>
+   ''' The fax panel's sender ID names: a name entered in a slot through FFaxIdNameSetting, made
+   ''' the default, and deleted again reaches the fax sender settings.
+   ''' </summary>
+   Public Class FaxIdNameTests
+
+      <Fact>
+      Public Sub ANameIsEnteredMadeTheDefaultAndDeleted()
+         Dim objDevice As DevData.CDevice = AdminPanel.NewDevice()
+         With objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Fax.FaxSender
+            .DefaultVal = "1"
+            .FaxSenderInfoList.Add(New Permanent.CFaxSenderInfo With {.Index = "1", .Name = "Head office", .Entry = "True"})
+            For i As Integer = 2 To 3
+               .FaxSenderInfoList.Add(New Permanent.CFaxSenderInfo With {.Index = i.ToString})
+            Next
+         End With
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType, objDevice)
+            Dim objSender = objPanel.Setting.PermanentSetting.Fax.FaxSender
+            objPanel.Row(CConst.TypeAdminSetting.ctlFaxIdName).Selected = True
+            Dim objNames As Control = objPanel.Part(Of Control)("ctlFaxIdName")
+            Dim lstNames As ListView = objPanel.Part(Of ListView)("lstSetting", objNames)
+            lstNames.SelectedItems.Clear()
+            lstNames.Items(1).Selected = True
+
+            objPanel.InDialog(objPanel.Part(Of Button)("btnEdit_AcsD", objNames), "FFaxIdNameSetting",
+                              Sub(f) f.Controls.Find("txtName", True)(0).Text = "Sales", "btnOK")
+            Assert.Equal("Sales", objSender.FaxSenderInfoList(1).Name)
+            Assert.True(objSender.FaxSenderInfoList(1).IsEntry)
+            Assert.Equal(EEditFlag.Modify, objPanel.State())
+
+            objPanel.Part(Of Button)("btnDefault_Acs", objNames).PerformClick()
+            Assert.Equal("2", objSender.DefaultVal)
+
+            Using objAnswers As New Global.Tests.Files.DialogAnswers()
+               objAnswers.Button("Yes")
+               objPanel.Part(Of Button)("btnDelete_Acs", objNames).PerformClick()
+            End Using
+            Assert.Equal("", objSender.FaxSenderInfoList(1).Name)
+            Assert.Equal("1", objSender.DefaultVal)
+            Assert.Equal(EEditFlag.Original, objPanel.State())
+         End Using
+      End Sub
+
+   End Class
+End Namespace

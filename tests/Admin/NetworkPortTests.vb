@@ -1,0 +1,43 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
+
+Namespace Admin
+   ''' <summary>
+   ''' The RAW port panel: a port number outside its definition (1 to 65535) and a port number that
+   ''' another port already uses are listed in CErrorControl's list against the port's item.
+   ''' </summary>
+   Public Class NetworkPortTests
+
+      Private Shared Function PortText(ByVal objPanel As AdminPanel, ByVal intPort As Integer) As PsaInputText
+         Return objPanel.Part(Of PsaInputText)("txtItem", objPanel.Part(Of Control)("ctlRawPort" & intPort))
+      End Function
+
+      <Fact>
+      Public Sub APortOutsideItsLimitIsListedAgainstItsItem()
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminRawType, AdminPanel.NewDevice())
+            PortText(objPanel, 2).Text = "65536"
+            Assert.Equal("65536", objPanel.Setting.NetworkSetting.RawPort.GetItemByIndex("2").PortNo)
+            Assert.NotNull(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort2))
+            Assert.NotEqual("", objPanel.Row(CConst.TypeAdminSetting.ctlRawPort2).SubItems(3).Text)
+            Assert.Equal(EEditFlag.NG, objPanel.State())
+
+            PortText(objPanel, 2).Text = "9101"
+            Assert.Null(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort2))
+            Assert.Equal(EEditFlag.Original, objPanel.State())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub APortNumberTwoPortsShareIsListedAsADuplicate()
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminRawType, AdminPanel.NewDevice())
+            PortText(objPanel, 3).Text = "9100"
+            Assert.NotNull(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort1))
+            Assert.NotNull(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort3))
+            Assert.Null(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort2))
+         End Using
+      End Sub
+
+   End Class
+End Namespace

@@ -1,0 +1,41 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
+Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
+Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
+
+Namespace Admin
+   ''' <summary>
+   ''' The reference groups panel: a group's name and reference level reach that group's
+   ''' setting, and the printer's values restore the panel.
+   ''' </summary>
+   Public Class ReferGroupTests
+
+      <Fact>
+      Public Sub AGroupsNameAndLevelReachItsSetting()
+         Dim objDevice As DevData.CDevice = AdminPanel.NewDevice()
+         For i As Integer = 1 To 20
+            objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.Add(
+               New Permanent.CReferLicenceGroup With {.Index = i.ToString, .ReferGroupNo = i.ToString, .ReferGroupName = "Group " & i, .ReferPossibleLevel = "1"})
+         Next
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminReferenceGroupSettingType, objDevice)
+            Dim objGroup3 As Control = objPanel.Part(Of Control)("ctlReferLevel03")
+            Dim txtName As PsaInputText = objPanel.Part(Of PsaInputText)("txtData", objGroup3)
+            Assert.Equal("Group 3", txtName.Text)
+
+            txtName.Text = "Accounting"
+            objPanel.Part(Of ComboBox)("cmbLevel", objGroup3).SelectedValue = "4"
+            Dim objSetting = objPanel.Setting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.GetItemByIndex("3")
+            Assert.Equal({"Accounting", "4"}, {objSetting.ReferGroupName, objSetting.ReferPossibleLevel})
+            Assert.Equal("Group 4", objPanel.Setting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.GetItemByIndex("4").ReferGroupName)
+            Assert.Equal(EEditFlag.Modify, objPanel.State())
+
+            txtName.Text = "Group 3"
+            objPanel.Part(Of ComboBox)("cmbLevel", objGroup3).SelectedValue = "1"
+            Assert.Equal(EEditFlag.Original, objPanel.State())
+         End Using
+      End Sub
+
+   End Class
+End Namespace
