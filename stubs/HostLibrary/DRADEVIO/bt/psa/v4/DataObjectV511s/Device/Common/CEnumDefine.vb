@@ -98,13 +98,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          NdsOverTcpIp = 7
       End Enum
 
+      ''' <summary>Edit flags. The status names that the lists show (ADDED, MODIFIED, DELETED) and the admin
+      ''' panels' Modify are the values of Add, Edit and Delete.</summary>
       Public Enum EEditFlag
          None = 0
          Add = 1
          Edit = 2
          Delete = 3
          Update = 4
-         Modify = 5
+         Modify = Edit
          [Error] = 6
          AddDelete = 7
          all = 8
@@ -133,7 +135,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          Entried = 31
          EmptyCanPaste = 32
          Edited = 33
-         DELETED = 34
+         DELETED = Delete
          ContentUpdate = 35
          eNotUse = 36
          eError = 37
@@ -160,7 +162,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          REFER = 58
          NewDelete = 59
          ModifyDelete = 60
-         MODIFIED = 61
+         MODIFIED = Edit
          LoadFormatError = 62
          IconImage = 63
          INIT = 64
@@ -182,7 +184,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          CHG = 80
          AddPhoto = 81
          AddByCancel = 82
-         ADDED = 83
+         ADDED = Add
          項番エラー = 84
          項目数不一致エラー = 85
       End Enum
