@@ -6,13 +6,15 @@
 '   Launcher.exe [host-address | local-file] [market-area]
 '
 ' The target is the printer at 127.0.0.1 (the printer stand-in) unless a host address or the name
-' of a local device file (under the data folder) is given.
+' of a local device file (under the data folder) is given. The printer stand-in keeps its printers
+' in the folder that PRINTER_STANDIN_FOLDER names.
 Imports System.IO
 Imports System.Reflection
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
 Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
 Public Module Program
 
@@ -41,6 +43,14 @@ Public Module Program
 
       Dim isFile As Boolean = File.Exists(Path.Combine(dataFolder, target)) OrElse File.Exists(target)
       plugin.TargetDeviceManagementInfo = NewManagementInfo(target, isFile, marketArea)
+      ' The stand-in printers come with factory settings: those of a new device file that the
+      ' plug-in makes (SaveLocalFile), written once into the printers' folder.
+      Dim factory As String = Path.Combine(CStandInPrinter.Folder, CStandInPrinter.FACTORY_FILE)
+      If Not File.Exists(factory) Then
+         Directory.CreateDirectory(CStandInPrinter.Folder)
+         plugin.SaveLocalFile("", "", factory, plugin.CryptoKey)
+      End If
+      AddHandler Application.ThreadException, Sub(s, e) MessageBox.Show(e.Exception.ToString(), plugin.MessageBoxTitle)
       AddHandler plugin.PluginClosed, Sub(s, mac, host) Console.WriteLine("ClosePlugin: " & host)
       AddHandler plugin.DeviceManagementChanged, Sub(s, info) Console.WriteLine("NotifyChangeDeviceManagement: " & info.HostAddress)
 

@@ -2,64 +2,30 @@ Imports System.Reflection
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
-Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
-Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
 Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
 Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
 Imports DevCDevice = DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
-Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
-Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
 
 Namespace Main
    ''' <summary>
    ''' The window as the host opens it (GetDeviceInfoForm, SetTargetDevice, Init, Execute, as the
-   ''' launcher does) on a printer stand-in kept in a temporary folder.
+   ''' launcher does): the first load from the printer, and a write read back by a new load.
    ''' </summary>
    Public Class MainWindowTests
-      Implements IDisposable
+      Inherits PrinterTestBase
 
-      Private ReadOnly myFolder As String = Path.Combine(Path.GetTempPath(), "MainTests_" & Guid.NewGuid().ToString("N"))
-      Private ReadOnly myOldFolder As String = Environment.GetEnvironmentVariable(CStandInPrinter.FOLDER_VARIABLE)
-      Private ReadOnly myOldStep As String = Environment.GetEnvironmentVariable(CStandInPrinter.STEP_VARIABLE)
       Private ReadOnly myForms As New List(Of Form)
-      Private ReadOnly myNotified As New List(Of CDeviceManagementInfo)
 
-      Public Sub New()
-         Directory.CreateDirectory(myFolder)
-         Environment.SetEnvironmentVariable(CStandInPrinter.FOLDER_VARIABLE, Path.Combine(myFolder, "printers"))
-         Environment.SetEnvironmentVariable(CStandInPrinter.STEP_VARIABLE, "0")
-      End Sub
-
-      Public Sub Dispose() Implements IDisposable.Dispose
+      Public Overrides Sub Dispose()
          For Each objForm As Form In Enumerable.Reverse(myForms)
             objForm.Dispose()
          Next
-         Environment.SetEnvironmentVariable(CStandInPrinter.FOLDER_VARIABLE, myOldFolder)
-         Environment.SetEnvironmentVariable(CStandInPrinter.STEP_VARIABLE, myOldStep)
-         Directory.Delete(myFolder, True)
+         MyBase.Dispose()
       End Sub
 
-      ''' <summary>The plug-in as the host sets it up, for the printer at 127.0.0.1.</summary>
-      Private Function NewPlugin(Optional ByVal strPassword As String = "admin") As CCtrPh10Plugin
-         Dim objPlugin As New CCtrPh10Plugin
-         objPlugin.DataFolderPath = Global.Tests.Define.DefinitionFilesTests.DataFolder()
-         objPlugin.LogFolderPath = Path.Combine(myFolder, "Log")
-         objPlugin.HelpFolderPath = Path.Combine(myFolder, "Help")
-         objPlugin.CryptoKey = "key"
-         objPlugin.MessageBoxTitle = "Tests"
-         objPlugin.Template = New Template.CTemplate()
-         Directory.CreateDirectory(objPlugin.LogFolderPath)
-         Dim objInfo As New CDeviceManagementInfo With {.HostAddress = "127.0.0.1", .RegisterName = "printer", .MarketArea = "Japan"}
-         objInfo.AdminInfo.Password = strPassword
-         For Each eFunc As CEnumDefine.EFunction In {CEnumDefine.EFunction.Device, CEnumDefine.EFunction.Address, CEnumDefine.EFunction.Admin, CEnumDefine.EFunction.Auth}
-            objInfo.LoadConfigList.Add(New CLoadConfig With {.FunctionKind = eFunc, .CanOperate = True, .DoLoad = True, .DoWrite = True})
-         Next
-         objPlugin.TargetDeviceManagementInfo = objInfo
-         AddHandler objPlugin.DeviceManagementChanged, Sub(s, info) myNotified.Add(info)
-         Return objPlugin
-      End Function
-
-      ''' <summary>Opens the window as the launcher does and waits until the first load has ended.</summary>
+      ''' <summary>Opens the plug-in's window in an MDI parent as the launcher does and waits until the first load has ended.</summary>
       Private Function OpenWindow(ByVal objPlugin As CCtrPh10Plugin) As FDeviceView
          Dim objParent As New Form With {.IsMdiContainer = True}
          myForms.Add(objParent)
@@ -79,6 +45,7 @@ Namespace Main
          objContext.SetValue("actionid", "Open")
          objAction.Init(objContext, New Bean())
          objAction.Execute(objParent)
+         ' The load runs on a worker thread; its end (endLoad, on this thread) lets the window close again.
          WaitUntil(Function() objView.CanClose OrElse objView.IsDisposed)
          Return objView
       End Function
@@ -92,34 +59,114 @@ Namespace Main
          Loop
       End Sub
 
-      ''' <summary>The device data the window works on.</summary>
+      ''' <summary>The device data the window shows and edits.</summary>
       Private Shared Function DeviceOf(ByVal objView As FDeviceView) As DevCDevice
          Return CType(GetType(FDeviceView).GetField("m_DeviceInfo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objView), DevCDevice)
       End Function
 
-      Private Shared Sub DumpControls(c As Control, ind As String)
-         Console.WriteLine(ind & c.GetType().Name & " " & c.Name & " " & c.Visible)
-         For Each x As Control In c.Controls
-            DumpControls(x, ind & "  ")
-         Next
-      End Sub
+      ''' <summary>Presses the button of that name on the dialog of that name.</summary>
+      Private Shared Function Press(ByVal objForm As Form, ByVal strForm As String, ByVal strButton As String) As Boolean
+         If objForm.Name <> strForm Then Return False
+         Dim objButton As Button = CType(objForm.Controls.Find(strButton, True).Single(), Button)
+         objForm.BeginInvoke(New MethodInvoker(AddressOf objButton.PerformClick))
+         Return True
+      End Function
 
       <Fact>
       Public Sub LoadShowsThePrintersValues()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
-         Dim objPrinter As CStandInPrinter = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo)
-         objPrinter.Device.DeviceData.Address.AbbrCollection.Add(New CAbbr With {.AbbrNo = "1", .Name = "Sales"})
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         objPrinter.Device.DeviceData.Address.AbbrCollection(0).Name = "Sales"
          objPrinter.Device.AdminDeviceInfo.PrinterStatus = CPrinterStatus.EDevicePrinterStatus.Offline
          objPrinter.Save()
 
          Dim objView As FDeviceView = OpenWindow(objPlugin)
          Assert.False(objView.IsDisposed)
-         Dim objAbbr As CAbbr = DeviceOf(objView).DeviceData.Address.AbbrCollection(0)
-         Assert.Equal("Sales", objAbbr.Name)
-         DumpControls(objView, "")
+         Assert.Equal("Sales", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).Name)
          ' The device information panel that the window shows first lists the printer's status.
          Dim objStatus As ListView = CType(objView.Controls.Find("lstDeviceStatus", True).Single(), ListView)
          Assert.Equal("Offline", objStatus.Items(0).SubItems(1).Text)
+      End Sub
+
+      <Fact>
+      Public Sub AnEditWrittenIsReadBackByANewLoad()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Address.AbbrCollection(0)
+            .Name = "Sales"
+            .SendConfiguration.AddressInfo.SendMode = "Email"
+            .SendConfiguration.AddressInfo.EmailMode.ToInfo = "sales@example.com"
+            .IsEntry = True
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Assert.Equal("Sales", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).Name)
+
+         ' The user deletes the first speed dial in its panel and writes to the printer.
+         Dim objTree As TreeView = CType(objView.Controls.Find("treFunc", True).Single(), TreeView)
+         objTree.SelectedNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType.Equals(n.Tag))
+         Dim lstAbbr As ListView = CType(objView.Controls.Find("lstAbbr", True).Single(), ListView)
+         lstAbbr.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(objView.Controls.Find("btnDelete_Acs", True).Single(), Button).PerformClick()
+            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         Assert.False(objView.IsDisposed)
+
+         With DeviceOf(OpenWindow(NewPlugin())).DeviceData.Address.AbbrCollection(0)
+            Assert.False(.IsEntry)
+            Assert.Equal("", .Name)
+         End With
+      End Sub
+
+      Private Shared Function AllNodes(ByVal objNodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+         Return objNodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+      End Function
+
+      <Fact>
+      Public Sub AReloadShowsWhatThePrinterHoldsNowAndTellsTheHost()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ' Someone else changes the printer meanwhile.
+         Dim objPrinter As CStandInPrinter = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo)
+         objPrinter.Device.DeviceData.Address.AbbrCollection(0).Name = "Support"
+         objPrinter.Save()
+         myNotified.Clear()
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
+            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         Assert.Equal("Support", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).Name)
+         Assert.NotEmpty(myNotified)
+         Assert.NotEqual(Date.MinValue, myNotified.Last().LoadConfigList.ItemByFunction(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.Device).LastAccessDate)
+      End Sub
+
+      <Fact>
+      Public Sub ClosingTheWindowTellsTheHost()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim lstClosed As New List(Of String)
+         AddHandler objPlugin.PluginClosed, Sub(s, strMac, strHost) lstClosed.Add(strHost)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim blnExit As Boolean = False
+         AddHandler CType(objView, pluginAction).OnExit, Sub(s, e) blnExit = True
+
+         Assert.True(CType(objView, pluginAction).ConfirmQuit())
+         ' Nothing was edited: the window closes without asking.
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("No")
+            objView.Close()
+            Assert.False(objAnswers.AllAnswered)
+         End Using
+         Assert.Equal({"127.0.0.1"}, lstClosed)
+         Assert.True(blnExit)
       End Sub
 
    End Class

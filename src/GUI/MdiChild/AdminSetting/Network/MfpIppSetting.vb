@@ -111,8 +111,8 @@ Public Class MfpIppSetting
             ctlIppPrinterUri4.SetData(.PrinterUriList.GetItemByIndex("4").Uri)
             ctlIppPrinterUri5.SetData(.PrinterUriList.GetItemByIndex("5").Uri)
             ctlIppPrinterUri6.SetData(.PrinterUriList.GetItemByIndex("6").Uri)
-            ctlIppPrinterUri7.SetData(.PrinterUriList.GetItemByIndex("7").Uri)
-            ctlIppPrinterUri8.SetData(.PrinterUriList.GetItemByIndex("8").Uri)
+            If Not .PrinterUriList.GetItemByIndex("7") Is Nothing Then ctlIppPrinterUri7.SetData(.PrinterUriList.GetItemByIndex("7").Uri)
+            If Not .PrinterUriList.GetItemByIndex("8") Is Nothing Then ctlIppPrinterUri8.SetData(.PrinterUriList.GetItemByIndex("8").Uri)
             ctlIppAuthSetting.SetData(.IppAuthentication.IsEnable, .IppAuthentication.AuthenticationType, .IppAuthentication.UserName, .IppAuthentication.IsPasswordEnable, .IppAuthentication.Password, .IppAuthentication.Realm)
         End With
         ' Values are loaded before the handlers are attached, so loading flags nothing as edited.
@@ -143,8 +143,8 @@ Public Class MfpIppSetting
             ctlIppPrinterUri4.GetData(.PrinterUriList.GetItemByIndex("4").Uri)
             ctlIppPrinterUri5.GetData(.PrinterUriList.GetItemByIndex("5").Uri)
             ctlIppPrinterUri6.GetData(.PrinterUriList.GetItemByIndex("6").Uri)
-            ctlIppPrinterUri7.GetData(.PrinterUriList.GetItemByIndex("7").Uri)
-            ctlIppPrinterUri8.GetData(.PrinterUriList.GetItemByIndex("8").Uri)
+            If Not .PrinterUriList.GetItemByIndex("7") Is Nothing Then ctlIppPrinterUri7.GetData(.PrinterUriList.GetItemByIndex("7").Uri)
+            If Not .PrinterUriList.GetItemByIndex("8") Is Nothing Then ctlIppPrinterUri8.GetData(.PrinterUriList.GetItemByIndex("8").Uri)
             ctlIppAuthSetting.GetData(.IppAuthentication.IsEnable, .IppAuthentication.AuthenticationType, .IppAuthentication.UserName, .IppAuthentication.IsPasswordEnable, .IppAuthentication.Password, .IppAuthentication.Realm)
         End With
     End Sub

@@ -90,7 +90,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             printer.m_Device = New CDevice()
             If File.Exists(Path.Combine(Folder, FACTORY_FILE)) Then
                printer.m_Device = BackupV511s.CBackupDataFactory.LoadFromFileWithCrypto(Path.Combine(Folder, FACTORY_FILE), cryptoKey).MfpDataList(0).IntegratedMfpData.Device
-               printer.m_Device.DeviceData = printer.m_Device.DeviceDataB02
+               printer.m_Device.DeviceData = Settled(printer.m_Device.DeviceDataB02)
             End If
             With printer.m_Device
                .HostAddress = info.HostAddress

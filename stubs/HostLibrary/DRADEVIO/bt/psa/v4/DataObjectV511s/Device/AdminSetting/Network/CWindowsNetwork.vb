@@ -8,7 +8,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property Comment As String = ""
       Public Property DirectHosting As String = ""
       Public Property Host As String = ""
-      Public Property IsEnableDirectHosting As String = ""
+      Public Property IsEnableDirectHosting() As Boolean
+         Get
+            Return CDataModelCopy.IsOn(DirectHosting)
+         End Get
+         Set(ByVal value As Boolean)
+            DirectHosting = CDataModelCopy.OnText(value)
+         End Set
+      End Property
       Public Property PrintFunction As New CPrintFunction()
       Public Property ScanFunction As New CScanFunction()
       Public Property Wins As New CWins()
