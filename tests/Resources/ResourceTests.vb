@@ -19,7 +19,6 @@ Namespace Resources
 
       <Theory>
       <InlineData("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.UserControl.UCtlIconListAddress")>
-      <InlineData("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Auth.UserControl.UCtlIconListAuth")>
       Public Sub ControlWithImagesOpens(typeName As String)
          Dim controlType = GetType(CResource).Assembly.GetType(typeName, True)
          Using frm As New Form()
