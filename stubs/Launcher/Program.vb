@@ -57,6 +57,13 @@ Public Module Program
       Dim parent As New Form With {.Text = "Launcher", .IsMdiContainer = True, .Width = 1100, .Height = 800}
       Dim menu As New MenuStrip()
       Dim fileMenu As New ToolStripMenuItem("ファイル(&F)")
+      ' New device files and a change of a file's key, as the host's File menu asks the plug-in for them
+      ' (SaveLocalFile); the files live in the data folder, where the launcher opens them.
+      fileMenu.DropDownItems.Add("New local file...", Nothing,
+         Sub(s, e) ReportSave(plugin, "", "", InputBox("File name (data folder):", "New local file"), plugin.CryptoKey))
+      fileMenu.DropDownItems.Add("Save local file with another key...", Nothing,
+         Sub(s, e) ReportSave(plugin, InputBox("File to load (data folder):"), InputBox("Its crypto key:"),
+                              InputBox("File to save (data folder):"), InputBox("New crypto key:")))
       fileMenu.DropDownItems.Add("&Exit", Nothing, Sub(s, e) parent.Close())
       menu.Items.Add(fileMenu)
       parent.MainMenuStrip = menu
@@ -88,6 +95,14 @@ Public Module Program
       Application.Run(parent)
       Return 0
    End Function
+
+   ''' <summary>Calls SaveLocalFile on files of the data folder and says whether the plug-in saved or refused.</summary>
+   Private Sub ReportSave(plugin As AbstractDevicePlugin, loadName As String, loadKey As String, saveName As String, saveKey As String)
+      If saveName = "" Then Return
+      Dim loadFile As String = If(loadName = "", "", plugin.DataFolderPath & loadName)
+      Dim saved As Boolean = plugin.SaveLocalFile(loadFile, loadKey, plugin.DataFolderPath & saveName, saveKey)
+      MessageBox.Show(If(saved, "Saved: " & saveName, "Refused: " & saveName), plugin.MessageBoxTitle)
+   End Sub
 
    ''' <summary>Loads the plug-in as a host does: by file, the first public class that inherits AbstractDevicePlugin.</summary>
    Public Function LoadPlugin(fileName As String) As AbstractDevicePlugin
