@@ -108,6 +108,12 @@ Namespace Library
             If objHelpProvider Is Nothing OrElse String.IsNullOrEmpty(objHelpProvider.HelpNamespace) Then
                 Return
             End If
+            ' A help file that is not there is reported, as HTML Help does on Windows; Mono's
+            ' Help.ShowHelp with a navigator does nothing at all.
+            If Not File.Exists(objHelpProvider.HelpNamespace) Then
+                MessageBox.Show(objForm, New FileNotFoundException(Nothing, objHelpProvider.HelpNamespace).Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End If
             ' The keyword and navigator are those the designer set for the form, e.g. the topic
             ' "/data/PSDA_ExternalServerSet.html#LDAP".
             Help.ShowHelp(objForm, objHelpProvider.HelpNamespace, _

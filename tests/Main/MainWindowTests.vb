@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
@@ -6,7 +5,6 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
 Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
 Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
-Imports DevCDevice = DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
 
 Namespace Main
    ''' <summary>
@@ -16,61 +14,12 @@ Namespace Main
    Public Class MainWindowTests
       Inherits PrinterTestBase
 
-      Private ReadOnly myForms As New List(Of Form)
-
       Public Overrides Sub Dispose()
          For Each objForm As Form In Enumerable.Reverse(myForms)
             objForm.Dispose()
          Next
          MyBase.Dispose()
       End Sub
-
-      ''' <summary>Opens the plug-in's window in an MDI parent as the launcher does and waits until the first load has ended.</summary>
-      Private Function OpenWindow(ByVal objPlugin As CCtrPh10Plugin) As FDeviceView
-         Dim objParent As New Form With {.IsMdiContainer = True}
-         myForms.Add(objParent)
-         objParent.Show()
-         Dim objView As FDeviceView = CType(objPlugin.GetDeviceInfoForm(), FDeviceView)
-         myForms.Add(objView)
-         objView.MdiParent = objParent
-         objView.Show()
-         Dim objAction As pluginAction = objView
-         Dim objDevice As New Bean()
-         objDevice.SetValue("Key", "127.0.0.1")
-         objDevice.SetValue("RegistrationName", "127.0.0.1")
-         objAction.SetTargetDevice(objDevice)
-         Dim objContext As New Bean()
-         objContext.SetValue("pluginid", "CtrPh10Plugin")
-         objContext.SetValue("extensionid", "DeviceSetting")
-         objContext.SetValue("actionid", "Open")
-         objAction.Init(objContext, New Bean())
-         objAction.Execute(objParent)
-         ' The load runs on a worker thread; its end (endLoad, on this thread) lets the window close again.
-         WaitUntil(Function() objView.CanClose OrElse objView.IsDisposed)
-         Return objView
-      End Function
-
-      Private Shared Sub WaitUntil(ByVal fnDone As Func(Of Boolean))
-         Dim dtmEnd As Date = Now.AddSeconds(60)
-         Do Until fnDone()
-            Assert.True(Now < dtmEnd, "timed out")
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-         Loop
-      End Sub
-
-      ''' <summary>The device data the window shows and edits.</summary>
-      Private Shared Function DeviceOf(ByVal objView As FDeviceView) As DevCDevice
-         Return CType(GetType(FDeviceView).GetField("m_DeviceInfo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objView), DevCDevice)
-      End Function
-
-      ''' <summary>Presses the button of that name on the dialog of that name.</summary>
-      Private Shared Function Press(ByVal objForm As Form, ByVal strForm As String, ByVal strButton As String) As Boolean
-         If objForm.Name <> strForm Then Return False
-         Dim objButton As Button = CType(objForm.Controls.Find(strButton, True).Single(), Button)
-         objForm.BeginInvoke(New MethodInvoker(AddressOf objButton.PerformClick))
-         Return True
-      End Function
 
       <Fact>
       Public Sub LoadShowsThePrintersValues()
@@ -123,10 +72,6 @@ Namespace Main
          End With
       End Sub
 
-      Private Shared Function AllNodes(ByVal objNodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
-         Return objNodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
-      End Function
-
       <Fact>
       Public Sub AReloadShowsWhatThePrinterHoldsNowAndTellsTheHost()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -167,6 +112,52 @@ Namespace Main
          End Using
          Assert.Equal({"127.0.0.1"}, lstClosed)
          Assert.True(blnExit)
+      End Sub
+
+      <Fact>
+      Public Sub CancellingTheFirstLoadStopsItAndClosesTheWindowWithTheCancelStatus()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim lstClosed As New List(Of String)
+         AddHandler objPlugin.PluginClosed, Sub(s, strMac, strHost) lstClosed.Add(strHost)
+         ' The printer takes five seconds for the load: time to cancel it.
+         Environment.SetEnvironmentVariable(CStandInPrinter.STEP_VARIABLE, "500")
+         Dim objView As FDeviceView = OpenWindow(objPlugin, False)
+         Dim strStatus As String = Nothing
+         AddHandler CType(objView, pluginAction).OnAccess, Sub(s, e) If e.IsEnd Then strStatus = e.AccessInfo.GetValueAsString("Status")
+
+         ' The cancel button comes on once the printer has reported 30 % of the load.
+         Dim btnCancel As Button = CType(objView.Controls.Find("btnCancel_AcsD", True).Single(), Button)
+         WaitUntil(Function() btnCancel.Enabled)
+         btnCancel.PerformClick()
+         WaitUntil(Function() objView.IsDisposed)
+         Assert.Equal("66", strStatus)
+         Assert.Equal("E", CType(objView, pluginAction).GetLastErrorLevel())
+         Assert.Equal({"127.0.0.1"}, lstClosed)
+         Assert.Null(DeviceOf(objView))
+         ' The printer's access ended with the cancel code, not with a finished load.
+         Dim strLog As String = Directory.GetFiles(objPlugin.LogFolderPath, "SdkLibV511s.log", SearchOption.AllDirectories).Single()
+         Assert.EndsWith(CSdkSequence.ESDKLIBERROR.esdklibDeviceLoadCancel.ToString() & " 0", File.ReadAllLines(strLog).Last())
+      End Sub
+
+      <Fact>
+      Public Sub ThePageNameAndPrefixSuffixPanelsAreReachedFromTheTree()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData
+            .Address.ProgramPageNameInf.ProgramPageNameList(1).Name = "Floor2"
+            .DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList(0).Prefix = "0123"
+            ' A printer of the prefix/suffix system connection, with its hard disk.
+            .DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix = True
+            .DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim lstPageName As ListView = ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressPageName, "lstTitle")
+         Assert.Contains("Floor2", Texts(lstPageName.Items(1)))
+         Dim lstPrefixSuffix As ListView = ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressPrefixSuffixType, "lstPrefixSuffix")
+         Assert.Contains("0123", Texts(lstPrefixSuffix.Items(0)))
       End Sub
 
    End Class

@@ -1,7 +1,10 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
+Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
 
 Namespace Main
    ''' <summary>
@@ -57,6 +60,77 @@ Namespace Main
          Directory.CreateDirectory(CStandInPrinter.Folder)
          Assert.True(objPlugin.SaveLocalFile("", "", Path.Combine(CStandInPrinter.Folder, CStandInPrinter.FACTORY_FILE), objPlugin.CryptoKey))
          Return CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+      End Function
+
+      ''' <summary>The windows that OpenWindow opened; a class that opens any releases them in its Dispose.</summary>
+      Protected ReadOnly myForms As New List(Of Form)
+
+      ''' <summary>
+      ''' Opens the plug-in's window in an MDI parent as the launcher does (GetDeviceInfoForm,
+      ''' SetTargetDevice, Init, Execute) and, unless told not to, waits until the first load has ended.
+      ''' </summary>
+      Protected Function OpenWindow(ByVal objPlugin As CCtrPh10Plugin, Optional ByVal blnWait As Boolean = True) As FDeviceView
+         Dim objParent As New Form With {.IsMdiContainer = True}
+         myForms.Add(objParent)
+         objParent.Show()
+         Dim objView As FDeviceView = CType(objPlugin.GetDeviceInfoForm(), FDeviceView)
+         myForms.Add(objView)
+         objView.MdiParent = objParent
+         objView.Show()
+         Dim objAction As pluginAction = objView
+         Dim objDevice As New Bean()
+         objDevice.SetValue("Key", "127.0.0.1")
+         objDevice.SetValue("RegistrationName", "127.0.0.1")
+         objAction.SetTargetDevice(objDevice)
+         Dim objContext As New Bean()
+         objContext.SetValue("pluginid", "CtrPh10Plugin")
+         objContext.SetValue("extensionid", "DeviceSetting")
+         objContext.SetValue("actionid", "Open")
+         objAction.Init(objContext, New Bean())
+         objAction.Execute(objParent)
+         ' The load runs on a worker thread; its end (endLoad, on this thread) lets the window close again.
+         If blnWait Then WaitUntil(Function() objView.CanClose OrElse objView.IsDisposed)
+         Return objView
+      End Function
+
+      ''' <summary>Lets this thread's window messages run until fnDone holds (at most a minute).</summary>
+      Protected Shared Sub WaitUntil(ByVal fnDone As Func(Of Boolean))
+         Dim dtmEnd As Date = Now.AddSeconds(60)
+         Do Until fnDone()
+            Assert.True(Now < dtmEnd, "timed out")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+         Loop
+      End Sub
+
+      ''' <summary>The device data the window shows and edits.</summary>
+      Protected Shared Function DeviceOf(ByVal objView As FDeviceView) As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
+         Return CType(GetType(FDeviceView).GetField("m_DeviceInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice)
+      End Function
+
+      ''' <summary>Presses the button of that name on the dialog of that name.</summary>
+      Protected Shared Function Press(ByVal objForm As Form, ByVal strForm As String, ByVal strButton As String) As Boolean
+         If objForm.Name <> strForm Then Return False
+         Dim objButton As Button = CType(objForm.Controls.Find(strButton, True).Single(), Button)
+         objForm.BeginInvoke(New MethodInvoker(AddressOf objButton.PerformClick))
+         Return True
+      End Function
+
+      ''' <summary>Every node of the tree, depth first.</summary>
+      Protected Shared Function AllNodes(ByVal objNodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+         Return objNodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+      End Function
+
+      ''' <summary>Selects the window's tree node of that function and returns the control of that name in the panel it shows.</summary>
+      Protected Shared Function ShowPanel(Of T As Control)(ByVal objView As FDeviceView, ByVal eFunction As CCtrPh10PluginTypes.FunctionTreeNodeType, ByVal strControl As String) As T
+         Dim objTree As TreeView = CType(objView.Controls.Find("treFunc", True).Single(), TreeView)
+         objTree.SelectedNode = AllNodes(objTree.Nodes).Single(Function(n) eFunction.Equals(n.Tag))
+         Return CType(objView.Controls.Find(strControl, True).Single(), T)
+      End Function
+
+      ''' <summary>The texts of a list row, column by column.</summary>
+      Protected Shared Function Texts(ByVal objItem As ListViewItem) As String()
+         Return objItem.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text).ToArray()
       End Function
 
    End Class

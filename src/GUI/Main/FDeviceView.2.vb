@@ -452,8 +452,12 @@ Namespace GUI.Main
          ' The item number comes from PROGRESS_VALUE, which is 10, so this is item 10, between 9
          ' and 11. Changing that constant moves this node to another item.
          nodeLevel_1 = AddNode(nodeLevel_0, PROGRESS_VALUE, 34)
+         nodeLevel_1 = AddNode(nodeLevel_0, 61, 64)
          nodeLevel_1 = AddNode(nodeLevel_0, 11, 35)
          nodeLevel_1 = AddNode(nodeLevel_0, 12, 36)
+         If m_ParameterInfo.IsSupportPrefixSuffix(m_DeviceInfo) Then
+            nodeLevel_1 = AddNode(nodeLevel_0, 13, 37)
+         End If
 
          Return nodeLevel_0
 
