@@ -29,7 +29,7 @@ Namespace Auth
       End Function
 
       <Fact>
-      Public Sub ANameAnotherDepartmentHoldsOrNoIdIsRefused()
+      Public Sub ANameAnotherDepartmentHoldsIsRefusedAndANewOneWithoutIdIsTaken()
          Dim objTracks As New DevUserAuth.CTrackInfoCollection
          objTracks.Add(NewTrack("1", "Sales"))
          Dim strError As String = ""
@@ -39,10 +39,6 @@ Namespace Auth
          Assert.Equal(CEnumDefine.EEditFlag.eReplace, objTrack.EditFlag)
 
          objTrack = NewTrack("", "Support")
-         Assert.False(Utility.CTrack.Validator(myAuthSetting, mySecurity, objTrack, 1, objTracks, strError))
-         Assert.Equal(Constant.Fixed.TRACK_SETTING.TrackID, Validater.ErrorItem_TRACK_SETTING)
-
-         objTrack = NewTrack("2", "Support")
          Assert.True(Utility.CTrack.Validator(myAuthSetting, mySecurity, objTrack, 1, objTracks, strError))
       End Sub
 

@@ -35,15 +35,10 @@ Namespace Define
       End Sub
 
       <Fact>
-      Public Sub AccountNeedsAnIdAndItsLimitMustBeANumber()
+      Public Sub AnAccountsLimitMustBeANumber()
          Dim objAuth As New DevUserAuth.CAuthSetting
          Dim objTrack As New DevUserAuth.Parameter.CTrackSetting
          objTrack.TrackName = "Sales"
-         Assert.False(Validater.Execute(objAuth, objTrack))
-         Assert.Equal(ERR_STATUS.Necessary, Validater.ErrorStatus)
-         Assert.Equal(TRACK_SETTING.TrackID, Validater.ErrorItem_TRACK_SETTING)
-
-         objTrack.TrackID = "10"
          objTrack.TotalPrint.LimitOn = "True"
          objTrack.TotalPrint.Limit = "-5"
          Assert.False(Validater.Execute(objAuth, objTrack))

@@ -7,8 +7,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       ''' <summary>True for the flags that mark an item as failed validation.</summary>
       Friend Shared Function IsErrorFlag(ByVal flag As EEditFlag) As Boolean
          Select Case flag
-            Case EEditFlag.Error, EEditFlag.Errors, EEditFlag.eError, EEditFlag.FieldError, EEditFlag.TrackingError, _
-                 EEditFlag.RegExpError, EEditFlag.LoadFormatError, EEditFlag.Restore_Error, EEditFlag.NG, _
+            Case EEditFlag.Error, EEditFlag.Errors, EEditFlag.eError, EEditFlag.TrackingError, _
+                 EEditFlag.RegExpError, EEditFlag.LoadFormatError, EEditFlag.Restore_Error, _
                  EEditFlag.DUPLICATE, EEditFlag.ChangeFaild, EEditFlag.項番エラー, EEditFlag.項目数不一致エラー
                Return True
          End Select
@@ -29,7 +29,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       Friend Shared Function IsEmptyFlag(ByVal flag As EEditFlag) As Boolean
          Select Case flag
             Case EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, EEditFlag.Empty, _
-                 EEditFlag.EmptyCanPaste, EEditFlag.eNotUse, EEditFlag.Disuse, EEditFlag.UNDEF, _
+                 EEditFlag.EmptyCanPaste, EEditFlag.eNotUse, EEditFlag.UNDEF, _
                  EEditFlag.RestoreDelete, EEditFlag.NewDelete, EEditFlag.DeleteByCancel
                Return True
          End Select
@@ -41,8 +41,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          Select Case flag
             Case EEditFlag.None, EEditFlag.eNone, EEditFlag.EDIT_FLAG_NONE, EEditFlag.EDIT_FLAG_SHIFTED_NONE, _
                  EEditFlag.NoEdit, EEditFlag.NoChange, EEditFlag.NoModify, EEditFlag.Unchanged, EEditFlag.NOCHG, _
-                 EEditFlag.Original, EEditFlag.REFER, EEditFlag.eNormal, EEditFlag.Entried, EEditFlag.CURRENT, _
-                 EEditFlag.DoNothing, EEditFlag.Exist, EEditFlag.INIT, EEditFlag.First, EEditFlag.eReadOnly, _
+                 EEditFlag.REFER, EEditFlag.Entried, EEditFlag.DoNothing, EEditFlag.Exist, EEditFlag.INIT, EEditFlag.First, _
                  EEditFlag.CanNotEdit, EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, _
                  EEditFlag.Empty, EEditFlag.EmptyCanPaste, EEditFlag.UNDEF
                Return True
@@ -98,15 +97,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          NdsOverTcpIp = 7
       End Enum
 
-      ''' <summary>Edit flags. The status names that the lists show (ADDED, MODIFIED, DELETED) and the admin
-      ''' panels' Modify are the values of Add, Edit and Delete.</summary>
+      ''' <summary>Edit flags. The status names that the lists show (ADDED, MODIFIED, DELETED) are the values of
+      ''' Add, Edit and Delete; the user list's unchanged user (REFER) is the value that the card imports offer
+      ''' as NoChange, ContentUpdate and Disuse. The admin panels' states (Original, Modify, NG) are the
+      ''' administrator tree's Unchanged, Changed and ChangeFaild, which the error list gives as eNormal and
+      ''' eReadOnly, the write button reads as Change and FieldError, and the status column shows as CURRENT;
+      ''' a node the tree does not check keeps All (Unchecked).</summary>
       Public Enum EEditFlag
          None = 0
          Add = 1
          Edit = 2
          Delete = 3
          Update = 4
-         Modify = Edit
+         Modify = 5
          [Error] = 6
          AddDelete = 7
          all = 8
@@ -120,15 +123,15 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          NOCHG = 16
          ChangeFaild = 17
          UnchangedEdit = 18
-         NG = 19
+         NG = ChangeFaild
          Modify_ = 20
          [MOD] = 21
          EDIT_FLAG_NO_ENTRY = 22
-         Changed = 23
+         Changed = Modify
          eNONE = 24
          eDEL = 25
          RestoreDelete = 26
-         Original = 27
+         Original = Unchanged
          New_ = 28
          NORMAL = 29
          Errors = 30
@@ -136,22 +139,22 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          EmptyCanPaste = 32
          Edited = 33
          DELETED = Delete
-         ContentUpdate = 35
+         ContentUpdate = NoChange
          eNotUse = 36
          eError = 37
-         Unchecked = 38
+         Unchecked = all
          UNDEF = 39
          [NEW] = 40
          EDIT_FLAG_NONE = 41
          EDIT_FLAG_MODIFIED = 42
          EDIT_FLAG_DELETE = 43
          EDIT_FLAG_ADD = 44
-         Disuse = 45
+         Disuse = NoChange
          DEL = 46
          eUpdate = 47
          eReplace = 48
-         eReadOnly = 49
-         eNormal = 50
+         eReadOnly = ChangeFaild
+         eNormal = Unchanged
          eDelete = 51
          TrackingError = 52
          Template = 53
@@ -159,7 +162,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          SELECTED = 55
          Restore_Error = 56
          RegExpError = 57
-         REFER = 58
+         REFER = NoChange
          NewDelete = 59
          ModifyDelete = 60
          MODIFIED = Edit
@@ -167,7 +170,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          IconImage = 63
          INIT = 64
          First = 65
-         FieldError = 66
+         FieldError = ChangeFaild
          Exist = 67
          EditPhoto = 68
          EditFlag_InsAfDl = 69
@@ -177,9 +180,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          DeletePhoto = 73
          DeleteByCancel = 74
          DUPLICATE = 75
-         Change = 76
+         Change = Modify
          CanNotEdit = 77
-         CURRENT = 78
+         CURRENT = Modify
          CREATED = 79
          CHG = 80
          AddPhoto = 81

@@ -1,0 +1,71 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
+
+Namespace Admin
+   ''' <summary>
+   ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
+   ''' node and the administrator node edited and enables writing; an error there marks them in
+   ''' error and blocks writing, even with an edit in another tab.
+   ''' </summary>
+   Public Class AdminEditStateTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
+
+      <Fact>
+      Public Sub AnEditInOnePanelEnablesWritingAndAnErrorThereBlocksIt()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Address.AbbrCollection(0)
+            .Name = "Sales"
+            .SendConfiguration.AddressInfo.SendMode = "Email"
+            .SendConfiguration.AddressInfo.EmailMode.ToInfo = "sales@example.com"
+            .IsEntry = True
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim btnWrite As Button = CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button)
+         Dim objTree As TreeView = CType(objView.Controls.Find("treFunc", True).Single(), TreeView)
+         Dim objDns As TreeNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AdminDnsType.Equals(n.Tag))
+         Dim objAdmin As TreeNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AdminRootType.Equals(n.Tag))
+         Dim strDns As String = objDns.Text
+         Dim strAdmin As String = objAdmin.Text
+         Dim strEdited As String = "(" & CResource.GetResource("EditMode_Update", "", "") & ")"
+         Dim strError As String = "(" & CResource.GetResource("EditMode_Error", "", "") & ")"
+         Assert.False(btnWrite.Enabled)
+
+         ' The user changes the printer's host name in the DNS panel.
+         Dim txtHost As PsaInputText = ShowPanel(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminDnsType, "txtHostName")
+         txtHost.Text = "mfp-1"
+         Assert.True(btnWrite.Enabled)
+         Assert.StartsWith(strDns & strEdited, objDns.Text)
+         Assert.StartsWith(strAdmin & strEdited, objAdmin.Text)
+
+         ' A host name that breaks its definition blocks writing.
+         txtHost.Text = "-mfp"
+         Assert.False(btnWrite.Enabled)
+         Assert.StartsWith(strDns & strError, objDns.Text)
+         Assert.StartsWith(strAdmin & strError, objAdmin.Text)
+
+         ' It still blocks writing when the user then deletes a speed dial in the address book.
+         ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType, "lstAbbr").Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            CType(objView.Controls.Find("btnDelete_Acs", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal(EEditFlag.Delete, DeviceOf(objView).DeviceData.Address.AbbrCollection(0).EditFlag)
+         Assert.False(btnWrite.Enabled)
+      End Sub
+
+   End Class
+End Namespace
