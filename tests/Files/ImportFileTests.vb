@@ -10,7 +10,8 @@ Namespace Files
    ''' <summary>
    ''' "Import speed dials from a file" and "from an old device's file" as the File menu runs them
    ''' (CFileAccess through the window to the host's import libraries): the entries of the file
-   ''' fill the empty slots, and a file with a bad line is reported and adds nothing.
+   ''' fill the empty slots, the options asked for (FFileImportOptionSetting) go into the entries,
+   ''' and a file with a bad line is reported and adds nothing.
    ''' </summary>
    Public Class ImportFileTests
       Implements IDisposable
@@ -96,6 +97,38 @@ Namespace Files
             Assert.Equal("sales@example.com", .SendConfiguration.AddressInfo.EmailMode.ToInfo)
             Assert.Equal(CEnumDefine.EEditFlag.Add, .EditFlag)
          End With
+      End Sub
+
+      <Fact>
+      Public Sub TheOptionsChosenForFtpEntriesGoIntoThemAndACancelAddsNothing()
+         myDevice.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.Scan = "True"
+         File.WriteAllLines(myFile, {"NAME" & vbTab & "SENDMODE" & vbTab & "FTP_ADDRESS", "Scans" & vbTab & "FTP" & vbTab & "ftp.example.com"})
+         ' The option dialog (FFileImportOptionSetting) asks for what the file does not carry: passive mode on.
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Act(Function(objForm As Form)
+                              If objForm.Name <> "FFileImportOptionSetting" Then Return False
+                              CType(objForm.Controls.Find("chkFtpPASV_Acs", True)(0), CheckBox).Checked = True
+                              Return True
+                           End Function)
+            objAnswers.Button("OK")
+            Assert.Equal("", myAccess.LoadAbbrFromFile(0, 0, myDevice, 0))
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With myDevice.DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo
+            Assert.Equal("ftp.example.com", .FtpServerMode.Address)
+            Assert.True(.FtpServerMode.IsPassive)
+            Assert.False(.FtpServerMode.IsProxy)
+         End With
+
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Act(Function(objForm As Form) objForm.Name = "FFileImportOptionSetting")
+            objAnswers.Button("Cancel")
+            Assert.Equal("Message_CancelDataLoad", myAccess.LoadAbbrFromFile(0, 0, myDevice, 0))
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.Equal(CEnumDefine.EEditFlag.EmptyCanPaste, myDevice.DeviceData.Address.AbbrCollection(1).EditFlag)
       End Sub
 
    End Class

@@ -6,8 +6,9 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 
 Namespace Files
    ''' <summary>
-   ''' "Save the speed dials as tab text" from the File menu (CFileAccess.SaveTabTextAbbr): one row
-   ''' a registered entry under the header, unregistered slots and passwords left out.
+   ''' "Save the speed dials / users / departments as tab text" from the File menu
+   ''' (CFileAccess.SaveTabTextAbbr, SaveTabTextUser, SaveTabTextTrack): one row a registered entry
+   ''' under the header, unregistered slots and the speed dials' passwords left out.
    ''' </summary>
    Public Class TabTextTests
       Implements IDisposable
@@ -50,6 +51,94 @@ Namespace Files
          Assert.Equal("Share", aryLines(2).Split(ControlChars.Tab)(0))
          Assert.Contains("fileserver", aryLines(2).Split(ControlChars.Tab))
          Assert.DoesNotContain("hidden-password", File.ReadAllText(myFile))
+      End Sub
+
+      ''' <summary>The file written, without empty lines, split into its columns.</summary>
+      Private Function SavedRows() As String()()
+         Return File.ReadAllLines(myFile, System.Text.Encoding.Default).Where(Function(l) l <> "").Select(Function(l) l.Split(ControlChars.Tab)).ToArray()
+      End Function
+
+      <Fact>
+      Public Sub TheRegisteredUsersAreWrittenWithTheirLimitsAndCounters()
+         Dim objUsers As New Device.UserAuth.CUserInfoCollection
+         Dim objAlice As New Device.UserAuth.CUserInfo With {.IsEntry = True}
+         objAlice.AuthUserSetting.UserName = "alice"
+         objAlice.AuthUserSetting.ServerName = "ldap1"
+         objAlice.AuthUserSetting.Address = "alice@example.com"
+         objAlice.AuthUserSetting.TotalPrint.IsLimitOn = True
+         objAlice.AuthUserSetting.TotalPrint.Limit = "500"
+         objAlice.AuthCounter.TotalCounterList.Add(New Device.UserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "12"})
+         objAlice.AuthCounter.ScanFaxCounterList.Add(New Device.UserAuth.Parameter.CTypeCounter With {.CounterType = "FaxSend", .Count = "3"})
+         Dim objEmpty As New Device.UserAuth.CUserInfo With {.IsEntry = False}
+         objEmpty.AuthUserSetting.UserName = "unregistered"
+         objUsers.Add(objAlice)
+         objUsers.Add(objEmpty)
+
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Button("OK")
+            ' Under server authentication a server column follows the name.
+            CFileAccess.SaveTabTextUser(objUsers, New PluginGui.CParameterInfo(New CDeviceManagementInfo, "Title", "", "", New CDevice), True)
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+
+         Dim aryRows As String()() = SavedRows()
+         Assert.Equal(2, aryRows.Length)
+         Assert.Equal(43, aryRows(0).Length)
+         Assert.Equal(New String() {"alice", "ldap1", "alice@example.com", "500"}, aryRows(1).Take(4).ToArray())
+         Assert.Equal(43, aryRows(1).Length)
+         Assert.Equal("12", aryRows(1)(6))
+         Assert.Equal("3", aryRows(1)(42))
+      End Sub
+
+      <Fact>
+      Public Sub TheRegisteredDepartmentsAreWrittenByPasswordOrByName()
+         Dim objTracks As New Device.UserAuth.CTrackInfoCollection
+         Dim objSales As New Device.UserAuth.CTrackInfo With {.IsEntry = True}
+         objSales.TrackSetting.TrackName = "Sales"
+         objSales.TrackSetting.TrackPassword = "1234"
+         objSales.TrackSetting.TrackInfo = "Second floor"
+         objSales.TrackSetting.BwPrint.IsLimitOn = True
+         objSales.TrackSetting.BwPrint.Limit = "300"
+         objSales.TrackCounter.CopyCounterList.Add(New Device.UserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "7"})
+         Dim objEmpty As New Device.UserAuth.CTrackInfo With {.IsEntry = False}
+         objEmpty.TrackSetting.TrackName = "Unregistered"
+         objTracks.Add(objSales)
+         objTracks.Add(objEmpty)
+         Dim objAuthSetting As New Device.UserAuth.CAuthSetting
+         Dim objInfo As New PluginGui.CParameterInfo(New CDeviceManagementInfo, "Title", "", "", New CDevice)
+
+         ' Departments known by password: password and information, then the limits and counters.
+         objAuthSetting.TrackMode.TrackType = "Password"
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Button("OK")
+            CFileAccess.SaveTabTextTrack(objTracks, objInfo, objAuthSetting)
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Dim aryRows As String()() = SavedRows()
+         Assert.Equal(2, aryRows.Length)
+         Assert.Equal(42, aryRows(0).Length)
+         Assert.Equal(New String() {"1234", "Second floor"}, aryRows(1).Take(2).ToArray())
+         Assert.Equal("300", aryRows(1)(4))
+         Assert.Equal("7", aryRows(1)(17))
+         Assert.Equal(42, aryRows(1).Length)
+
+         ' Departments known by name: the name alone.
+         File.Delete(myFile)
+         objAuthSetting.TrackMode.TrackType = "None"
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Button("OK")
+            CFileAccess.SaveTabTextTrack(objTracks, objInfo, objAuthSetting)
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         aryRows = SavedRows()
+         Assert.Equal(2, aryRows.Length)
+         Assert.Equal(41, aryRows(0).Length)
+         Assert.Equal("Sales", aryRows(1)(0))
+         Assert.Equal("300", aryRows(1)(3))
+         Assert.Equal(41, aryRows(1).Length)
       End Sub
 
    End Class

@@ -1,0 +1,131 @@
+Imports System.Reflection
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
+Imports DevUserAuth = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
+Imports DevEditFlag = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag
+
+Namespace Files
+   ''' <summary>
+   ''' The File menu's card imports on the users read from a printer that authenticates by FeliCa
+   ''' card: IC card files, HID card numbers (H10301, H10302, H10304) and cards read one after
+   ''' another through the reader give the users named in them their card data.
+   ''' </summary>
+   Public Class CardImportTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Private ReadOnly myFile As String = Path.Combine(myFolder, "cards.txt")
+      Private myView As FDeviceView
+
+      Public Sub New()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData
+            .DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.DeviceAuthMethod = "CardAuth"
+            .DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType = "Felica"
+            .Authentication.AuthCapability.MaxEntry = "100"
+            For Each strName As String In {"alice", "bob"}
+               Dim objUser As New DevUserAuth.CUserInfo
+               objUser.AuthUserSetting.UserName = strName
+               .Authentication.UserCollection.Add(objUser)
+            Next
+         End With
+         objPrinter.Save()
+
+         ' The window as the host opens it, after its first load, with the user list chosen.
+         myView = OpenWindow(objPlugin)
+         Dim objTree As TreeView = CType(myView.Controls.Find("treFunc", True).Single(), TreeView)
+         objTree.SelectedNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType.Equals(n.Tag))
+      End Sub
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
+
+      Private Function User(ByVal strName As String) As DevUserAuth.CUserInfo
+         Return DeviceOf(myView).DeviceData.Authentication.UserCollection.Cast(Of DevUserAuth.CUserInfo)().Single(Function(u) u.AuthUserSetting.UserName = strName)
+      End Function
+
+      ''' <summary>
+      ''' Chooses the File menu item of that name, picks the file of those lines and presses OK on the
+      ''' message that follows (and on a second one, so that an import that goes on after refusing
+      ''' the file fails the test instead of waiting).
+      ''' </summary>
+      Private Sub ImportFile(ByVal strMenu As String, ByVal ParamArray aryLines As String())
+         File.WriteAllLines(myFile, aryLines)
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Button("OK")
+            objAnswers.Button("OK")
+            Click(strMenu)
+         End Using
+      End Sub
+
+      Private Sub Click(ByVal strMenu As String)
+         CType(GetType(FDeviceView).GetProperty(strMenu, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(myView, Nothing), ToolStripMenuItem).PerformClick()
+      End Sub
+
+      <Fact>
+      Public Sub AnICCardFileGivesTheNamedUsersTheirCardsAndARepeatedCardIsAnError()
+         ImportFile("mnuFileImportFromICCardFile", "alice" & vbTab & "0123456789abcdef", "carol" & vbTab & "1111111111111111", "bob" & vbTab & "0123456789ABCDEF")
+         With User("alice")
+            Assert.Equal("0123456789ABCDEF", .UserAuthData.AuthData)
+            Assert.Equal("Felica", .UserAuthData.CardType)
+            Assert.Equal("CardAuth", .UserAuthData.DeviceAuthMethod)
+            Assert.False(.IsError)
+         End With
+         ' bob's card is alice's: the card is given but the user is in error.
+         Assert.Equal("0123456789ABCDEF", User("bob").UserAuthData.AuthData)
+         Assert.True(User("bob").IsError)
+      End Sub
+
+      <Fact>
+      Public Sub AnICCardFileWithABadLineIsRefusedAndChangesNoUser()
+         ImportFile("mnuFileImportFromICCardFile", "alice" & vbTab & "0123456789ABCDEF", "bob" & vbTab & "0123")
+         Assert.Equal("", User("alice").UserAuthData.AuthData)
+         Assert.Equal(DevEditFlag.REFER, User("alice").EditFlag)
+      End Sub
+
+      ''' <summary>Each HID format makes its Wiegand frame from the facility code and the card number.</summary>
+      <Theory>
+      <InlineData("mnuFileImportFromH10301File", "18", "4660", "0000000002242469")>
+      <InlineData("mnuFileImportFromH10302File", "", "123456789", "000000100EB79A2A")>
+      <InlineData("mnuFileImportFromH10304File", "1234", "56789", "000000104D21BBAA")>
+      Public Sub AHidCardFileGivesTheNamedUserTheCardsFrame(ByVal strMenu As String, ByVal strFacility As String, ByVal strNumber As String, ByVal strFrame As String)
+         ImportFile(strMenu, "bob" & vbTab & strFacility & vbTab & strNumber)
+         With User("bob")
+            Assert.Equal(strFrame, .UserAuthData.AuthData)
+            Assert.Equal("Felica", .UserAuthData.CardType)
+            Assert.False(.IsError)
+         End With
+         Assert.Equal("", User("alice").UserAuthData.AuthData)
+      End Sub
+
+      <Fact>
+      Public Sub CardsReadOneAfterAnotherGoToTheirUsers()
+         Using objAnswers As New DialogAnswers
+            objAnswers.Act(Function(objDialog As Form)
+                              Dim objGrid As DataGridView = objDialog.Controls.OfType(Of DataGridView)().FirstOrDefault()
+                              If objGrid Is Nothing Then Return False
+                              For Each objRow As DataGridViewRow In objGrid.Rows
+                                 If CStr(objRow.Cells(1).Value) = "bob" Then objRow.Cells(2).Value = "FEDCBA9876543210"
+                              Next
+                              Return True
+                           End Function)
+            objAnswers.Button("OK")
+            Click("mnuFileImportFromICCardFileSerial")
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With User("bob")
+            Assert.Equal("FEDCBA9876543210", .UserAuthData.AuthData)
+            Assert.Equal("Felica", .UserAuthData.CardType)
+            Assert.Equal("CardAuth", .UserAuthData.DeviceAuthMethod)
+         End With
+         Assert.Equal("", User("alice").UserAuthData.AuthData)
+      End Sub
+
+   End Class
+End Namespace
