@@ -102,7 +102,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       ''' as NoChange, ContentUpdate and Disuse. The admin panels' states (Original, Modify, NG) are the
       ''' administrator tree's Unchanged, Changed and ChangeFaild, which the error list gives as eNormal and
       ''' eReadOnly, the write button reads as Change and FieldError, and the status column shows as CURRENT;
-      ''' a node the tree does not check keeps All (Unchecked).</summary>
+      ''' a node the tree does not check keeps All (Unchecked). The speed-dial list's entry as read (Entried) and
+      ''' empty slot (EmptyCanPaste) are the values a load and the local file give them: None and AddDelete.</summary>
       Public Enum EEditFlag
          None = 0
          Add = 1
@@ -135,8 +136,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          New_ = 28
          NORMAL = 29
          Errors = 30
-         Entried = 31
-         EmptyCanPaste = 32
+         Entried = None
+         EmptyCanPaste = AddDelete
          Edited = 33
          DELETED = Delete
          ContentUpdate = NoChange
