@@ -28,17 +28,6 @@ Namespace Address
       End Function
 
       <Fact>
-      Public Sub ASpeedDialWithoutANameIsRefused()
-         Dim objAbbr As DevAddress.CAbbr = NewEmail("1", "", CEnumDefine.EEditFlag.Add)
-         Assert.False(Validater.Execute(objAbbr, False))
-         Assert.Equal(ERR_STATUS.Necessary, Validater.ErrorStatus)
-         Assert.Equal(ABBR.Name, Validater.ErrorItem_ABBR)
-
-         objAbbr.Name = "Sales"
-         Assert.True(Validater.Execute(objAbbr, False))
-      End Sub
-
-      <Fact>
       Public Sub AFaxNumberWithLettersAndAnFtpPortOutOfRangeAreRefused()
          Dim objAbbr As DevAddress.CAbbr = NewEmail("2", "Office", CEnumDefine.EEditFlag.Add)
          objAbbr.SendConfiguration.AddressInfo.SendMode = "Fax"

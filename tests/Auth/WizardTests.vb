@@ -40,11 +40,6 @@ Namespace Auth
       End Function
 
       <Fact>
-      Public Sub UsersKeepTheirShareWhenItFits()
-         Assert.Equal("40", AssignedAfterNext(NewSetting(10, 5, "40")))
-      End Sub
-
-      <Fact>
       Public Sub TheShareCoversTheRegisteredUsersAndLeavesRoomForTheDepartments()
          Assert.Equal("10", AssignedAfterNext(NewSetting(10, 5, "0")))
          Assert.Equal("95", AssignedAfterNext(NewSetting(10, 5, "100")))

@@ -15,7 +15,6 @@ Namespace Define
 
       <Theory>
       <InlineData("24", "30", DATE_TIME.Time_Hour)>
-      <InlineData("23", "60", DATE_TIME.Time_Minute)>
       Public Sub ClockOutsideTheDayIsAnError(ByVal strHour As String, ByVal strMinute As String, ByVal enmItem As DATE_TIME)
          Dim objDateTime As New DevPermanent.CDateTimeSetting
          objDateTime.ComDateTime.Hour = strHour

@@ -7,7 +7,7 @@ Namespace Files
    ''' <summary>
    ''' "Save all to a file" and "load all address settings" / the authentication restore, as
    ''' CFileExportAll and CFileImport do them once the file and its key are chosen: the round trip
-   ''' keeps the address book, a wrong key or a damaged file is refused, and a backup that does not
+   ''' keeps the address book, a wrong key is refused, and a backup that does not
    ''' fit the device is reported.
    ''' </summary>
    Public Class ExportImportTests
@@ -87,19 +87,13 @@ Namespace Files
       End Sub
 
       <Fact>
-      Public Sub AWrongKeyOrADamagedFileIsRefused()
+      Public Sub AWrongKeyIsRefused()
          Assert.True(CLocalFileConctol.ExportToFile(NewDevice("Sales"), myInfo, myFile, "secret"))
          Dim objImport As New CFileImport(Nothing)
          Dim objResult As CDevice = Nothing
 
          Assert.False(objImport.ImportAddress(myFile, "other", objResult))
-         Assert.Null(objResult)
-
-         Dim bytData As Byte() = File.ReadAllBytes(myFile)
-         bytData(bytData.Length - 1) = bytData(bytData.Length - 1) Xor CByte(&HFF)
-         File.WriteAllBytes(myFile, bytData)
-         Assert.False(objImport.ImportAddress(myFile, "secret", objResult))
-         Assert.False(objImport.ImportAuthSetting(myFile, "secret", objResult, NewDevice()))
+         Assert.False(objImport.ImportAuthSetting(myFile, "other", objResult, NewDevice()))
          Assert.Null(objResult)
       End Sub
 

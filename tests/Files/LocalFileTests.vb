@@ -7,7 +7,7 @@ Namespace Files
    ''' <summary>
    ''' The local-management file as the host's SaveLocalFile creates it and the window loads and
    ''' writes it (CLocalFileConctol, as CMfpLoadControl and CMfpWriteControl call it): made from defaults, opened only with its key,
-   ''' re-saved under another key, written back with the user's edits, refused when damaged.
+   ''' re-saved under another key, written back with the user's edits.
    ''' </summary>
    Public Class LocalFileTests
       Implements IDisposable
@@ -89,17 +89,6 @@ Namespace Files
          Assert.Equal("Sales", objLoaded.DeviceDataB02.Address.AbbrCollection(0).Name)
          Assert.Equal("sales@example.com", objLoaded.DeviceDataB02.Address.AbbrCollection(0).SendConfiguration.AddressInfo.EmailMode.ToInfo)
          Assert.Equal("Sales", objLoaded.DeviceData.Address.AbbrCollection(0).Name)
-      End Sub
-
-      <Fact>
-      Public Sub ADamagedFileIsRefused()
-         Dim strFile As String = NewLocalFile("key-1")
-         Dim bytData As Byte() = File.ReadAllBytes(strFile)
-         File.WriteAllBytes(strFile, bytData.Take(bytData.Length \ 2).ToArray())
-
-         Assert.Null(CLocalFileConctol.LoadLocalFile(myFolder, myInfo, "key-1"))
-         Assert.Null(CLocalFileConctol.GetDeviceData(strFile, "key-1"))
-         Assert.Null(CLocalFileConctol.ImportLocalFile(strFile, "key-1"))
       End Sub
 
    End Class

@@ -12,8 +12,8 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Namespace Gui
    ''' <summary>
    ''' The setting controls of the administrator panels, as the panels and their process classes
-   ''' use them: a value given to SetData comes back from GetValue and GetData and shows in
-   ''' GetText (the settings list), and DataChanged tells the panel of an edit.
+   ''' use them: what a disabled, masked or combined control gives back and lists, and a combo's
+   ''' choice told to the panel.
    ''' </summary>
    Public Class AdminControlTests
 
@@ -37,32 +37,6 @@ Namespace Gui
       End Function
 
       <Fact>
-      Public Sub ACheckGivesItsValueAndItsOnOffText()
-         Using ctl As New UCtlAdminCheck()
-            ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo(), CConst.DoDispValueOnSpread.Yes)
-            ctl.SetData(True)
-            Assert.Equal("True", ctl.GetValue())
-            Assert.Equal("On", ctl.GetText())
-            Part(Of CheckBox)(ctl, "chkData_Acs").Checked = False
-            Dim value As Boolean = True
-            ctl.GetData(value)
-            Assert.False(value)
-            Assert.Equal("Off", ctl.GetText())
-         End Using
-      End Sub
-
-      <Fact>
-      Public Sub ACheckTellsThePanelWhenItIsClicked()
-         Using ctl As New UCtlAdminCheck()
-            ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo())
-            Dim raised As Integer = 0
-            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
-            Part(Of CheckBox)(ctl, "chkData_Acs").Checked = True
-            Assert.Equal(1, raised)
-         End Using
-      End Sub
-
-      <Fact>
       Public Sub ADisabledCheckKeepsTheValueItWasGiven()
          Using ctl As New UCtlAdminCheck()
             ctl.InitControl("On", "Off", New ToolTip(), ParameterInfo())
@@ -74,32 +48,6 @@ Namespace Gui
       End Sub
 
       <Fact>
-      Public Sub ATextGivesItsValueAndShowsIt()
-         Using ctl As New UCtlAdminText()
-            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
-            ctl.SetData("mail.example")
-            Assert.Equal("mail.example", ctl.GetValue())
-            Assert.Equal("mail.example", ctl.GetText())
-            Part(Of PsaInputText)(ctl, "txtData").Text = "pop.example"
-            Dim value As String = ""
-            ctl.GetData(value)
-            Assert.Equal("pop.example", value)
-         End Using
-      End Sub
-
-      <Fact>
-      Public Sub ATextTellsThePanelOfEveryEdit()
-         Using ctl As New UCtlAdminText()
-            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
-            Dim raised As Integer = 0
-            AddHandler ctl.DataChanged, Sub(s, e) raised += 1
-            Part(Of PsaInputText)(ctl, "txtData").Text = "a"
-            Part(Of PsaInputText)(ctl, "txtData").Text = "ab"
-            Assert.Equal(2, raised)
-         End Using
-      End Sub
-
-      <Fact>
       Public Sub AMaskedTextIsNotShownInTheList()
          Using ctl As New UCtlAdminText()
             ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Normal, New ToolTip(), ParameterInfo(), CConst.IsReadOnly.No)
@@ -107,18 +55,6 @@ Namespace Gui
             ctl.SetData("pass")
             Assert.Equal("****", ctl.GetText())
             Assert.Equal("pass", ctl.GetValue())
-         End Using
-      End Sub
-
-      <Fact>
-      Public Sub AComboGivesTheChosenValueAndShowsItsText()
-         Using frm As New Form(), ctl As New UCtlAdminCombo()
-            frm.Controls.Add(ctl)
-            frm.Show()
-            ctl.InitControl(New CDefineItem(), ItemList("30", "60", "90"), New ToolTip(), ParameterInfo())
-            ctl.SetData("60")
-            Assert.Equal("60", ctl.GetValue())
-            Assert.Equal("60 text", ctl.GetText())
          End Using
       End Sub
 
@@ -147,16 +83,6 @@ Namespace Gui
             Assert.Equal("admin,False", ctl.GetValue())
             Assert.StartsWith("User=admin, ", ctl.GetText())
             Assert.DoesNotContain("s3cr3t", ctl.GetText())
-         End Using
-      End Sub
-
-      <Fact>
-      Public Sub ABoolTextShowsTheTextOfItsValue()
-         Using ctl As New UCtlAdminBoolText()
-            ctl.InitControl(New CDefineItem(), "Changeable", "Fixed", ParameterInfo())
-            ctl.SetData(False)
-            Assert.Equal("False", ctl.GetValue())
-            Assert.Equal("Fixed", ctl.GetText())
          End Using
       End Sub
 

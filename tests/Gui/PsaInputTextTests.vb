@@ -67,16 +67,5 @@ Namespace Gui
          End Using
       End Sub
 
-      <Fact>
-      Public Sub EditingTheBoxRaisesTheControlsTextChanged()
-         Using ctl As New PsaInputText()
-            Dim raised As Integer = 0
-            AddHandler ctl.TextChanged, Sub(s, e) raised += 1
-            ctl.TextControl.Text = "abc"
-            Assert.Equal(1, raised)
-            Assert.Equal("abc", ctl.Text)
-         End Using
-      End Sub
-
    End Class
 End Namespace

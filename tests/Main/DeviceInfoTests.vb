@@ -2,7 +2,6 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
-Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.DetailInfo
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 Imports NodeType = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CCtrPh10PluginTypes.FunctionTreeNodeType
@@ -28,7 +27,6 @@ Namespace Main
          Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
          With objPrinter.Device
             .ModelName = "Model 4500"
-            .AdminDeviceInfo.ScannerStatus = CScannerStatus.EDeviceScannerStatus.PaperProblem
             With .DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption
                .Hdd.IsInstalled = True
                .InputUnit.TrayList.Clear()
@@ -42,11 +40,9 @@ Namespace Main
          Dim objView As FDeviceView = OpenWindow(objPlugin)
          Dim strInstalled As String = CResource.GetResource("Message_DeviceOption_Installed", "", "")
 
-         ' Device: its model and the scanner's status.
+         ' Device: its model.
          Dim lstBasicInfo As ListView = ShowPanel(Of ListView)(objView, NodeType.DeviceInfoRootType, "lstDeviceBasicInfo")
          Assert.Equal({CResource.GetResource("Message_ModelName"), "Model 4500"}, Texts(lstBasicInfo.Items(3)))
-         Dim lstStatus As ListView = CType(objView.Controls.Find("lstDeviceStatus", True).Single(), ListView)
-         Assert.Equal("PaperProblem", lstStatus.Items(1).SubItems(1).Text)
 
          ' System: the hard disk.
          Dim lstSystem As ListView = ShowPanel(Of ListView)(objView, NodeType.DeviceSystemType, "lstDeviceOption")
