@@ -11,7 +11,6 @@ Namespace DRADEVIO.bt.Library.UserAuth.GUI
       Private grdUsers As New DataGridView()
       Private btnOK As New Button()
       Private btnCancel As New Button()
-      Private m_HelpFolderPath As String = ""
 
       Public Property AuthNoList As System.Collections.Specialized.StringCollection
       Public Property UserNameList As System.Collections.Specialized.StringCollection
@@ -44,9 +43,8 @@ Namespace DRADEVIO.bt.Library.UserAuth.GUI
          Me.CancelButton = btnCancel
       End Sub
 
-      ''' <summary>Keeps the help folder for the help key.</summary>
+      ''' <summary>The help folder for the help key; the stand-in window has no help.</summary>
       Public Sub SetHelpProvider(ByVal helpFolderPath As String)
-         m_HelpFolderPath = helpFolderPath
       End Sub
 
       Protected Overrides Sub OnLoad(ByVal e As EventArgs)

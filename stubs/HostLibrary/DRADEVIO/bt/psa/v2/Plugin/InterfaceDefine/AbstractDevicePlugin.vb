@@ -4,7 +4,8 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
    ''' <summary>
    ''' The base class of a device plug-in. The host sets the folders, crypto key, templates and
    ''' the target device, then asks for the device window. What the plug-in hands back to the
-   ''' host (changed device information, closing, the clipboard) is raised as events here.
+   ''' host (changed device information, closing) is raised as events here; the clipboard is
+   ''' kept here.
    ''' </summary>
    Public MustInherit Class AbstractDevicePlugin
 
@@ -18,8 +19,6 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
       Public Event DeviceManagementChanged(ByVal sender As Object, ByVal info As DeviceManagement.CDeviceManagementInfo)
       ''' <summary>Raised when the plug-in's window for a device closes.</summary>
       Public Event PluginClosed(ByVal sender As Object, ByVal macAddress As String, ByVal hostAddress As String)
-      ''' <summary>Raised when the plug-in puts data on the host's clipboard.</summary>
-      Public Event ClipboardChanged(ByVal sender As Object, ByVal data As Transfer.CDragData)
 
 #Region "What the host sets"
       ''' <summary>The data folder, ending with a path separator.</summary>
@@ -97,7 +96,6 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
       ''' </summary>
       Public Sub AddToClipboard(ByVal data As Transfer.CDragData)
          s_Clipboard = data
-         RaiseEvent ClipboardChanged(Me, data)
       End Sub
 
       ''' <summary>

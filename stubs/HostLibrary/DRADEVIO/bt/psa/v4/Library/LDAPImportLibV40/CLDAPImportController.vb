@@ -117,7 +117,7 @@ Namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
                Dim mail As String = GetValue(found, "mail")
                Dim fax As String = GetValue(found, "facsimileTelephoneNumber")
                entry(EAbbrKey.Name) = name
-               entry(EAbbrKey.SearchKey) = GetSearchKey(name)
+               entry(EAbbrKey.SearchKey) = DRADEVIO.bt.psa.v3.Library.FileImportLibV40.CFileImportController.GetSearchKey(name)
                With Request.AbbrRequestItems.SendModeOptions
                   If mail <> "" AndAlso .Email Then
                      entry(EAbbrKey.SendMode) = "Email"
@@ -160,18 +160,6 @@ Namespace DRADEVIO.bt.psa.v4.Library.LDAPImportLibV40
             End If
          Next
          Return ""
-      End Function
-
-      ''' <summary>
-      ''' The index group of a name by its first letter (Abc ... Wxyz, else Other).
-      ''' </summary>
-      Private Shared Function GetSearchKey(ByVal name As String) As String
-         If name = "" Then Return "Other"
-         Dim first As Char = Char.ToUpperInvariant(name(0))
-         For Each group As String In New String() {"Abc", "Def", "Ghi", "Jkl", "Mno", "Pqrs", "Tuv", "Wxyz"}
-            If group.ToUpperInvariant().IndexOf(first) >= 0 Then Return group
-         Next
-         Return "Other"
       End Function
 
    End Class

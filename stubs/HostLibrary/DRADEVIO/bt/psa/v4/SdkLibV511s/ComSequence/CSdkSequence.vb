@@ -37,7 +37,6 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       End Enum
 
       Protected m_LogFolderPath As String
-      Protected m_DataFolderPath As String
       Protected m_CryptoKey As String
       Protected m_LogFileName As String = "SdkLibV511s.log"
       Protected m_Parent As Form
@@ -53,7 +52,6 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
       Protected Sub New(ByVal logFolderPath As String, ByVal dataFolderPath As String, ByVal cryptoKey As String)
          m_LogFolderPath = logFolderPath
-         m_DataFolderPath = dataFolderPath
          m_CryptoKey = cryptoKey
       End Sub
 

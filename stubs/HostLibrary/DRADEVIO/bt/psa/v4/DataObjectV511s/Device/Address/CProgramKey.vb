@@ -343,53 +343,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
-
-               ''' <summary>The PositionAdjust part of DateStamp.</summary>
-               <Serializable()>
-               Public Class CPositionAdjust
-                  Inherits CDataObject
-
-                  Public Property Horizontal As New CHorizontal()
-                  Public Property Vertical As New CVertical()
-
-                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CHorizontal
-                     Inherits CDataObject
-
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
-
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
-
-                  ''' <summary>The Vertical part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CVertical
-                     Inherits CDataObject
-
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
-
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
-               End Class
             End Class
 
             ''' <summary>The PageStamp part of TextPrintInfo.</summary>
@@ -417,53 +370,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
-
-               ''' <summary>The PositionAdjust part of PageStamp.</summary>
-               <Serializable()>
-               Public Class CPositionAdjust
-                  Inherits CDataObject
-
-                  Public Property Horizontal As New CHorizontal()
-                  Public Property Vertical As New CVertical()
-
-                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CHorizontal
-                     Inherits CDataObject
-
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
-
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
-
-                  ''' <summary>The Vertical part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CVertical
-                     Inherits CDataObject
-
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
-
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
-               End Class
             End Class
 
             ''' <summary>The Stamp part of TextPrintInfo.</summary>
@@ -489,52 +395,52 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
                      Enable = CDataModelCopy.OnText(value)
                   End Set
                End Property
+            End Class
 
-               ''' <summary>The PositionAdjust part of Stamp.</summary>
+            ''' <summary>The PositionAdjust part of DateStamp, PageStamp and Stamp.</summary>
+            <Serializable()>
+            Public Class CPositionAdjust
+               Inherits CDataObject
+
+               Public Property Horizontal As New CHorizontal()
+               Public Property Vertical As New CVertical()
+
+               ''' <summary>The Horizontal part of PositionAdjust.</summary>
                <Serializable()>
-               Public Class CPositionAdjust
+               Public Class CHorizontal
                   Inherits CDataObject
 
-                  Public Property Horizontal As New CHorizontal()
-                  Public Property Vertical As New CVertical()
+                  Public Property Direction As String = ""
+                  Public Property Enable As String = Boolean.FalseString
+                  Public Property Value As String = ""
 
-                  ''' <summary>The Horizontal part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CHorizontal
-                     Inherits CDataObject
+                  Public Property IsEnable() As Boolean
+                     Get
+                        Return CDataModelCopy.IsOn(Enable)
+                     End Get
+                     Set(ByVal value As Boolean)
+                        Enable = CDataModelCopy.OnText(value)
+                     End Set
+                  End Property
+               End Class
 
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
+               ''' <summary>The Vertical part of PositionAdjust.</summary>
+               <Serializable()>
+               Public Class CVertical
+                  Inherits CDataObject
 
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
+                  Public Property Direction As String = ""
+                  Public Property Enable As String = Boolean.FalseString
+                  Public Property Value As String = ""
 
-                  ''' <summary>The Vertical part of PositionAdjust.</summary>
-                  <Serializable()>
-                  Public Class CVertical
-                     Inherits CDataObject
-
-                     Public Property Direction As String = ""
-                     Public Property Enable As String = Boolean.FalseString
-                     Public Property Value As String = ""
-
-                     Public Property IsEnable() As Boolean
-                        Get
-                           Return CDataModelCopy.IsOn(Enable)
-                        End Get
-                        Set(ByVal value As Boolean)
-                           Enable = CDataModelCopy.OnText(value)
-                        End Set
-                     End Property
-                  End Class
+                  Public Property IsEnable() As Boolean
+                     Get
+                        Return CDataModelCopy.IsOn(Enable)
+                     End Get
+                     Set(ByVal value As Boolean)
+                        Enable = CDataModelCopy.OnText(value)
+                     End Set
+                  End Property
                End Class
             End Class
          End Class

@@ -49,22 +49,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          Return False
       End Function
 
-      ''' <summary>True when any item of the list carries an edit flag other than an unchanged one.</summary>
-      Friend Shared Function AnyEdited(ByVal flags As IEnumerable(Of EEditFlag)) As Boolean
-         For Each flag As EEditFlag In flags
-            If Not IsUnchangedFlag(flag) Then Return True
-         Next
-         Return False
-      End Function
-
-      ''' <summary>True when any item of the list carries an error flag.</summary>
-      Friend Shared Function AnyError(ByVal flags As IEnumerable(Of EEditFlag)) As Boolean
-         For Each flag As EEditFlag In flags
-            If IsErrorFlag(flag) Then Return True
-         Next
-         Return False
-      End Function
-
       ''' <summary>The send mode a SendMode text names ("Email", "Fax", "Abbr" ...); None when it names none.</summary>
       Friend Shared Function ToSendModeType(ByVal strSendMode As String) As SendModeType
          Dim result As SendModeType

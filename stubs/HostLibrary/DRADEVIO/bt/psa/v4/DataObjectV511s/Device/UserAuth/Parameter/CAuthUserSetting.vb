@@ -8,7 +8,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property Address As String = ""
       Public Property AuthNo As String = ""
       Public Property BiometricAuthData As String = ""
-      Public Property BoxNumberLimit As New CBoxNumberLimit()
+      Public Property BoxNumberLimit As New Device.UserAuth.Parameter.CUserBoxLimit()
       Public Property BwPrint As New Device.UserAuth.Parameter.CBwPrint()
       Public Property CardAuthData As String = ""
       Public Property ColorPrint As New Device.UserAuth.Parameter.CColorPrint()
@@ -28,24 +28,6 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Function Copy() As CAuthUserSetting
          Return CDataModelCopy.DeepCopy(Me)
       End Function
-
-      ''' <summary>The BoxNumberLimit part of CAuthUserSetting.</summary>
-      <Serializable()>
-      Public Class CBoxNumberLimit
-         Inherits CDataObject
-
-         Public Property Limit As String = ""
-         Public Property LimitOn As String = Boolean.FalseString
-
-         Public Property IsLimitOn() As Boolean
-            Get
-               Return CDataModelCopy.IsOn(LimitOn)
-            End Get
-            Set(ByVal value As Boolean)
-               LimitOn = CDataModelCopy.OnText(value)
-            End Set
-         End Property
-      End Class
 
       ''' <summary>The ColorSend part of CAuthUserSetting.</summary>
       <Serializable()>
