@@ -293,10 +293,6 @@ Namespace GUI.Common
         End Function
 
         ''' <summary>
-        ''' Switching buttons raises CheckedChanged on both, so enableControls runs twice per
-        ''' switch.
-        ''' </summary>
-        ''' <summary>
         ''' 選択されたほうのボタンだけを有効にする
         ''' </summary>
         Private Sub enableControls()
@@ -304,6 +300,10 @@ Namespace GUI.Common
             pnlPic.Enabled = rdbPic.Checked
         End Sub
 
+        ''' <summary>
+        ''' Switching buttons raises CheckedChanged on both, so enableControls runs twice per
+        ''' switch.
+        ''' </summary>
         Private Sub rdb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbIcon.CheckedChanged, rdbPic.CheckedChanged
 
             enableControls()

@@ -1,5 +1,3 @@
-Imports System.Xml.Schema
-
 Namespace Define.Schema.Info
 
     ''' <summary>
@@ -7,18 +5,7 @@ Namespace Define.Schema.Info
     ''' </summary>
     Public Class CComplexType
 
-        Private mySchemaComplexType As XmlSchemaComplexType
         Private mySchemas As New ArrayList
-
-        Public Sub New(ByVal objSchemaComplexType As XmlSchemaComplexType)
-            mySchemaComplexType = objSchemaComplexType
-        End Sub
-
-        Public ReadOnly Property SchemaComplexType() As XmlSchemaComplexType
-            Get
-                Return mySchemaComplexType
-            End Get
-        End Property
 
         ''' <summary>
         ''' 子のスキーマ情報（CElement, CComplexType）

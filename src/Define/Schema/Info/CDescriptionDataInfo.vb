@@ -124,7 +124,7 @@ Namespace Define.Schema.Info
 
         Private Function toComplexType(ByVal objSchemaComplexType As XmlSchemaComplexType) As CComplexType
 
-            Dim objComplexType As New CComplexType(objSchemaComplexType)
+            Dim objComplexType As New CComplexType
             addParticle(objSchemaComplexType.Particle, objComplexType.Schemas)
             Return objComplexType
 

@@ -18,7 +18,6 @@ Public Class CSuperRestoreControl
             .ManagementInfo = _DeviceManagementInfo.Copy
             .LogFolderPath = _LogFolderPath
             .DataFolderPath = _DataFolderPath
-            .HelpFolderPath = _HelpFolderPath
         End With
     End Sub
 
@@ -26,12 +25,6 @@ Public Class CSuperRestoreControl
     Public ReadOnly Property DeviceManagementInfo() As CDeviceManagementInfo
         Get
             Return m_Setting.ManagementInfo
-        End Get
-    End Property
-
-    Public ReadOnly Property SuperRestoreSetting() As CSuperRestoreSetting
-        Get
-            Return m_Setting
         End Get
     End Property
 

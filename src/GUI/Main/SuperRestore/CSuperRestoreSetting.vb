@@ -10,7 +10,6 @@ Public Class CSuperRestoreSetting
     Public Device As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
     Public LogFolderPath As String
     Public DataFolderPath As String
-    Public HelpFolderPath As String
     Public CryptoKey As String
     '復元実行の成否
     Public EndWithSuccess As Boolean = False

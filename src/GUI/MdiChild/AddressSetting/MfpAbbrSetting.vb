@@ -60,43 +60,12 @@ Partial Public Class MfpAbbrSetting
                     Return m_ParameterInfo.GetSendModeNameSpeedDial(.SendConfiguration.AddressInfo.SendMode)
                 Case CAbbr.SUBITEM_ADDRESS
                     If Not .IsEntry Then Return ""
-                    Return GetAddressText(.SendConfiguration.AddressInfo)
+                    Return m_ParameterInfo.GetAddressPhone(.SendConfiguration.AddressInfo)
                 Case CAbbr.SUBITEM_WELL_USE
-                    If .IsEntry AndAlso LCase(.WellUse) = "true" Then Return m_ParameterInfo.MsgFuncON
-                    Return ""
+                    Return m_ParameterInfo.GetWellUse(.IsEntry AndAlso LCase(.WellUse) = "true")
                 Case CAbbr.SUBITEM_SEARCH_KEY
-                    Return .SearchKey
-                Case Else
-                    Return ""
-            End Select
-        End With
-    End Function
-
-    ''' <summary>
-    ''' The destination of an entry as the list shows it, by its send mode.
-    ''' </summary>
-    Friend Shared Function GetAddressText(ByVal objAddressInfo As DataAddress.Parameter.CAddressInfo) As String
-        With objAddressInfo
-            Select Case .SendMode
-                Case "Fax"
-                    Return .FaxMode.PhoneNumber
-                Case "Email"
-                    Return .EmailMode.ToInfo
-                Case "Ifax"
-                    Return .IfaxMode.ToInfo
-                Case "Smb"
-                    Return .SmbMode.Host & "\" & .SmbMode.Folder
-                Case "Ftp"
-                    Return .FtpServerMode.Address & "/" & .FtpServerMode.Folder
-                Case "WebDav"
-                    Return .WebDavMode.Address & "/" & .WebDavMode.Folder
-                Case "Box"
-                    If .BoxMode.BoxID <> "" Then Return .BoxMode.BoxID
-                    Return .BoxMode.Name
-                Case "SipFax"
-                    Return .SipFaxMode.PhoneNumber
-                Case "IPAddressFax"
-                    Return .IPAddressFaxMode.Host
+                    If Not .IsEntry Then Return ""
+                    Return m_ParameterInfo.GetSearchKey(.SearchKey)
                 Case Else
                     Return ""
             End Select
@@ -196,7 +165,9 @@ Partial Public Class MfpAbbrSetting
 
     ''' <summary>The empty slots from the selected row on.</summary>
     Public Function GetLaterEmptyCount() As Integer
-        Return CAbbr.EmptyDataCount(GetLaterCollection()) + CountDeleted(GetLaterCollection())
+        Dim intEntry, intEmpty, intError As Integer
+        CAbbr.DataCount(GetLaterCollection(), intEntry, intEmpty, intError)
+        Return intEmpty
     End Function
 
     Public Function GetLaterEmptyCount4Imports() As Integer
@@ -209,14 +180,6 @@ Partial Public Class MfpAbbrSetting
             objLater.Add(AbbrCollection(i))
         Next
         Return objLater
-    End Function
-
-    Private Shared Function CountDeleted(ByVal objAbbrCollection As DataAddress.CAbbrCollection) As Integer
-        Dim intCount As Integer = 0
-        For Each objAbbr As DataAddress.CAbbr In objAbbrCollection
-            If objAbbr.EditFlag = CEnumDefine.EEditFlag.Delete Then intCount += 1
-        Next
-        Return intCount
     End Function
 #End Region
 
@@ -445,7 +408,7 @@ Partial Public Class MfpAbbrSetting
             Dim intIndex As Integer = (intStart + n) Mod AbbrCollection.Count
             With AbbrCollection(intIndex)
                 If .IsEntry AndAlso (.Name.IndexOf(strFind, StringComparison.CurrentCultureIgnoreCase) >= 0 _
-                    OrElse GetAddressText(.SendConfiguration.AddressInfo).IndexOf(strFind, StringComparison.CurrentCultureIgnoreCase) >= 0) Then
+                    OrElse m_ParameterInfo.GetAddressPhone(.SendConfiguration.AddressInfo).IndexOf(strFind, StringComparison.CurrentCultureIgnoreCase) >= 0) Then
                     SetFocusRow(intIndex)
                     lstAbbr.Focus()
                     Exit Sub

@@ -61,14 +61,7 @@ Partial Public Class MfpProgramKeySetting
                     Return m_ParameterInfo.GetSendModeNameProgramKey(.SendConfiguration.AddressInfo.SendMode, True)
                 Case CProgramKey.SUBITEM_ADDRESS
                     If Not .IsEntry Then Return ""
-                    Select Case .SendConfiguration.AddressInfo.SendMode
-                        Case "Abbr"
-                            Return .SendConfiguration.AddressInfo.AbbrNo
-                        Case "GroupAbbr"
-                            Return .SendConfiguration.AddressInfo.GroupAbbrNo
-                        Case Else
-                            Return MfpAbbrSetting.GetAddressText(.SendConfiguration.AddressInfo)
-                    End Select
+                    Return m_ParameterInfo.GetAddressPhone(.SendConfiguration.AddressInfo, m_DeviceInfo.DeviceData.Address.AbbrCollection, m_DeviceInfo.DeviceData.Address.GroupAbbrCollection)
                 Case Else
                     Return ""
             End Select

@@ -10,14 +10,7 @@ Namespace GUI.MdiChild.AdminSetting
 Public Class MfpSecurityInfo
     Inherits AbstractMfpView
 
-    Private myMessageBox As CMessageBox
-
     Private myControl As CControl
-    ''' <summary>
-    ''' Read by the selection handler with the selected row's index, in the order of the
-    ''' CreateViewSubItem calls in InitForm.
-    ''' </summary>
-    Private myTypeList() As CConst.TypeAdminSetting
 
     ''' <summary>
     ''' イニシャライズ処理
@@ -35,8 +28,6 @@ Public Class MfpSecurityInfo
     ''' イニシャライズ処理
     ''' </summary>
     Private Sub myInit()
-        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
-
         ' コントロールクラスのインスタンス生成
         Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
                                      Me.lstSetting, Me.m_ParameterInfo, -1)
@@ -52,34 +43,6 @@ Public Class MfpSecurityInfo
 
         Me.myControl.InitListView(22, True)
 
-    End Sub
-
-    ''' <summary>
-    ''' リストビューのアイテムを初期化
-    ''' </summary>
-    Private Sub InitForm()
-    End Sub
-
-    ''' <summary>
-    ''' 機器情報を表示
-    ''' </summary>
-    Private Sub ObjectToGUI()
-        InitForm()
-    End Sub
-
-    ''' <summary>
-    ''' GUIの情報を機器情報に変換して返す
-    ''' </summary>
-    Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
-    End Sub
-
-    ''' <summary>
-    ''' The device values are loaded when the control is loaded.
-    ''' </summary>
-    Private Sub MfpSecurityInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles MyBase.Load
-
-        Me.ObjectToGUI()
     End Sub
 
     Public Function ReviewSubItem() As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag

@@ -34,12 +34,7 @@ Namespace GUI.MdiChild.AuthSetting
         ''' reader, card type for a card reader.
         ''' </summary>
         Public Sub DispData()
-            Dim objColumns As MainControl.CListView.CListColumnCollection = m_ParameterInfo.FingerVeinColumn
-            lstInfo.Items.Clear()
-            lstInfo.Columns.Clear()
-            For i As Integer = 0 To objColumns.Count - 1
-                objColumns(i).AddColumn(lstInfo.Columns)
-            Next
+            Utility.CDeviceBasicInfo.ResetListColumns(m_ParameterInfo.FingerVeinColumn, lstInfo)
             With m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting
                 AddRow("Message_DeviceOption_DeviceAuthMethod", Main.AuthRestore.CWizardResource.GetAuthMethod(.DeviceAuthMethod))
                 Select Case .DeviceAuthMethod

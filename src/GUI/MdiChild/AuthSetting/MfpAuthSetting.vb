@@ -1683,9 +1683,6 @@ Namespace GUI.MdiChild.AuthSetting
 
         End Function
         ''' <summary>
-        ''' 各コントロール変更時処理
-        ''' </summary>
-        ''' <summary>
         ''' The mode change button starts the change-authentication-mode wizard, as the window's
         ''' menu does.
         ''' </summary>
@@ -1693,6 +1690,9 @@ Namespace GUI.MdiChild.AuthSetting
             m_ParameterInfo.FDeviceView.mnuAuthModeChange.PerformClick()
         End Sub
 
+        ''' <summary>
+        ''' 各コントロール変更時処理
+        ''' </summary>
         Private Sub ctlCounterLimitAction_DataChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
             ' Each handler passes its own row index, taken from its Tag, together with its own

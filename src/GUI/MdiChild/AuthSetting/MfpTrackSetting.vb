@@ -73,11 +73,7 @@ Namespace GUI.MdiChild.AuthSetting
         Public Sub DispListView()
             Dim objColumns As MainControl.CListView.CListColumnCollection = m_ParameterInfo.TrackListColumn
             lstTrack.BeginUpdate()
-            lstTrack.Items.Clear()
-            lstTrack.Columns.Clear()
-            For i As Integer = 0 To objColumns.Count - 1
-                objColumns(i).AddColumn(lstTrack.Columns)
-            Next
+            CTrack.ResetListColumns(objColumns, lstTrack)
             With m_DeviceInfo.DeviceData.Authentication.TrackCollection
                 For intIndex As Integer = 0 To .Count - 1
                     Dim objTrackInfo As CTrackInfo = .Item(intIndex)
@@ -119,20 +115,22 @@ Namespace GUI.MdiChild.AuthSetting
                         Return .TrackName
                     Case CTrack.SUBITEM_PASSWORD
                         Return New String("*"c, .TrackPassword.Length)
+                    Case CTrack.SUBITEM_PRINT_ENABLED
+                        Return m_ParameterInfo.GetTrackPrintEnabled(objTrackInfo.TrackSetting)
                     Case CTrack.SUBITEM_ENABLED_COLOR_PRINT
-                        Return GetPermissionText(.ColorPrint.Print)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.ColorPrint.Print)
                     Case CTrack.SUBITEM_ENABLED_BW_PRINT
-                        Return GetPermissionText(.BwPrint.Print)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.BwPrint.Print)
                     Case CTrack.SUBITEM_ENABLED_BW_SEND
-                        Return GetPermissionText(.ColorSend.Send)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.ColorSend.Send)
                     Case CTrack.SUBITEM_TOTAL_LIMIT
-                        Return GetLimitText(.TotalPrint.IsLimitOn, .TotalPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.TotalPrint.IsLimitOn, .TotalPrint.Limit)
                     Case CTrack.SUBITEM_COLOR_LIMIT_MANAGE
-                        Return GetLimitText(.ColorPrint.IsLimitOn, .ColorPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.ColorPrint.IsLimitOn, .ColorPrint.Limit)
                     Case CTrack.SUBITEM_BW_LIMIT_MANAGE
-                        Return GetLimitText(.BwPrint.IsLimitOn, .BwPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.BwPrint.IsLimitOn, .BwPrint.Limit)
                     Case CTrack.SUBITEM_BOX_LIMIT_MANAGE
-                        Return GetLimitText(.BoxNumberLimit.IsLimitOn, .BoxNumberLimit.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.BoxNumberLimit.IsLimitOn, .BoxNumberLimit.Limit)
                 End Select
             End With
             Return ""
@@ -151,24 +149,6 @@ Namespace GUI.MdiChild.AuthSetting
                     Return CResource.GetResource("EditMode_Error", "", "")
             End Select
             Return ""
-        End Function
-
-        Private Function GetEnableText(ByVal blnEnabled As Boolean) As String
-            If blnEnabled Then Return m_ParameterInfo.EnabledMessage
-            Return m_ParameterInfo.DisabledMessage
-        End Function
-
-        ''' <summary>"True", "False" or "tonersave", shown as in the edit dialog's lists.</summary>
-        Private Function GetPermissionText(ByVal strValue As String) As String
-            For Each objItem As v2.Library.Combo.CComboBoxListItem In CTrack.GetPrintItemList()
-                If String.Equals(CStr(objItem.ValueMember), strValue, StringComparison.OrdinalIgnoreCase) Then Return CStr(objItem.DisplayMember)
-            Next
-            Return strValue
-        End Function
-
-        Private Function GetLimitText(ByVal blnLimitOn As Boolean, ByVal strLimit As String) As String
-            If blnLimitOn Then Return strLimit
-            Return m_ParameterInfo.DisabledMessage
         End Function
 
         ''' <summary>The collection indexes of the selected rows.</summary>

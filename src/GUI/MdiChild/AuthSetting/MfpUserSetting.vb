@@ -73,11 +73,7 @@ Namespace GUI.MdiChild.AuthSetting
         Public Sub DispListView()
             Dim objColumns As MainControl.CListView.CListColumnCollection = m_ParameterInfo.UserListColumn
             lstUser.BeginUpdate()
-            lstUser.Items.Clear()
-            lstUser.Columns.Clear()
-            For i As Integer = 0 To objColumns.Count - 1
-                objColumns(i).AddColumn(lstUser.Columns)
-            Next
+            CUser.ResetListColumns(objColumns, lstUser)
             With m_DeviceInfo.DeviceData.Authentication.UserCollection
                 For intIndex As Integer = 0 To .Count - 1
                     Dim objUserInfo As CUserInfo = .Item(intIndex)
@@ -115,36 +111,38 @@ Namespace GUI.MdiChild.AuthSetting
                         Return .UserName
                     Case CUser.SUBITEM_ADDRESS
                         Return .Address
+                    Case CUser.SUBITEM_PRINT_ENABLED
+                        Return m_ParameterInfo.GetUserPrintEnabled(objUserInfo.AuthUserSetting)
                     Case CUser.SUBITEM_ENABLED_COLOR_PRINT
-                        Return GetPermissionText(.ColorPrint.Print)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.ColorPrint.Print)
                     Case CUser.SUBITEM_ENABLED_BW_PRINT
-                        Return GetPermissionText(.BwPrint.Print)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.BwPrint.Print)
                     Case CUser.SUBITEM_ENABLED_BW_SEND
-                        Return GetPermissionText(.ColorSend.Send)
+                        Return m_ParameterInfo.GetFuncCombEnabled(.ColorSend.Send)
                     Case CUser.SUBITEM_ENABLED_COPY
-                        Return GetEnableText(.FunctionLimit.IsEnableCopy)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableCopy)
                     Case CUser.SUBITEM_ENABLED_SCAN
-                        Return GetEnableText(.FunctionLimit.IsEnableScan)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableScan)
                     Case CUser.SUBITEM_ENABLED_FAX
-                        Return GetEnableText(.FunctionLimit.IsEnableFaxSend)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableFaxSend)
                     Case CUser.SUBITEM_ENABLED_BOX
-                        Return GetEnableText(.FunctionLimit.IsEnableBox)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableBox)
                     Case CUser.SUBITEM_ENABLED_PRINT
-                        Return GetEnableText(.FunctionLimit.IsEnablePrint)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnablePrint)
                     Case CUser.SUBITEM_ENABLED_PRINT_SEND
-                        Return GetEnableText(.FunctionLimit.IsEnablePrintSend)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnablePrintSend)
                     Case CUser.SUBITEM_SCANTOUSB_LIMIT_MANAGE
-                        Return GetEnableText(.FunctionLimit.IsEnableScanToUsb)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableScanToUsb)
                     Case CUser.SUBITEM_ADDRESSMANUALINPUT_MANAGE
-                        Return GetEnableText(.FunctionLimit.IsEnableAddressManualInput)
+                        Return m_ParameterInfo.GetFunctionEnabled(.FunctionLimit.IsEnableAddressManualInput)
                     Case CUser.SUBITEM_TOTAL_LIMIT
-                        Return GetLimitText(.TotalPrint.IsLimitOn, .TotalPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.TotalPrint.IsLimitOn, .TotalPrint.Limit)
                     Case CUser.SUBITEM_COLOR_LIMIT_MANAGE
-                        Return GetLimitText(.ColorPrint.IsLimitOn, .ColorPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.ColorPrint.IsLimitOn, .ColorPrint.Limit)
                     Case CUser.SUBITEM_BW_LIMIT_MANAGE
-                        Return GetLimitText(.BwPrint.IsLimitOn, .BwPrint.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.BwPrint.IsLimitOn, .BwPrint.Limit)
                     Case CUser.SUBITEM_BOX_LIMIT_MANAGE
-                        Return GetLimitText(.BoxNumberLimit.IsLimitOn, .BoxNumberLimit.Limit)
+                        Return m_ParameterInfo.GetBoxLimit(.BoxNumberLimit.IsLimitOn, .BoxNumberLimit.Limit)
                 End Select
             End With
             Return ""
@@ -165,24 +163,6 @@ Namespace GUI.MdiChild.AuthSetting
                     Return CResource.GetResource("EditMode_Error", "", "")
             End Select
             Return ""
-        End Function
-
-        Private Function GetEnableText(ByVal blnEnabled As Boolean) As String
-            If blnEnabled Then Return m_ParameterInfo.EnabledMessage
-            Return m_ParameterInfo.DisabledMessage
-        End Function
-
-        ''' <summary>"True", "False" or "tonersave", shown as in the edit dialog's lists.</summary>
-        Private Function GetPermissionText(ByVal strValue As String) As String
-            For Each objItem As v2.Library.Combo.CComboBoxListItem In CUser.GetPrintItemList()
-                If String.Equals(CStr(objItem.ValueMember), strValue, StringComparison.OrdinalIgnoreCase) Then Return CStr(objItem.DisplayMember)
-            Next
-            Return strValue
-        End Function
-
-        Private Function GetLimitText(ByVal blnLimitOn As Boolean, ByVal strLimit As String) As String
-            If blnLimitOn Then Return strLimit
-            Return m_ParameterInfo.DisabledMessage
         End Function
 
         ''' <summary>The collection indexes of the selected rows.</summary>

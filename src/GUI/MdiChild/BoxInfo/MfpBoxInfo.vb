@@ -34,7 +34,7 @@ Public Class MfpBoxInfo
             ' Sub-items follow Utility.CBox: ID, name, attribute, owner.
             With Me.lstSetting.Items.Add(objBox.BoxID)
                 .SubItems.Add(objBox.ComInf.BoxName)
-                .SubItems.Add(objBox.ComInf.BoxAttribute.Attribute)
+                .SubItems.Add(m_ParameterInfo.GetBoxAttribute(objBox.ComInf.BoxAttribute.Attribute))
                 .SubItems.Add(objBox.CreateInf.UserName)
             End With
         Next

@@ -10,8 +10,6 @@ Namespace GUI.MdiChild.AdminSetting.Fax
 Public Class MfpMultiLineSetting
     Inherits AbstractMfpView
 
-    Private myMessageBox As CMessageBox
-
     Private myControl As CControl
     ''' <summary>
     ''' Read by the selection handler with the selected row's index, in the order of the
@@ -35,8 +33,6 @@ Public Class MfpMultiLineSetting
     ''' イニシャライズ処理
     ''' </summary>
     Private Sub myInit()
-        Me.myMessageBox = New CMessageBox(Me.m_ParameterInfo.MessageBoxTitle)
-
         ' コントロールクラスのインスタンス生成
         Me.myControl = New CControl(Me, m_DeviceInfo.DeviceDataB02.DeviceAdminSetting, _
                                      Me.lstSetting, Me.m_ParameterInfo, -1)

@@ -616,11 +616,6 @@ Public Class UCtlAdminListIpSecSa
     End Sub
 
     ''' <summary>
-    ''' 編集ボタンを押して設定内容を編集する
-    ''' </summary>
-    ''' <param name="sender">呼び出し元</param>
-    ''' <param name="e">イベントハンドラ</param>
-    ''' <summary>
     ''' 追加ボタン押下処理。ダイアログで入力した新しいエントリーを、OKのときリストの末尾に追加する
     ''' </summary>
     Private Sub btnAdd_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
@@ -639,6 +634,11 @@ Public Class UCtlAdminListIpSecSa
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 編集ボタンを押して設定内容を編集する
+    ''' </summary>
+    ''' <param name="sender">呼び出し元</param>
+    ''' <param name="e">イベントハンドラ</param>
     Private Sub btnEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
         Dim EditDlg As Network.Ipsec.FIpsecSaSettingRdo
         Dim intIndex As Integer
