@@ -45,7 +45,13 @@ Namespace Admin
 
             ' The dialog refuses the first peer's address with a message, and is then cancelled.
             Using objAnswers As New Global.Tests.Files.DialogAnswers()
-               objAnswers.Button("OK")
+               ' Only the message box is answered: the peer dialog has an OK button too.
+               objAnswers.Act(Function(f)
+                                 Dim btnOK As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK")
+                                 If f.Name = "FPfsSetting" OrElse btnOK Is Nothing Then Return False
+                                 f.BeginInvoke(New MethodInvoker(AddressOf btnOK.PerformClick))
+                                 Return True
+                              End Function)
                objPanel.InDialog(btnEdit, "FPfsSetting",
                                  Sub(f)
                                     Fill(f, "txtAddress", "10.0.0.1")
