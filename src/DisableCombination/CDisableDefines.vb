@@ -32,8 +32,14 @@ Public Class CDisableDefines
             Dim strSetting1() As String = strFields(2).Split("="c)
             Dim strSetting2() As String = strFields(3).Split("="c)
             If strSetting1.Length <> 2 OrElse strSetting2.Length <> 2 Then Continue For
-            objDefine.Items.Add(New CDisableDefineItem With {.Item1 = strSetting1(0), .Value1 = strSetting1(1), _
-                                                             .Item2 = strSetting2(0), .Value2 = strSetting2(1)})
+            Dim objItem As New CDisableDefineItem
+            With objItem
+                .Item1 = strSetting1(0)
+                .Value1 = strSetting1(1)
+                .Item2 = strSetting2(0)
+                .Value2 = strSetting2(1)
+            End With
+            objDefine.Items.Add(objItem)
         Next
         Return objDefine
     End Function

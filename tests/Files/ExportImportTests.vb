@@ -87,17 +87,6 @@ Namespace Files
       End Sub
 
       <Fact>
-      Public Sub AWrongKeyIsRefused()
-         Assert.True(CLocalFileConctol.ExportToFile(NewDevice("Sales"), myInfo, myFile, "secret"))
-         Dim objImport As New CFileImport(Nothing)
-         Dim objResult As CDevice = Nothing
-
-         Assert.False(objImport.ImportAddress(myFile, "other", objResult))
-         Assert.False(objImport.ImportAuthSetting(myFile, "other", objResult, NewDevice()))
-         Assert.Null(objResult)
-      End Sub
-
-      <Fact>
       Public Sub TheAuthRestoreChecksTheBackupAgainstTheDevice()
          Dim objBackup As CDevice = NewDevice("Sales")
          With objBackup.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting

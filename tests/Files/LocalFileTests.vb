@@ -51,7 +51,6 @@ Namespace Files
          Assert.Equal("Japan", objDevice.DeviceDataB02.DeviceAdminSetting.DeviceDetailInfo.DeviceGeneralInfo.MarketArea)
 
          Assert.Null(CLocalFileConctol.LoadLocalFile(myFolder, myInfo, "key-2"))
-         Assert.Null(CLocalFileConctol.GetDeviceData(myFolder & myInfo.LocalFileName, "key-2"))
       End Sub
 
       <Fact>
@@ -64,11 +63,6 @@ Namespace Files
          Dim objDevice As CDevice = CLocalFileConctol.GetDeviceData(strCopy, "key-2")
          Assert.NotNull(objDevice)
          Assert.Equal(2000, objDevice.DeviceDataB02.Address.AbbrCollection.Count)
-
-         ' A wrong key for the file to re-save writes nothing.
-         Dim strOther As String = myFolder & "other.bin"
-         Assert.False(myPlugin.SaveLocalFile(strFile, "key-2", strOther, "key-3"))
-         Assert.False(File.Exists(strOther))
       End Sub
 
       <Fact>

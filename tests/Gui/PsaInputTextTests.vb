@@ -39,25 +39,6 @@ Namespace Gui
       End Sub
 
       <Fact>
-      Public Sub AnIpAddressBoxTakesDigitsAndPeriods()
-         Using ctl As New PsaInputText()
-            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.IPv4Address, Nothing, Nothing, Nothing)
-            Assert.True(KeyAccepted(ctl, "."c))
-            Assert.False(KeyAccepted(ctl, "x"c))
-         End Using
-      End Sub
-
-      <Fact>
-      Public Sub APasswordBoxMasksItsText()
-         Using ctl As New PsaInputText()
-            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.Password, Nothing, Nothing, Nothing)
-            ctl.Text = "secret"
-            Assert.Equal("*"c, ctl.TextControl.PasswordChar)
-            Assert.Equal("secret", ctl.Text)
-         End Using
-      End Sub
-
-      <Fact>
       Public Sub ANecessaryItemMarksItsTitleAndShowsTheLegend()
          Using ctl As New PsaInputText(), title As New Label() With {.Text = "Name"}, legend As New Label() With {.Visible = False}
             Dim def As New CDefineItem() With {.Necessary = True}

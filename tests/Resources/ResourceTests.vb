@@ -17,16 +17,12 @@ Namespace Resources
          Assert.Null(CResource.GetResource("NoSuchCode", "", ""))
       End Sub
 
-      <Theory>
-      <InlineData("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.UserControl.UCtlIconListAddress")>
-      Public Sub ControlWithImagesOpens(typeName As String)
-         Dim controlType = GetType(CResource).Assembly.GetType(typeName, True)
-         Using frm As New Form()
-            ' The Designer reads its image list from the control's own .resx here.
-            frm.Controls.Add(CType(Activator.CreateInstance(controlType), Control))
-            frm.Show()
-            Application.DoEvents()
-            Assert.True(frm.Controls(0).Visible)
+      <Fact>
+      Public Sub AControlsImagesComeFromItsResx()
+         ' The Designer reads the send-mode icons from the control's own .resx; the lists show
+         ' them by the indexes 0 to 20 that the control hands out.
+         Using ctl As New DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.UserControl.UCtlIconListAddress()
+            Assert.Equal(21, ctl.Items.Images.Count)
          End Using
       End Sub
 

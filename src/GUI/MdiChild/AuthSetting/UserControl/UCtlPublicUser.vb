@@ -152,7 +152,11 @@ Public Class UCtlPublicUser
         ' SetData's own ticks are not a change. A click's ItemCheck comes before the new state is
         ' stored, so the change is told once it is.
         If mySetting Then Return
-        Me.BeginInvoke(New EventHandler(Sub(s, a) RaiseEvent DataChanged(Me, a)), Me, EventArgs.Empty)
+        Me.BeginInvoke(New EventHandler(AddressOf RaiseDataChanged), Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub RaiseDataChanged(ByVal sender As Object, ByVal e As EventArgs)
+        RaiseEvent DataChanged(Me, e)
     End Sub
 End Class
 End Namespace
