@@ -160,5 +160,25 @@ Namespace Main
          Assert.Contains("0123", Texts(lstPrefixSuffix.Items(0)))
       End Sub
 
+      <Fact>
+      Public Sub AProhibitionLockChangedInItsPanelIsWrittenToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         ' The prohibition panel is reached from the tree; the job deletion lock is set to Prohibition.
+         Dim ctlLock As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, "ctlDeleteJobLock")
+         CType(ctlLock.Controls.Find("cmbData", False).Single(), ComboBox).SelectedIndex = 1
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+
+         Dim objPrinter As CStandInPrinter = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+         Assert.Equal("True", objPrinter.Device.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.DeleteJobLock)
+      End Sub
+
    End Class
 End Namespace

@@ -431,6 +431,7 @@ Namespace GUI.Main
          End If
 
          '利用制限設定の設定画面を作成する
+         nodeLevel_1 = AddNode(nodeLevel_0, 62, 65)
          m_MfpView(62) = AbstractMfpView.CreateView(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, Me.m_DeviceManagementInfo, m_DeviceInfo, m_ParameterInfo)
 
          Return nodeLevel_0
