@@ -38,7 +38,7 @@ Public Module Program
       plugin.HelpFolderPath = Path.Combine(Application.StartupPath, "Help")
       plugin.CryptoKey = If(Environment.GetEnvironmentVariable("LAUNCHER_CRYPTO_KEY"), "launcher")
       plugin.MessageBoxTitle = "Launcher"
-      plugin.Template = New Template.CTemplate()
+      plugin.Template = HostTemplate()
       Directory.CreateDirectory(plugin.LogFolderPath)
 
       Dim isFile As Boolean = File.Exists(Path.Combine(dataFolder, target)) OrElse File.Exists(target)
@@ -113,6 +113,26 @@ Public Module Program
          End If
       Next
       Return Nothing
+   End Function
+
+   ''' <summary>
+   ''' What the host's templates hold: a department and a user template (the defaults), and a system
+   ''' authentication-setting template for each mode the change-authentication-mode wizard offers, the
+   ''' two with user authentication first (the wizard makes those authenticate on a server when the
+   ''' printer does).
+   ''' </summary>
+   Private Function HostTemplate() As Template.CTemplate
+      Dim templates As New Template.CTemplate()
+      templates.TrackTemplateList.Add(New Template.CTrackSettingTemplate With {.TemplateName = "Department", .IsDefault = True})
+      templates.UserTemplateList.Add(New Template.CUserSettingTemplate With {.TemplateName = "User", .IsDefault = True})
+      For Each mode As String() In {({"Device", "None"}), ({"Device", "OnWithUserAuthentication"}),
+                                    ({"None", "AccountPassword"}), ({"None", "Password"}), ({"None", "None"})}
+         Dim authTemplate As New Template.CAuthSettingTemplate With {.IsSystemTemplate = True}
+         authTemplate.Template.AuthMode.AuthType = mode(0)
+         authTemplate.Template.TrackMode.TrackType = mode(1)
+         templates.AuthSettingTemplateList.Add(authTemplate)
+      Next
+      Return templates
    End Function
 
    ''' <summary>The target printer as the host's device list describes it.</summary>

@@ -119,6 +119,29 @@ Namespace Auth
       End Sub
 
       <Fact>
+      Public Sub ChangeAuthModeToUsersAndDepartmentsAsksTheUsersShareAndWritesBoth()
+         Dim objDevice As DevCDevice = LoadedPrinter(Sub(d) d.Authentication.AuthSetting.TrackMode.TrackType = "None")
+         Dim objTemplate As New Template.CTemplate
+         Dim objMode As New Template.CAuthSettingTemplate With {.IsSystemTemplate = True}
+         objMode.Template.AuthMode.AuthType = "Device"
+         objMode.Template.TrackMode.TrackType = "OnWithUserAuthentication"
+         objTemplate.AuthSettingTemplateList.Add(objMode)
+
+         Dim objWizard As New ChangeAuthMode.CWizardControl(myInfo, objDevice, objTemplate, Nothing, Path.Combine(myFolder, "Log"), myFolder, "key", "Tests", myFolder)
+         NextOn(Of ChangeAuthMode.ChangeAuthModeStartPanel)()
+         NextOn(Of ChangeAuthMode.ChangeAuthModeSelectModePanel)(Sub(p) Descendants(p).OfType(Of ListView)().First().Items(0).Selected = True)
+         NextOn(Of ChangeAuthMode.ChangeAuthModeUserAssignPanel)(Sub(p) Descendants(p).OfType(Of NumericUpDown)().First().Value = 70)
+         NextOn(Of ChangeAuthMode.ChangeAuthModeWriteStartPanel)()
+         NextOn(Of ChangeAuthMode.ChangeAuthModeWriteCompletePanel)()
+         Assert.True(objWizard.Execute())
+
+         With Printer().Authentication.AuthSetting
+            Assert.Equal("OnWithUserAuthentication", .TrackMode.TrackType)
+            Assert.Equal("70", .AuthMode.AssignedAuthUser)
+         End With
+      End Sub
+
+      <Fact>
       Public Sub ChangeCounterAreaWritesTheUsersShareToThePrinter()
          Dim objDevice As DevCDevice = LoadedPrinter(Sub(d) d.Authentication.UserCollection.Add(User("alice", "5")))
 

@@ -213,8 +213,8 @@ Public Class FWizardMain
             'ページインデックス加算
             m_CurrentPageIndex = m_CurrentPageIndex + 1
 
-            ' The user assignment page (index 2) is shown only for IC-card authentication. For any
-            ' other mode, Next goes straight from page 1 to page 3.
+            ' The user assignment page (index 2) is shown only for the mode UsingIcCard, which has
+            ' users and departments. For any other mode, Next goes straight from page 1 to page 3.
             If m_CurrentPageIndex = 2 Then
                 If m_WizardSetting.Device.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode <> CAuthSetting.EAuthModeSimple.UsingIcCard Then
                     m_CurrentPageIndex = 3
@@ -238,8 +238,8 @@ Public Class FWizardMain
 
         m_CurrentPageIndex = m_CurrentPageIndex - 1
 
-        ' This mirrors the skip in gotoNext: without IC-card mode, Back from page 3 lands on page
-        ' 1, not on the unused assignment page.
+        ' This mirrors the skip in gotoNext: in other modes than UsingIcCard, Back from page 3 lands
+        ' on page 1, not on the unused assignment page.
         If m_CurrentPageIndex = 2 Then
             If m_WizardSetting.Device.DeviceData.Authentication.AuthSetting.SimpleAuthenticateMode <> CAuthSetting.EAuthModeSimple.UsingIcCard Then
                 m_CurrentPageIndex = 1

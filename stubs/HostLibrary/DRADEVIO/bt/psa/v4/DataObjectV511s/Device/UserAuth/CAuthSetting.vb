@@ -154,6 +154,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Public Property TrackType As String = ""
       End Class
 
+      ''' <summary>The names that the change-authentication-mode wizard reads for the modes above share their
+      ''' value: TR_NONE, TR_EACLO, TR_PNLALO, UATN_NONE and TRTN_NONE; UsingIcCard, for which it asks how the
+      ''' entries are divided between users and departments, is the mode that has both.</summary>
       Public Enum EAuthModeSimple
          None = 0
          TrackAccount = 1
@@ -174,18 +177,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          Privilege = 16
          RegistrationNG = 17
          RegistrationOK = 18
-         TR_EACLO = 19
+         TR_EACLO = TrackAccount
          TR_NFC = 20
-         TR_NONE = 21
-         TR_PNLALO = 22
+         TR_NONE = None
+         TR_PNLALO = TrackPasswordOnly
          TrackingAccount = 23
          TrackingNG = 24
          TrackingPasswordOnly = 25
-         TRTN_NONE = 26
-         UATN_NONE = 27
+         TRTN_NONE = UserAuthAndTrack
+         UATN_NONE = UserAuth
          UserAuthentication = 28
          UserTrackingAccount = 29
-         UsingIcCard = 30
+         UsingIcCard = UserAuthAndTrack
          Cooperate = UserAuthAndTrack
          COOPERATION = UserAuthAndTrack
       End Enum
