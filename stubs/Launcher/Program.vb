@@ -7,7 +7,8 @@
 '
 ' The target is the printer at 127.0.0.1 (the printer stand-in) unless a host address or the name
 ' of a local device file (under the data folder) is given. The printer stand-in keeps its printers
-' in the folder that PRINTER_STANDIN_FOLDER names.
+' in the folder that PRINTER_STANDIN_FOLDER names. LAUNCHER_SUPER_RESTORE names a backup file to
+' restore to the target as the window opens.
 Imports System.IO
 Imports System.Reflection
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
@@ -43,6 +44,13 @@ Public Module Program
 
       Dim isFile As Boolean = File.Exists(Path.Combine(dataFolder, target)) OrElse File.Exists(target)
       plugin.TargetDeviceManagementInfo = NewManagementInfo(target, isFile, marketArea)
+      ' A backup file named in LAUNCHER_SUPER_RESTORE is restored to the target as its window opens
+      ' (Super Restore); the host asks for it this way.
+      Dim backup As String = Environment.GetEnvironmentVariable("LAUNCHER_SUPER_RESTORE")
+      If Not String.IsNullOrEmpty(backup) Then
+         plugin.TargetDeviceManagementInfo.SuperRestoreInfo.Enable = True
+         plugin.TargetDeviceManagementInfo.SuperRestoreInfo.FileName = backup
+      End If
       ' The stand-in printers come with factory settings: those of a new device file that the
       ' plug-in makes (SaveLocalFile), written once into the printers' folder.
       Dim factory As String = Path.Combine(CStandInPrinter.Folder, CStandInPrinter.FACTORY_FILE)

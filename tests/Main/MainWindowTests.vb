@@ -180,5 +180,31 @@ Namespace Main
          Assert.Equal("True", objPrinter.Device.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.DeleteJobLock)
       End Sub
 
+      <Fact>
+      Public Sub SuperRestoreAtOpenWritesAnExportedBackupToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         ' A backup of the printer with one more user, saved as export-all saves it.
+         Dim objBackup As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice = objPrinter.Read()
+         Dim objUser As New DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo
+         objUser.AuthUserSetting.UserName = "carol"
+         objBackup.DeviceDataB02.Authentication.UserCollection.Add(objUser)
+         Dim strBackup As String = Path.Combine(myFolder, "backup.dat")
+         Assert.True(MainControl.CLocalFileConctol.ExportToFile(objBackup, objPlugin.TargetDeviceManagementInfo.Copy(), strBackup, objPlugin.CryptoKey))
+         objPlugin.TargetDeviceManagementInfo.SuperRestoreInfo.Enable = True
+         objPlugin.TargetDeviceManagementInfo.SuperRestoreInfo.FileName = strBackup
+
+         Dim objView As FDeviceView
+         ' A failed restore reports an error (pressed here) and gives no window.
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("OK")
+            objView = OpenWindow(objPlugin)
+         End Using
+
+         objPrinter = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
+         Assert.Equal("carol", objPrinter.Device.DeviceData.Authentication.UserCollection.Cast(Of DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo)().Last().AuthUserSetting.UserName)
+         Assert.Equal("carol", DeviceOf(objView).DeviceData.Authentication.UserCollection.Cast(Of DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.CUserInfo)().Last().AuthUserSetting.UserName)
+      End Sub
+
    End Class
 End Namespace

@@ -40,7 +40,10 @@ Public Class CSuperRestoreControl
         End If
         m_Setting.CryptoKey = _CryptoKey
         m_Setting.Device = MainControl.CLocalFileConctol.GetDeviceData(fileName, _CryptoKey)
-        Return m_Setting.Device IsNot Nothing
+        If m_Setting.Device Is Nothing Then Return False
+        ' A backup holds the settings as read (DeviceDataB02); they are the ones written.
+        m_Setting.Device.DeviceData = m_Setting.Device.DeviceDataB02
+        Return True
     End Function
 
     ''' <summary>
