@@ -7,7 +7,8 @@
 '
 ' The target is the printer at 127.0.0.1 (the printer stand-in) unless a host address or the name
 ' of a local device file (under the data folder) is given. The printer stand-in keeps its printers
-' in the folder that PRINTER_STANDIN_FOLDER names.
+' in the folder that PRINTER_STANDIN_FOLDER names. LAUNCHER_SUPER_RESTORE names a backup file to
+' restore to the target as the window opens.
 Imports System.IO
 Imports System.Reflection
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
@@ -38,11 +39,18 @@ Public Module Program
       plugin.HelpFolderPath = Path.Combine(Application.StartupPath, "Help")
       plugin.CryptoKey = If(Environment.GetEnvironmentVariable("LAUNCHER_CRYPTO_KEY"), "launcher")
       plugin.MessageBoxTitle = "Launcher"
-      plugin.Template = New Template.CTemplate()
+      plugin.Template = HostTemplate()
       Directory.CreateDirectory(plugin.LogFolderPath)
 
       Dim isFile As Boolean = File.Exists(Path.Combine(dataFolder, target)) OrElse File.Exists(target)
       plugin.TargetDeviceManagementInfo = NewManagementInfo(target, isFile, marketArea)
+      ' A backup file named in LAUNCHER_SUPER_RESTORE is restored to the target as its window opens
+      ' (Super Restore); the host asks for it this way.
+      Dim backup As String = Environment.GetEnvironmentVariable("LAUNCHER_SUPER_RESTORE")
+      If Not String.IsNullOrEmpty(backup) Then
+         plugin.TargetDeviceManagementInfo.SuperRestoreInfo.Enable = True
+         plugin.TargetDeviceManagementInfo.SuperRestoreInfo.FileName = backup
+      End If
       ' The stand-in printers come with factory settings: those of a new device file that the
       ' plug-in makes (SaveLocalFile), written once into the printers' folder.
       Dim factory As String = Path.Combine(CStandInPrinter.Folder, CStandInPrinter.FACTORY_FILE)
@@ -113,6 +121,26 @@ Public Module Program
          End If
       Next
       Return Nothing
+   End Function
+
+   ''' <summary>
+   ''' What the host's templates hold: a department and a user template (the defaults), and a system
+   ''' authentication-setting template for each mode the change-authentication-mode wizard offers, the
+   ''' two with user authentication first (the wizard makes those authenticate on a server when the
+   ''' printer does).
+   ''' </summary>
+   Private Function HostTemplate() As Template.CTemplate
+      Dim templates As New Template.CTemplate()
+      templates.TrackTemplateList.Add(New Template.CTrackSettingTemplate With {.TemplateName = "Department", .IsDefault = True})
+      templates.UserTemplateList.Add(New Template.CUserSettingTemplate With {.TemplateName = "User", .IsDefault = True})
+      For Each mode As String() In {({"Device", "None"}), ({"Device", "OnWithUserAuthentication"}),
+                                    ({"None", "AccountPassword"}), ({"None", "Password"}), ({"None", "None"})}
+         Dim authTemplate As New Template.CAuthSettingTemplate With {.IsSystemTemplate = True}
+         authTemplate.Template.AuthMode.AuthType = mode(0)
+         authTemplate.Template.TrackMode.TrackType = mode(1)
+         templates.AuthSettingTemplateList.Add(authTemplate)
+      Next
+      Return templates
    End Function
 
    ''' <summary>The target printer as the host's device list describes it.</summary>
