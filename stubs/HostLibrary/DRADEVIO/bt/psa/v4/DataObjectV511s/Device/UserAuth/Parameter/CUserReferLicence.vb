@@ -32,7 +32,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          Inherits CDataObject
 
          Public Property EnableReferLevel As String = Boolean.FalseString
-         Public Property ReferLevel As String = ""
+         Public Property ReferLevel As String = "0"
 
          Public Property IsEnableReferLevel() As Boolean
             Get

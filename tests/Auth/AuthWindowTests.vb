@@ -1,0 +1,56 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
+Imports DevUserAuth = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
+Imports NodeType = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CCtrPh10PluginTypes.FunctionTreeNodeType
+
+Namespace Auth
+   ''' <summary>
+   ''' The authentication panels of the window as the host opens it on a printer new from the
+   ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
+   ''' users and departments the printer holds, and an authentication server added to an empty
+   ''' slot and written.
+   ''' </summary>
+   Public Class AuthWindowTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
+
+      Private Shared Function Part(ByVal objParent As Control, ByVal strName As String) As Control
+         Return objParent.Controls.Find(strName, True).Single()
+      End Function
+
+      <Fact>
+      Public Sub AUsersMailChangedInTheUserDialogIsKept()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         Dim objBob As New DevUserAuth.CUserInfo
+         objBob.AuthUserSetting.UserName = "bob"
+         objPrinter.Device.DeviceData.Authentication.UserCollection.Add(objBob)
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
+         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEdit" Then Return False
+                              Part(f, "txtMailAddress").Controls("txtData").Text = "bob@example.com"
+                              Return Press(f, "FEdit", "btnOK")
+                           End Function)
+            btnEdit.PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With DeviceOf(objView).DeviceData.Authentication.UserCollection(0).AuthUserSetting
+            Assert.Equal("bob@example.com", .Address)
+            Assert.Equal("0", .ReferLicence.ReferLevelSetting.ReferLevel)
+         End With
+      End Sub
+
+   End Class
+End Namespace
