@@ -52,5 +52,46 @@ Namespace Auth
          End With
       End Sub
 
+      <Fact>
+      Public Sub UpperLimitsSetInBulkReachTheUsersAndDepartmentsOfThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Authentication
+            Dim objUser As New DevUserAuth.CUserInfo
+            objUser.AuthUserSetting.UserName = "alice"
+            .UserCollection.Add(objUser)
+            Dim objTrack As New DevUserAuth.CTrackInfo
+            objTrack.TrackSetting.TrackName = "sales"
+            objTrack.TrackSetting.TrackPassword = "1111"
+            .TrackCollection.Add(objTrack)
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         For Each objTarget As Object() In {New Object() {NodeType.AuthUserType, "mnuSettingLimitUser"}, New Object() {NodeType.AuthAccountType, "mnuSettingLimitTrack"}}
+            ShowPanel(Of Button)(objView, CType(objTarget(0), NodeType), "btnAdd_AcsD")
+            Using objAnswers As New Global.Tests.Files.DialogAnswers
+               ' All entries, the total limit the counter plus 500, limits that are off switched on.
+               objAnswers.Act(Function(f)
+                                 If f.GetType().Name <> "FCounterLimit" Then Return False
+                                 CType(Part(f, "rdoAllLimit_Acs"), RadioButton).Checked = True
+                                 CType(Part(f, "chkLimitTotal_Acs"), CheckBox).Checked = True
+                                 Part(f, "cmbLimitTotal").Text = "500"
+                                 CType(Part(f, "chkForceUpdateSetting_Acs"), CheckBox).Checked = True
+                                 CType(Part(f, "btnOK"), Button).PerformClick()
+                                 Return True
+                              End Function)
+               CType(GetType(FDeviceView).GetProperty(CStr(objTarget(1)), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripMenuItem).PerformClick()
+               Assert.True(objAnswers.AllAnswered)
+            End Using
+         Next
+         With DeviceOf(objView).DeviceData.Authentication
+            Assert.True(.UserCollection(0).AuthUserSetting.TotalPrint.IsLimitOn)
+            Assert.Equal("500", .UserCollection(0).AuthUserSetting.TotalPrint.Limit)
+            Assert.True(.TrackCollection(0).TrackSetting.TotalPrint.IsLimitOn)
+            Assert.Equal("500", .TrackCollection(0).TrackSetting.TotalPrint.Limit)
+         End With
+      End Sub
+
    End Class
 End Namespace

@@ -9,7 +9,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Property CopyCounterList As New CCopyCounterList()
       Public Property PrintCounterList As New CPrintCounterList()
       Public Property ScanFaxCounterList As New CScanFaxCounterList()
-      Public Property TotalCounter As String = ""
+      Public Property TotalCounter As String = "0"
       Public Property TotalCounterList As New CTotalCounterList()
       Public Property TotalSizeCounterList As New CTotalSizeCounterList()
       Public Property UserType As String = ""
