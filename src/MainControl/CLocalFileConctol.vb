@@ -328,11 +328,11 @@ Namespace MainControl
                         'IDごとの権限
                         '  'No1～20の設定を行う
                         For i As Integer = 1 To 20
-                            ' Twenty server entries with Index "1" to "20" and no other values.
-                            ' WriteToLocalFile later marks every entry not flagged Delete with
-                            ' IsEntryInfo True.
+                            ' Twenty empty server slots (AddDelete) with Index "1" to "20" and no
+                            ' other values. WriteToLocalFile leaves AddDelete slots as they are.
                             Dim sas As New DataObjectV511s.Device.UserAuth.Parameter.CAuthenticationServerInfo()
                             sas.Index = i.ToString()
+                            sas.EditFlag = DataObjectV511s.Device.Common.CEnumDefine.EEditFlag.AddDelete
                             .AuthenticationServerInfoList.Add(sas)
                         Next
                     End With

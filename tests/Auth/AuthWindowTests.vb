@@ -93,5 +93,46 @@ Namespace Auth
          End With
       End Sub
 
+      <Fact>
+      Public Sub AServerAddedToAnEmptySlotIsListedAndWrittenToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            ' The server type asked first, then the server.
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSelectMode" Then Return False
+                              CType(Part(f, "rdoSmb2"), RadioButton).Checked = True
+                              Return Press(f, "FSelectMode", "btnOK")
+                           End Function)
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEditNTLMv2" Then Return False
+                              Part(f, "txtServerName").Text = "ntlm2srv"
+                              Part(f, "txtDomain").Text = "corp"
+                              Return Press(f, "FEditNTLMv2", "btnOK")
+                           End Function)
+            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.Contains("ntlm2srv", Texts(lstServer.Items(0)))
+         Assert.True(Part(objView, "btnDelete_Acs").Enabled)
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(Part(objView, "btnWrite_AcsD"), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting
+            Assert.True(.AuthenticationServerInfoList(0).IsEntryInfo)
+            Assert.Equal("ntlm2srv", .AuthenticationServerInfoList(0).ServerName)
+            Assert.Equal("Ntlmv2", .AuthenticationServerInfoList(0).ServerType)
+            Assert.False(.AuthenticationServerInfoList(1).IsEntryInfo)
+         End With
+      End Sub
+
    End Class
 End Namespace

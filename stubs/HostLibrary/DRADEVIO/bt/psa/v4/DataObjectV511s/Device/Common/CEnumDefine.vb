@@ -87,7 +87,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       ''' administrator tree's Unchanged, Changed and ChangeFaild, which the error list gives as eNormal and
       ''' eReadOnly, the write button reads as Change and FieldError, and the status column shows as CURRENT;
       ''' a node the tree does not check keeps All (Unchecked). The speed-dial list's entry as read (Entried) and
-      ''' empty slot (EmptyCanPaste) are the values a load and the local file give them: None and AddDelete.</summary>
+      ''' empty slot (EmptyCanPaste) are the values a load and the local file give them: None and AddDelete; so are the
+      ''' authentication server list's server as read (NoModify) and empty slot (NoEntry), and the servers it adds (New_)
+      ''' and changes (Modify_) are the Add and Modify that the write reads.</summary>
       Public Enum EEditFlag
          None = 0
          Add = 1
@@ -98,18 +100,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          [Error] = 6
          AddDelete = 7
          all = 8
-         NoEntry = 9
+         NoEntry = AddDelete
          Empty = 10
          Unchanged = 11
          NoEdit = 12
          NoChange = 13
          eAdd = 14
-         NoModify = 15
+         NoModify = None
          NOCHG = 16
          ChangeFaild = 17
          UnchangedEdit = 18
          NG = ChangeFaild
-         Modify_ = 20
+         Modify_ = Modify
          [MOD] = 21
          EDIT_FLAG_NO_ENTRY = 22
          Changed = Modify
@@ -117,7 +119,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          eDEL = 25
          RestoreDelete = 26
          Original = Unchanged
-         New_ = 28
+         New_ = Add
          NORMAL = 29
          Errors = 30
          Entried = None

@@ -50,9 +50,9 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          Return IsExist() AndAlso Not Device.Common.CEnumDefine.IsErrorFlag(EditFlag)
       End Function
 
-      ''' <summary>True when the server is registered and its slot is not empty or deleted.</summary>
+      ''' <summary>True when the server is registered (the device reports it, or it is added or changed) and its slot is not empty or deleted.</summary>
       Public Function IsExist() As Boolean
-         Return IsEntryInfo AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag)
+         Return (IsEntryInfo OrElse IsEdited()) AndAlso Not Device.Common.CEnumDefine.IsEmptyFlag(EditFlag)
       End Function
 
       ''' <summary>Clears the server back to the state of a new one; the index and the edit flag stay.</summary>
