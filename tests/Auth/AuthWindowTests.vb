@@ -1,0 +1,138 @@
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
+Imports DevUserAuth = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
+Imports NodeType = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.CCtrPh10PluginTypes.FunctionTreeNodeType
+
+Namespace Auth
+   ''' <summary>
+   ''' The authentication panels of the window as the host opens it on a printer new from the
+   ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
+   ''' users and departments the printer holds, and an authentication server added to an empty
+   ''' slot and written.
+   ''' </summary>
+   Public Class AuthWindowTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
+
+      Private Shared Function Part(ByVal objParent As Control, ByVal strName As String) As Control
+         Return objParent.Controls.Find(strName, True).Single()
+      End Function
+
+      <Fact>
+      Public Sub AUsersMailChangedInTheUserDialogIsKept()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         Dim objBob As New DevUserAuth.CUserInfo
+         objBob.AuthUserSetting.UserName = "bob"
+         objPrinter.Device.DeviceData.Authentication.UserCollection.Add(objBob)
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
+         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEdit" Then Return False
+                              Part(f, "txtMailAddress").Controls("txtData").Text = "bob@example.com"
+                              Return Press(f, "FEdit", "btnOK")
+                           End Function)
+            btnEdit.PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With DeviceOf(objView).DeviceData.Authentication.UserCollection(0).AuthUserSetting
+            Assert.Equal("bob@example.com", .Address)
+            Assert.Equal("0", .ReferLicence.ReferLevelSetting.ReferLevel)
+         End With
+      End Sub
+
+      <Fact>
+      Public Sub UpperLimitsSetInBulkReachTheUsersAndDepartmentsOfThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Authentication
+            Dim objUser As New DevUserAuth.CUserInfo
+            objUser.AuthUserSetting.UserName = "alice"
+            .UserCollection.Add(objUser)
+            Dim objTrack As New DevUserAuth.CTrackInfo
+            objTrack.TrackSetting.TrackName = "sales"
+            objTrack.TrackSetting.TrackPassword = "1111"
+            .TrackCollection.Add(objTrack)
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         For Each objTarget As Object() In {New Object() {NodeType.AuthUserType, "mnuSettingLimitUser"}, New Object() {NodeType.AuthAccountType, "mnuSettingLimitTrack"}}
+            ShowPanel(Of Button)(objView, CType(objTarget(0), NodeType), "btnAdd_AcsD")
+            Using objAnswers As New Global.Tests.Files.DialogAnswers
+               ' All entries, the total limit the counter plus 500, limits that are off switched on.
+               objAnswers.Act(Function(f)
+                                 If f.GetType().Name <> "FCounterLimit" Then Return False
+                                 CType(Part(f, "rdoAllLimit_Acs"), RadioButton).Checked = True
+                                 CType(Part(f, "chkLimitTotal_Acs"), CheckBox).Checked = True
+                                 Part(f, "cmbLimitTotal").Text = "500"
+                                 CType(Part(f, "chkForceUpdateSetting_Acs"), CheckBox).Checked = True
+                                 CType(Part(f, "btnOK"), Button).PerformClick()
+                                 Return True
+                              End Function)
+               CType(GetType(FDeviceView).GetProperty(CStr(objTarget(1)), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripMenuItem).PerformClick()
+               Assert.True(objAnswers.AllAnswered)
+            End Using
+         Next
+         With DeviceOf(objView).DeviceData.Authentication
+            Assert.True(.UserCollection(0).AuthUserSetting.TotalPrint.IsLimitOn)
+            Assert.Equal("500", .UserCollection(0).AuthUserSetting.TotalPrint.Limit)
+            Assert.True(.TrackCollection(0).TrackSetting.TotalPrint.IsLimitOn)
+            Assert.Equal("500", .TrackCollection(0).TrackSetting.TotalPrint.Limit)
+         End With
+      End Sub
+
+      <Fact>
+      Public Sub AServerAddedToAnEmptySlotIsListedAndWrittenToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            ' The server type asked first, then the server.
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSelectMode" Then Return False
+                              CType(Part(f, "rdoSmb2"), RadioButton).Checked = True
+                              Return Press(f, "FSelectMode", "btnOK")
+                           End Function)
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEditNTLMv2" Then Return False
+                              Part(f, "txtServerName").Text = "ntlm2srv"
+                              Part(f, "txtDomain").Text = "corp"
+                              Return Press(f, "FEditNTLMv2", "btnOK")
+                           End Function)
+            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.Contains("ntlm2srv", Texts(lstServer.Items(0)))
+         Assert.True(Part(objView, "btnDelete_Acs").Enabled)
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(Part(objView, "btnWrite_AcsD"), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting
+            Assert.True(.AuthenticationServerInfoList(0).IsEntryInfo)
+            Assert.Equal("ntlm2srv", .AuthenticationServerInfoList(0).ServerName)
+            Assert.Equal("Ntlmv2", .AuthenticationServerInfoList(0).ServerType)
+            Assert.False(.AuthenticationServerInfoList(1).IsEntryInfo)
+         End With
+      End Sub
+
+   End Class
+End Namespace
