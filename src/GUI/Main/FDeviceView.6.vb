@@ -129,9 +129,10 @@ Partial Public Class FDeviceView
         oMsg = New CMessageBox(m_CtrPh10Plugin.MessageBoxTitle)
 
         If bretExec Then
-            m_DeviceInfo.DeviceDataB02.Address = dev.DeviceDataB02.Address
+            ' The printer's copies (B02, B01) keep the address book it holds; the edit copy takes
+            ' the file's, each entry marked as added, changed or cleared against it.
+            CFileImport.MarkAddress(dev.DeviceData.Address, m_DeviceInfo.DeviceDataB02.Address)
             m_DeviceInfo.DeviceData.Address = dev.DeviceData.Address
-            m_DeviceInfo.DeviceDataB01.Address = dev.DeviceDataB01.Address
 
             'Issue No.392 2009/07/28 START -------------------------------------------------------------------------------------
             m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList = dev.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Copy()

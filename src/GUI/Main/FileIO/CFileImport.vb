@@ -67,6 +67,34 @@ Namespace GUI.Main.FileIO
         End Function
 
         ''' <summary>
+        ''' Marks the speed dials, groups and program keys read from a file (objAddress) against
+        ''' those the printer holds (objPrinterAddress), slot by slot, as the write check reads
+        ''' them: Add where the printer's slot is empty, Edit where it holds other data, Delete
+        ''' where the file's slot is empty. A slot that holds the same data keeps its state as read.
+        ''' </summary>
+        Public Shared Sub MarkAddress(ByVal objAddress As Device.CAddress, ByVal objPrinterAddress As Device.CAddress)
+            MarkEntries(objAddress.AbbrCollection, objPrinterAddress.AbbrCollection)
+            MarkEntries(objAddress.GroupAbbrCollection, objPrinterAddress.GroupAbbrCollection)
+            MarkEntries(objAddress.ProgramKeyCollection, objPrinterAddress.ProgramKeyCollection)
+        End Sub
+
+        ''' <summary>The entries are CAbbr, CGroupAbbr or CProgramKey, whose IsEntry and EditFlag are read late bound.</summary>
+        Private Shared Sub MarkEntries(ByVal objList As IList, ByVal objPrinterList As IList)
+            For intIndex As Integer = 0 To Math.Min(objList.Count, objPrinterList.Count) - 1
+                Dim objEntry As Object = objList(intIndex)
+                Dim objPrinterEntry As Object = objPrinterList(intIndex)
+                If objEntry.Equals(objPrinterEntry) OrElse Not (objEntry.IsEntry OrElse objPrinterEntry.IsEntry) Then Continue For
+                If Not objPrinterEntry.IsEntry Then
+                    objEntry.EditFlag = Device.Common.CEnumDefine.EEditFlag.Add
+                ElseIf objEntry.IsEntry Then
+                    objEntry.EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit
+                Else
+                    objEntry.EditFlag = Device.Common.CEnumDefine.EEditFlag.Delete
+                End If
+            Next
+        End Sub
+
+        ''' <summary>
         ''' 認証設定インポート実行
         ''' </summary>
         ''' <param name="_Result">読込んだデバイス(成功時)</param>
