@@ -2,6 +2,9 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.MainControl
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main.FileIO
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
 Namespace Files
    ''' <summary>
@@ -134,6 +137,78 @@ Namespace Files
          Assert.False(objImport.ImportAuthSetting(myFile, "secret", objResult, objDevice))
          Assert.True(objImport.OnSecurity)
          Assert.False(objImport.bOptionConflict)
+      End Sub
+
+   End Class
+
+   ''' <summary>
+   ''' "Load all address settings" from the window's File menu on the printer stand-in: the
+   ''' backup's entries come back marked as added, changed or cleared against what the printer
+   ''' holds, so that Write enables and the printer holds the backup's book again.
+   ''' </summary>
+   Public Class ImportAllTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
+
+      Private Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
+         objAbbr.Name = strName
+         objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
+         objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = strName.ToLower() & "@example.com"
+         objAbbr.IsEntry = True
+      End Sub
+
+      <Fact>
+      Public Sub TheBackupsBookIsMarkedAgainstThePrinterAndWritten()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         Dim strFile As String = Path.Combine(myFolder, "backup.bin")
+         ' The backup: Sales and Support in the first two slots, a group of both.
+         Dim objBackup As CDevice = objPrinter.Read()
+         With objBackup.DeviceDataB02.Address
+            SetAbbr(.AbbrCollection(0), "Sales")
+            SetAbbr(.AbbrCollection(1), "Support")
+            .GroupAbbrCollection(0).Name = "Team"
+            .GroupAbbrCollection(0).AbbrNoList.Add(.AbbrCollection(0).AbbrNo)
+            .GroupAbbrCollection(0).EditFlag = Device.Common.CEnumDefine.EEditFlag.None
+         End With
+         Assert.True(CLocalFileConctol.ExportToFile(objBackup, objPlugin.TargetDeviceManagementInfo, strFile, "secret"))
+         ' The printer meanwhile holds another first entry and a third one.
+         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(0), "Other")
+         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(2), "Extra")
+         objPrinter.Save()
+
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim btnWrite As Button = CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button)
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(strFile)
+            objAnswers.CryptoKey("secret")
+            CType(GetType(FDeviceView).GetProperty("mnuFileImportFromFileAll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With DeviceOf(objView).DeviceData.Address
+            Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Edit, .AbbrCollection(0).EditFlag)
+            Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, .AbbrCollection(1).EditFlag)
+            Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Delete, .AbbrCollection(2).EditFlag)
+            Assert.Equal(Device.Common.CEnumDefine.EEditFlag.Add, .GroupAbbrCollection(0).EditFlag)
+         End With
+         Assert.True(btnWrite.Enabled)
+
+         Using objAnswers As New DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            btnWrite.PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Address
+            Assert.Equal(New String() {"Sales", "Support", ""}, .AbbrCollection.Take(3).Select(Function(a) a.Name).ToArray())
+            Assert.Equal("Team", .GroupAbbrCollection(0).Name)
+         End With
       End Sub
 
    End Class
