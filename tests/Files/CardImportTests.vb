@@ -68,6 +68,43 @@ Namespace Files
          CType(GetType(FDeviceView).GetProperty(strMenu, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(myView, Nothing), ToolStripMenuItem).PerformClick()
       End Sub
 
+      Private Function WriteEnabled() As Boolean
+         Return CType(myView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled
+      End Function
+
+      ''' <summary>Adds a user of that name with the user list's Add button and the user dialog.</summary>
+      Private Sub AddUser(ByVal strName As String)
+         Using objAnswers As New DialogAnswers
+            objAnswers.Act(Function(objDialog As Form)
+                              If objDialog.Name <> "FEdit" Then Return False
+                              objDialog.Controls("txtName").Text = strName
+                              Return True
+                           End Function)
+            objAnswers.Button("OK")
+            CType(myView.Controls.Find("btnAdd_AcsD", True).Single(), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+      End Sub
+
+      ''' <summary>Reads cards one after another (the card reader's grid): each user named gets the card ID after its name.</summary>
+      Private Sub ReadCards(ByVal ParamArray aryNameAndCard As String())
+         Using objAnswers As New DialogAnswers
+            objAnswers.Act(Function(objDialog As Form)
+                              Dim objGrid As DataGridView = objDialog.Controls.OfType(Of DataGridView)().FirstOrDefault()
+                              If objGrid Is Nothing Then Return False
+                              For Each objRow As DataGridViewRow In objGrid.Rows
+                                 For i As Integer = 0 To aryNameAndCard.Length - 1 Step 2
+                                    If CStr(objRow.Cells(1).Value) = aryNameAndCard(i) Then objRow.Cells(2).Value = aryNameAndCard(i + 1)
+                                 Next
+                              Next
+                              Return True
+                           End Function)
+            objAnswers.Button("OK")
+            Click("mnuFileImportFromICCardFileSerial")
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+      End Sub
+
       <Fact>
       Public Sub AnICCardFileGivesTheNamedUsersTheirCardsAndARepeatedCardIsAnError()
          ImportFile("mnuFileImportFromICCardFile", "alice" & vbTab & "0123456789abcdef", "carol" & vbTab & "1111111111111111", "bob" & vbTab & "0123456789ABCDEF")
@@ -100,31 +137,45 @@ Namespace Files
             Assert.Equal(strFrame, .UserAuthData.AuthData)
             Assert.Equal("Felica", .UserAuthData.CardType)
             Assert.False(.IsError)
+            ' Changed, as the user list marks it, and to be written.
+            Assert.Equal(DevEditFlag.CHANGE, .EditFlag)
          End With
+         Assert.True(WriteEnabled())
          Assert.Equal("", User("alice").UserAuthData.AuthData)
       End Sub
 
       <Fact>
       Public Sub CardsReadOneAfterAnotherGoToTheirUsers()
-         Using objAnswers As New DialogAnswers
-            objAnswers.Act(Function(objDialog As Form)
-                              Dim objGrid As DataGridView = objDialog.Controls.OfType(Of DataGridView)().FirstOrDefault()
-                              If objGrid Is Nothing Then Return False
-                              For Each objRow As DataGridViewRow In objGrid.Rows
-                                 If CStr(objRow.Cells(1).Value) = "bob" Then objRow.Cells(2).Value = "FEDCBA9876543210"
-                              Next
-                              Return True
-                           End Function)
-            objAnswers.Button("OK")
-            Click("mnuFileImportFromICCardFileSerial")
-            Assert.True(objAnswers.AllAnswered)
-         End Using
+         ReadCards("bob", "FEDCBA9876543210")
          With User("bob")
             Assert.Equal("FEDCBA9876543210", .UserAuthData.AuthData)
             Assert.Equal("Felica", .UserAuthData.CardType)
             Assert.Equal("CardAuth", .UserAuthData.DeviceAuthMethod)
          End With
          Assert.Equal("", User("alice").UserAuthData.AuthData)
+      End Sub
+
+      <Fact>
+      Public Sub CardsReadOneAfterAnotherMarkAReadUserChangedAndKeepOneAddedInTheWindowNew()
+         AddUser("carol")
+         ReadCards("bob", "FEDCBA9876543210", "carol", "0011223344556677")
+         Assert.Equal(DevEditFlag.CHANGE, User("bob").EditFlag)
+         Assert.Equal("0011223344556677", User("carol").UserAuthData.AuthData)
+         Assert.Equal(DevEditFlag.NORMAL, User("carol").EditFlag)
+         Assert.True(WriteEnabled())
+      End Sub
+
+      ''' <summary>Each card import takes the users another one changed, and a user added in the window.</summary>
+      <Fact>
+      Public Sub EachCardImportTakesUsersAnotherChangedAndOneAddedInTheWindow()
+         AddUser("carol")
+         ImportFile("mnuFileImportFromICCardFile", "bob" & vbTab & "0123456789ABCDEF", "carol" & vbTab & "1111222233334444")
+         Assert.Equal("1111222233334444", User("carol").UserAuthData.AuthData)
+         ImportFile("mnuFileImportFromH10302File", "bob" & vbTab & vbTab & "123456789", "carol" & vbTab & vbTab & "123456780")
+         Assert.Equal(New String() {"000000100EB79A2A", "000000100EB79A19"}, {User("bob").UserAuthData.AuthData, User("carol").UserAuthData.AuthData})
+         ImportFile("mnuFileImportFromH10304File", "bob" & vbTab & "1234" & vbTab & "1002", "carol" & vbTab & "1234" & vbTab & "1003")
+         Assert.Equal(New String() {"000000104D2007D4", "000000104D2007D7"}, {User("bob").UserAuthData.AuthData, User("carol").UserAuthData.AuthData})
+         Assert.Equal(DevEditFlag.NORMAL, User("carol").EditFlag)
       End Sub
 
    End Class

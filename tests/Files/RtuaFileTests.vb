@@ -81,7 +81,7 @@ Namespace Files
          Next
          Choose(objView, "mnuFileImportRtua")
          Assert.Equal(New String() {"0123456789ABCDEF", "1111222233334444"}, Cards(objView))
-         Assert.Equal(CEnumDefine.EEditFlag.Edit, objUsers(0).EditFlag)
+         Assert.Equal(CEnumDefine.EEditFlag.CHANGE, objUsers(0).EditFlag)
          Assert.Equal("Felica", objUsers(1).UserAuthData.CardType)
       End Sub
 

@@ -63,8 +63,8 @@ Partial Public Class FDeviceView
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
 
-            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Add OrElse _
-                    currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit OrElse _
+            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL OrElse _
+                    currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE OrElse _
                     currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                 '2010.07.27 CardDat import bug fix start
@@ -114,8 +114,8 @@ Partial Public Class FDeviceView
             Dim myCurrentUserName As String
 
             For myCount = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Add _
-                        OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit _
+                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
+                        OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
                         OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                     myCurrentUserName = m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).AuthUserSetting.UserName
@@ -172,15 +172,15 @@ Partial Public Class FDeviceView
                             myErrorMessage, _
                             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting _
                             ) Then
-                        ' A user flagged Error no longer passes the Add/Edit/NoChange filters.
+                        ' A user flagged Error no longer passes the NORMAL/CHANGE/NoChange filters.
                         ' Later imports skip that user until the flag is changed elsewhere.
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Error
                     Else
-                        ' A user still flagged Add stays Add, so it is still created rather than
-                        ' edited. Every other user that passes validation becomes Edit, even if
-                        ' the card data did not change.
-                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.Add Then
-                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit
+                        ' A user added in the window (NORMAL) stays NORMAL, so it is still created
+                        ' rather than edited. Every other user that passes validation becomes CHANGE,
+                        ' even if the card data did not change.
+                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.NORMAL Then
+                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE
                         End If
                     End If
                     ' This counts matched rows, including those that failed validation. The
@@ -266,8 +266,8 @@ Partial Public Class FDeviceView
 
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
-            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Add _
-            OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit _
+            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
+            OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                 ' Card data is sent as stored, with no shortening for FcfGeneral, FcfCampus or
@@ -299,8 +299,8 @@ Partial Public Class FDeviceView
             Dim myCurrentUserName As String
 
             For myCount = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Add _
-                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit _
+                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
+                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
                 OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                     myCurrentUserName = m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).AuthUserSetting.UserName
@@ -339,8 +339,8 @@ Partial Public Class FDeviceView
                             ) Then
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Error
                     Else
-                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.Add Then
-                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit
+                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.NORMAL Then
+                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE
                         End If
                     End If
                     myIndex = myIndex + 1
@@ -377,8 +377,8 @@ Partial Public Class FDeviceView
 
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
-            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Add _
-            OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit _
+            If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
+            OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                 myCardUserList(currentUser.AuthUserSetting.UserName) = currentUser.UserAuthData.AuthData
@@ -407,8 +407,8 @@ Partial Public Class FDeviceView
             Dim myCurrentUserName As String
 
             For myCount = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Add _
-                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit _
+                If m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
+                OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
                 OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
 
                     myCurrentUserName = m_DeviceInfo.DeviceData.Authentication.UserCollection(myCount).AuthUserSetting.UserName
@@ -445,8 +445,8 @@ Partial Public Class FDeviceView
                             ) Then
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Error
                     Else
-                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.Add Then
-                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.Edit
+                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag <> Device.Common.CEnumDefine.EEditFlag.NORMAL Then
+                            m_DeviceInfo.DeviceData.Authentication.UserCollection(myTempIndex).EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE
                         End If
                     End If
                     myIndex = myIndex + 1

@@ -34,12 +34,12 @@ Namespace GUI.Main
 
             'UserNameとAuthDataを対応付けるテーブルの作成
             Dim _userTable As New Hashtable()
-            ' Only users marked Add, ContentUpdate or Update are offered to the wizard. A repeated
+            ' Only users marked NORMAL, ContentUpdate or REFER are offered to the wizard. A repeated
             ' user name overwrites the earlier entry, so each name appears once.
             For Each _userInfo As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
-                If _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.Add OrElse _
+                If _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL OrElse _
                     _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.ContentUpdate OrElse _
-                    _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.Update Then
+                    _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.REFER Then
 
                     _userTable(_userInfo.AuthUserSetting.UserName) = _userInfo.UserAuthData.AuthData
 
@@ -76,9 +76,9 @@ Namespace GUI.Main
             ' filter as above. Empty or Nothing names are skipped, and for a repeated name the
             ' last index wins.
             For iLoop As Integer = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-                If m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).EditFlag = Device.Common.CEnumDefine.EEditFlag.Add OrElse _
+                If m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL OrElse _
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).EditFlag = Device.Common.CEnumDefine.EEditFlag.ContentUpdate OrElse _
-                    m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).EditFlag = Device.Common.CEnumDefine.EEditFlag.Update Then
+                    m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).EditFlag = Device.Common.CEnumDefine.EEditFlag.REFER Then
 
                     Dim key As String = m_DeviceInfo.DeviceData.Authentication.UserCollection(iLoop).AuthUserSetting.UserName
 
@@ -107,8 +107,8 @@ Namespace GUI.Main
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).UserAuthData.AuthData = _val
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).UserAuthData.CardType = _registCardTypeStr
                     m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).UserAuthData.DeviceAuthMethod = deviceAuthMethod
-                    ' On failed validation the user is set to DoNothing. On success an Add user
-                    ' keeps Add, and any other user becomes ContentUpdate.
+                    ' On failed validation the user is set to DoNothing. On success a NORMAL user
+                    ' keeps NORMAL, and any other user becomes ContentUpdate.
                     If Not Utility.CUser.Validator(m_DeviceInfo.DeviceData.Authentication.UserCollection(_num), _
                             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Security, _
                             m_DeviceInfo.DeviceData.Authentication.AuthSetting, _
@@ -120,7 +120,7 @@ Namespace GUI.Main
                             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting) Then
                         m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).EditFlag = Device.Common.CEnumDefine.EEditFlag.DoNothing
                     Else
-                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).EditFlag <> Device.Common.CEnumDefine.EEditFlag.Add Then
+                        If m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).EditFlag <> Device.Common.CEnumDefine.EEditFlag.NORMAL Then
                             m_DeviceInfo.DeviceData.Authentication.UserCollection(_num).EditFlag = Device.Common.CEnumDefine.EEditFlag.ContentUpdate
                         End If
                     End If

@@ -250,11 +250,11 @@ Namespace GUI.Main
             'ICCard Import画面表示　返り値として元データと照合データを返す
             'この処理では 認証情報 ユーザー と紐付く カードデータ - ユーザー情報は ユーザー名で紐つけ。元の情報にあるカードデータは無視する（上書き                                 
             Dim dtbData As New System.Collections.Hashtable
-            ' Only users flagged Add, Modify or Disuse are offered to the wizard. The table is
+            ' Only users flagged NORMAL, Modify or Disuse are offered to the wizard. The table is
             ' keyed by user name, so when two users share a name, the later user's card data is
             ' the one sent.
             For Each item As VIEWDATA.Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
-                If item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Add _
+                If item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.NORMAL _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Modify _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Disuse _
                     Then
@@ -290,7 +290,7 @@ Namespace GUI.Main
             ' This index is built separately from dtbData because the update below needs each
             ' user's position in the collection. It must use the same three edit flags as dtbData.
             For ri As Integer = 0 To m_DeviceInfo.DeviceData.Authentication.UserCollection.Count - 1
-                If m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(ri).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Add _
+                If m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(ri).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.NORMAL _
                      OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(ri).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Modify _
                      OrElse m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(ri).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Disuse _
                      Then
@@ -325,9 +325,9 @@ Namespace GUI.Main
                         ' counted in cntUpdate below; only its flag changes to Error.
                         m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(tmpidx).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Error
                     Else
-                        ' Add stays Add so a new user is still sent as new, while Modify and
+                        ' NORMAL stays NORMAL so a new user is still sent as new, while Modify and
                         ' Disuse both become Modify.
-                        If Not m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(tmpidx).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Add Then
+                        If Not m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(tmpidx).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.NORMAL Then
                             m_DeviceInfo.DeviceData.Authentication.UserCollection.Item(tmpidx).EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Modify
                         End If
                     End If

@@ -130,10 +130,10 @@ Partial Public Class FDeviceView
                             uObj.UserAuthData.CardType = m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting.CardAuthSetting.CardType
 
                             If cuObj.Equals(uObj) = False Then
-                                ' A user still flagged eAdd keeps that flag, so it is written as a
-                                ' new user. Any other changed user gets eNone.
-                                If .UserCollection(i).EditFlag <> CEnumDefine.EEditFlag.eAdd Then
-                                    uObj.EditFlag = CEnumDefine.EEditFlag.eNone
+                                ' A user added in the window keeps NORMAL, so it is written as a
+                                ' new user. Any other changed user gets CHANGE.
+                                If .UserCollection(i).EditFlag <> CEnumDefine.EEditFlag.NORMAL Then
+                                    uObj.EditFlag = CEnumDefine.EEditFlag.CHANGE
                                 End If
                             End If
 

@@ -83,7 +83,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 
       ''' <summary>Edit flags. The status names that the lists show (ADDED, MODIFIED, DELETED) are the values of
       ''' Add, Edit and Delete; the user list's unchanged user (REFER) is the value that the card imports offer
-      ''' as NoChange, ContentUpdate and Disuse. The admin panels' states (Original, Modify, NG) are the
+      ''' as NoChange and Disuse, and its changed user (CHANGE) the one they set as Modify and ContentUpdate.
+      ''' The admin panels' states (Original, Modify, NG) are the
       ''' administrator tree's Unchanged, Changed and ChangeFaild, which the error list gives as eNormal and
       ''' eReadOnly, the write button reads as Change and FieldError, and the status column shows as CURRENT;
       ''' a node the tree does not check keeps All (Unchecked). The speed-dial list's entry as read (Entried) and
@@ -124,7 +125,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          EmptyCanPaste = AddDelete
          Edited = 33
          DELETED = Delete
-         ContentUpdate = NoChange
+         ContentUpdate = Modify
          eNotUse = 36
          eError = 37
          Unchecked = all
