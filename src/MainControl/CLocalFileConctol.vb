@@ -491,6 +491,7 @@ Namespace MainControl
                 '     -ServerLimit：
                 '       -LimitSize:　0
                 '     -Authentication：
+                '       -Type:　Off
                 '       -PopBeforeSmtpSetting:　5
                 With .DeviceDataB02.DeviceAdminSetting.NetworkSetting.MailSend
                     .ServerAddress = "0.0.0.0"
@@ -501,6 +502,7 @@ Namespace MainControl
                         .LimitSize = "0"
                     End With
                     With .Authentication
+                        .Type = "Off"
                         .PopBeforeSmtpSetting = "5"
                     End With
                 End With

@@ -9,7 +9,8 @@ Namespace Admin
    ''' <summary>
    ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
    ''' node and the administrator node edited and enables writing; an error there marks them in
-   ''' error and blocks writing, even with an edit in another tab.
+   ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
+   ''' panel takes a binary division size that is written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -65,6 +66,27 @@ Namespace Admin
          End Using
          Assert.Equal(EEditFlag.Delete, DeviceOf(objView).DeviceData.Address.AbbrCollection(0).EditFlag)
          Assert.False(btnWrite.Enabled)
+      End Sub
+
+      <Fact>
+      Public Sub ABinaryDivisionSizeIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlDivision As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
+         ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "20"
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         Assert.Equal("20", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DispDivisionSize)
+
+         ' The panel as the window builds it again after the write.
+         ctlDivision = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
+         Assert.Equal("20", ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text)
       End Sub
 
    End Class
