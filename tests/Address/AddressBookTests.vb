@@ -1,5 +1,7 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Setting.Address.UserControl
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Constant.Fixed
 Imports DevAddress = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
@@ -8,7 +10,8 @@ Namespace Address
    ''' <summary>
    ''' The address book on a device built here: a speed dial checked as the edit dialogs check it
    ''' (Define/Valid/Address through Validater), and "clear all destinations"
-   ''' (Utility.CAddressSetting.AllClear) as the File menu runs it.
+   ''' (Utility.CAddressSetting.AllClear) as the File menu runs it, and the list that a program
+   ''' key's speed dial is picked from.
    ''' </summary>
    Public Class AddressBookTests
 
@@ -60,6 +63,32 @@ Namespace Address
             Assert.False(.Item(1).IsEntry)
             Assert.Equal(CEnumDefine.EEditFlag.NoEdit, .Item(1).EditFlag)
          End With
+      End Sub
+
+      <Fact>
+      Public Sub TheSpeedDialPickListNamesItsColumns()
+         Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
+         Dim objAbbr As DevAddress.CAbbr = NewEmail("1", "Sales", CEnumDefine.EEditFlag.None)
+         objAbbr.IsEntry = True
+         objDevice.DeviceData.Address.AbbrCollection.Add(objAbbr)
+         Dim objParam As New CParameterInfo(New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, "", Global.Tests.Define.DefinitionFilesTests.DataFolder(), "", objDevice)
+         Dim lstColumns As New List(Of String)
+         Using objForm As New Form, ctlDial As New UCtlSelectDial
+            objForm.Controls.Add(ctlDial)
+            objForm.Show()
+            ctlDial.InitControl()
+            ctlDial.ObjectToGUI(New DevAddress.Parameter.CAddressInfo, objParam, objDevice)
+            Using objAnswers As New Global.Tests.Files.DialogAnswers
+               objAnswers.Act(Function(f)
+                                 If f.Name <> "FSelectList" Then Return False
+                                 lstColumns.AddRange(CType(f.Controls.Find("lstData", True).Single(), ListView).Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text))
+                                 f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                                 Return True
+                              End Function)
+               CType(ctlDial.Controls.Find("btnSelect_AcsD", True).Single(), Button).PerformClick()
+            End Using
+         End Using
+         Assert.Equal({"No", "Name"}, lstColumns)
       End Sub
 
    End Class

@@ -6,7 +6,8 @@ Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Namespace Admin
    ''' <summary>
    ''' The RAW port panel: a port number outside its definition (1 to 65535) and a port number that
-   ''' another port already uses are listed in CErrorControl's list against the port's item.
+   ''' another port already uses are listed in CErrorControl's list against the port's item. The
+   ''' FTP and TCP socket panels take a port number, every row of their lists named.
    ''' </summary>
    Public Class NetworkPortTests
 
@@ -36,6 +37,20 @@ Namespace Admin
             Assert.NotNull(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort1))
             Assert.NotNull(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort3))
             Assert.Null(objPanel.ErrorOf(CConst.TypeAdminSetting.ctlRawPort2))
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub TheFtpAndTcpSocketPanelsTakeAPortNumber()
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFtpType, AdminPanel.NewDevice())
+            objPanel.Part(Of PsaInputText)("txtData", objPanel.Part(Of Control)("ctlFtpPortNo")).Text = "2121"
+            Assert.Equal("2121", objPanel.Setting.NetworkSetting.FtpClient.PortNo)
+            Assert.Equal(EEditFlag.Modify, objPanel.State())
+         End Using
+         Using objPanel As New AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminTcpSocketType, AdminPanel.NewDevice())
+            objPanel.Part(Of PsaInputText)("txtData", objPanel.Part(Of Control)("ctlTcpSocketPortNo")).Text = "59160"
+            Assert.Equal("59160", objPanel.Setting.NetworkSetting.TcpSocket.PortNo)
+            Assert.Equal(EEditFlag.Modify, objPanel.State())
          End Using
       End Sub
 
