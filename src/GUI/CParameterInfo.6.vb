@@ -627,9 +627,9 @@ Partial Public Class CParameterInfo
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType
                     If myAbstractMfpView(i) IsNot Nothing Then
                         enmEditFlag(i) = CType(myAbstractMfpView(i), MfpIpV6AddressInfo).ReviewSubItem
+                    Else
+                        enmEditFlag(i) = myAdminErrorList.GetEditFlag(FunctionValueArray(i))
                     End If
-                    ' This node always ends as Edit, whether or not its view is open.
-                    enmEditFlag(i) = CEnumDefine.EEditFlag.Edit
 
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType
                     If myAbstractMfpView(i) IsNot Nothing Then

@@ -69,6 +69,20 @@ Namespace Admin
       End Sub
 
       <Fact>
+      Public Sub AnIpv6AddressEditMarksItsNodeEdited()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim objTree As TreeView = CType(objView.Controls.Find("treFunc", True).Single(), TreeView)
+         Dim objNode As TreeNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType.Equals(n.Tag))
+         Dim strNode As String = objNode.Text
+
+         Dim ctlGateway As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6GatewayAddress")
+         ctlGateway.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "fe80::1"
+         Assert.StartsWith(strNode & "(" & CResource.GetResource("EditMode_Update", "", "") & ")", objNode.Text)
+      End Sub
+
+      <Fact>
       Public Sub ABinaryDivisionSizeIsWrittenAndShownAgain()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          NewPrinter(objPlugin)
