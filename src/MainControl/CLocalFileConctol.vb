@@ -859,6 +859,7 @@ Namespace MainControl
                         With .MailReceiveSmtp
                             .IsEnable = True
                             With .MailReceiveSmtpAuthentication
+                                .AuthenticationType = "Off"
                                 ' 10 SMTP authentication slots, then 50 admission and 50 rejection
                                 ' domains, each numbered from "1".
                                 For dmi As Integer = 1 To 10

@@ -1,5 +1,6 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminInfo.Status
@@ -158,6 +159,26 @@ Namespace Main
          Assert.Contains("Floor2", Texts(lstPageName.Items(1)))
          Dim lstPrefixSuffix As ListView = ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressPrefixSuffixType, "lstPrefixSuffix")
          Assert.Contains("0123", Texts(lstPrefixSuffix.Items(0)))
+      End Sub
+
+      <Fact>
+      Public Sub TheSmtpReceivePanelIsReachedFromTheTreeAndShownAgainAfterAWrite()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlPort As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType, "ctlMlRcvSmtpPortNo")
+         ctlPort.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "2525"
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         Assert.Equal("2525", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailReceiveSmtp.PortNo)
+
+         ' The panel as the window builds it again after the write.
+         ctlPort = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType, "ctlMlRcvSmtpPortNo")
+         Assert.Equal("2525", ctlPort.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
       End Sub
 
    End Class

@@ -367,6 +367,7 @@ Namespace GUI.Main
             nodeLevel_2 = AddNode(nodeLevel_1, 46, 17)
             nodeLevel_2 = AddNode(nodeLevel_1, 47, 5)
             nodeLevel_2 = AddNode(nodeLevel_1, 50, 53)
+            nodeLevel_2 = AddNode(nodeLevel_1, 51, 54)
 
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
                nodeLevel_2 = AddNode(nodeLevel_1, 55, 63)
