@@ -163,13 +163,18 @@ Namespace Auth
          objRestore.DeviceData.Authentication.UserCollection.Clear()
          objRestore.DeviceData.Authentication.UserCollection.Add(User("bob", "12"))
          objRestore.DeviceData.Authentication.UserCollection.Add(User("carol", "7"))
+         objRestore.DeviceData.Authentication.AuthSetting.AuthMode.AuthType = "Device"
+         objRestore.DeviceData.Authentication.AuthSetting.TrackMode.TrackType = "None"
 
          Dim objControl As New AuthRestore.AuthRestoreControl(myInfo, objRestore, Nothing, Path.Combine(myFolder, "Log"), myFolder, "key", "Tests", myFolder, False, True)
          ' On the start page the counters are chosen to start from zero.
          NextOn(Of AuthRestore.AuthRestoreStartPanel)(Sub(p) Descendants(p).OfType(Of RadioButton)().First(Function(r) r.Name = "rdoZero").Checked = True)
-         NextOn(Of AuthRestore.AuthRestoreConfirmPanel)()
+         ' The confirm page names the backup's authentication mode.
+         Dim strMode As String = Nothing
+         NextOn(Of AuthRestore.AuthRestoreConfirmPanel)(Sub(p) strMode = Descendants(p).OfType(Of ListView)().First().Items(0).SubItems(1).Text)
          NextOn(Of AuthRestore.AuthRestoreCompletePanel)()
          Assert.True(objControl.Execute())
+         Assert.Equal(DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library.CResource.GetResource("AuthModeSimple_UserAuth", "", ""), strMode)
 
          Dim objUsers As DevUserAuth.CUserInfoCollection = Printer().Authentication.UserCollection
          Assert.Equal({"bob", "carol"}, objUsers.Cast(Of DevUserAuth.CUserInfo)().Select(Function(u) u.AuthUserSetting.UserName).ToArray())

@@ -156,7 +156,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
 
       ''' <summary>The names that the change-authentication-mode wizard reads for the modes above share their
       ''' value: TR_NONE, TR_EACLO, TR_PNLALO, UATN_NONE and TRTN_NONE; UsingIcCard, for which it asks how the
-      ''' entries are divided between users and departments, is the mode that has both.</summary>
+      ''' entries are divided between users and departments, is the mode that has both. The restore wizard reads
+      ''' them as TrackingAccount, TrackingPasswordOnly, UserAuthentication and UserTrackingAccount.</summary>
       Public Enum EAuthModeSimple
          None = 0
          TrackAccount = 1
@@ -181,13 +182,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
          TR_NFC = 20
          TR_NONE = None
          TR_PNLALO = TrackPasswordOnly
-         TrackingAccount = 23
+         TrackingAccount = TrackAccount
          TrackingNG = 24
-         TrackingPasswordOnly = 25
+         TrackingPasswordOnly = TrackPasswordOnly
          TRTN_NONE = UserAuthAndTrack
          UATN_NONE = UserAuth
-         UserAuthentication = 28
-         UserTrackingAccount = 29
+         UserAuthentication = UserAuth
+         UserTrackingAccount = UserAuthAndTrack
          UsingIcCard = UserAuthAndTrack
          Cooperate = UserAuthAndTrack
          COOPERATION = UserAuthAndTrack
