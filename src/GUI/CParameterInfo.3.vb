@@ -543,16 +543,16 @@ Namespace GUI
         ''' <returns>運用モードの文字列</returns>
         Public Function GetStatusMessage(ByVal objEditFlag As EEditFlag) As String
 
-            ' Each flag reads a fixed slot of myEditModeString (ADDED 0, MODIFIED 1, CURRENT 2,
-            ' DELETED 4, SELECTED 5, CREATED 6), so the array needs at least 7 entries; slot 3 is
-            ' never read here.
+            ' Each flag reads the slot of myEditModeString with the label of its meaning (ADDED 0
+            ' add, DELETED 1 delete, MODIFIED and CURRENT 2 update, SELECTED 5, CREATED 6), so the
+            ' array needs at least 7 entries; slots 3 and 4 are never read here.
             Select Case objEditFlag
 
                 Case EEditFlag.ADDED
                     Return myEditModeString(0)
 
                 Case EEditFlag.MODIFIED
-                    Return myEditModeString(1)
+                    Return myEditModeString(2)
 
                 Case EEditFlag.CURRENT
 
@@ -565,7 +565,7 @@ Namespace GUI
 
                 Case EEditFlag.DELETED
 
-                    Return myEditModeString(4)
+                    Return myEditModeString(1)
 
                 Case EEditFlag.SELECTED
 
