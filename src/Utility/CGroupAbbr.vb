@@ -38,9 +38,9 @@ Namespace Utility
 		End Function
 
 		''' <summary>
-		''' Only Edit, Add and Normal count as entries. Every other flag, such as None or Delete,
-		''' counts as empty. intErrorCount is always left at 0. Example: 10 groups with 6 in Edit,
-		''' Add or Normal give 6 entries and 4 empty.
+		''' The registered groups (IsEntry, as the list shows them: read from the device, added or
+		''' edited) count as entries, every other slot as empty. intErrorCount is always left at 0.
+		''' Example: 10 groups with 6 registered give 6 entries and 4 empty.
 		''' </summary>
 		Public Shared Sub DataCount(ByVal objGroupAbbrCollection As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbrCollection, ByRef intEntryCount As Integer, ByRef intEmptyCount As Integer, ByRef intErrorCount As Integer)
 			intEntryCount = 0
@@ -50,15 +50,13 @@ Namespace Utility
 			Dim objGroupAbbr As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbr
 
 			For Each objGroupAbbr In objGroupAbbrCollection
-				Select Case objGroupAbbr.EditFlag
-					Case CEnumDefine.EEditFlag.Edit, CEnumDefine.EEditFlag.Add, CEnumDefine.EEditFlag.Normal
-						intEntryCount = intEntryCount + 1
-					Case Else
-				End Select
+				If objGroupAbbr.IsEntry Then
+					intEntryCount = intEntryCount + 1
+				End If
 			Next
 
-			' Empty is derived from the total rather than counted, so any flag outside the three
-			' entry states lands here.
+			' Empty is derived from the total rather than counted, so any slot without a
+			' registered group lands here.
 			intEmptyCount = objGroupAbbrCollection.Count - intEntryCount
 		End Sub
 

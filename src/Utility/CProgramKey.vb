@@ -170,9 +170,9 @@ Public Class CProgramKey
     ''' <param name="intEmptyCount"></param>
     ''' <remarks></remarks>
     Public Shared Sub DataCount(ByVal objProgramKeyCollection As CProgramKeyCollection, ByRef intEntryCount As Integer, ByRef intEmptyCount As Integer, ByRef intErrorCount As Integer)
-        ' Unchanged, UnchangedEdit and Add count as entries. Every other flag, including Error and
-        ' both delete flags, counts as empty. For example, 100 keys with 60 in those three flags
-        ' give 60 entries and 40 empty.
+        ' The registered keys (IsEntry, as the list shows them: read from the device, added or
+        ' edited) count as entries. Every other slot, including one in error or deleted, counts as
+        ' empty. For example, 100 keys with 60 registered give 60 entries and 40 empty.
         Dim objProgramKey As DataAddress.CProgramKey
 
         intEntryCount = 0
@@ -180,13 +180,9 @@ Public Class CProgramKey
         intErrorCount = 0
 
         For Each objProgramKey In objProgramKeyCollection
-            With objProgramKey
-                Select Case .EditFlag
-                    Case CEnumDefine.EEditFlag.Unchanged, CEnumDefine.EEditFlag.UnchangedEdit, CEnumDefine.EEditFlag.Add
-                        intEntryCount += 1
-                    Case Else
-                End Select
-            End With
+            If objProgramKey.IsEntry Then
+                intEntryCount += 1
+            End If
         Next
 
         intEmptyCount = objProgramKeyCollection.Count - intEntryCount
