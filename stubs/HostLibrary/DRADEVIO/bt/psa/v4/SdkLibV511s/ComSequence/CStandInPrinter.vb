@@ -151,9 +151,11 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       End Sub
 
       ''' <summary>
-      ''' A copy of sent as a printer keeps it: an entry flagged for deletion becomes an empty slot
-      ''' that keeps only its number (AbbrNo, KeyNo, Index and the like) and the flag AddDelete, or
-      ''' leaves its list when it has no number; every other edit flag goes back to None.
+      ''' A copy of sent as a printer keeps it: an entry flagged for deletion, or sent as changed
+      ''' (Modify) with nothing left in it (IsEntry False, as clearing the address book sends it),
+      ''' becomes an empty slot that keeps only its number (AbbrNo, KeyNo, Index and the like) and
+      ''' the flag AddDelete, or leaves its list when it has no number; every other edit flag goes
+      ''' back to None.
       ''' </summary>
       Public Shared Function Settled(ByVal sent As CDeviceData) As CDeviceData
          Dim settings As CDeviceData = sent.Copy()
@@ -175,7 +177,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             For i As Integer = list.Count - 1 To 0 Step -1
                Dim flag As PropertyInfo = If(list(i) Is Nothing, Nothing, list(i).GetType().GetProperty("EditFlag"))
                If flag IsNot Nothing AndAlso flag.PropertyType Is GetType(CEnumDefine.EEditFlag) AndAlso _
-                  CEnumDefine.IsDeleteFlag(CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag)) Then
+                  (CEnumDefine.IsDeleteFlag(CType(flag.GetValue(list(i), Nothing), CEnumDefine.EEditFlag)) OrElse cleared(list(i), flag)) Then
                   Dim slot As Object = Activator.CreateInstance(list(i).GetType())
                   Dim numbered As Boolean = False
                   For Each p As PropertyInfo In slot.GetType().GetProperties()
@@ -207,6 +209,13 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             End If
          Next
       End Sub
+
+      ''' <summary>True for an entry sent as changed that holds no entry any more.</summary>
+      Private Shared Function cleared(ByVal item As Object, ByVal flag As PropertyInfo) As Boolean
+         Dim entry As PropertyInfo = item.GetType().GetProperty("IsEntry")
+         Return CType(flag.GetValue(item, Nothing), CEnumDefine.EEditFlag) = CEnumDefine.EEditFlag.Modify AndAlso _
+            entry IsNot Nothing AndAlso entry.PropertyType Is GetType(Boolean) AndAlso Not CBool(entry.GetValue(item, Nothing))
+      End Function
 
    End Class
 
