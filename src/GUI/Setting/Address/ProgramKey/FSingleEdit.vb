@@ -729,14 +729,6 @@ Namespace GUI.Setting.Address.ProgramKey
             End If
 
 
-            ' add 2012/07/20 Clear mode
-            btnReferenceSet.Visible = False
-            ' The refer-permission controls are always hidden here, even after
-            ' ObjectToGUI_ReferLicence has filled them.
-            lblReferPermissionType.Visible = False
-            lblReferPermission.Visible = False
-            ' add 2012/07/20 Clear mode end
-
         End Sub
 #End Region
 

@@ -475,13 +475,12 @@ Partial Public Class FSingleEdit
 
         Me.Text = Me.Text & "(" & aSendMode & ")"
 
-        ' The refer and icon controls are hidden on every load, whatever the entry holds.
-        btnSetRefer_AcsD.Visible = False        '参照ボタンを非表示
-        lblReferName.Visible = False            '「参照」テキストboxを非表示
-        lblRefer_Acs.Visible = False            '「参照」ラベルを非表示
-        lblIcon.Visible = False                 'アイコンラベルを非表示
-        pctIcon.Visible = False                 'アイコン表示のPictureBox 
-        btnIconSet_AcsD.Visible = False         'アイコン設定のボタン 
+        ' The refer controls show the entry's refer permission; the icon controls show only where
+        ' the device holds icons.
+        Dim blnIcon As Boolean = myDeviceInfo.AdminDeviceInfo.EnableFunctionInfo2.FunctionBitStatus.IsFEK
+        lblIcon.Visible = blnIcon               'アイコンラベル
+        pctIcon.Visible = blnIcon               'アイコン表示のPictureBox 
+        btnIconSet_AcsD.Visible = blnIcon       'アイコン設定のボタン 
 
     End Sub
 
