@@ -8,7 +8,8 @@ Namespace GUI.MdiChild.AddressSetting
 ''' <summary>
 ''' プログラム宛先一覧: the program keys of the device. Editing an empty key asks for its send
 ''' group and send mode first (FSelectMode); the key is edited in ProgramKey.FSingleEdit, its scan
-''' and communication details in the dialogs that one opens.
+''' and communication details in the dialogs that one opens. Several selected keys take one refer
+''' permission together (FSelectReferMulti).
 ''' </summary>
 Partial Public Class MfpProgramKeySetting
     Inherits AbstractMfpView
@@ -129,13 +130,17 @@ Partial Public Class MfpProgramKeySetting
     Public Sub SetButtonsEnabled()
         Dim intSelected As Integer = lstProgram.SelectedItems.Count
         Dim blnEntry As Boolean = False
+        Dim blnAllEntry As Boolean = True
         For Each objItem As ListViewItem In lstProgram.SelectedItems
-            If ProgramKeyCollection(CInt(objItem.Tag)).IsEntry Then blnEntry = True
+            If ProgramKeyCollection(CInt(objItem.Tag)).IsEntry Then blnEntry = True Else blnAllEntry = False
         Next
 
+        ' One row opens the single edit (an empty one adds a key); several rows, all registered,
+        ' open the refer permission for all of them.
+        Dim blnEdit As Boolean = (intSelected = 1) OrElse (intSelected > 1 AndAlso blnAllEntry)
         Dim blnPaste As Boolean = (intSelected = 1) AndAlso myClipProgramKey.Count > 0
-        btnEdit_AcsD.Enabled = (intSelected = 1)
-        ctmEdit.Enabled = (intSelected = 1)
+        btnEdit_AcsD.Enabled = blnEdit
+        ctmEdit.Enabled = blnEdit
         btnDelete_Acs.Enabled = blnEntry
         ctmDelete.Enabled = blnEntry
         btnCopy_Acs.Enabled = blnEntry
@@ -144,7 +149,7 @@ Partial Public Class MfpProgramKeySetting
         ctmPaste.Enabled = blnPaste
 
         With m_ParameterInfo.FDeviceView
-            .mnuEditModify.Enabled = (intSelected = 1)
+            .mnuEditModify.Enabled = blnEdit
             .mnuEditRemove.Enabled = blnEntry
             .mnuEditCopy.Enabled = blnEntry
             .mnuEditPaste.Enabled = blnPaste
@@ -188,9 +193,13 @@ Partial Public Class MfpProgramKeySetting
 
     ''' <summary>
     ''' 編集: a new key first takes its send group and mode in FSelectMode, then the key is edited
-    ''' in FSingleEdit.
+    ''' in FSingleEdit; several keys open FSelectReferMulti.
     ''' </summary>
     Private Sub btnEdit_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit_AcsD.Click
+        If lstProgram.SelectedItems.Count > 1 Then
+            EditReferMulti()
+            Exit Sub
+        End If
         If lstProgram.SelectedItems.Count <> 1 Then Exit Sub
         Dim intIndex As Integer = CInt(lstProgram.SelectedItems(0).Tag)
         Dim objEditProgramKey As DataAddress.CProgramKey = ProgramKeyCollection(intIndex).Copy
@@ -218,8 +227,41 @@ Partial Public Class MfpProgramKeySetting
     End Sub
 
     ''' <summary>
+    ''' The refer permission chosen in FSelectReferMulti, which starts from the first selected
+    ''' key's, goes to every selected key: its use and the chosen group or level (the other value
+    ''' stays as it was).
+    ''' </summary>
+    Private Sub EditReferMulti()
+        Dim objFirst As DataAddress.CProgramKey = ProgramKeyCollection(CInt(lstProgram.SelectedItems(0).Tag))
+        Dim strReferConfig As String = objFirst.ReferLicence.ReferPossibleLevel
+        If objFirst.ReferLicence.UseReferLicence = "Group" Then strReferConfig = objFirst.ReferLicence.ReferGroupNo
+
+        Using objRefer As New GUI.Setting.Address.UserControl.FSelectReferMulti(m_DeviceInfo, objFirst.ReferLicence.UseReferLicence, strReferConfig, m_ParameterInfo)
+            If objRefer.ShowDialog() <> DialogResult.OK Then Exit Sub
+            For Each objItem As ListViewItem In lstProgram.SelectedItems
+                Dim intIndex As Integer = CInt(objItem.Tag)
+                Dim objEditProgramKey As DataAddress.CProgramKey = ProgramKeyCollection(intIndex).Copy
+                With objEditProgramKey.ReferLicence
+                    .UseReferLicence = objRefer.UseReferLicence
+                    If .UseReferLicence = "Group" Then
+                        .ReferGroupNo = objRefer.ReferGroupNo
+                    Else
+                        .ReferPossibleLevel = objRefer.ReferPossibleLevel
+                    End If
+                End With
+                ApplyEdit(intIndex, objEditProgramKey)
+                SetListViewItem(objItem, ProgramKeyCollection(intIndex))
+            Next
+        End Using
+
+        Me.SetButtonsEnabled()
+        lstProgram.Focus()
+        m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False)
+    End Sub
+
+    ''' <summary>
     ''' A slot without a key, or one added in this session, becomes Add; any other UnchangedEdit
-    ''' (the flags CProgramKey.DataCount counts).
+    ''' (the flag CProgramKey reads as edited).
     ''' </summary>
     Private Sub ApplyEdit(ByVal intIndex As Integer, ByVal objEditProgramKey As DataAddress.CProgramKey)
         Dim objOld As DataAddress.CProgramKey = ProgramKeyCollection(intIndex)
