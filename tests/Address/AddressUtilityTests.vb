@@ -8,7 +8,8 @@ Namespace Address
    ''' <summary>
    ''' The Utility classes the address panels use, on a device built here: the speed dial check of
    ''' the edit dialog, the group combination rule of the group dialog, deleting a speed dial that a
-   ''' group holds, and pasting copied speed dials into empty slots.
+   ''' group holds, pasting copied speed dials into empty slots, and the speed-dial list's counts and
+   ''' status column.
    ''' </summary>
    Public Class AddressUtilityTests
 
@@ -114,6 +115,27 @@ Namespace Address
             Assert.Equal(3, objPanel.GetAllEmptyCount())
             objPanel.SetFocusRow(2)
             Assert.Equal(1, objPanel.GetLaterEmptyCount4Imports())
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub TheStatusColumnShowsTheUpdateLabelForAnEditedEntryAndTheDeleteLabelForADeletedOne()
+         Dim objDevice As New DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice
+         For Each objData As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData In New DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceData() {objDevice.DeviceData, objDevice.DeviceDataB02}
+            objData.Address.AbbrCollection.Add(NewAbbr("1", "Email", CEnumDefine.EEditFlag.Edit))
+            objData.Address.AbbrCollection.Add(NewAbbr("2", "Email", CEnumDefine.EEditFlag.Delete))
+         Next
+         Dim objMgmt As New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo
+         Dim objParam As New PluginGui.CParameterInfo(objMgmt, "", Global.Tests.Define.DefinitionFilesTests.DataFolder(), "", objDevice)
+         objParam.CreateListColumn(objDevice)
+         objParam.FDeviceView = New PluginGui.Main.FDeviceView(New CCtrPh10Plugin())
+
+         Using objForm As New Form, objPanel As New PluginGui.MdiChild.AddressSetting.MfpAbbrSetting(objMgmt, objDevice, objParam)
+            objForm.Controls.Add(objPanel)
+            objForm.Show()
+            Dim lstAbbr As ListView = CType(objPanel.Controls.Find("lstAbbr", True).Single(), ListView)
+            Assert.Equal("Update", lstAbbr.Items(0).SubItems(0).Text)
+            Assert.Equal("Delete", lstAbbr.Items(1).SubItems(0).Text)
          End Using
       End Sub
 
