@@ -206,6 +206,8 @@ Namespace Address
             Assert.Equal("Group", .UseReferLicence)
             Assert.Equal("5", .ReferGroupNo)
          End With
+         ' The edited key's row shows the update label.
+         Assert.Equal("Update", lstProgram.Items(0).SubItems(0).Text)
       End Sub
 
       <Fact>

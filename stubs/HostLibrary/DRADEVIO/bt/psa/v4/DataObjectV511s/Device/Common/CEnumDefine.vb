@@ -82,8 +82,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       End Enum
 
       ''' <summary>Edit flags. The status names that the lists show (ADDED, MODIFIED, DELETED) are the values of
-      ''' Add, Edit and Delete; the user list's unchanged user (REFER) is the value that the card imports offer
-      ''' as NoChange and Disuse, and its changed user (CHANGE) the one they set as Modify and ContentUpdate.
+      ''' Add, Edit and Delete, and the program-key list's edited key (UnchangedEdit) is Edit; the user list's
+      ''' unchanged user (REFER) is the value that the card imports offer as NoChange and Disuse, and its changed user (CHANGE) the one they set as Modify and ContentUpdate.
       ''' The admin panels' states (Original, Modify, NG) are the
       ''' administrator tree's Unchanged, Changed and ChangeFaild, which the error list gives as eNormal and
       ''' eReadOnly, the write button reads as Change and FieldError, and the status column shows as CURRENT;
@@ -110,7 +110,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          NoModify = None
          NOCHG = 16
          ChangeFaild = 17
-         UnchangedEdit = 18
+         UnchangedEdit = Edit
          NG = ChangeFaild
          Modify_ = Modify
          [MOD] = 21
