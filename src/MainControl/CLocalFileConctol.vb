@@ -945,11 +945,13 @@ Namespace MainControl
                 'ReferLicenseList：01 ~ 20
                 With .DeviceDataB02
                     With .DeviceAdminSetting.PermanentSetting
-                        ' Twenty licence groups, ReferGroupNo "1" to "20".
+                        ' Twenty licence groups, Index and ReferGroupNo "1" to "20", at level "0".
                         For i As Integer = 1 To 20
                             Dim lg As New DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroup()
                             With lg
+                                .Index = i.ToString
                                 .ReferGroupNo = i.ToString
+                                .ReferPossibleLevel = "0"
                             End With
                             .ReferLicenceSetting.ReferLicenceGroupList.Add(lg)
                         Next

@@ -1,6 +1,8 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
@@ -8,9 +10,18 @@ Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Perma
 Namespace Admin
    ''' <summary>
    ''' The reference groups panel: a group's name and reference level reach that group's
-   ''' setting, and the printer's values restore the panel.
+   ''' setting, and the printer's values restore the panel; on a new printer, they are written and
+   ''' shown again.
    ''' </summary>
    Public Class ReferGroupTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
 
       <Fact>
       Public Sub AGroupsNameAndLevelReachItsSetting()
@@ -35,6 +46,24 @@ Namespace Admin
             objPanel.Part(Of ComboBox)("cmbLevel", objGroup3).SelectedValue = "1"
             Assert.Equal(EEditFlag.Original, objPanel.State())
          End Using
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersGroupIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim objGroup3 As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminReferenceGroupSettingType, "ctlReferLevel03")
+         objGroup3.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "Accounting"
+         objGroup3.Controls.Find("cmbLevel", True).OfType(Of ComboBox)().Single().SelectedValue = "4"
+         WriteToPrinter(objView)
+         Dim objGroups = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList
+         Assert.Equal({"Accounting", "4", "0"}, {objGroups.GetItemByIndex("3").ReferGroupName, objGroups.GetItemByIndex("3").ReferPossibleLevel, objGroups.GetItemByIndex("4").ReferPossibleLevel})
+
+         ' The panel as the window builds it again after the write.
+         objGroup3 = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminReferenceGroupSettingType, "ctlReferLevel03")
+         Assert.Equal("Accounting", objGroup3.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+         Assert.Equal("4", objGroup3.Controls.Find("cmbLevel", True).OfType(Of ComboBox)().Single().SelectedValue)
       End Sub
 
    End Class

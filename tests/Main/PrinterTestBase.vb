@@ -116,6 +116,16 @@ Namespace Main
          Return True
       End Function
 
+      ''' <summary>Writes the window's edits to the printer as a user does (Write, its confirmation, OK) and waits until the write has ended.</summary>
+      Protected Shared Sub WriteToPrinter(ByVal objView As FDeviceView)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
+            objAnswers.Button("OK")
+            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+      End Sub
+
       ''' <summary>Every node of the tree, depth first.</summary>
       Protected Shared Function AllNodes(ByVal objNodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
          Return objNodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
