@@ -1,5 +1,8 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter
@@ -7,9 +10,18 @@ Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Perma
 Namespace Admin
    ''' <summary>
    ''' The fax panel's sender ID names: a name entered in a slot through FFaxIdNameSetting, made
-   ''' the default, and deleted again reaches the fax sender settings.
+   ''' the default, and deleted again reaches the fax sender settings. On a new printer, the panel's
+   ''' edits are written and the panel is shown again, its lists left unchosen as they were.
    ''' </summary>
    Public Class FaxIdNameTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
 
       <Fact>
       Public Sub ANameIsEnteredMadeTheDefaultAndDeleted()
@@ -46,6 +58,26 @@ Namespace Admin
             Assert.Equal("1", objSender.DefaultVal)
             Assert.Equal(EEditFlag.Original, objPanel.State())
          End Using
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersPanelIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlFaxId As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType, "ctlFaxID")
+         ctlFaxId.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "0312345678"
+         CType(objView.Controls.Find("ctlDialType", True).Single().Controls.Find("cmbData", True).Single(), ComboBox).SelectedIndex = 1
+         WriteToPrinter(objView)
+         ' The transmission information and receive type stay as the printer gave them: none chosen.
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.PermanentSetting.Fax
+            Assert.Equal({"0312345678", "", ""}, {.FaxID.ID, .Information.Tti, .CircuitParameter.ReceiveType})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         ctlFaxId = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType, "ctlFaxID")
+         Assert.Equal("0312345678", ctlFaxId.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+         Assert.Equal(-1, CType(objView.Controls.Find("ctlTtiInfo", True).Single().Controls.Find("cmbData", True).Single(), ComboBox).SelectedIndex)
       End Sub
 
    End Class

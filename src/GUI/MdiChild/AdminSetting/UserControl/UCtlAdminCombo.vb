@@ -7,7 +7,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 
     ''' <summary>
     ''' One setting chosen from a drop-down list. The value passed to SetData is kept, so a
-    ''' disabled control still reports it from GetData and GetValue.
+    ''' disabled control, or one with no item of its list selected, still reports it from
+    ''' GetData and GetValue.
     ''' </summary>
     Public Class UCtlAdminCombo
 
@@ -70,11 +71,11 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' </summary>
         ''' <param name="_Value"></param>
         Public Sub GetData(ByRef _Value As String)
-            If Me.Enabled Then
+            If Me.Enabled AndAlso Me.cmbData.SelectedIndex >= 0 Then
                 ' 表示上の情報から値を取得する
                 _Value = CStr(Me.cmbData.SelectedValue)
             Else
-                ' 元々の値
+                ' 元々の値 (disabled, or no item of the list selected)
                 _Value = myInitValue
             End If
         End Sub
