@@ -718,7 +718,7 @@ Namespace MainControl
                         With .Ldap
                             ' Each of the five LDAP servers gets its own AuthenticationUser,
                             ' always with Index "1". Each also gets plain port 389, SSL port 636,
-                            ' MaxResult 100 and TimeOut 60.
+                            ' MaxResult 100, TimeOut 60 and anonymous authentication.
                             For i As Integer = 0 To 4
                                 Dim ls As New DataObjectV511s.Device.AdminSetting.Network.Parameter.CLdapServer()
                                 Dim au As New DataObjectV511s.Device.AdminSetting.Network.Parameter.CAuthenticationUser()
@@ -736,6 +736,7 @@ Namespace MainControl
                                 .ServerList(i).SslPortNo = "636"
                                 .ServerList(i).MaxResult = "100"
                                 .ServerList(i).TimeOut = "60"
+                                .ServerList(i).AuthenticationMethod = "Anonymous"
                             Next
                         End With
                         '   -NetWare：

@@ -1,6 +1,8 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports Network = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
@@ -8,9 +10,18 @@ Imports Network = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 Namespace Admin
    ''' <summary>
    ''' An LDAP server panel (the second of five): its port reaches that server's setting, and a port
-   ''' outside 1 to 65535 is listed in CErrorControl's list against that server's port item.
+   ''' outside 1 to 65535 is listed in CErrorControl's list against that server's port item. On a
+   ''' new printer, the first server's edits are written and the panel is shown again.
    ''' </summary>
    Public Class LdapServerTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
 
       <Fact>
       Public Sub ThePortOfTheSecondServerReachesItAndABadOneIsListedOnItsPanel()
@@ -32,6 +43,25 @@ Namespace Admin
             Assert.NotEqual("", objPanel.Row(CConst.TypeAdminSetting.ctlLdapPortNo).SubItems(3).Text)
             Assert.Equal(EEditFlag.NG, objPanel.State())
          End Using
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersServerIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlName As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminLdapServer1Type, "ctlLdapServerName")
+         ctlName.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "directory"
+         objView.Controls.Find("ctlLdapSearchBase", True).Single().Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "dc=example,dc=com"
+         WriteToPrinter(objView)
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Ldap.ServerList(0)
+            Assert.Equal({"directory", "dc=example,dc=com", "Anonymous"}, {.ServerName, .SearchBase, .AuthenticationMethod})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         ctlName = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminLdapServer1Type, "ctlLdapServerName")
+         Assert.Equal("directory", ctlName.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+         Assert.Equal("Anonymous", CType(objView.Controls.Find("cmbAuthenticationType", True).Single(), ComboBox).SelectedValue)
       End Sub
 
    End Class
