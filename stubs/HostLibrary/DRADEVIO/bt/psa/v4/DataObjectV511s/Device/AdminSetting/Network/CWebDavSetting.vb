@@ -7,7 +7,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
 
       Public Property CertificationCharSet As String = ""
       Public Property Enable As String = Boolean.FalseString
-      Public Property IsChunkSendEnable As String = ""
+      Public Property IsChunkSendEnable As String = Boolean.FalseString
       Public Property Proxy As New CProxy()
       Public Property TimeOut As String = ""
       Public Property VerificationStrength As New Device.AdminSetting.Network.Parameter.CVerificationStrength()
