@@ -1,5 +1,7 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports Network = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
@@ -8,9 +10,18 @@ Namespace Admin
    ''' <summary>
    ''' The IPsec panel's lists of IKE, IPsec SA and PFS (peer address) entries: an entry added,
    ''' edited or deleted through the list's dialog reaches the settings, and the peer dialog
-   ''' refuses a peer of another peer's address (the duplicate check).
+   ''' refuses a peer of another peer's address (the duplicate check). On a new printer, IPsec is
+   ''' switched on with an entry of each list set in its dialog, and written.
    ''' </summary>
    Public Class IpsecTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Public Overrides Sub Dispose()
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
+         MyBase.Dispose()
+      End Sub
 
       Private Shared Function NewDevice() As DevData.CDevice
          Dim objDevice As DevData.CDevice = AdminPanel.NewDevice()
@@ -108,6 +119,66 @@ Namespace Admin
             Assert.Equal("10.0.0.3", PfsList(objPanel)(2).Address)
             Assert.Equal(EEditFlag.Modify, objPanel.State())
          End Using
+      End Sub
+
+      ''' <summary>In the dialog of that name, checks the radio buttons of those names and presses OK.</summary>
+      Private Shared Function Choose(ByVal objDialog As Form, ByVal strDialog As String, ByVal ParamArray aryButtons As String()) As Boolean
+         If objDialog.Name <> strDialog Then Return False
+         For Each strButton As String In aryButtons
+            CType(objDialog.Controls.Find(strButton, True)(0), RadioButton).Checked = True
+         Next
+         Dim btnOK As Button = CType(objDialog.Controls.Find("btnOK", True)(0), Button)
+         objDialog.BeginInvoke(New MethodInvoker(AddressOf btnOK.PerformClick))
+         Return True
+      End Function
+
+      <Fact>
+      Public Sub IpsecIsSwitchedOnOnANewPrinterWithAnEntryOfEachListSetInItsDialog()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlEnable As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpSecSettingType, "ctlIpsecEnable")
+         ctlEnable.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         ' The first entry of each list, edited in its dialog. What a dialog throws is kept, as the
+         ' host's handler would show it.
+         Dim lstThrown As New List(Of Exception)
+         Dim fnThrown As Threading.ThreadExceptionEventHandler = Sub(s, e) lstThrown.Add(e.Exception)
+         AddHandler Application.ThreadException, fnThrown
+         Try
+            Using objAnswers As New Global.Tests.Files.DialogAnswers()
+               objAnswers.Act(Function(f) Choose(f, "FIkeSettingRdo", "rdoEncryptionAlgorithm3DesCbc_Acs", "rdoAuthAlgorithmSha1_Acs"))
+               objAnswers.Act(Function(f) Choose(f, "FIpsecSaSettingRdo", "rdoSecurityProtocolEsp_Acs", "rdoEspEncryptionAlgorithm3DesCbc_Acs", "rdoEspAuthAlgorithmSha1_Acs"))
+               objAnswers.Act(Function(f)
+                                 If f.Name <> "FPfsSetting" Then Return False
+                                 Fill(f, "txtAddress", "10.0.0.9")
+                                 Fill(f, "txtPreSharedKey", "key9")
+                                 CType(f.Controls.Find("cmbCapsuleMode", True)(0), ComboBox).SelectedValue = "Tunnel"
+                                 Dim btnOK As Button = CType(f.Controls.Find("btnOK", True)(0), Button)
+                                 f.BeginInvoke(New MethodInvoker(AddressOf btnOK.PerformClick))
+                                 Return True
+                              End Function)
+               ' The panel's rows of the three lists, each selected to show its list, as a user's click does.
+               Dim lstRows As ListView = objView.Controls.Find("lstSetting", True).OfType(Of ListView)().First(Function(l) l.Items.Count > 0 AndAlso TypeOf l.Items(0).Tag Is CConst.TypeAdminSetting)
+               For Each enmList As CConst.TypeAdminSetting In {CConst.TypeAdminSetting.ctlIpsecIke, CConst.TypeAdminSetting.ctlIpsecSa, CConst.TypeAdminSetting.ctlIpsecPfs}
+                  lstRows.Items.Cast(Of ListViewItem)().First(Function(r) enmList.Equals(r.Tag)).Selected = True
+                  Dim ctlList As Control = objView.Controls.Find(enmList.ToString(), True).Single()
+                  CType(ctlList.Controls.Find("lstSetting", True).Single(), ListView).Items(0).Selected = True
+                  CType(ctlList.Controls.Find("btnEdit_AcsD", True).Single(), Button).PerformClick()
+               Next
+               Assert.True(objAnswers.AllAnswered)
+            End Using
+         Finally
+            RemoveHandler Application.ThreadException, fnThrown
+         End Try
+         Assert.Empty(lstThrown)
+         WriteToPrinter(objView)
+
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec
+            Assert.True(.IsEnable)
+            Assert.Equal({"True", "3Des_Cbc", "Sha1"}, {.Ike.IkeInfoList(0).Entry, .Ike.IkeInfoList(0).EncryptionAlgorithm, .Ike.IkeInfoList(0).AuthenticationAlgorithm})
+            Assert.Equal({"True", "Esp"}, {.IpsecSa.IpsecSaInfoList(0).Entry, .IpsecSa.IpsecSaInfoList(0).SecurityProtocol})
+            Assert.Equal({"True", "10.0.0.9"}, {.CorrespondencePartAddress.PfsInfoList(0).Entry, .CorrespondencePartAddress.PfsInfoList(0).Address})
+         End With
       End Sub
 
    End Class

@@ -552,7 +552,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         Private Sub btnAdd_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
             Dim fIKeSetting As New FIkeSettingRdo(Me.myParameterInfo)
             Try
-                fIKeSetting.EditIkeInfo = New CIkeInfo With {.EncryptionAlgorithm = "Off", .AuthenticationAlgorithm = "Off"}
+                fIKeSetting.EditIkeInfo = New CIkeInfo
                 fIKeSetting.EditIkeInfo.Index = (Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Count + 1).ToString
                 If fIKeSetting.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Add(fIKeSetting.EditIkeInfo)

@@ -621,7 +621,7 @@ Public Class UCtlAdminListIpSecSa
     Private Sub btnAdd_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd_AcsD.Click
         Dim EditDlg As New Network.Ipsec.FIpsecSaSettingRdo(Me.myParameterInfo)
         Try
-            EditDlg.EditIpsecSaInfo = New DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfo With {.SecurityProtocol = "Off", .EspEncryptionAlgorithm = "Off", .EspAuthAlgorithm = "Off", .AhAuthAlgorithm = "Off"}
+            EditDlg.EditIpsecSaInfo = New DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfo
             EditDlg.EditIpsecSaInfo.Index = (myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Count + 1).ToString
             EditDlg.EditIpsecSaInfoList = myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Copy()
             If EditDlg.ShowDialog() = DialogResult.OK Then

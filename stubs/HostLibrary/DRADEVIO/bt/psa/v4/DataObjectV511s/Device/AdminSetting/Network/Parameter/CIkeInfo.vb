@@ -5,8 +5,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CIkeInfo
       Inherits CDataObject
 
-      Public Property AuthenticationAlgorithm As String = ""
-      Public Property EncryptionAlgorithm As String = ""
+      Public Property AuthenticationAlgorithm As String = "Off"
+      Public Property EncryptionAlgorithm As String = "Off"
       Public Property Entry As String = Boolean.FalseString
       Public Property Index As String = ""
 

@@ -5,12 +5,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
    Public Class CIpsecSaInfo
       Inherits CDataObject
 
-      Public Property AhAuthAlgorithm As String = ""
+      Public Property AhAuthAlgorithm As String = "Off"
       Public Property Entry As String = Boolean.FalseString
-      Public Property EspAuthAlgorithm As String = ""
-      Public Property EspEncryptionAlgorithm As String = ""
+      Public Property EspAuthAlgorithm As String = "Off"
+      Public Property EspEncryptionAlgorithm As String = "Off"
       Public Property Index As String = ""
-      Public Property SecurityProtocol As String = ""
+      Public Property SecurityProtocol As String = "Off"
 
       ''' <summary>A deep copy: it shares no object with this one.</summary>
       Public Function Copy() As CIpsecSaInfo
