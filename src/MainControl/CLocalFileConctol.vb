@@ -720,7 +720,7 @@ Namespace MainControl
                         With .Ldap
                             ' Each of the five LDAP servers gets its own AuthenticationUser,
                             ' always with Index "1". Each also gets plain port 389, SSL port 636,
-                            ' MaxResult 100 and TimeOut 60.
+                            ' MaxResult 100, TimeOut 60 and anonymous authentication.
                             For i As Integer = 0 To 4
                                 Dim ls As New DataObjectV511s.Device.AdminSetting.Network.Parameter.CLdapServer()
                                 Dim au As New DataObjectV511s.Device.AdminSetting.Network.Parameter.CAuthenticationUser()
@@ -738,6 +738,7 @@ Namespace MainControl
                                 .ServerList(i).SslPortNo = "636"
                                 .ServerList(i).MaxResult = "100"
                                 .ServerList(i).TimeOut = "60"
+                                .ServerList(i).AuthenticationMethod = "Anonymous"
                             Next
                         End With
                         '   -NetWare：
@@ -948,11 +949,13 @@ Namespace MainControl
                 'ReferLicenseList：01 ~ 20
                 With .DeviceDataB02
                     With .DeviceAdminSetting.PermanentSetting
-                        ' Twenty licence groups, ReferGroupNo "1" to "20".
+                        ' Twenty licence groups, Index and ReferGroupNo "1" to "20", at level "0".
                         For i As Integer = 1 To 20
                             Dim lg As New DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CReferLicenceGroup()
                             With lg
+                                .Index = i.ToString
                                 .ReferGroupNo = i.ToString
+                                .ReferPossibleLevel = "0"
                             End With
                             .ReferLicenceSetting.ReferLicenceGroupList.Add(lg)
                         Next

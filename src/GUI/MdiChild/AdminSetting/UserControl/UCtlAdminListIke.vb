@@ -553,10 +553,6 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             Dim fIKeSetting As New FIkeSettingRdo(Me.myParameterInfo)
             Try
                 fIKeSetting.EditIkeInfo = New CIkeInfo
-                With fIKeSetting.EditIkeInfo
-                    .EncryptionAlgorithm = "Off"
-                    .AuthenticationAlgorithm = "Off"
-                End With
                 fIKeSetting.EditIkeInfo.Index = (Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Count + 1).ToString
                 If fIKeSetting.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Me.myTcpipGeneral.Ipsec.Ike.IkeInfoList.Add(fIKeSetting.EditIkeInfo)

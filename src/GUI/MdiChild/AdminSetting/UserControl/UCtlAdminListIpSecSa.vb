@@ -622,12 +622,6 @@ Public Class UCtlAdminListIpSecSa
         Dim EditDlg As New Network.Ipsec.FIpsecSaSettingRdo(Me.myParameterInfo)
         Try
             EditDlg.EditIpsecSaInfo = New DataObjectV511s.Device.AdminSetting.Network.Parameter.CIpsecSaInfo
-            With EditDlg.EditIpsecSaInfo
-                .SecurityProtocol = "Off"
-                .EspEncryptionAlgorithm = "Off"
-                .EspAuthAlgorithm = "Off"
-                .AhAuthAlgorithm = "Off"
-            End With
             EditDlg.EditIpsecSaInfo.Index = (myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Count + 1).ToString
             EditDlg.EditIpsecSaInfoList = myTcpipGeneral.Ipsec.IpsecSa.IpsecSaInfoList.Copy()
             If EditDlg.ShowDialog() = DialogResult.OK Then
