@@ -15,13 +15,6 @@ Namespace Address
    Public Class AddressBookWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       ''' <summary>A printer whose first two speed dials, first group and first two program keys hold entries, as the printer keeps them.</summary>
       Private Function PrinterWithEntries(ByVal objPlugin As CCtrPh10Plugin) As CStandInPrinter
          Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)

@@ -15,13 +15,6 @@ Namespace Admin
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       <Fact>
       Public Sub AnEditInOnePanelEnablesWritingAndAnErrorThereBlocksIt()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -90,12 +83,7 @@ Namespace Admin
          Dim ctlDivision As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
          ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
          ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "20"
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
-            objAnswers.Button("OK")
-            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         WriteToPrinter(objView)
          Assert.Equal("20", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DispDivisionSize)
 
          ' The panel as the window builds it again after the write.

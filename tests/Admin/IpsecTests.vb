@@ -16,13 +16,6 @@ Namespace Admin
    Public Class IpsecTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       Private Shared Function NewDevice() As DevData.CDevice
          Dim objDevice As DevData.CDevice = AdminPanel.NewDevice()
          With objDevice.DeviceDataB02.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipsec

@@ -16,13 +16,6 @@ Namespace Admin
    Public Class LdapServerTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       <Fact>
       Public Sub ThePortOfTheSecondServerReachesItAndABadOneIsListedOnItsPanel()
          Dim objDevice As DevData.CDevice = AdminPanel.NewDevice()

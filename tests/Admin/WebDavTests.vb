@@ -9,13 +9,6 @@ Namespace Admin
    Public Class WebDavTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       <Fact>
       Public Sub ANewPrintersPanelTakesChunkedSending()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()

@@ -14,13 +14,6 @@ Namespace Auth
    Public Class AuthWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       Private Shared Function Part(ByVal objParent As Control, ByVal strName As String) As Control
          Return objParent.Controls.Find(strName, True).Single()
       End Function
@@ -120,12 +113,7 @@ Namespace Auth
          Assert.Contains("ntlm2srv", Texts(lstServer.Items(0)))
          Assert.True(Part(objView, "btnDelete_Acs").Enabled)
 
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
-            objAnswers.Button("OK")
-            CType(Part(objView, "btnWrite_AcsD"), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         WriteToPrinter(objView)
          With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting
             Assert.True(.AuthenticationServerInfoList(0).IsEntryInfo)
             Assert.Equal("ntlm2srv", .AuthenticationServerInfoList(0).ServerName)

@@ -38,13 +38,6 @@ Namespace Files
          objTree.SelectedNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType.Equals(n.Tag))
       End Sub
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       Private Function User(ByVal strName As String) As DevUserAuth.CUserInfo
          Return DeviceOf(myView).DeviceData.Authentication.UserCollection.Cast(Of DevUserAuth.CUserInfo)().Single(Function(u) u.AuthUserSetting.UserName = strName)
       End Function

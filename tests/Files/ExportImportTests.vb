@@ -138,13 +138,6 @@ Namespace Files
    Public Class ImportAllTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       Private Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
          objAbbr.Name = strName
          objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
@@ -188,12 +181,7 @@ Namespace Files
          End With
          Assert.True(btnWrite.Enabled)
 
-         Using objAnswers As New DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
-            objAnswers.Button("OK")
-            btnWrite.PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         WriteToPrinter(objView)
          With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Address
             Assert.Equal(New String() {"Sales", "Support", ""}, .AbbrCollection.Take(3).Select(Function(a) a.Name).ToArray())
             Assert.Equal("Team", .GroupAbbrCollection(0).Name)

@@ -51,13 +51,6 @@ Namespace Files
          myView = OpenWindow(objPlugin)
       End Sub
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       Private Shared Function NewAbbr(ByVal strNo As String, ByVal strName As String, ByVal strSendMode As String) As DevAddress.CAbbr
          Dim objAbbr As New DevAddress.CAbbr With {.AbbrNo = strNo, .Name = strName, .IsEntry = True}
          With objAbbr.SendConfiguration.AddressInfo

@@ -16,9 +16,6 @@ Namespace Files
       Private ReadOnly myFile As String = Path.Combine(Path.GetTempPath(), "FilesRtua_" & Guid.NewGuid().ToString("N") & ".txt")
 
       Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
          If File.Exists(myFile) Then File.Delete(myFile)
          MyBase.Dispose()
       End Sub

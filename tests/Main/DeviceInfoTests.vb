@@ -14,13 +14,6 @@ Namespace Main
    Public Class DeviceInfoTests
       Inherits PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       <Fact>
       Public Sub EachDeviceInformationPanelShowsThePrintersValues()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()

@@ -15,13 +15,6 @@ Namespace Main
    Public Class MainWindowTests
       Inherits PrinterTestBase
 
-      Public Overrides Sub Dispose()
-         For Each objForm As Form In Enumerable.Reverse(myForms)
-            objForm.Dispose()
-         Next
-         MyBase.Dispose()
-      End Sub
-
       <Fact>
       Public Sub LoadShowsThePrintersValues()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -170,12 +163,7 @@ Namespace Main
          ' The prohibition panel is reached from the tree; the job deletion lock is set to Prohibition.
          Dim ctlLock As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, "ctlDeleteJobLock")
          CType(ctlLock.Controls.Find("cmbData", False).Single(), ComboBox).SelectedIndex = 1
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
-            objAnswers.Button("OK")
-            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         WriteToPrinter(objView)
 
          Dim objPrinter As CStandInPrinter = CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
          Assert.Equal("True", objPrinter.Device.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.DeleteJobLock)
@@ -214,12 +202,7 @@ Namespace Main
          Dim objView As FDeviceView = OpenWindow(objPlugin)
          Dim ctlPort As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEmailSmtpSettingType, "ctlMlRcvSmtpPortNo")
          ctlPort.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "2525"
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FWriteConfirm", "btnWrite"))
-            objAnswers.Button("OK")
-            CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         WriteToPrinter(objView)
          Assert.Equal("2525", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailReceiveSmtp.PortNo)
 
          ' The panel as the window builds it again after the write.

@@ -27,6 +27,9 @@ Namespace Main
       End Sub
 
       Public Overridable Sub Dispose() Implements IDisposable.Dispose
+         For Each objForm As Form In Enumerable.Reverse(myForms)
+            objForm.Dispose()
+         Next
          Environment.SetEnvironmentVariable(CStandInPrinter.FOLDER_VARIABLE, myOldFolder)
          Environment.SetEnvironmentVariable(CStandInPrinter.STEP_VARIABLE, myOldStep)
          Directory.Delete(myFolder, True)
@@ -62,7 +65,7 @@ Namespace Main
          Return CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo, objPlugin.CryptoKey)
       End Function
 
-      ''' <summary>The windows that OpenWindow opened; a class that opens any releases them in its Dispose.</summary>
+      ''' <summary>The windows that OpenWindow opened; Dispose releases them.</summary>
       Protected ReadOnly myForms As New List(Of Form)
 
       ''' <summary>
