@@ -11,7 +11,8 @@ Namespace Admin
    ''' <summary>
    ''' The fax panel's sender ID names: a name entered in a slot through FFaxIdNameSetting, made
    ''' the default, and deleted again reaches the fax sender settings. On a new printer, the panel's
-   ''' edits are written and the panel is shown again, its lists left unchosen as they were.
+   ''' edits, sender names in two of its slots among them, are written and the panel is shown
+   ''' again, its lists left unchosen as they were.
    ''' </summary>
    Public Class FaxIdNameTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -61,17 +62,41 @@ Namespace Admin
          Dim ctlFaxId As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType, "ctlFaxID")
          ctlFaxId.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "0312345678"
          CType(objView.Controls.Find("ctlDialType", True).Single().Controls.Find("cmbData", True).Single(), ComboBox).SelectedIndex = 1
+         ' Names in the first and third sender slots, each entered in the slot's dialog.
+         Dim lstNames As ListView = SenderNames(objView)
+         For Each i As Integer In {0, 2}
+            Dim strName As String = If(i = 0, "Head office", "Sales")
+            lstNames.SelectedItems.Clear()
+            lstNames.Items(i).Selected = True
+            Using objAnswers As New Global.Tests.Files.DialogAnswers()
+               objAnswers.Act(Function(f)
+                                 If f.Name <> "FFaxIdNameSetting" Then Return False
+                                 f.Controls.Find("txtName", True)(0).Text = strName
+                                 Return Press(f, "FFaxIdNameSetting", "btnOK")
+                              End Function)
+               CType(objView.Controls.Find("ctlFaxIdName", True).Single().Controls.Find("btnEdit_AcsD", True).Single(), Button).PerformClick()
+            End Using
+         Next
          WriteToPrinter(objView)
          ' The transmission information and receive type stay as the printer gave them: none chosen.
          With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.PermanentSetting.Fax
             Assert.Equal({"0312345678", "", ""}, {.FaxID.ID, .Information.Tti, .CircuitParameter.ReceiveType})
+            Assert.Equal({"Head office", "", "Sales"}, .FaxSender.FaxSenderInfoList.Take(3).Select(Function(x) x.Name))
          End With
 
          ' The panel as the window builds it again after the write.
          ctlFaxId = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType, "ctlFaxID")
          Assert.Equal("0312345678", ctlFaxId.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
          Assert.Equal(-1, CType(objView.Controls.Find("ctlTtiInfo", True).Single().Controls.Find("cmbData", True).Single(), ComboBox).SelectedIndex)
+         Assert.Equal({"Head office", "", "Sales"}, SenderNames(objView).Items.Cast(Of ListViewItem)().Take(3).Select(Function(r) r.SubItems(1).Text))
       End Sub
+
+      ''' <summary>The fax panel's list of sender names, shown by selecting its row of the panel's settings, as a user's click does.</summary>
+      Private Shared Function SenderNames(ByVal objView As FDeviceView) As ListView
+         Dim lstRows As ListView = objView.Controls.Find("lstSetting", True).OfType(Of ListView)().First(Function(l) l.Items.Count > 0 AndAlso TypeOf l.Items(0).Tag Is CConst.TypeAdminSetting)
+         lstRows.Items.Cast(Of ListViewItem)().First(Function(r) CConst.TypeAdminSetting.ctlFaxIdName.Equals(r.Tag)).Selected = True
+         Return CType(objView.Controls.Find("ctlFaxIdName", True).Single().Controls.Find("lstSetting", True).Single(), ListView)
+      End Function
 
    End Class
 End Namespace

@@ -8,12 +8,14 @@
 ' A printer met for the first time comes with its factory settings: the device settings of the
 ' local-management file "factory.bin" in that folder when there is one (a file such as the
 ' plug-in's SaveLocalFile makes for a new device, read with the access's crypto key), else the
-' data model's defaults (New CDevice). It takes its identity from the caller's
-' CDeviceManagementInfo (host, MAC, names, firmware) and, as its administrator password, the
-' AdminInfo.Password of that first access: whoever reaches a new printer first sets it up. From
-' then on its file decides. A test seeds a printer by opening it with the management info it will
-' use (CStandInPrinter.Open), editing Device.DeviceData (or AdminPassword), and calling Save; or
-' just by a first access with the password it wants.
+' data model's defaults (New CDevice), and with what the printer itself holds: its calendar, the
+' current month's days (WorkingDaySetting: year, month and one day each, all operating days), and
+' its FAX_SENDER_SLOTS fax sender ID-name slots, numbered from 1, empty, no default ("0"). It
+' takes its identity from the caller's CDeviceManagementInfo (host, MAC, names, firmware) and, as
+' its administrator password, the AdminInfo.Password of that first access: whoever reaches a new
+' printer first sets it up. From then on its file decides. A test seeds a printer by opening it
+' with the management info it will use (CStandInPrinter.Open), editing Device.DeviceData (or
+' AdminPassword), and calling Save; or just by a first access with the password it wants.
 ' PRINTER_STANDIN_STEP_MS (default 200) is the time the printer takes for each tenth of an access.
 Imports System.IO
 Imports System.Reflection
@@ -35,6 +37,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       Public Const FOLDER_VARIABLE As String = "PRINTER_STANDIN_FOLDER"
       Public Const STEP_VARIABLE As String = "PRINTER_STANDIN_STEP_MS"
       Public Const FACTORY_FILE As String = "factory.bin"
+      ''' <summary>The printer's fax sender ID-name slots.</summary>
+      Public Const FAX_SENDER_SLOTS As Integer = 8
 
       Private m_Device As CDevice
       Private m_AdminPassword As String
@@ -99,6 +103,17 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
                .SysObjectId = info.SysObjectId
                .ModelName = info.ModelName
                .FWVersion = info.FWVersion
+            End With
+            Dim today As Date = Date.Today
+            With printer.m_Device.DeviceData.DeviceAdminSetting.PermanentSetting
+               .WorkingDaySetting = New AdminSetting.Permanent.CWorkingDaySetting With {.Year = CStr(today.Year), .Month = CStr(today.Month)}
+               For day As Integer = 1 To Date.DaysInMonth(today.Year, today.Month)
+                  .WorkingDaySetting.WorkingDaySettingList.Add(New AdminSetting.Permanent.Parameter.CWorkingDay With {.Day = CStr(day), .IsEnable = True})
+               Next
+               .Fax.FaxSender = New AdminSetting.Permanent.Parameter.CFaxSender With {.DefaultVal = "0"}
+               For index As Integer = 1 To FAX_SENDER_SLOTS
+                  .Fax.FaxSender.FaxSenderInfoList.Add(New AdminSetting.Permanent.Parameter.CFaxSenderInfo With {.Index = CStr(index)})
+               Next
             End With
             printer.Save()
          End If
