@@ -1,6 +1,7 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Network
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
@@ -11,7 +12,8 @@ Namespace Admin
    ''' The IPsec panel's lists of IKE, IPsec SA and PFS (peer address) entries: an entry added,
    ''' edited or deleted through the list's dialog reaches the settings, and the peer dialog
    ''' refuses a peer of another peer's address (the duplicate check). On a new printer, IPsec is
-   ''' switched on with an entry of each list set in its dialog, and written.
+   ''' switched on with an entry of each list set in its dialog, and written; the read-only IPsec
+   ''' list then sums up each entry with its values.
    ''' </summary>
    Public Class IpsecTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -172,6 +174,19 @@ Namespace Admin
             Assert.Equal({"True", "Esp"}, {.IpsecSa.IpsecSaInfoList(0).Entry, .IpsecSa.IpsecSaInfoList(0).SecurityProtocol})
             Assert.Equal({"True", "10.0.0.9"}, {.CorrespondencePartAddress.PfsInfoList(0).Entry, .CorrespondencePartAddress.PfsInfoList(0).Address})
          End With
+
+         ' The read-only IPsec list, which no tree node opens, made on the window's device and
+         ' parameter info as CreateView makes a view: the rows of the first IKE, SA and peer entries.
+         Dim objParam As Object = GetType(FDeviceView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView)
+         Using objForm As New Form, objInfo As New MfpIpSecInfo(objPlugin.TargetDeviceManagementInfo, DeviceOf(objView), objParam)
+            objForm.Controls.Add(objInfo)
+            objForm.Show()
+            Dim lstRows As ListView = CType(objInfo.Controls.Find("lstSetting", True).Single(), ListView)
+            Assert.Equal({"Encryption Algorithm: 3 Des Cbc, Authentication Algorithm: Sha 1",
+                          "Security Protocol: Esp, Esp Encryption Algorithm: 3 Des Cbc, Esp Auth Algorithm: Sha 1, Ah Auth Algorithm: Off",
+                          "Perfect Forward Secrecy: Do Not Use, Address: 10.0.0.9, Pre Shared Key: key9, Capsule Mode: Tunnel"},
+                         {lstRows.Items(4).SubItems(1).Text, lstRows.Items(8).SubItems(1).Text, lstRows.Items(16).SubItems(1).Text})
+         End Using
       End Sub
 
    End Class

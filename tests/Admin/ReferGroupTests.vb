@@ -2,6 +2,7 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine
 Imports DevData = DRADEVIO.bt.psa.v4.DataObjectV511s
@@ -10,8 +11,8 @@ Imports Permanent = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Perma
 Namespace Admin
    ''' <summary>
    ''' The reference groups panel: a group's name and reference level reach that group's
-   ''' setting, and the printer's values restore the panel; on a new printer, they are written and
-   ''' shown again.
+   ''' setting and show in its row, and the printer's values restore the panel; on a new printer,
+   ''' they are written and shown again.
    ''' </summary>
    Public Class ReferGroupTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -32,6 +33,7 @@ Namespace Admin
             objPanel.Part(Of ComboBox)("cmbLevel", objGroup3).SelectedValue = "4"
             Dim objSetting = objPanel.Setting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.GetItemByIndex("3")
             Assert.Equal({"Accounting", "4"}, {objSetting.ReferGroupName, objSetting.ReferPossibleLevel})
+            Assert.Equal("Group Name: Accounting, Level: " & CResource.GetResource("UserReferLevel_4", "", ""), objPanel.Row(CConst.TypeAdminSetting.ctlReferLevel03).SubItems(2).Text)
             Assert.Equal("Group 4", objPanel.Setting.PermanentSetting.ReferLicenceSetting.ReferLicenceGroupList.GetItemByIndex("4").ReferGroupName)
             Assert.Equal(EEditFlag.Modify, objPanel.State())
 

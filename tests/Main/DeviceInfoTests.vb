@@ -33,9 +33,10 @@ Namespace Main
          Dim objView As FDeviceView = OpenWindow(objPlugin)
          Dim strInstalled As String = CResource.GetResource("Message_DeviceOption_Installed", "", "")
 
-         ' Device: its model.
+         ' Device: its model, and the time of its status.
          Dim lstBasicInfo As ListView = ShowPanel(Of ListView)(objView, NodeType.DeviceInfoRootType, "lstDeviceBasicInfo")
          Assert.Equal({CResource.GetResource("Message_ModelName"), "Model 4500"}, Texts(lstBasicInfo.Items(3)))
+         Assert.StartsWith("Device Current Status (" & Today.ToString("d"), objView.Controls.Find("grpDeviceStatus", True).Single().Text)
 
          ' System: the hard disk.
          Dim lstSystem As ListView = ShowPanel(Of ListView)(objView, NodeType.DeviceSystemType, "lstDeviceOption")
