@@ -5,6 +5,8 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main.Controls
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.MainControl
+Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
 Namespace Files
    ''' <summary>
@@ -129,6 +131,81 @@ Namespace Files
             Assert.True(objAnswers.AllAnswered)
          End Using
          Assert.Equal(CEnumDefine.EEditFlag.EmptyCanPaste, myDevice.DeviceData.Address.AbbrCollection(1).EditFlag)
+      End Sub
+
+   End Class
+
+   ''' <summary>
+   ''' "Import from a file" in the window on the printer stand-in, choosing a device file or a
+   ''' backup that the window's export of all settings made: the speed dials the file holds fill
+   ''' the empty slots, are written and read back.
+   ''' </summary>
+   Public Class ImportDeviceFileTests
+      Inherits Global.Tests.Main.PrinterTestBase
+
+      Private Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
+         objAbbr.Name = strName
+         objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
+         objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = strName.ToLower() & "@example.com"
+         objAbbr.IsEntry = True
+      End Sub
+
+      Private Shared Sub ClickMenu(ByVal objView As PluginGui.Main.FDeviceView, ByVal strMenu As String)
+         CType(GetType(PluginGui.Main.FDeviceView).GetProperty(strMenu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem).PerformClick()
+      End Sub
+
+      ''' <summary>Imports the file on the speed-dial panel and checks that its two speed dials Sales and Support come in from slot intFirst on, are written and read back.</summary>
+      Private Sub ImportWriteAndReadBack(ByVal objPlugin As CCtrPh10Plugin, ByVal objView As PluginGui.Main.FDeviceView, ByVal strFile As String, ByVal intFirst As Integer)
+         ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType, "lstAbbr")
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(strFile)
+            ClickMenu(objView, "mnuFileImportFromFile")
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         With DeviceOf(objView).DeviceData.Address
+            Assert.Equal(New String() {"Sales", "Support", ""}, .AbbrCollection.Skip(intFirst).Take(3).Select(Function(a) a.Name).ToArray())
+            Assert.Equal(CEnumDefine.EEditFlag.Add, .AbbrCollection(intFirst + 1).EditFlag)
+            Assert.Equal(CEnumDefine.EEditFlag.EmptyCanPaste, .AbbrCollection(intFirst + 2).EditFlag)
+         End With
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+
+         WriteToPrinter(objView)
+         With DeviceOf(OpenWindow(objPlugin)).DeviceData.Address
+            Assert.Equal(New String() {"Sales", "Support", ""}, .AbbrCollection.Skip(intFirst).Take(3).Select(Function(a) a.Name).ToArray())
+         End With
+      End Sub
+
+      <Fact>
+      Public Sub TheSpeedDialsOfADeviceFileComeInWithoutItsEmptySlots()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         ' A local device file of a new device with two speed dials, as the window writes it.
+         Dim objFile As CDevice = NewPrinter(objPlugin).Read()
+         SetAbbr(objFile.DeviceData.Address.AbbrCollection(0), "Sales")
+         SetAbbr(objFile.DeviceData.Address.AbbrCollection(1), "Support")
+         Assert.True(CLocalFileConctol.WriteToLocalFile(objFile, New CDeviceManagementInfo With {.LocalFileName = "device.bin"}, myFolder & Path.DirectorySeparatorChar, objPlugin.CryptoKey, False))
+
+         ImportWriteAndReadBack(objPlugin, OpenWindow(objPlugin), Path.Combine(myFolder, "device.bin"), 0)
+      End Sub
+
+      <Fact>
+      Public Sub TheSpeedDialsOfABackupOfAllSettingsComeIn()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(0), "Sales")
+         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(1), "Support")
+         objPrinter.Save()
+         Dim objView As PluginGui.Main.FDeviceView = OpenWindow(objPlugin)
+         Dim strFile As String = Path.Combine(myFolder, "backup.bin")
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(strFile)
+            objAnswers.CryptoKey(objPlugin.CryptoKey)
+            objAnswers.Button("OK")
+            ClickMenu(objView, "mnuFileExportAll")
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+
+         ' The backup's two speed dials come in after the two the printer holds.
+         ImportWriteAndReadBack(objPlugin, objView, strFile, 2)
       End Sub
 
    End Class

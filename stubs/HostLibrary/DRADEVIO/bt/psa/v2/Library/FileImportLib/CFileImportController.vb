@@ -3,7 +3,9 @@
 ' The host's side of a file import (AbstractDevicePlugin.FileImportExecute): asks for the file and
 ' reads it. A backup file (the encrypted container of DRADEVIO.bt.psa.v4.BackupV511s, opened with
 ' the host's crypto key) gives its devices, each under its data format key and, as DataObject, in
-' the v2.0 format; any other file is left to FileImportLibV40 to read as tab text.
+' the v2.0 format; of the speed dials of its settings as read (DeviceDataB02) it gives only those
+' the file holds (IsEntry), not the empty slots, as a tab text gives only its lines. Any other file
+' is left to FileImportLibV40 to read as tab text.
 Namespace DRADEVIO.bt.psa.v2.Library.FileImportLib
 
    Public Class CFileImportController
@@ -38,6 +40,7 @@ Namespace DRADEVIO.bt.psa.v2.Library.FileImportLib
             For Each mfpData As DRADEVIO.bt.psa.v4.BackupV511s.MfpData.CMfpData In container.MfpDataList
                Dim device As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice = mfpData.IntegratedMfpData.Device
                If device Is Nothing Then Continue For
+               device.DeviceDataB02.Address.AbbrCollection.RemoveAll(Function(abbr) Not abbr.IsEntry)
                result.AddDevice(device.Key(), device)
                result.DataObject = DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity.V511stoV20.CConvertDevice.DeviceToV20(device)
                result.AddDevice(result.DataObject.Key(), result.DataObject)

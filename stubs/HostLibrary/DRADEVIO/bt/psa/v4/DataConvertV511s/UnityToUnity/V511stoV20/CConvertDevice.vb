@@ -8,11 +8,13 @@ Namespace DRADEVIO.bt.psa.v4.DataConvertV511s.UnityToUnity.V511stoV20
    Public Class CConvertDevice
 
       ''' <summary>
-      ''' The device in the v2.0 format; its DeviceDataB02 is converted from the source's.
+      ''' The device in the v2.0 format; its DeviceDataB02 is converted from the source's, and its
+      ''' DeviceData from the source's where the source holds one (an exported backup holds only
+      ''' the settings as read).
       ''' </summary>
       Public Shared Function DeviceToV20(ByVal src As DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice) As DRADEVIO.bt.psa.v2.DataObject.CDevice
          Dim ret As New DRADEVIO.bt.psa.v2.DataObject.CDevice
-         ret.DeviceData = DataDataToV20(src.DeviceData)
+         If src.DeviceData IsNot Nothing Then ret.DeviceData = DataDataToV20(src.DeviceData)
          ret.DeviceDataB02 = DataDataToV20(src.DeviceDataB02)
          Return ret
       End Function
