@@ -8,8 +8,8 @@ Namespace Auth
    ''' <summary>
    ''' The authentication panels of the window as the host opens it on a printer new from the
    ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
-   ''' users and departments the printer holds, and an authentication server added to an empty
-   ''' slot and written.
+   ''' users and departments the printer holds, an authentication server added to an empty
+   ''' slot and written, counters cleared and a default server changed, written and loaded again.
    ''' </summary>
    Public Class AuthWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -120,6 +120,74 @@ Namespace Auth
             Assert.Equal("Ntlmv2", .AuthenticationServerInfoList(0).ServerType)
             Assert.False(.AuthenticationServerInfoList(1).IsEntryInfo)
          End With
+      End Sub
+
+      <Fact>
+      Public Sub CountersClearedInTheUserAndDepartmentListsReadBackAsZeroAndNoClearIsAskedAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Authentication
+            Dim objUser As New DevUserAuth.CUserInfo
+            objUser.AuthUserSetting.UserName = "alice"
+            objUser.AuthCounter.TotalCounter = "120"
+            objUser.AuthCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "120"})
+            .UserCollection.Add(objUser)
+            Dim objTrack As New DevUserAuth.CTrackInfo
+            objTrack.TrackSetting.TrackName = "sales"
+            objTrack.TrackSetting.TrackPassword = "1111"
+            objTrack.TrackCounter.TotalCounter = "50"
+            objTrack.TrackCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "50"})
+            .TrackCollection.Add(objTrack)
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         For Each objTarget As Object() In {New Object() {NodeType.AuthUserType, "mnuClearCounterUser"}, New Object() {NodeType.AuthAccountType, "mnuClearCounterTrack"}}
+            ShowPanel(Of Button)(objView, CType(objTarget(0), NodeType), "btnAdd_AcsD")
+            Using objAnswers As New Global.Tests.Files.DialogAnswers
+               objAnswers.Act(Function(f) f.GetType().Name = "FCounterClear" AndAlso Press(f, f.Name, "btnOK"))
+               CType(GetType(FDeviceView).GetProperty(CStr(objTarget(1)), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripMenuItem).PerformClick()
+               Assert.True(objAnswers.AllAnswered)
+            End Using
+         Next
+         WriteToPrinter(objView)
+
+         With DeviceOf(OpenWindow(NewPlugin())).DeviceData.Authentication
+            Assert.Equal({"0", "0", "False"}, {.UserCollection(0).AuthCounter.TotalCounter, .UserCollection(0).AuthCounter.TotalCounterList(0).Count, .UserCollection(0).ExecuteCounterClear})
+            Assert.Equal({"0", "0", "False"}, {.TrackCollection(0).TrackCounter.TotalCounter, .TrackCollection(0).TrackCounter.TotalCounterList(0).Count, .TrackCollection(0).ExecuteCounterClear})
+         End With
+      End Sub
+
+      <Fact>
+      Public Sub ADefaultServerAndFunctionLimitChangedAndWrittenShowNoChangeAtTheNextLoad()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         For i As Integer = 0 To 1
+            With objPrinter.Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.AuthenticationServerInfoList(i)
+               .EditFlag = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag.None
+               .IsEntryInfo = True
+               .ServerName = "srv" & i
+               .ServerType = "Ntlmv2"
+            End With
+         Next
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         ' The second server made the default as the mouse selects it, and a function permission ticked.
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.SelectedItems.Clear()
+         lstServer.Items(1).Selected = True
+         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lstServer, {New MouseEventArgs(MouseButtons.Left, 1, 10, 30, 0)})
+         CType(Part(objView, "btnDefaultSetting_Acs"), Button).PerformClick()
+         With CType(Part(Part(objView, "clbFunctionPermission"), "clbList"), CheckedListBox)
+            .SelectedIndex = 0
+            .SetItemChecked(0, Not .GetItemChecked(0))
+         End With
+         WriteToPrinter(objView)
+
+         Dim objNext As FDeviceView = OpenWindow(NewPlugin())
+         Assert.Equal("2", DeviceOf(objNext).DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.DefaultServer)
+         Assert.False(CType(Part(objNext, "btnWrite_AcsD"), Button).Enabled)
       End Sub
 
    End Class

@@ -23,6 +23,8 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
+Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
 
 Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
@@ -155,13 +157,51 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       ''' (Modify) with nothing left in it (IsEntry False, as clearing the address book sends it),
       ''' becomes an empty slot that keeps only its number (AbbrNo, KeyNo, Index and the like) and
       ''' the flag AddDelete, or leaves its list when it has no number; every other edit flag goes
-      ''' back to None.
+      ''' back to None. The requests sent are carried out and not kept (see carryOut).
       ''' </summary>
       Public Shared Function Settled(ByVal sent As CDeviceData) As CDeviceData
          Dim settings As CDeviceData = sent.Copy()
          settle(settings, New ObjectIDGenerator())
+         carryOut(settings.Authentication)
          Return settings
       End Function
+
+      ''' <summary>
+      ''' Carries out the requests a write sends and keeps none of them: each user and department
+      ''' asked to clear its counters (ExecuteCounterClear) has them all at 0, and the marks of a
+      ''' changed default server (DefaultServerModifyFlag) and function limit (ModifyFlag) go.
+      ''' </summary>
+      Private Shared Sub carryOut(ByVal auth As CAuthentication)
+         For Each user As CUserInfo In auth.UserCollection
+            If user.IsExecuteCounterClear Then
+               With user.AuthCounter
+                  clearCounters(.TotalCounter, .CopyCounterList, .PrintCounterList, .ScanFaxCounterList, .TotalCounterList, .TotalSizeCounterList)
+               End With
+               user.IsExecuteCounterClear = False
+            End If
+         Next
+         For Each track As CTrackInfo In auth.TrackCollection
+            If track.IsExecuteCounterClear Then
+               With track.TrackCounter
+                  clearCounters(.TotalCounter, .CopyCounterList, .PrintCounterList, .ScanFaxCounterList, .TotalCounterList, .TotalSizeCounterList)
+               End With
+               track.IsExecuteCounterClear = False
+            End If
+         Next
+         With auth.AuthSetting.AuthMode.ServerSetting
+            .DefaultServerModifyFlag = False
+            .FunctionLimit.ModifyFlag = False
+         End With
+      End Sub
+
+      Private Shared Sub clearCounters(ByRef total As String, ByVal ParamArray lists As IEnumerable())
+         total = "0"
+         For Each list As IEnumerable In lists
+            For Each counter As CTypeCounter In list
+               counter.Count = "0"
+            Next
+         Next
+      End Sub
 
       Private Shared Sub settle(ByVal item As Object, ByVal seen As ObjectIDGenerator)
          Dim firstTime As Boolean
