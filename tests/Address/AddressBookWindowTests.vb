@@ -10,7 +10,7 @@ Namespace Address
    ''' <summary>
    ''' The address book in the window as the host opens it on the printer stand-in: the root
    ''' panel's counts after a load, clearing the book, several speed dials or program keys edited
-   ''' together, and the refer and icon dialogs of the edit dialogs.
+   ''' together, the refer and icon dialogs of the edit dialogs, and deleting a group.
    ''' </summary>
    Public Class AddressBookWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -178,6 +178,25 @@ Namespace Address
             Assert.Equal("3", .ReferLicence.ReferGroupNo)
             Assert.Equal("Photo", .SendConfiguration.AddressInfo.ImageType)
          End With
+      End Sub
+
+      <Fact>
+      Public Sub AGroupReadFromThePrinterIsDeletedAndWritten()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithEntries(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstGroup As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressGroupType, "lstGroup")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstGroup, 0)
+            Click(lstGroup, "btnDelete_Acs")
+         End Using
+         Assert.Equal("Delete", lstGroup.Items(0).SubItems(0).Text)
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+         WriteToPrinter(objView)
+
+         Assert.Equal("0", ShowPanel(Of Label)(OpenWindow(NewPlugin()), NodeType.AddressRootType, "lblEntryGroup").Text)
       End Sub
 
       <Fact>

@@ -132,12 +132,16 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
 
       ''' <summary>
       ''' What a read of the printer gives: a copy of it whose DeviceData, DeviceDataB01 and
-      ''' DeviceDataB02 are each a copy of its settings.
+      ''' DeviceDataB02 are each a copy of its settings, where a registered group reads as Normal
+      ''' (the flag of a group read from the device).
       ''' </summary>
       Public Function Read() As CDevice
          Dim result As CDevice = m_Device.Copy()
-         result.DeviceDataB01 = m_Device.DeviceData.Copy()
-         result.DeviceDataB02 = m_Device.DeviceData.Copy()
+         For Each objGroup As Address.CGroupAbbr In result.DeviceData.Address.GroupAbbrCollection
+            If objGroup.IsEntry Then objGroup.EditFlag = CEnumDefine.EEditFlag.Normal
+         Next
+         result.DeviceDataB01 = result.DeviceData.Copy()
+         result.DeviceDataB02 = result.DeviceData.Copy()
          Return result
       End Function
 

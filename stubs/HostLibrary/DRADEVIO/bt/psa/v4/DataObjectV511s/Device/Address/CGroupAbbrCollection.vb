@@ -6,10 +6,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address
    Public Class CGroupAbbrCollection
       Inherits CDataList(Of Device.Address.CGroupAbbr)
 
-      ''' <summary>True when any item was added, edited or deleted.</summary>
+      ''' <summary>True when any item was added, edited or deleted (a group as read is Normal).</summary>
       Public Function IsEdited() As Boolean
          For Each objItem As CGroupAbbr In Me
-            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) Then Return True
+            If Not Device.Common.CEnumDefine.IsUnchangedFlag(objItem.EditFlag) AndAlso objItem.EditFlag <> Device.Common.CEnumDefine.EEditFlag.Normal Then Return True
          Next
          Return False
       End Function
