@@ -507,13 +507,8 @@ Namespace GUI
                 ' Only the file numbers 1 to 24 are looked for; an icon with a higher number is
                 ' never loaded.
                 For i As Integer = 1 To 24
-                    ' The folder path is joined without adding a separator, so myDataFolderPath
-                    ' has to end with one; for i = 7 the file is Define\CtrPh10Plugin\Icon\ID7.png
-                    ' under the data folder.
-                    strImgFile = myDataFolderPath _
-                        & "Define\CtrPh10Plugin\Icon\ID" _
-                        & i.ToString _
-                        & ".png"
+                    ' For i = 7 the file is Define\CtrPh10Plugin\Icon\ID7.png under the data folder.
+                    strImgFile = IO.Path.Combine(myDataFolderPath, "Define", "CtrPh10Plugin", "Icon", "ID" & i.ToString & ".png")
 
                     ' A missing file is skipped, so the list can have gaps and positions shift;
                     ' icons should be found by key, not by index.

@@ -181,6 +181,57 @@ Namespace Address
       End Sub
 
       <Fact>
+      Public Sub AnIconChosenForASpeedDialIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         objPrinter.Device.AdminDeviceInfo.EnableFunctionInfo2.FunctionBitStatus.IsFEK = True
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            Dim blnListed As Boolean = False
+            objAnswers.Act(Function(f) PressShown(f, "FSingleEdit", "btnIconSet_AcsD"))
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FWhichIconOrPic" Then Return False
+                              CType(f.Controls.Find("rdbIcon", True).Single(), RadioButton).Checked = True
+                              Return Press(f, "FWhichIconOrPic", "btnIconSet_AcsD")
+                           End Function)
+            ' The third icon is chosen; where the chooser lists none, both dialogs are cancelled.
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FIconSelect" Then Return False
+                              Dim lstIcon As ListView = CType(f.Controls.Find("lstvwIcon", True).Single(), ListView)
+                              blnListed = lstIcon.Items.Count > 2
+                              If blnListed Then lstIcon.Items(2).Selected = True
+                              Return Press(f, "FIconSelect", If(blnListed, "btnOK", "btnCancel"))
+                           End Function)
+            objAnswers.Act(Function(f) Press(f, "FWhichIconOrPic", If(blnListed, "btnOK", "btnCancel")))
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("3", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo.IconID)
+         WriteToPrinter(objView)
+
+         ' The speed dial read back holds the icon, and its edit dialog opens showing it.
+         objView = OpenWindow(NewPlugin())
+         lstAbbr = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+         Dim objIcon As Drawing.Image = Nothing
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSingleEdit" Then Return False
+                              objIcon = CType(f.Controls.Find("pctIcon", True).Single(), PictureBox).Image
+                              Return Press(f, "FSingleEdit", "btnCancel")
+                           End Function)
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.NotNull(objIcon)
+      End Sub
+
+      <Fact>
       Public Sub AGroupReadFromThePrinterIsDeletedAndWritten()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          PrinterWithEntries(objPlugin)
