@@ -65,9 +65,13 @@ Namespace Address
          Return Press(objForm, strForm, strButton)
       End Function
 
+      ''' <summary>The title and group button text of each refer dialog that ChooseReferGroup answered.</summary>
+      Private ReadOnly myReferTexts As New List(Of String)
+
       ''' <summary>Chooses a refer group in FSelectRefer or FSelectReferMulti and presses OK.</summary>
-      Private Shared Function ChooseReferGroup(ByVal objForm As Form, ByVal strForm As String, ByVal intIndex As Integer) As Boolean
+      Private Function ChooseReferGroup(ByVal objForm As Form, ByVal strForm As String, ByVal intIndex As Integer) As Boolean
          If objForm.Name <> strForm Then Return False
+         myReferTexts.Add(objForm.Text & "/" & objForm.Controls.Find("rdoGroup_Acs", True).Single().Text)
          CType(objForm.Controls.Find("cmbReferGroup", True).Single(), ComboBox).SelectedIndex = intIndex
          CType(objForm.Controls.Find("rdoGroup_Acs", True).Single(), RadioButton).Checked = True
          Return Press(objForm, strForm, "btnOK")
@@ -271,6 +275,7 @@ Namespace Address
          End With
          ' The edited key's row shows the update label.
          Assert.Equal("Update", lstProgram.Items(0).SubItems(0).Text)
+         Assert.Equal({"Select Refer/Group"}, myReferTexts)
       End Sub
 
       <Fact>
@@ -293,6 +298,7 @@ Namespace Address
                Assert.Equal(CEnumDefine.EEditFlag.UnchangedEdit, .EditFlag)
             End With
          Next
+         Assert.Equal({"Select Refer Multi/Group"}, myReferTexts)
       End Sub
 
    End Class

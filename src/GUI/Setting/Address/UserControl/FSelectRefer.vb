@@ -52,6 +52,7 @@ Public Class FSelectRefer
     ''' setting: by group when UseReferLicence is "Group", by level otherwise.
     ''' </summary>
     Private Sub myInit()
+        CFormUtility.SetFormStyle(Me, CFormUtility.FormSizeType.Size_400_180, btnOK, btnCancel, Nothing, ToolTip1, HelpProvider1, myParameterInfo.HelpFolderPath, True, False, True)
         CFormUtility.SetComboBoxItem(cmbReferLebel, Utility.CUser.GetReferLevelItemList(False))
         CFormUtility.SetComboBoxItem(cmbReferGroup, GetReferGroupItemList(devInfo))
 

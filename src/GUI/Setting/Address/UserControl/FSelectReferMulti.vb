@@ -35,6 +35,7 @@ Public Class FSelectReferMulti
     ''' _TargetRefer says whether it is a group ("Group") or a level, _ReferConfig its value.
     ''' </summary>
     Private Sub myInit()
+        CFormUtility.SetFormStyle(Me, CFormUtility.FormSizeType.Size_400_180, btnOK, btnCancel, Nothing, ToolTip1, HelpProvider1, myParameterInfo.HelpFolderPath, True, False, True)
         CFormUtility.SetComboBoxItem(cmbReferLebel, Utility.CUser.GetReferLevelItemList(False))
         CFormUtility.SetComboBoxItem(cmbReferGroup, FSelectRefer.GetReferGroupItemList(myDeviceInfo))
 
