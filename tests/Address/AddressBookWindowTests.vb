@@ -10,7 +10,7 @@ Namespace Address
    ''' <summary>
    ''' The address book in the window as the host opens it on the printer stand-in: the root
    ''' panel's counts after a load, clearing the book, several speed dials or program keys edited
-   ''' together, and the refer and icon dialogs of the edit dialogs.
+   ''' together, the refer and icon dialogs of the edit dialogs, and deleting a group.
    ''' </summary>
    Public Class AddressBookWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -65,9 +65,13 @@ Namespace Address
          Return Press(objForm, strForm, strButton)
       End Function
 
+      ''' <summary>The title and group button text of each refer dialog that ChooseReferGroup answered.</summary>
+      Private ReadOnly myReferTexts As New List(Of String)
+
       ''' <summary>Chooses a refer group in FSelectRefer or FSelectReferMulti and presses OK.</summary>
-      Private Shared Function ChooseReferGroup(ByVal objForm As Form, ByVal strForm As String, ByVal intIndex As Integer) As Boolean
+      Private Function ChooseReferGroup(ByVal objForm As Form, ByVal strForm As String, ByVal intIndex As Integer) As Boolean
          If objForm.Name <> strForm Then Return False
+         myReferTexts.Add(objForm.Text & "/" & objForm.Controls.Find("rdoGroup_Acs", True).Single().Text)
          CType(objForm.Controls.Find("cmbReferGroup", True).Single(), ComboBox).SelectedIndex = intIndex
          CType(objForm.Controls.Find("rdoGroup_Acs", True).Single(), RadioButton).Checked = True
          Return Press(objForm, strForm, "btnOK")
@@ -181,6 +185,76 @@ Namespace Address
       End Sub
 
       <Fact>
+      Public Sub AnIconChosenForASpeedDialIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         objPrinter.Device.AdminDeviceInfo.EnableFunctionInfo2.FunctionBitStatus.IsFEK = True
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            Dim blnListed As Boolean = False
+            objAnswers.Act(Function(f) PressShown(f, "FSingleEdit", "btnIconSet_AcsD"))
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FWhichIconOrPic" Then Return False
+                              CType(f.Controls.Find("rdbIcon", True).Single(), RadioButton).Checked = True
+                              Return Press(f, "FWhichIconOrPic", "btnIconSet_AcsD")
+                           End Function)
+            ' The third icon is chosen; where the chooser lists none, both dialogs are cancelled.
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FIconSelect" Then Return False
+                              Dim lstIcon As ListView = CType(f.Controls.Find("lstvwIcon", True).Single(), ListView)
+                              blnListed = lstIcon.Items.Count > 2
+                              If blnListed Then lstIcon.Items(2).Selected = True
+                              Return Press(f, "FIconSelect", If(blnListed, "btnOK", "btnCancel"))
+                           End Function)
+            objAnswers.Act(Function(f) Press(f, "FWhichIconOrPic", If(blnListed, "btnOK", "btnCancel")))
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("3", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo.IconID)
+         WriteToPrinter(objView)
+
+         ' The speed dial read back holds the icon, and its edit dialog opens showing it.
+         objView = OpenWindow(NewPlugin())
+         lstAbbr = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+         Dim objIcon As Drawing.Image = Nothing
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSingleEdit" Then Return False
+                              objIcon = CType(f.Controls.Find("pctIcon", True).Single(), PictureBox).Image
+                              Return Press(f, "FSingleEdit", "btnCancel")
+                           End Function)
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.NotNull(objIcon)
+      End Sub
+
+      <Fact>
+      Public Sub AGroupReadFromThePrinterIsDeletedAndWritten()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithEntries(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstGroup As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressGroupType, "lstGroup")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstGroup, 0)
+            Click(lstGroup, "btnDelete_Acs")
+         End Using
+         Assert.Equal("Delete", lstGroup.Items(0).SubItems(0).Text)
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+         WriteToPrinter(objView)
+
+         Assert.Equal("0", ShowPanel(Of Label)(OpenWindow(NewPlugin()), NodeType.AddressRootType, "lblEntryGroup").Text)
+      End Sub
+
+      <Fact>
       Public Sub TheProgramKeyEditOpensTheReferDialog()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          PrinterWithEntries(objPlugin)
@@ -201,6 +275,7 @@ Namespace Address
          End With
          ' The edited key's row shows the update label.
          Assert.Equal("Update", lstProgram.Items(0).SubItems(0).Text)
+         Assert.Equal({"Select Refer/Group"}, myReferTexts)
       End Sub
 
       <Fact>
@@ -223,6 +298,7 @@ Namespace Address
                Assert.Equal(CEnumDefine.EEditFlag.UnchangedEdit, .EditFlag)
             End With
          Next
+         Assert.Equal({"Select Refer Multi/Group"}, myReferTexts)
       End Sub
 
    End Class
