@@ -10,7 +10,8 @@ Namespace Admin
    ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
-   ''' panel takes a binary division size that is written and shown again.
+   ''' panel takes a binary division size that is written and shown again; its IPP panel is
+   ''' written with its defaults and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -89,6 +90,22 @@ Namespace Admin
          ' The panel as the window builds it again after the write.
          ctlDivision = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
          Assert.Equal("20", ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersIppPanelIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "mfp-1"
+         WriteToPrinter(objView)
+         ' The authentication type stays as the printer gave it: none of its list.
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Ipp
+            Assert.Equal({"mfp-1", ""}, {.PrinterName, .IppAuthentication.AuthenticationType})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         Assert.Equal("mfp-1", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
       End Sub
 
    End Class

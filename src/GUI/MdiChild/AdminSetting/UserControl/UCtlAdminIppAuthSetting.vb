@@ -5,7 +5,8 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Namespace GUI.MdiChild.AdminSetting.UserControl
     ''' <summary>
     ''' IPP authentication: enable, type, user, password and realm. The values passed to SetData
-    ''' are kept, so a disabled control still reports them.
+    ''' are kept, so a disabled control still reports them; GetData also reports the type given
+    ''' while no item of its list is selected.
     ''' </summary>
     Public Class UCtlAdminIppAuthSetting
 
@@ -65,7 +66,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                            ByRef _PasswordEnable As Boolean, ByRef _Password As String, ByRef _Realm As String)
             If Me.Enabled Then
                 _Enable = Me.chkEnable_Acs.Checked
-                _AuthenticationType = CStr(Me.cmbAuthenticationType.SelectedValue)
+                _AuthenticationType = If(Me.cmbAuthenticationType.SelectedIndex >= 0, CStr(Me.cmbAuthenticationType.SelectedValue), myInitAuthenticationType)
                 _UserName = Me.txtUserName.Text
                 _PasswordEnable = Me.chkEnablePassword_Acs.Checked
                 _Password = Me.txtPassword.Text
