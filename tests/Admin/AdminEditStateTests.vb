@@ -10,8 +10,8 @@ Namespace Admin
    ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
-   ''' panel takes a binary division size that is written and shown again; its IPP panel is
-   ''' written with its defaults and shown again.
+   ''' panel takes a binary division size that is written and shown again; its IPP and SNMP
+   ''' panels are written with their defaults and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -106,6 +106,21 @@ Namespace Admin
 
          ' The panel as the window builds it again after the write.
          Assert.Equal("mfp-1", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersSnmpPanelIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "ctx"
+         WriteToPrinter(objView)
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+            Assert.Equal({"ctx", "None", "AuthPassword"}, {.ContextName, .ReadUserSecurityLevel, .WriteUserSecurityLevel})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         Assert.Equal("ctx", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
       End Sub
 
    End Class

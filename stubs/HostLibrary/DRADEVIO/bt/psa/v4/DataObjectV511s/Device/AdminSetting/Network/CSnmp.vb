@@ -12,13 +12,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Property EnableSnmpV1 As String = Boolean.FalseString
       Public Property EnableSnmpV1V2 As String = Boolean.FalseString
       Public Property EnableSnmpV3 As String = Boolean.FalseString
-      Public Property ReadUserSecurityLevel As String = ""
+      Public Property ReadUserSecurityLevel As String = "None"
       Public Property Snmpv3AuthType As String = ""
       Public Property Snmpv3Encryption As String = ""
       Public Property UdpPortNo As String = ""
       Public Property UserList As New Device.AdminSetting.Network.CUserList()
       Public Property WriteCommunityPermission As String = Boolean.FalseString
-      Public Property WriteUserSecurityLevel As String = ""
+      Public Property WriteUserSecurityLevel As String = "AuthPassword"
 
       Public Property IsEnable() As Boolean
          Get
