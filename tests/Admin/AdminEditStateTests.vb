@@ -11,7 +11,8 @@ Namespace Admin
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
    ''' panel takes a binary division size that is written and shown again; its IPP and SNMP
-   ''' panels are written with their defaults and shown again.
+   ''' panels are written with their defaults and shown again, and its IPv6 automatic setting is
+   ''' written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -121,6 +122,19 @@ Namespace Admin
 
          ' The panel as the window builds it again after the write.
          Assert.Equal("ctx", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub TheIpv6AutomaticSettingIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         WriteToPrinter(objView)
+         Assert.True(CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.IsAuto)
+
+         ' The panel as the window builds it again after the write.
+         Assert.True(ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked)
       End Sub
 
    End Class

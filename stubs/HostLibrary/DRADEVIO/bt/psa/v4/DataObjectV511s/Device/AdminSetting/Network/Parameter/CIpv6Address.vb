@@ -11,10 +11,13 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Paramet
       Public Property LinkLocalAddress As String = ""
       Public Property PrefixLength As String = ""
 
-      Public ReadOnly Property IsAuto() As Boolean
+      Public Property IsAuto() As Boolean
          Get
             Return CDataModelCopy.IsOn(AutoInfo)
          End Get
+         Set(ByVal value As Boolean)
+            AutoInfo = CDataModelCopy.OnText(value)
+         End Set
       End Property
    End Class
 
