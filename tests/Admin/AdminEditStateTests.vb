@@ -10,9 +10,9 @@ Namespace Admin
    ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
-   ''' panel takes a binary division size that is written and shown again; its IPP and SNMP
-   ''' panels are written with their defaults and shown again, and its IPv6 automatic setting is
-   ''' written and shown again.
+   ''' panel takes a binary division size that is written and shown again, and refuses one past
+   ''' its maximum; its IPP and SNMP panels are written with their defaults and shown again, and
+   ''' its IPv6 automatic setting is written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -86,11 +86,23 @@ Namespace Admin
          ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
          ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "20"
          WriteToPrinter(objView)
-         Assert.Equal("20", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DispDivisionSize)
+         Assert.Equal("2000", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DivisionSize)
 
          ' The panel as the window builds it again after the write.
          ctlDivision = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
          Assert.Equal("20", ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub ABinaryDivisionSizePastItsMaximumBlocksWriting()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlDivision As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
+         ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         ' 500 hundreds: past the maximum of 15000.
+         ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "500"
+         Assert.False(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
       End Sub
 
       <Fact>

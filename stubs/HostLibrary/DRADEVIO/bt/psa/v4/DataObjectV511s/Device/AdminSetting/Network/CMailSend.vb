@@ -63,9 +63,19 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network
       Public Class CBinaryDivision
          Inherits CDataObject
 
-         Public Property DispDivisionSize As String = ""
          Public Property DivisionSize As String = ""
          Public Property Enable As String = Boolean.FalseString
+
+         ''' <summary>DivisionSize in units of 100, as the panel edits it; text that is no number stays as it is.</summary>
+         Public Property DispDivisionSize() As String
+            Get
+               If IsNumeric(DivisionSize) Then Return CStr(CDbl(DivisionSize) / 100)
+               Return DivisionSize
+            End Get
+            Set(ByVal value As String)
+               If IsNumeric(value) Then DivisionSize = CStr(CDbl(value) * 100) Else DivisionSize = value
+            End Set
+         End Property
 
          Public Property IsEnable() As Boolean
             Get
