@@ -10,7 +10,9 @@ Namespace Admin
    ''' The window on the printer stand-in: an edit in one administrator panel alone marks its tree
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
-   ''' panel takes a binary division size that is written and shown again.
+   ''' panel takes a binary division size that is written and shown again, and refuses one past
+   ''' its maximum; its IPP and SNMP panels are written with their defaults and shown again, and
+   ''' its IPv6 automatic setting is written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -84,11 +86,67 @@ Namespace Admin
          ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
          ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "20"
          WriteToPrinter(objView)
-         Assert.Equal("20", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DispDivisionSize)
+         Assert.Equal("2000", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.MailSend.BinaryDivision.DivisionSize)
 
          ' The panel as the window builds it again after the write.
          ctlDivision = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
          Assert.Equal("20", ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub ABinaryDivisionSizePastItsMaximumBlocksWriting()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim ctlDivision As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminEMailSmtpType, "ctlMailSendBinaryDivision")
+         ctlDivision.Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         ' 500 hundreds: past the maximum of 15000.
+         ctlDivision.Controls.Find("txtItem", True).OfType(Of PsaInputText)().Single().Text = "500"
+         Assert.False(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersIppPanelIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "mfp-1"
+         WriteToPrinter(objView)
+         ' The authentication type stays as the printer gave it: none of its list.
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Ipp
+            Assert.Equal({"mfp-1", ""}, {.PrinterName, .IppAuthentication.AuthenticationType})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         Assert.Equal("mfp-1", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub ANewPrintersSnmpPanelIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "ctx"
+         WriteToPrinter(objView)
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+            Assert.Equal({"ctx", "None", "AuthPassword"}, {.ContextName, .ReadUserSecurityLevel, .WriteUserSecurityLevel})
+         End With
+
+         ' The panel as the window builds it again after the write.
+         Assert.Equal("ctx", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+      End Sub
+
+      <Fact>
+      Public Sub TheIpv6AutomaticSettingIsWrittenAndShownAgain()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         WriteToPrinter(objView)
+         Assert.True(CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.IsAuto)
+
+         ' The panel as the window builds it again after the write.
+         Assert.True(ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked)
       End Sub
 
    End Class
