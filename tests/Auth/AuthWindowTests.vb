@@ -122,5 +122,53 @@ Namespace Auth
          End With
       End Sub
 
+      <Fact>
+      Public Sub AnLdapServerAddedWithTheDialogsMethodOpensAgainWithAllItsValuesAfterALoad()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSelectMode" Then Return False
+                              CType(Part(f, "rdoLdap"), RadioButton).Checked = True
+                              Return Press(f, "FSelectMode", "btnOK")
+                           End Function)
+            ' The authentication method left as the dialog shows it.
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEditLDAP" Then Return False
+                              For Each objValue As String() In {({"txtServerName", "ldapsrv"}), ({"txtHost", "ldap.example.com"}), ({"txtPortNumber", "389"}),
+                                                               ({"txtSslPortNumber", "636"}), ({"txtTimeOut", "30"}), ({"txtSearchBase", "dc=example,dc=com"})}
+                                 Part(f, objValue(0)).Text = objValue(1)
+                              Next
+                              Return Press(f, "FEditLDAP", "btnOK")
+                           End Function)
+            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         WriteToPrinter(objView)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
+            CType(Part(objView, "btnLoad_AcsD"), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+
+         Dim aryShown As String() = Nothing
+         lstServer = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEditLDAP" Then Return False
+                              aryShown = {Part(f, "txtTimeOut").Text, Part(f, "txtSearchBase").Text, CStr(CType(Part(f, "cmbAuthMethod"), ComboBox).SelectedValue)}
+                              Return Press(f, "FEditLDAP", "btnCancel")
+                           End Function)
+            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.Equal({"30", "dc=example,dc=com", "Simple"}, aryShown)
+      End Sub
+
    End Class
 End Namespace

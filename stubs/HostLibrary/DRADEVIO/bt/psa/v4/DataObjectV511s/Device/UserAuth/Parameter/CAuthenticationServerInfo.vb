@@ -87,7 +87,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
       Public Class CLdapServerInfo
          Inherits CDataObject
 
-         Public Property AuthenticationMethod As String = ""
+         ''' <summary>Simple authentication, the first method of the LDAP server dialog's list, for a new server.</summary>
+         Public Property AuthenticationMethod As String = "Simple"
          Public Property PortNo As String = ""
          Public Property SearchAttribute As String = ""
          Public Property SearchBase As String = ""
