@@ -170,5 +170,23 @@ Namespace Auth
          Assert.Equal({"30", "dc=example,dc=com", "Simple"}, aryShown)
       End Sub
 
+      <Fact>
+      Public Sub AnNtlmV1ServerOfThePrinterIsListedAsNtlmV1()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Authentication.AuthSetting.AuthMode.ServerSetting.AuthenticationServerInfoList(0)
+            .EditFlag = DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common.CEnumDefine.EEditFlag.None
+            .IsEntryInfo = True
+            .ServerName = "ntlm1srv"
+            .ServerType = "Ntlm"
+            .NtlmInfo.NtlmDomain = "corp"
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         Assert.Equal(Library.CResource.GetResource("AuthServer_Ntlm", "", ""), Texts(lstServer.Items(0)).Last())
+      End Sub
+
    End Class
 End Namespace

@@ -67,9 +67,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth.Parameter
          NtlmInfo = objNew.NtlmInfo
       End Sub
 
-      ''' <summary>The server type ServerType names.</summary>
+      ''' <summary>The server type ServerType names; the plug-in names NTLM v1 "Ntlm".</summary>
       Public Function WhatIsMyServerType() As Device.Common.CEnumDefine.AuthServerType
          Dim result As Device.Common.CEnumDefine.AuthServerType
+         If String.Equals(ServerType, "Ntlm", StringComparison.OrdinalIgnoreCase) Then Return Device.Common.CEnumDefine.AuthServerType.NTLMv1
          [Enum].TryParse(ServerType, True, result)
          Return result
       End Function
