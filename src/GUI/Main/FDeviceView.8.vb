@@ -559,6 +559,8 @@ Partial Public Class FDeviceView
             trackListColumn = m_ParameterInfo.TrackListColumn
             userListColumn = m_ParameterInfo.UserListColumn
             m_ParameterInfo.CreateListColumn(m_DeviceInfo)
+            m_ParameterInfo.TrackListColumn = trackListColumn
+            m_ParameterInfo.UserListColumn = userListColumn
             m_ParameterInfo.SetEnabledWriteButton(False)
             FormRefrash(TargetFunction)
             m_ParameterInfo.UpdateTree(m_DeviceInfo, False, False)
