@@ -119,6 +119,32 @@ Namespace Auth
       End Sub
 
       <Fact>
+      Public Sub ChangeAuthModeListsTheTwoUserModesByTheirWholeNames()
+         Dim objDevice As DevCDevice = LoadedPrinter(Sub(d) d.Authentication.AuthSetting.AuthMode.AuthType = "None")
+         Dim objTemplate As New Template.CTemplate
+         For Each strTrack As String In {"None", "OnWithUserAuthentication"}
+            Dim objMode As New Template.CAuthSettingTemplate With {.IsSystemTemplate = True}
+            objMode.Template.AuthMode.AuthType = "Device"
+            objMode.Template.TrackMode.TrackType = strTrack
+            objTemplate.AuthSettingTemplateList.Add(objMode)
+         Next
+
+         Dim objWizard As New ChangeAuthMode.CWizardControl(myInfo, objDevice, objTemplate, Nothing, Path.Combine(myFolder, "Log"), myFolder, "key", "Tests", myFolder)
+         NextOn(Of ChangeAuthMode.ChangeAuthModeStartPanel)()
+         Dim aryModes As String() = Nothing
+         myAnswers.Act(Function(objForm As Form)
+                          Dim objList As ListView = Descendants(objForm).OfType(Of ChangeAuthMode.ChangeAuthModeSelectModePanel)().SelectMany(Function(p) Descendants(p).OfType(Of ListView)()).FirstOrDefault()
+                          If objList Is Nothing Then Return False
+                          aryModes = objList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                          objForm.DialogResult = DialogResult.Cancel
+                          Return True
+                       End Function)
+         Assert.False(objWizard.Execute())
+
+         Assert.Equal(2, aryModes.Distinct().Count())
+      End Sub
+
+      <Fact>
       Public Sub ChangeAuthModeToUsersAndDepartmentsAsksTheUsersShareAndWritesBoth()
          Dim objDevice As DevCDevice = LoadedPrinter(Sub(d) d.Authentication.AuthSetting.TrackMode.TrackType = "None")
          Dim objTemplate As New Template.CTemplate
