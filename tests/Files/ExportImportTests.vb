@@ -138,7 +138,7 @@ Namespace Files
    Public Class ImportAllTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Private Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
+      Friend Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
          objAbbr.Name = strName
          objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
          objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = strName.ToLower() & "@example.com"

@@ -143,13 +143,6 @@ Namespace Files
    Public Class ImportDeviceFileTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Private Shared Sub SetAbbr(ByVal objAbbr As Device.Address.CAbbr, ByVal strName As String)
-         objAbbr.Name = strName
-         objAbbr.SendConfiguration.AddressInfo.SendMode = "Email"
-         objAbbr.SendConfiguration.AddressInfo.EmailMode.ToInfo = strName.ToLower() & "@example.com"
-         objAbbr.IsEntry = True
-      End Sub
-
       Private Shared Sub ClickMenu(ByVal objView As PluginGui.Main.FDeviceView, ByVal strMenu As String)
          CType(GetType(PluginGui.Main.FDeviceView).GetProperty(strMenu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem).PerformClick()
       End Sub
@@ -180,8 +173,8 @@ Namespace Files
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          ' A local device file of a new device with two speed dials, as the window writes it.
          Dim objFile As CDevice = NewPrinter(objPlugin).Read()
-         SetAbbr(objFile.DeviceData.Address.AbbrCollection(0), "Sales")
-         SetAbbr(objFile.DeviceData.Address.AbbrCollection(1), "Support")
+         ImportAllTests.SetAbbr(objFile.DeviceData.Address.AbbrCollection(0), "Sales")
+         ImportAllTests.SetAbbr(objFile.DeviceData.Address.AbbrCollection(1), "Support")
          Assert.True(CLocalFileConctol.WriteToLocalFile(objFile, New CDeviceManagementInfo With {.LocalFileName = "device.bin"}, myFolder & Path.DirectorySeparatorChar, objPlugin.CryptoKey, False))
 
          ImportWriteAndReadBack(objPlugin, OpenWindow(objPlugin), Path.Combine(myFolder, "device.bin"), 0)
@@ -191,8 +184,8 @@ Namespace Files
       Public Sub TheSpeedDialsOfABackupOfAllSettingsComeIn()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
-         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(0), "Sales")
-         SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(1), "Support")
+         ImportAllTests.SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(0), "Sales")
+         ImportAllTests.SetAbbr(objPrinter.Device.DeviceData.Address.AbbrCollection(1), "Support")
          objPrinter.Save()
          Dim objView As PluginGui.Main.FDeviceView = OpenWindow(objPlugin)
          Dim strFile As String = Path.Combine(myFolder, "backup.bin")
