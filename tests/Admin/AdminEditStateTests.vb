@@ -17,6 +17,11 @@ Namespace Admin
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
 
+      ''' <summary>The part of that name of the control of that name in the panel of that node, as the window shows it.</summary>
+      Private Shared Function PanelPart(Of T As Control)(ByVal objView As FDeviceView, ByVal eNode As CCtrPh10PluginTypes.FunctionTreeNodeType, ByVal strControl As String, ByVal strPart As String) As T
+         Return ShowPanel(Of Control)(objView, eNode, strControl).Controls.Find(strPart, True).OfType(Of T)().Single()
+      End Function
+
       <Fact>
       Public Sub AnEditInOnePanelEnablesWritingAndAnErrorThereBlocksIt()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -72,8 +77,7 @@ Namespace Admin
          Dim objNode As TreeNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType.Equals(n.Tag))
          Dim strNode As String = objNode.Text
 
-         Dim ctlGateway As Control = ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6GatewayAddress")
-         ctlGateway.Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "fe80::1"
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6GatewayAddress", "txtData").Text = "fe80::1"
          Assert.StartsWith(strNode & "(" & CResource.GetResource("EditMode_Update", "", "") & ")", objNode.Text)
       End Sub
 
@@ -110,7 +114,7 @@ Namespace Admin
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          NewPrinter(objPlugin)
          Dim objView As FDeviceView = OpenWindow(objPlugin)
-         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "mfp-1"
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName", "txtData").Text = "mfp-1"
          WriteToPrinter(objView)
          ' The authentication type stays as the printer gave it: none of its list.
          With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Ipp
@@ -118,7 +122,7 @@ Namespace Admin
          End With
 
          ' The panel as the window builds it again after the write.
-         Assert.Equal("mfp-1", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+         Assert.Equal("mfp-1", PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIppType, "ctlIppPrinterName", "txtData").Text)
       End Sub
 
       <Fact>
@@ -126,14 +130,14 @@ Namespace Admin
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          NewPrinter(objPlugin)
          Dim objView As FDeviceView = OpenWindow(objPlugin)
-         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text = "ctx"
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName", "txtData").Text = "ctx"
          WriteToPrinter(objView)
          With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
             Assert.Equal({"ctx", "None", "AuthPassword"}, {.ContextName, .ReadUserSecurityLevel, .WriteUserSecurityLevel})
          End With
 
          ' The panel as the window builds it again after the write.
-         Assert.Equal("ctx", ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName").Controls.Find("txtData", True).OfType(Of PsaInputText)().Single().Text)
+         Assert.Equal("ctx", PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName", "txtData").Text)
       End Sub
 
       <Fact>
@@ -141,12 +145,12 @@ Namespace Admin
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          NewPrinter(objPlugin)
          Dim objView As FDeviceView = OpenWindow(objPlugin)
-         ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked = True
+         PanelPart(Of CheckBox)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto", "chkData_Acs").Checked = True
          WriteToPrinter(objView)
          Assert.True(CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.TcpipGeneral.Ipv6Address.IsAuto)
 
          ' The panel as the window builds it again after the write.
-         Assert.True(ShowPanel(Of Control)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto").Controls.Find("chkData_Acs", True).OfType(Of CheckBox)().Single().Checked)
+         Assert.True(PanelPart(Of CheckBox)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminIpV6AddressSettingType, "ctlIpv6Auto", "chkData_Acs").Checked)
       End Sub
 
    End Class

@@ -18,6 +18,21 @@ Namespace Auth
          Return objParent.Controls.Find(strName, True).Single()
       End Function
 
+      ''' <summary>The printer of a new plug-in, holding the user alice and the department sales (password 1111), not yet saved.</summary>
+      Private Function PrinterWithAliceAndSales(ByVal objPlugin As CCtrPh10Plugin) As CStandInPrinter
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.Authentication
+            Dim objUser As New DevUserAuth.CUserInfo
+            objUser.AuthUserSetting.UserName = "alice"
+            .UserCollection.Add(objUser)
+            Dim objTrack As New DevUserAuth.CTrackInfo
+            objTrack.TrackSetting.TrackName = "sales"
+            objTrack.TrackSetting.TrackPassword = "1111"
+            .TrackCollection.Add(objTrack)
+         End With
+         Return objPrinter
+      End Function
+
       <Fact>
       Public Sub AUsersMailChangedInTheUserDialogIsKept()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -48,17 +63,7 @@ Namespace Auth
       <Fact>
       Public Sub UpperLimitsSetInBulkReachTheUsersAndDepartmentsOfThePrinter()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
-         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
-         With objPrinter.Device.DeviceData.Authentication
-            Dim objUser As New DevUserAuth.CUserInfo
-            objUser.AuthUserSetting.UserName = "alice"
-            .UserCollection.Add(objUser)
-            Dim objTrack As New DevUserAuth.CTrackInfo
-            objTrack.TrackSetting.TrackName = "sales"
-            objTrack.TrackSetting.TrackPassword = "1111"
-            .TrackCollection.Add(objTrack)
-         End With
-         objPrinter.Save()
+         PrinterWithAliceAndSales(objPlugin).Save()
          Dim objView As FDeviceView = OpenWindow(objPlugin)
 
          For Each objTarget As Object() In {New Object() {NodeType.AuthUserType, "mnuSettingLimitUser"}, New Object() {NodeType.AuthAccountType, "mnuSettingLimitTrack"}}
@@ -74,7 +79,7 @@ Namespace Auth
                                  CType(Part(f, "btnOK"), Button).PerformClick()
                                  Return True
                               End Function)
-               CType(GetType(FDeviceView).GetProperty(CStr(objTarget(1)), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripMenuItem).PerformClick()
+               MenuItem(objView, CStr(objTarget(1))).PerformClick()
                Assert.True(objAnswers.AllAnswered)
             End Using
          Next
@@ -125,19 +130,12 @@ Namespace Auth
       <Fact>
       Public Sub CountersClearedInTheUserAndDepartmentListsReadBackAsZeroAndNoClearIsAskedAgain()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
-         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         Dim objPrinter As CStandInPrinter = PrinterWithAliceAndSales(objPlugin)
          With objPrinter.Device.DeviceData.Authentication
-            Dim objUser As New DevUserAuth.CUserInfo
-            objUser.AuthUserSetting.UserName = "alice"
-            objUser.AuthCounter.TotalCounter = "120"
-            objUser.AuthCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "120"})
-            .UserCollection.Add(objUser)
-            Dim objTrack As New DevUserAuth.CTrackInfo
-            objTrack.TrackSetting.TrackName = "sales"
-            objTrack.TrackSetting.TrackPassword = "1111"
-            objTrack.TrackCounter.TotalCounter = "50"
-            objTrack.TrackCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "50"})
-            .TrackCollection.Add(objTrack)
+            .UserCollection(0).AuthCounter.TotalCounter = "120"
+            .UserCollection(0).AuthCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "120"})
+            .TrackCollection(0).TrackCounter.TotalCounter = "50"
+            .TrackCollection(0).TrackCounter.TotalCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.CounterType = "Bw", .Count = "50"})
          End With
          objPrinter.Save()
          Dim objView As FDeviceView = OpenWindow(objPlugin)
@@ -146,7 +144,7 @@ Namespace Auth
             ShowPanel(Of Button)(objView, CType(objTarget(0), NodeType), "btnAdd_AcsD")
             Using objAnswers As New Global.Tests.Files.DialogAnswers
                objAnswers.Act(Function(f) f.GetType().Name = "FCounterClear" AndAlso Press(f, f.Name, "btnOK"))
-               CType(GetType(FDeviceView).GetProperty(CStr(objTarget(1)), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripMenuItem).PerformClick()
+               MenuItem(objView, CStr(objTarget(1))).PerformClick()
                Assert.True(objAnswers.AllAnswered)
             End Using
          Next

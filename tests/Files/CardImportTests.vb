@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
@@ -58,7 +57,7 @@ Namespace Files
       End Sub
 
       Private Sub Click(ByVal strMenu As String)
-         CType(GetType(FDeviceView).GetProperty(strMenu, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(myView, Nothing), ToolStripMenuItem).PerformClick()
+         MenuItem(myView, strMenu).PerformClick()
       End Sub
 
       Private Function WriteEnabled() As Boolean

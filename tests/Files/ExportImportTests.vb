@@ -170,7 +170,7 @@ Namespace Files
          Using objAnswers As New DialogAnswers
             objAnswers.FileName(strFile)
             objAnswers.CryptoKey("secret")
-            CType(GetType(FDeviceView).GetProperty("mnuFileImportFromFileAll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem).PerformClick()
+            MenuItem(objView, "mnuFileImportFromFileAll").PerformClick()
             Assert.True(objAnswers.AllAnswered)
          End Using
          With DeviceOf(objView).DeviceData.Address

@@ -143,16 +143,12 @@ Namespace Files
    Public Class ImportDeviceFileTests
       Inherits Global.Tests.Main.PrinterTestBase
 
-      Private Shared Sub ClickMenu(ByVal objView As PluginGui.Main.FDeviceView, ByVal strMenu As String)
-         CType(GetType(PluginGui.Main.FDeviceView).GetProperty(strMenu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem).PerformClick()
-      End Sub
-
       ''' <summary>Imports the file on the speed-dial panel and checks that its two speed dials Sales and Support come in from slot intFirst on, are written and read back.</summary>
       Private Sub ImportWriteAndReadBack(ByVal objPlugin As CCtrPh10Plugin, ByVal objView As PluginGui.Main.FDeviceView, ByVal strFile As String, ByVal intFirst As Integer)
          ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType, "lstAbbr")
          Using objAnswers As New DialogAnswers
             objAnswers.FileName(strFile)
-            ClickMenu(objView, "mnuFileImportFromFile")
+            MenuItem(objView, "mnuFileImportFromFile").PerformClick()
             Assert.True(objAnswers.AllAnswered)
          End Using
          With DeviceOf(objView).DeviceData.Address
@@ -193,7 +189,7 @@ Namespace Files
             objAnswers.FileName(strFile)
             objAnswers.CryptoKey(objPlugin.CryptoKey)
             objAnswers.Button("OK")
-            ClickMenu(objView, "mnuFileExportAll")
+            MenuItem(objView, "mnuFileExportAll").PerformClick()
             Assert.True(objAnswers.AllAnswered)
          End Using
 

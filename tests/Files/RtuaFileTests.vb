@@ -49,7 +49,7 @@ Namespace Files
 
       ''' <summary>Chooses the window's File menu item of that name, answering its dialogs with the file and then the buttons.</summary>
       Private Sub Choose(ByVal objView As FDeviceView, ByVal strItem As String, ByVal ParamArray aryButtons As String())
-         Dim objItem As ToolStripItem = CType(GetType(FDeviceView).GetProperty(strItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem)
+         Dim objItem As ToolStripItem = MenuItem(objView, strItem)
          Assert.True(objItem.Enabled)
          Using objAnswers As New DialogAnswers
             objAnswers.FileName(myFile)

@@ -129,6 +129,11 @@ Namespace Main
          End Using
       End Sub
 
+      ''' <summary>The window's menu item of that name.</summary>
+      Protected Shared Function MenuItem(ByVal objView As FDeviceView, ByVal strName As String) As ToolStripItem
+         Return CType(GetType(FDeviceView).GetProperty(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem)
+      End Function
+
       ''' <summary>Every node of the tree, depth first.</summary>
       Protected Shared Function AllNodes(ByVal objNodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
          Return objNodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
