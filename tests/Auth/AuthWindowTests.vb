@@ -33,6 +33,29 @@ Namespace Auth
          Return objPrinter
       End Function
 
+      ''' <summary>Adds a server in the first slot of the server list: its type chosen in FSelectMode, then its values typed in the type's dialog and OK.</summary>
+      Private Shared Function AddServer(ByVal objView As FDeviceView, ByVal strType As String, ByVal strDialog As String, ByVal aryValues As String()()) As ListView
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         lstServer.Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FSelectMode" Then Return False
+                              CType(Part(f, strType), RadioButton).Checked = True
+                              Return Press(f, "FSelectMode", "btnOK")
+                           End Function)
+            objAnswers.Act(Function(f)
+                              If f.Name <> strDialog Then Return False
+                              For Each objValue As String() In aryValues
+                                 Part(f, objValue(0)).Text = objValue(1)
+                              Next
+                              Return Press(f, strDialog, "btnOK")
+                           End Function)
+            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Return lstServer
+      End Function
+
       <Fact>
       Public Sub AUsersMailChangedInTheUserDialogIsKept()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -97,24 +120,7 @@ Namespace Auth
          NewPrinter(objPlugin)
          Dim objView As FDeviceView = OpenWindow(objPlugin)
 
-         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
-         lstServer.Items(0).Selected = True
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            ' The server type asked first, then the server.
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FSelectMode" Then Return False
-                              CType(Part(f, "rdoSmb2"), RadioButton).Checked = True
-                              Return Press(f, "FSelectMode", "btnOK")
-                           End Function)
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FEditNTLMv2" Then Return False
-                              Part(f, "txtServerName").Text = "ntlm2srv"
-                              Part(f, "txtDomain").Text = "corp"
-                              Return Press(f, "FEditNTLMv2", "btnOK")
-                           End Function)
-            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
-            Assert.True(objAnswers.AllAnswered)
-         End Using
+         Dim lstServer As ListView = AddServer(objView, "rdoSmb2", "FEditNTLMv2", {({"txtServerName", "ntlm2srv"}), ({"txtDomain", "corp"})})
          Assert.Contains("ntlm2srv", Texts(lstServer.Items(0)))
          Assert.True(Part(objView, "btnDelete_Acs").Enabled)
 
@@ -194,26 +200,9 @@ Namespace Auth
          NewPrinter(objPlugin)
          Dim objView As FDeviceView = OpenWindow(objPlugin)
 
-         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
-         lstServer.Items(0).Selected = True
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FSelectMode" Then Return False
-                              CType(Part(f, "rdoLdap"), RadioButton).Checked = True
-                              Return Press(f, "FSelectMode", "btnOK")
-                           End Function)
-            ' The authentication method left as the dialog shows it.
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FEditLDAP" Then Return False
-                              For Each objValue As String() In {({"txtServerName", "ldapsrv"}), ({"txtHost", "ldap.example.com"}), ({"txtPortNumber", "389"}),
-                                                               ({"txtSslPortNumber", "636"}), ({"txtTimeOut", "30"}), ({"txtSearchBase", "dc=example,dc=com"})}
-                                 Part(f, objValue(0)).Text = objValue(1)
-                              Next
-                              Return Press(f, "FEditLDAP", "btnOK")
-                           End Function)
-            CType(Part(objView, "btnEdit_AcsD"), Button).PerformClick()
-            Assert.True(objAnswers.AllAnswered)
-         End Using
+         ' The authentication method left as the dialog shows it.
+         AddServer(objView, "rdoLdap", "FEditLDAP", {({"txtServerName", "ldapsrv"}), ({"txtHost", "ldap.example.com"}), ({"txtPortNumber", "389"}),
+                                                    ({"txtSslPortNumber", "636"}), ({"txtTimeOut", "30"}), ({"txtSearchBase", "dc=example,dc=com"})})
          WriteToPrinter(objView)
          Using objAnswers As New Global.Tests.Files.DialogAnswers
             objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
@@ -222,7 +211,7 @@ Namespace Auth
          End Using
 
          Dim aryShown As String() = Nothing
-         lstServer = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
+         Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
          lstServer.Items(0).Selected = True
          Using objAnswers As New Global.Tests.Files.DialogAnswers
             objAnswers.Act(Function(f)
