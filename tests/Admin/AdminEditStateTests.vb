@@ -1,5 +1,6 @@
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Main
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
 Imports DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
@@ -11,8 +12,9 @@ Namespace Admin
    ''' node and the administrator node edited and enables writing; an error there marks them in
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
    ''' panel takes a binary division size that is written and shown again, and refuses one past
-   ''' its maximum; its IPP and SNMP panels are written with their defaults and shown again, and
-   ''' its IPv6 automatic setting is written and shown again.
+   ''' its maximum; its IPP and SNMP panels are written with their defaults and shown again, its
+   ''' SNMP v3 users' passwords are written when typed alike and refused when mistyped, and its
+   ''' IPv6 automatic setting is written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -138,6 +140,47 @@ Namespace Admin
 
          ' The panel as the window builds it again after the write.
          Assert.Equal("ctx", PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpContextName", "txtData").Text)
+      End Sub
+
+      <Fact>
+      Public Sub TheSnmpV3UsersPasswordsAreWrittenWhenTypedAlikeAndRefusedWhenMistyped()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim btnWrite As Button = CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button)
+         PanelPart(Of CheckBox)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpV3", "chkData_Acs").Checked = True
+         TypeSnmpUser(objView, "ctlSnmpReadUserName", "rduser1", "rdauth1", "rdpriv1")
+         TypeSnmpUser(objView, "ctlSnmpWriteUserName", "wruser1", "wrauth1", "wrpriv1")
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "txtAuthPasswordRe").Text = "wrauthX"
+         Dim objRow As ListViewItem = ShowPanel(Of ListView)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "lstSetting").Items.Cast(Of ListViewItem)().Single(Function(r) CConst.TypeAdminSetting.ctlSnmpWriteUserName.Equals(r.Tag))
+         Assert.Contains("Password Not Match", Texts(objRow))
+         Assert.False(btnWrite.Enabled)
+
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "txtAuthPasswordRe").Text = "wrauth1"
+         Assert.True(btnWrite.Enabled)
+         WriteToPrinter(objView)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
+            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+         With DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+            Assert.Equal({"AuthPrivPassword", "rduser1", "rdauth1", "rdpriv1"}, {.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword})
+            Assert.Equal({"AuthPrivPassword", "wruser1", "wrauth1", "wrpriv1"}, {.WriteUserSecurityLevel, .UserList.GetItemByAccessType("ReadWrite").UserName, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword})
+         End With
+      End Sub
+
+      ''' <summary>Sets the SNMP v3 user of that control to Auth+Priv with that name and both passwords, each typed twice alike.</summary>
+      Private Shared Sub TypeSnmpUser(ByVal objView As FDeviceView, ByVal strControl As String, ByVal strName As String, ByVal strAuth As String, ByVal strPriv As String)
+         Dim eNode As CCtrPh10PluginTypes.FunctionTreeNodeType = CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType
+         PanelPart(Of ComboBox)(objView, eNode, strControl, "cmbSecurityLevel").SelectedValue = "AuthPrivPassword"
+         PanelPart(Of PsaInputText)(objView, eNode, strControl, "txtUserName").Text = strName
+         PanelPart(Of CheckBox)(objView, eNode, strControl, "chkEnableAuthPassword_Acs").Checked = True
+         PanelPart(Of PsaInputText)(objView, eNode, strControl, "txtAuthPassword").Text = strAuth
+         PanelPart(Of PsaInputText)(objView, eNode, strControl, "txtAuthPasswordRe").Text = strAuth
+         PanelPart(Of CheckBox)(objView, eNode, strControl, "chkEnablePrivatePassword_Acs").Checked = True
+         PanelPart(Of PsaInputText)(objView, eNode, strControl, "txtPrivPassword").Text = strPriv
+         PanelPart(Of PsaInputText)(objView, eNode, strControl, "txtPrivPasswordRe").Text = strPriv
       End Sub
 
       <Fact>

@@ -109,8 +109,6 @@ Public Class MfpSnmpSetting
     ''' GUIの情報を機器情報に変換して返す
     ''' </summary>
     Public Sub GUIToObject(ByRef objDeviceAdminSetting As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.CDeviceAdminSetting)
-        Dim strOldPassword As String = ""
-        Dim strRePassword As String = ""
         With objDeviceAdminSetting.NetworkSetting.Snmp
             ctlSnmpEnable.GetData(.IsEnable)
             ctlSnmpV1V2.GetData(.IsEnableSnmpV1V2)
@@ -122,8 +120,8 @@ Public Class MfpSnmpSetting
             ctlSnmpWriteCommunityName.GetData(.CommunityList.GetItemByAccessRight("ReadWrite").CommunityName)
             ctlSnmpContextName.GetData(.ContextName)
             ctlSnmpDiscoveryUser.GetData(.IsEnableDiscoveryUser, .UserList.GetItemByAccessType("Discovery").UserName)
-            ctlSnmpReadUserName.GetData(.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, strOldPassword, strRePassword, .UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword, strOldPassword, strRePassword)
-            ctlSnmpWriteUserName.GetData(.WriteUserSecurityLevel, .UserList.GetItemByAccessType("ReadWrite").UserName, .UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, strOldPassword, strRePassword, .UserList.GetItemByAccessType("ReadWrite").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword, strOldPassword, strRePassword)
+            ctlSnmpReadUserName.GetData(.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, .UserList.GetItemByAccessType("ReadOnly").CurrentAuthPassword, .UserList.GetItemByAccessType("ReadOnly").AuthPasswordRe, .UserList.GetItemByAccessType("ReadOnly").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").CurrentPrivacyPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPasswordRe)
+            ctlSnmpWriteUserName.GetData(.WriteUserSecurityLevel, .UserList.GetItemByAccessType("ReadWrite").UserName, .UserList.GetItemByAccessType("ReadWrite").IsEnableAuthPassword, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, .UserList.GetItemByAccessType("ReadWrite").CurrentAuthPassword, .UserList.GetItemByAccessType("ReadWrite").AuthPasswordRe, .UserList.GetItemByAccessType("ReadWrite").IsEnablePrivacyPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword, .UserList.GetItemByAccessType("ReadWrite").CurrentPrivacyPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPasswordRe)
             ctlV3AuthType.GetData(.Snmpv3AuthType)
             ctlV3Encryption.GetData(.Snmpv3Encryption)
         End With
