@@ -64,7 +64,7 @@ Public Module Program
 
       Dim parent As New Form With {.Text = "Launcher", .IsMdiContainer = True, .Width = 1100, .Height = 800}
       Dim menu As New MenuStrip()
-      Dim fileMenu As New ToolStripMenuItem("ファイル(&F)")
+      Dim fileMenu As New ToolStripMenuItem("File")
       ' New device files and a change of a file's key, as the host's File menu asks the plug-in for them
       ' (SaveLocalFile); the files live in the data folder, where the launcher opens them.
       fileMenu.DropDownItems.Add("New local file...", Nothing,

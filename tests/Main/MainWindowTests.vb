@@ -32,6 +32,23 @@ Namespace Main
       End Sub
 
       <Fact>
+      Public Sub TheWindowsFileCommandsAreMergedIntoTheLaunchersFileMenu()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         ' The launcher's menu bar: its File menu, whose text the window's File menu matches.
+         Dim objFile As New ToolStripMenuItem("File")
+         objFile.DropDownItems.Add("&Exit")
+         Dim objMenu As New MenuStrip()
+         objMenu.Items.Add(objFile)
+
+         Dim objView As FDeviceView = OpenWindow(objPlugin, True, objMenu)
+         Dim lstItems As List(Of ToolStripItem) = objFile.DropDownItems.Cast(Of ToolStripItem)().ToList()
+         For Each strName As String In {"mnuLoadFromDevice", "mnuFileImport", "mnuFileExport", "mnuAuthRestore", "mnuFileClose"}
+            Assert.Contains(MenuItem(objView, strName), lstItems)
+         Next
+      End Sub
+
+      <Fact>
       Public Sub AnEditWrittenIsReadBackByANewLoad()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)

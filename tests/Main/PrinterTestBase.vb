@@ -70,10 +70,12 @@ Namespace Main
 
       ''' <summary>
       ''' Opens the plug-in's window in an MDI parent as the launcher does (GetDeviceInfoForm,
-      ''' SetTargetDevice, Init, Execute) and, unless told not to, waits until the first load has ended.
+      ''' SetTargetDevice, Init, Execute), with objMenu as the parent's menu bar when given, and,
+      ''' unless told not to, waits until the first load has ended.
       ''' </summary>
-      Protected Function OpenWindow(ByVal objPlugin As CCtrPh10Plugin, Optional ByVal blnWait As Boolean = True) As FDeviceView
-         Dim objParent As New Form With {.IsMdiContainer = True}
+      Protected Function OpenWindow(ByVal objPlugin As CCtrPh10Plugin, Optional ByVal blnWait As Boolean = True, Optional ByVal objMenu As MenuStrip = Nothing) As FDeviceView
+         Dim objParent As New Form With {.IsMdiContainer = True, .MainMenuStrip = objMenu}
+         If objMenu IsNot Nothing Then objParent.Controls.Add(objMenu)
          myForms.Add(objParent)
          objParent.Show()
          Dim objView As FDeviceView = CType(objPlugin.GetDeviceInfoForm(), FDeviceView)
