@@ -15,7 +15,7 @@ Namespace GUI.Common
         Private ttpToolTip As New ToolTip()
 
         Public Sub New()
-            Label.Name = "Label"
+            Label.Name = "Label1"
             btnOK.Name = "btnOK"
             btnCancel.Name = "btnCancel"
             Label.SetBounds(12, 8, 280, 20)
