@@ -10,7 +10,8 @@ Namespace Address
    ''' <summary>
    ''' The address book in the window as the host opens it on the printer stand-in: the root
    ''' panel's counts after a load, clearing the book, several speed dials or program keys edited
-   ''' together, the refer and icon dialogs of the edit dialogs, and deleting a group.
+   ''' together, the refer and icon dialogs of the edit dialogs, deleting a group and a title or page
+   ''' name changed alone.
    ''' </summary>
    Public Class AddressBookWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -252,6 +253,67 @@ Namespace Address
          WriteToPrinter(objView)
 
          Assert.Equal("0", ShowPanel(Of Label)(OpenWindow(NewPlugin()), NodeType.AddressRootType, "lblEntryGroup").Text)
+      End Sub
+
+      ''' <summary>Edits the first title or page name of the list that the panel shows with that edit dialog.</summary>
+      Private Shared Sub EditFirstRow(ByVal objList As ListView, ByVal strForm As String, ByVal strText As String, ByVal strName As String)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> strForm Then Return False
+                              Type(f, strText, strName)
+                              Return Press(f, strForm, "btnOK")
+                           End Function)
+            SelectRows(objList, 0)
+            Click(objList, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub ATitleEditedOrDeletedAloneIsWritten()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         For Each objTitle As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Permanent.Parameter.CSubjectSetting In objPrinter.Device.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Take(2)
+            objTitle.IsEntry = True
+            objTitle.SubjectTitle = "Title" & objTitle.SubjectNo
+         Next
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstTitle As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressTitleType, "lstTitle")
+
+         EditFirstRow(lstTitle, "FSubjectEdit", "txtMailInfo", "Edited")
+         Assert.Equal("Update", lstTitle.Items(0).SubItems(0).Text)
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+         WriteToPrinter(objView)
+
+         objView = OpenWindow(NewPlugin())
+         lstTitle = ShowPanel(Of ListView)(objView, NodeType.AddressTitleType, "lstTitle")
+         Assert.Equal("Edited", lstTitle.Items(0).SubItems(2).Text)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstTitle, 1)
+            Click(lstTitle, "btnDelete_Acs")
+         End Using
+         Assert.Equal("Delete", lstTitle.Items(1).SubItems(0).Text)
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+         WriteToPrinter(objView)
+
+         Assert.Equal("", ShowPanel(Of ListView)(OpenWindow(NewPlugin()), NodeType.AddressTitleType, "lstTitle").Items(1).SubItems(2).Text)
+      End Sub
+
+      <Fact>
+      Public Sub APageNameEditedAloneIsWritten()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithEntries(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstPage As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressPageName, "lstTitle")
+
+         EditFirstRow(lstPage, "FPageNameEdit", "txtPageName", "Edited")
+         Assert.Equal("Update", lstPage.Items(0).SubItems(0).Text)
+         Assert.True(CType(objView.Controls.Find("btnWrite_AcsD", True).Single(), Button).Enabled)
+         WriteToPrinter(objView)
+
+         Assert.Equal("Edited", ShowPanel(Of ListView)(OpenWindow(NewPlugin()), NodeType.AddressPageName, "lstTitle").Items(0).SubItems(2).Text)
       End Sub
 
       <Fact>

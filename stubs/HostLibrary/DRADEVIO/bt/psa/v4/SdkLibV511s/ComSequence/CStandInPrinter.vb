@@ -150,12 +150,15 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       ''' <summary>
       ''' What a read of the printer gives: a copy of it whose DeviceData, DeviceDataB01 and
       ''' DeviceDataB02 are each a copy of its settings, where a registered group reads as Normal
-      ''' (the flag of a group read from the device).
+      ''' and a registered page name as NOCHG (the flags of a group and a page name read from the device).
       ''' </summary>
       Public Function Read() As CDevice
          Dim result As CDevice = m_Device.Copy()
          For Each objGroup As Address.CGroupAbbr In result.DeviceData.Address.GroupAbbrCollection
             If objGroup.IsEntry Then objGroup.EditFlag = CEnumDefine.EEditFlag.Normal
+         Next
+         For Each objPage As Address.Parameter.CProgramPageName In result.DeviceData.Address.ProgramPageNameInf.ProgramPageNameList
+            If objPage.IsEntry Then objPage.EditFlag = CEnumDefine.EEditFlag.NOCHG
          Next
          result.DeviceDataB01 = result.DeviceData.Copy()
          result.DeviceDataB02 = result.DeviceData.Copy()

@@ -29,7 +29,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       Friend Shared Function IsEmptyFlag(ByVal flag As EEditFlag) As Boolean
          Select Case flag
             Case EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, EEditFlag.Empty, _
-                 EEditFlag.EmptyCanPaste, EEditFlag.eNotUse, EEditFlag.UNDEF, _
+                 EEditFlag.EmptyCanPaste, EEditFlag.eNotUse, _
                  EEditFlag.RestoreDelete, EEditFlag.NewDelete, EEditFlag.DeleteByCancel
                Return True
          End Select
@@ -43,7 +43,7 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
                  EEditFlag.NoEdit, EEditFlag.NoChange, EEditFlag.NoModify, EEditFlag.Unchanged, EEditFlag.NOCHG, _
                  EEditFlag.REFER, EEditFlag.Entried, EEditFlag.DoNothing, EEditFlag.Exist, EEditFlag.INIT, EEditFlag.First, _
                  EEditFlag.CanNotEdit, EEditFlag.AddDelete, EEditFlag.NoEntry, EEditFlag.EDIT_FLAG_NO_ENTRY, _
-                 EEditFlag.Empty, EEditFlag.EmptyCanPaste, EEditFlag.UNDEF
+                 EEditFlag.Empty, EEditFlag.EmptyCanPaste
                Return True
          End Select
          Return False
@@ -90,7 +90,10 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
       ''' a node the tree does not check keeps All (Unchecked). The speed-dial list's entry as read (Entried) and
       ''' empty slot (EmptyCanPaste) are the values a load and the local file give them: None and AddDelete; so are the
       ''' authentication server list's server as read (NoModify) and empty slot (NoEntry), and the servers it adds (New_)
-      ''' and changes (Modify_) are the Add and Modify that the write reads.</summary>
+      ''' and changes (Modify_) are the Add and Modify that the write reads. The title list's title as read (EDIT_FLAG_NONE)
+      ''' and empty slot (EDIT_FLAG_NO_ENTRY) are None and AddDelete, and the page-name list's empty slot (MOD) is AddDelete
+      ''' (a registered page name reads NOCHG); the titles and page names these lists add (EDIT_FLAG_ADD, NEW), edit
+      ''' (EDIT_FLAG_MODIFIED, UNDEF) and delete (EDIT_FLAG_DELETE, DEL) are Add, Edit and Delete.</summary>
       Public Enum EEditFlag
          None = 0
          Add = 1
@@ -113,8 +116,8 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          UnchangedEdit = Edit
          NG = ChangeFaild
          Modify_ = Modify
-         [MOD] = 21
-         EDIT_FLAG_NO_ENTRY = 22
+         [MOD] = AddDelete
+         EDIT_FLAG_NO_ENTRY = AddDelete
          Changed = Modify
          eNONE = 24
          eDEL = 25
@@ -131,14 +134,14 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Common
          eNotUse = 36
          eError = 37
          Unchecked = all
-         UNDEF = 39
-         [NEW] = 40
-         EDIT_FLAG_NONE = 41
-         EDIT_FLAG_MODIFIED = 42
-         EDIT_FLAG_DELETE = 43
-         EDIT_FLAG_ADD = 44
+         UNDEF = Edit
+         [NEW] = Add
+         EDIT_FLAG_NONE = None
+         EDIT_FLAG_MODIFIED = Edit
+         EDIT_FLAG_DELETE = Delete
+         EDIT_FLAG_ADD = Add
          Disuse = NoChange
-         DEL = 46
+         DEL = Delete
          eUpdate = 47
          eReplace = 48
          eReadOnly = ChangeFaild
