@@ -10,8 +10,8 @@ Namespace Address
    ''' <summary>
    ''' The address book in the window as the host opens it on the printer stand-in: the root
    ''' panel's counts after a load, clearing the book, several speed dials or program keys edited
-   ''' together, the refer and icon dialogs of the edit dialogs, deleting a group and a title or page
-   ''' name changed alone.
+   ''' together, the refer and icon dialogs of the edit dialogs, deleting a group, a title or page
+   ''' name changed alone, and a speed dial or group delete shown in the lists that use it.
    ''' </summary>
    Public Class AddressBookWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -314,6 +314,62 @@ Namespace Address
          WriteToPrinter(objView)
 
          Assert.Equal("Edited", ShowPanel(Of ListView)(OpenWindow(NewPlugin()), NodeType.AddressPageName, "lstTitle").Items(0).SubItems(2).Text)
+      End Sub
+
+      <Fact>
+      Public Sub ASpeedDialDeletedIsTakenOutOfTheProgramKeyThatSendsToIt()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         With objPrinter.Device.DeviceData.Address
+            .ProgramKeyCollection(0).SendConfiguration.AddressInfo.SendMode = "Abbr"
+            .ProgramKeyCollection(0).SendConfiguration.AddressInfo.AbbrNo = .AbbrCollection(0).AbbrNo
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnDelete_Acs")
+         End Using
+         WriteToPrinter(objView)
+
+         Assert.Equal("1", ShowPanel(Of Label)(OpenWindow(NewPlugin()), NodeType.AddressRootType, "lblEntryProgram").Text)
+      End Sub
+
+      <Fact>
+      Public Sub TheGroupAndProgramKeyListsShowADeleteAtOnce()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         With objPrinter.Device.DeviceData.Address
+            .GroupAbbrCollection(0).AbbrNoList.Add(.AbbrCollection(0).AbbrNo)
+            .GroupAbbrCollection(0).AbbrNoList.Add(.AbbrCollection(1).AbbrNo)
+            .ProgramKeyCollection(0).SendConfiguration.AddressInfo.SendMode = "GroupAbbr"
+            .ProgramKeyCollection(0).SendConfiguration.AddressInfo.GroupAbbrNo = .GroupAbbrCollection(0).GroupAbbrNo
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ShowPanel(Of ListView)(objView, NodeType.AddressProgramType, "lstProgram")
+         ShowPanel(Of ListView)(objView, NodeType.AddressGroupType, "lstGroup")
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         ' The speed dial delete takes the first speed dial out of the group, which the group list shows.
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnDelete_Acs")
+         End Using
+         Dim lstGroup As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressGroupType, "lstGroup")
+         Assert.Equal("Update", lstGroup.Items(0).SubItems(0).Text)
+
+         ' The group delete clears the program key that sends to the group, which the program key list counts.
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Button("Yes")
+            SelectRows(lstGroup, 0)
+            Click(lstGroup, "btnDelete_Acs")
+         End Using
+         Assert.Equal("1 / 400", ShowPanel(Of Label)(objView, NodeType.AddressProgramType, "lblProgramItemCount").Text)
       End Sub
 
       <Fact>

@@ -341,12 +341,14 @@ Partial Public Class MfpAbbrSetting
             Dim intIndex As Integer = CInt(objItem.Tag)
             If AbbrCollection(intIndex).IsEntry Then
                 arlDeleteNo.Add(AbbrCollection(intIndex).AbbrNo)
+                CProgramKey.RemoveAbbrData(m_DeviceInfo.DeviceData.Address.ProgramKeyCollection, AbbrCollection(intIndex).AbbrNo)
                 DeleteEntry(intIndex)
             End If
         Next
         CGroupAbbr.RemoveAbbrData(m_DeviceInfo.DeviceData.Address.GroupAbbrCollection, arlDeleteNo, _
                                   m_DeviceInfo.DeviceData.Address.ProgramKeyCollection, _
                                   m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Tsi)
+        m_ParameterInfo.UpdateListViewByDeleteSpeedDial()
 
         DispSelectedItems()
         Me.SetButtonsEnabled()

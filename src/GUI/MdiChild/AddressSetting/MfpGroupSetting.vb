@@ -236,6 +236,7 @@ Partial Public Class MfpGroupSetting
             End If
             SetListViewItem(objItem, objGroupAbbr)
         Next
+        m_ParameterInfo.UpdateListViewByDeleteGroupAbbr()
         GetDataCount()
         Me.SetButtonsEnabled()
         lstGroup.Focus()
