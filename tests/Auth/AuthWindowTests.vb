@@ -9,7 +9,8 @@ Namespace Auth
    ''' The authentication panels of the window as the host opens it on a printer new from the
    ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
    ''' users and departments the printer holds, an authentication server added to an empty
-   ''' slot and written, counters cleared and a default server changed, written and loaded again.
+   ''' slot and written, counters cleared and a default server changed, written and loaded again,
+   ''' and the user method changed alone on the authentication settings panel.
    ''' </summary>
    Public Class AuthWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -241,6 +242,26 @@ Namespace Auth
 
          Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
          Assert.Equal(Library.CResource.GetResource("AuthServer_Ntlm", "", ""), Texts(lstServer.Items(0)).Last())
+      End Sub
+
+      <Fact>
+      Public Sub AUserMethodChangedAloneIsWrittenAndUndoingAChangeLeavesWriteOff()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim btnWrite As Button = CType(Part(objView, "btnWrite_AcsD"), Button)
+
+         Dim cmbMethod As ComboBox = CType(Part(ShowPanel(Of Control)(objView, NodeType.AuthRootType, "ctlUserMethod"), "cmbData"), ComboBox)
+         cmbMethod.SelectedValue = "Server"
+         cmbMethod.SelectedValue = "Device"
+         Assert.False(btnWrite.Enabled)
+         cmbMethod.SelectedValue = "Server"
+         Assert.True(btnWrite.Enabled)
+         WriteToPrinter(objView)
+
+         Dim objNext As FDeviceView = OpenWindow(NewPlugin())
+         Assert.Equal("Server", DeviceOf(objNext).DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
+         Assert.False(CType(Part(objNext, "btnWrite_AcsD"), Button).Enabled)
       End Sub
 
    End Class

@@ -188,7 +188,8 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
       ''' <summary>
       ''' Carries out the requests a write sends and keeps none of them: each user and department
       ''' asked to clear its counters (ExecuteCounterClear) has them all at 0, and the marks of a
-      ''' changed default server (DefaultServerModifyFlag) and function limit (ModifyFlag) go.
+      ''' changed default server (DefaultServerModifyFlag) and function limit (ModifyFlag) and of a
+      ''' changed authentication setting (its EditFlag, Empty as the settings panel marks it) go.
       ''' </summary>
       Private Shared Sub carryOut(ByVal auth As CAuthentication)
          For Each user As CUserInfo In auth.UserCollection
@@ -211,6 +212,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             .DefaultServerModifyFlag = False
             .FunctionLimit.ModifyFlag = False
          End With
+         auth.AuthSetting.EditFlag = CEnumDefine.EEditFlag.None
       End Sub
 
       Private Shared Sub clearCounters(ByRef total As String, ByVal ParamArray lists As IEnumerable())

@@ -13,8 +13,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Property TrackMode As New CTrackMode()
       Public Property UserAndTrack As New Device.UserAuth.Parameter.CUserAndTrack()
 
+      ''' <summary>The authentication settings panel marks a changed setting Empty and an unchanged one all;
+      ''' every other flag reads as it does elsewhere.</summary>
       Public ReadOnly Property IsEdited() As Boolean
          Get
+            If EditFlag = Device.Common.CEnumDefine.EEditFlag.Empty Then Return True
+            If EditFlag = Device.Common.CEnumDefine.EEditFlag.all Then Return False
             Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
          End Get
       End Property
