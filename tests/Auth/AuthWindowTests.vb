@@ -10,7 +10,8 @@ Namespace Auth
    ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
    ''' users and departments the printer holds, an authentication server added to an empty
    ''' slot and written, counters cleared and a default server changed, written and loaded again,
-   ''' and the user method changed alone on the authentication settings panel.
+   ''' the user method changed alone on the authentication settings panel, and a user put in a
+   ''' department once Connect is written.
    ''' </summary>
    Public Class AuthWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -262,6 +263,32 @@ Namespace Auth
          Dim objNext As FDeviceView = OpenWindow(NewPlugin())
          Assert.Equal("Server", DeviceOf(objNext).DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
          Assert.False(CType(Part(objNext, "btnWrite_AcsD"), Button).Enabled)
+      End Sub
+
+      <Fact>
+      Public Sub AUserPutInADepartmentInTheUserDialogOnceConnectIsWrittenIsWrittenToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithAliceAndSales(objPlugin).Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         CType(Part(ShowPanel(Of Control)(objView, NodeType.AuthRootType, "ctlConnect"), "chkData_Acs"), CheckBox).Checked = True
+         WriteToPrinter(objView)
+
+         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
+         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
+         Dim blnListShown As Boolean = False
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEdit" Then Return False
+                              blnListShown = Part(f, "cmbTrackName").Visible
+                              CType(Part(Part(f, "cmbTrackName"), "cmbData"), ComboBox).SelectedValue = "sales"
+                              Return Press(f, "FEdit", "btnOK")
+                           End Function)
+            btnEdit.PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.True(blnListShown)
+         WriteToPrinter(objView)
+         Assert.Equal("sales", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.UserCollection(0).AuthUserSetting.TrackName)
       End Sub
 
    End Class

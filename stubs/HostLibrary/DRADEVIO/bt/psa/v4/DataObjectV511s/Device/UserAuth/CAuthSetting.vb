@@ -154,8 +154,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Class CTrackMode
          Inherits CDataObject
 
-         Public Property IsWithUserAuthentication As Boolean
          Public Property TrackType As String = ""
+
+         ''' <summary>True when users are joined to departments: TrackType OnWithUserAuthentication; not joined
+         ''' is AccountPassword.</summary>
+         Public Property IsWithUserAuthentication() As Boolean
+            Get
+               Return TrackType = "OnWithUserAuthentication"
+            End Get
+            Set(ByVal value As Boolean)
+               If value <> IsWithUserAuthentication Then TrackType = If(value, "OnWithUserAuthentication", "AccountPassword")
+            End Set
+         End Property
       End Class
 
       ''' <summary>The names that the change-authentication-mode wizard reads for the modes above share their
