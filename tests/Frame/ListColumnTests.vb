@@ -5,7 +5,8 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Utility
 Namespace Frame
    ''' <summary>
    ''' The box list (box information panel) shows its columns through CBox, as CParameterInfo
-   ''' builds them; the columns a user hides in a list of the window stay hidden.
+   ''' builds them; the columns a user hides in a list of the window stay hidden, and a Load after
+   ''' the department type changed shows that type's department columns.
    ''' </summary>
    Public Class ListColumnTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -53,6 +54,23 @@ Namespace Frame
          btnColumns = ShowPanel(Of Button)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType, "btnListColumnSetting_AcsD")
          Dim lstUser As ListView = btnColumns.Parent.Parent.Controls.OfType(Of ListView)().Single()
          Assert.DoesNotContain(strAddress, lstUser.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text))
+      End Sub
+
+      <Fact>
+      Public Sub ALoadAfterTheDepartmentTypeChangedOnThePrinterShowsThatTypesColumns()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         ' The printer's departments go by password only from now on.
+         Dim objPrinter As DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence.CStandInPrinter = DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence.CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo)
+         objPrinter.Device.DeviceData.Authentication.AuthSetting.AuthMode.AuthType = "None"
+         objPrinter.Device.DeviceData.Authentication.AuthSetting.TrackMode.TrackType = "Password"
+         objPrinter.Save()
+         LoadFromPrinter(objView)
+
+         Dim btnColumns As Button = ShowPanel(Of Button)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthAccountType, "btnListColumnSetting_AcsD")
+         Dim lstTrack As ListView = btnColumns.Parent.Parent.Controls.OfType(Of ListView)().Single()
+         Assert.Contains(Library.CResource.GetResource("ListColumn_TrackPassword"), lstTrack.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text))
       End Sub
 
    End Class

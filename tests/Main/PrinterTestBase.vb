@@ -129,6 +129,15 @@ Namespace Main
          End Using
       End Sub
 
+      ''' <summary>Loads the printer's settings into the window again as a user does (Load, its confirmation) and waits until the load has ended.</summary>
+      Protected Shared Sub LoadFromPrinter(ByVal objView As FDeviceView)
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
+            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
+            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
+         End Using
+      End Sub
+
       ''' <summary>The window's menu item of that name.</summary>
       Protected Shared Function MenuItem(ByVal objView As FDeviceView, ByVal strName As String) As ToolStripItem
          Return CType(GetType(FDeviceView).GetProperty(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), ToolStripItem)

@@ -424,8 +424,13 @@ Partial Public Class FDeviceView
         End Try
     End Sub
 
+    ''' <summary>Whether departments went by password only when the Load began; the end of the Load
+    ''' puts the old track columns back only when they still do.</summary>
+    Private myReLoadTrackTypeIsPassword As Boolean
+
     Private Sub beginReLoad()
         myPROGRESS_VALUE = PROGRESS_VALUE
+        myReLoadTrackTypeIsPassword = IsTrackTypePassword()
         Dim lockArgs As EditLockEventArgs
         Dim accessArgs As DeviceAccessEventArgs
         Try
@@ -559,7 +564,9 @@ Partial Public Class FDeviceView
             trackListColumn = m_ParameterInfo.TrackListColumn
             userListColumn = m_ParameterInfo.UserListColumn
             m_ParameterInfo.CreateListColumn(m_DeviceInfo)
-            m_ParameterInfo.TrackListColumn = trackListColumn
+            If IsTrackTypePassword() = myReLoadTrackTypeIsPassword Then
+                m_ParameterInfo.TrackListColumn = trackListColumn
+            End If
             m_ParameterInfo.UserListColumn = userListColumn
             m_ParameterInfo.SetEnabledWriteButton(False)
             FormRefrash(TargetFunction)
