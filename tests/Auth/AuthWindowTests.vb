@@ -206,11 +206,7 @@ Namespace Auth
          AddServer(objView, "rdoLdap", "FEditLDAP", {({"txtServerName", "ldapsrv"}), ({"txtHost", "ldap.example.com"}), ({"txtPortNumber", "389"}),
                                                     ({"txtSslPortNumber", "636"}), ({"txtTimeOut", "30"}), ({"txtSearchBase", "dc=example,dc=com"})})
          WriteToPrinter(objView)
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
-            CType(Part(objView, "btnLoad_AcsD"), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         LoadFromPrinter(objView)
 
          Dim aryShown As String() = Nothing
          Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")

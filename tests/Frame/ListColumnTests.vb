@@ -45,11 +45,7 @@ Namespace Frame
             btnColumns.PerformClick()
             Assert.True(objAnswers.AllAnswered)
          End Using
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
-            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         LoadFromPrinter(objView)
 
          btnColumns = ShowPanel(Of Button)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType, "btnListColumnSetting_AcsD")
          Dim lstUser As ListView = btnColumns.Parent.Parent.Controls.OfType(Of ListView)().Single()

@@ -77,11 +77,7 @@ Namespace Main
          objPrinter.Save()
          myNotified.Clear()
 
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
-            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         LoadFromPrinter(objView)
          Assert.Equal("Support", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).Name)
          Assert.NotEmpty(myNotified)
          Assert.NotEqual(Date.MinValue, myNotified.Last().LoadConfigList.ItemByFunction(DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine.EFunction.Device).LastAccessDate)
