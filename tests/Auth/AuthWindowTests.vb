@@ -9,7 +9,9 @@ Namespace Auth
    ''' The authentication panels of the window as the host opens it on a printer new from the
    ''' factory: a user of the printer edited in the user dialog, upper limits set in bulk on the
    ''' users and departments the printer holds, an authentication server added to an empty
-   ''' slot and written, counters cleared and a default server changed, written and loaded again.
+   ''' slot and written, counters cleared and a default server changed, written and loaded again,
+   ''' the user method changed alone on the authentication settings panel, and a user put in a
+   ''' department once Connect is written.
    ''' </summary>
    Public Class AuthWindowTests
       Inherits Global.Tests.Main.PrinterTestBase
@@ -204,11 +206,7 @@ Namespace Auth
          AddServer(objView, "rdoLdap", "FEditLDAP", {({"txtServerName", "ldapsrv"}), ({"txtHost", "ldap.example.com"}), ({"txtPortNumber", "389"}),
                                                     ({"txtSslPortNumber", "636"}), ({"txtTimeOut", "30"}), ({"txtSearchBase", "dc=example,dc=com"})})
          WriteToPrinter(objView)
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
-            CType(Part(objView, "btnLoad_AcsD"), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         LoadFromPrinter(objView)
 
          Dim aryShown As String() = Nothing
          Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
@@ -241,6 +239,52 @@ Namespace Auth
 
          Dim lstServer As ListView = ShowPanel(Of ListView)(objView, NodeType.AuthModeServerType, "lstTitle")
          Assert.Equal(Library.CResource.GetResource("AuthServer_Ntlm", "", ""), Texts(lstServer.Items(0)).Last())
+      End Sub
+
+      <Fact>
+      Public Sub AUserMethodChangedAloneIsWrittenAndUndoingAChangeLeavesWriteOff()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         NewPrinter(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim btnWrite As Button = CType(Part(objView, "btnWrite_AcsD"), Button)
+
+         Dim cmbMethod As ComboBox = CType(Part(ShowPanel(Of Control)(objView, NodeType.AuthRootType, "ctlUserMethod"), "cmbData"), ComboBox)
+         cmbMethod.SelectedValue = "Server"
+         cmbMethod.SelectedValue = "Device"
+         Assert.False(btnWrite.Enabled)
+         cmbMethod.SelectedValue = "Server"
+         Assert.True(btnWrite.Enabled)
+         WriteToPrinter(objView)
+
+         Dim objNext As FDeviceView = OpenWindow(NewPlugin())
+         Assert.Equal("Server", DeviceOf(objNext).DeviceData.Authentication.AuthSetting.AuthMode.AuthType)
+         Assert.False(CType(Part(objNext, "btnWrite_AcsD"), Button).Enabled)
+      End Sub
+
+      <Fact>
+      Public Sub AUserPutInADepartmentInTheUserDialogOnceConnectIsWrittenIsWrittenToThePrinter()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithAliceAndSales(objPlugin).Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         CType(Part(ShowPanel(Of Control)(objView, NodeType.AuthRootType, "ctlConnect"), "chkData_Acs"), CheckBox).Checked = True
+         WriteToPrinter(objView)
+
+         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
+         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
+         Dim blnListShown As Boolean = False
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEdit" Then Return False
+                              blnListShown = Part(f, "cmbTrackName").Visible
+                              CType(Part(Part(f, "cmbTrackName"), "cmbData"), ComboBox).SelectedValue = "sales"
+                              Return Press(f, "FEdit", "btnOK")
+                           End Function)
+            btnEdit.PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+         Assert.True(blnListShown)
+         WriteToPrinter(objView)
+         Assert.Equal("sales", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.UserCollection(0).AuthUserSetting.TrackName)
       End Sub
 
    End Class

@@ -13,8 +13,12 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Property TrackMode As New CTrackMode()
       Public Property UserAndTrack As New Device.UserAuth.Parameter.CUserAndTrack()
 
+      ''' <summary>The authentication settings panel marks a changed setting Empty and an unchanged one all;
+      ''' every other flag reads as it does elsewhere.</summary>
       Public ReadOnly Property IsEdited() As Boolean
          Get
+            If EditFlag = Device.Common.CEnumDefine.EEditFlag.Empty Then Return True
+            If EditFlag = Device.Common.CEnumDefine.EEditFlag.all Then Return False
             Return Not Device.Common.CEnumDefine.IsUnchangedFlag(EditFlag)
          End Get
       End Property
@@ -150,8 +154,18 @@ Namespace DRADEVIO.bt.psa.v4.DataObjectV511s.Device.UserAuth
       Public Class CTrackMode
          Inherits CDataObject
 
-         Public Property IsWithUserAuthentication As Boolean
          Public Property TrackType As String = ""
+
+         ''' <summary>True when users are joined to departments: TrackType OnWithUserAuthentication; not joined
+         ''' is AccountPassword.</summary>
+         Public Property IsWithUserAuthentication() As Boolean
+            Get
+               Return TrackType = "OnWithUserAuthentication"
+            End Get
+            Set(ByVal value As Boolean)
+               If value <> IsWithUserAuthentication Then TrackType = If(value, "OnWithUserAuthentication", "AccountPassword")
+            End Set
+         End Property
       End Class
 
       ''' <summary>The names that the change-authentication-mode wizard reads for the modes above share their
