@@ -58,6 +58,21 @@ Namespace Auth
          Return lstServer
       End Function
 
+      ''' <summary>Opens the first user of the user list in the user dialog, fills it with fnFill and presses OK.</summary>
+      Private Shared Sub EditFirstUser(ByVal objView As FDeviceView, ByVal fnFill As Action(Of Form))
+         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
+         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FEdit" Then Return False
+                              fnFill(f)
+                              Return Press(f, "FEdit", "btnOK")
+                           End Function)
+            btnEdit.PerformClick()
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+      End Sub
+
       <Fact>
       Public Sub AUsersMailChangedInTheUserDialogIsKept()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
@@ -68,17 +83,7 @@ Namespace Auth
          objPrinter.Save()
          Dim objView As FDeviceView = OpenWindow(objPlugin)
 
-         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
-         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FEdit" Then Return False
-                              Part(f, "txtMailAddress").Controls("txtData").Text = "bob@example.com"
-                              Return Press(f, "FEdit", "btnOK")
-                           End Function)
-            btnEdit.PerformClick()
-            Assert.True(objAnswers.AllAnswered)
-         End Using
+         EditFirstUser(objView, Sub(f) Part(f, "txtMailAddress").Controls("txtData").Text = "bob@example.com")
          With DeviceOf(objView).DeviceData.Authentication.UserCollection(0).AuthUserSetting
             Assert.Equal("bob@example.com", .Address)
             Assert.Equal("0", .ReferLicence.ReferLevelSetting.ReferLevel)
@@ -269,19 +274,11 @@ Namespace Auth
          CType(Part(ShowPanel(Of Control)(objView, NodeType.AuthRootType, "ctlConnect"), "chkData_Acs"), CheckBox).Checked = True
          WriteToPrinter(objView)
 
-         Dim btnEdit As Button = ShowPanel(Of Button)(objView, NodeType.AuthUserType, "btnEdit_AcsD")
-         btnEdit.Parent.Parent.Controls.OfType(Of ListView)().Single().Items(0).Selected = True
          Dim blnListShown As Boolean = False
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f)
-                              If f.Name <> "FEdit" Then Return False
-                              blnListShown = Part(f, "cmbTrackName").Visible
-                              CType(Part(Part(f, "cmbTrackName"), "cmbData"), ComboBox).SelectedValue = "sales"
-                              Return Press(f, "FEdit", "btnOK")
-                           End Function)
-            btnEdit.PerformClick()
-            Assert.True(objAnswers.AllAnswered)
-         End Using
+         EditFirstUser(objView, Sub(f)
+                                   blnListShown = Part(f, "cmbTrackName").Visible
+                                   CType(Part(Part(f, "cmbTrackName"), "cmbData"), ComboBox).SelectedValue = "sales"
+                                End Sub)
          Assert.True(blnListShown)
          WriteToPrinter(objView)
          Assert.Equal("sales", CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.Authentication.UserCollection(0).AuthUserSetting.TrackName)
