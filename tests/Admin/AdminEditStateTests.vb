@@ -13,7 +13,8 @@ Namespace Admin
    ''' error and blocks writing, even with an edit in another tab. A new printer's E-Mail SMTP
    ''' panel takes a binary division size that is written and shown again, and refuses one past
    ''' its maximum; its IPP and SNMP panels are written with their defaults and shown again, its
-   ''' SNMP v3 users' passwords are written when typed alike and refused when mistyped, and its
+   ''' SNMP v3 users' passwords are written when typed alike and refused when mistyped (and, once
+   ''' loaded again, stay as written through a change of the write community alone), and its
    ''' IPv6 automatic setting is written and shown again.
    ''' </summary>
    Public Class AdminEditStateTests
@@ -159,15 +160,25 @@ Namespace Admin
          PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "txtAuthPasswordRe").Text = "wrauth1"
          Assert.True(btnWrite.Enabled)
          WriteToPrinter(objView)
-         Using objAnswers As New Global.Tests.Files.DialogAnswers
-            objAnswers.Act(Function(f) Press(f, "FLoadConfirm", "btnLoad_Acs"))
-            CType(objView.Controls.Find("btnLoad_AcsD", True).Single(), Button).PerformClick()
-            WaitUntil(Function() objAnswers.AllAnswered AndAlso objView.CanClose)
-         End Using
+         LoadFromPrinter(objView)
          With DeviceOf(objView).DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
             Assert.Equal({"AuthPrivPassword", "rduser1", "rdauth1", "rdpriv1"}, {.ReadUserSecurityLevel, .UserList.GetItemByAccessType("ReadOnly").UserName, .UserList.GetItemByAccessType("ReadOnly").AuthPassword, .UserList.GetItemByAccessType("ReadOnly").PrivacyPassword})
             Assert.Equal({"AuthPrivPassword", "wruser1", "wrauth1", "wrpriv1"}, {.WriteUserSecurityLevel, .UserList.GetItemByAccessType("ReadWrite").UserName, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword})
          End With
+
+         ' After the Load, a change of the write community alone is written; the write user keeps its passwords.
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteCommunityName", "txtData").Text = "wr-lobby2"
+         Assert.True(btnWrite.Enabled)
+         WriteToPrinter(objView)
+         With CStandInPrinter.Open(objPlugin.TargetDeviceManagementInfo).Device.DeviceData.DeviceAdminSetting.NetworkSetting.Snmp
+            Assert.Equal({"wr-lobby2", "wrauth1", "wrpriv1"}, {.CommunityList.GetItemByAccessRight("ReadWrite").CommunityName, .UserList.GetItemByAccessType("ReadWrite").AuthPassword, .UserList.GetItemByAccessType("ReadWrite").PrivacyPassword})
+         End With
+
+         ' A new password with a mistyped re-type is still refused.
+         PanelPart(Of CheckBox)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "chkEnableAuthPassword_Acs").Checked = True
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "txtAuthPassword").Text = "wrauth2"
+         PanelPart(Of PsaInputText)(objView, CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, "ctlSnmpWriteUserName", "txtAuthPasswordRe").Text = "wrauthX"
+         Assert.False(btnWrite.Enabled)
       End Sub
 
       ''' <summary>Sets the SNMP v3 user of that control to Auth+Priv with that name and both passwords, each typed twice alike.</summary>

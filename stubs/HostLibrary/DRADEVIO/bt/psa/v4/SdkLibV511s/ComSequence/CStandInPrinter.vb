@@ -185,6 +185,7 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
          Dim settings As CDeviceData = sent.Copy()
          settle(settings, New ObjectIDGenerator())
          carryOut(settings.Authentication)
+         carryOut(settings.DeviceAdminSetting.NetworkSetting.Snmp.UserList)
          Return settings
       End Function
 
@@ -216,6 +217,23 @@ Namespace DRADEVIO.bt.psa.v4.SdkLibV511s.ComSequence
             .FunctionLimit.ModifyFlag = False
          End With
          auth.AuthSetting.EditFlag = CEnumDefine.EEditFlag.None
+      End Sub
+
+      ''' <summary>
+      ''' Carries out the SNMP users' request to set their passwords and keeps none of it: each user
+      ''' keeps its AuthPassword and PrivacyPassword, and its flags that ask to set them
+      ''' (IsEnableAuthPassword, IsEnablePrivacyPassword) go off and its current and re-typed
+      ''' passwords go empty.
+      ''' </summary>
+      Private Shared Sub carryOut(ByVal users As AdminSetting.Network.CUserList)
+         For Each user As AdminSetting.Network.Parameter.CSnmpUser In users
+            user.IsEnableAuthPassword = False
+            user.IsEnablePrivacyPassword = False
+            user.CurrentAuthPassword = ""
+            user.AuthPasswordRe = ""
+            user.CurrentPrivacyPassword = ""
+            user.PrivacyPasswordRe = ""
+         Next
       End Sub
 
       Private Shared Sub clearCounters(ByRef total As String, ByVal ParamArray lists As IEnumerable())
