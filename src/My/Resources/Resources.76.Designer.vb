@@ -111,17 +111,17 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitle_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitleName_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitle_Acs_ToolTip", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOriginalImage_lblTitleName_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
@@ -188,10 +188,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_Color_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_Color_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_Color_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_Color_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -202,10 +202,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_DateFormat_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_DateFormat_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_DateFormat_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_DateFormat_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -216,10 +216,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_FontSize_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_FontSize_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_FontSize_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_FontSize_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -251,10 +251,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPage_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPage_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPage_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPage_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -265,10 +265,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPos_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPos_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPos_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_PrintPos_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -279,10 +279,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustLR_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustLR_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustLR_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustLR_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -293,10 +293,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustTB_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustTB_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustTB_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_SetAdjustTB_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
@@ -307,10 +307,10 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_TimeFormat_lblTitle_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FScanSetting_pnlMain_pnlSetting_ctlOverLay_D_TimeFormat_lblTitleName_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FSc" & _
-                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_TimeFormat_lblTitle_Acs", resourceCulture)
+                        "anSetting_pnlMain_pnlSetting_ctlOverLay_D_TimeFormat_lblTitleName_Acs", resourceCulture)
             End Get
         End Property
 
