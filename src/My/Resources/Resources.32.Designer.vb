@@ -2,11 +2,11 @@ Namespace My.Resources
 
     Partial Friend Module Resources
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange1_lblTitleTill_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange1_lblEnd_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange1_lblTitleTil" & _
-                        "l_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange1_lblEnd" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
@@ -65,35 +65,35 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleFrom_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblStart_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleFr" & _
-                        "om_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblStart" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleFrom_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblStart_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleFr" & _
-                        "om_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblStart" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleTill_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblEnd_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleTi" & _
-                        "ll_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblEnd" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleTill_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblEnd_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblTitleTi" & _
-                        "ll_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange2_lblEnd" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
@@ -152,35 +152,35 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleFrom_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblStart_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleFr" & _
-                        "om_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblStart" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleFrom_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblStart_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleFr" & _
-                        "om_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblStart" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleTill_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblEnd_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleTi" & _
-                        "ll_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblEnd" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleTill_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblEnd_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblTitleTi" & _
-                        "ll_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange3_lblEnd" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
@@ -239,35 +239,35 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleFrom_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblStart_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleFr" & _
-                        "om_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblStart" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleFrom_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblStart_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleFr" & _
-                        "om_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblStart" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleTill_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblEnd_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleTi" & _
-                        "ll_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblEnd" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleTill_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblEnd_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblTitleTi" & _
-                        "ll_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange4_lblEnd" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
@@ -326,35 +326,35 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleFrom_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblStart_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleFr" & _
-                        "om_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblStart" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleFrom_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblStart_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleFr" & _
-                        "om_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblStart" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleTill_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblEnd_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleTi" & _
-                        "ll_Acs", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblEnd" & _
+                        "_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleTill_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_MfpRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblEnd_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_MdiChild_AdminSetting_Network_IPFiltering_Mf" & _
-                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblTitleTi" & _
-                        "ll_Acs_ToolTip", resourceCulture)
+                        "pRejectionSetting_pnlDetail_grpSetting_ctlIPFilteringRejectionRange5_lblEnd" & _
+                        "_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
