@@ -200,17 +200,17 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommunicationSetting_pnlMain_pnlSetting_ctlECM_chkData_Acs() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommunicationSetting_grpSetting_chkEcmOff_Acs() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommun" & _
-                        "icationSetting_pnlMain_pnlSetting_ctlECM_chkData_Acs", resourceCulture)
+                        "icationSetting_grpSetting_chkEcmOff_Acs", resourceCulture)
             End Get
         End Property
 
-        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommunicationSetting_pnlMain_pnlSetting_ctlECM_chkData_Acs_ToolTip() As String
+        Friend ReadOnly Property DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommunicationSetting_grpSetting_chkEcmOff_Acs_ToolTip() As String
             Get
                 Return ResourceManager.GetString("DRADEVIO_bt_psa_v4_Plugin_CtrPh10Plugin_GUI_Setting_Address_ProgramKey_Detail_FCommun" & _
-                        "icationSetting_pnlMain_pnlSetting_ctlECM_chkData_Acs_ToolTip", resourceCulture)
+                        "icationSetting_grpSetting_chkEcmOff_Acs_ToolTip", resourceCulture)
             End Get
         End Property
 
