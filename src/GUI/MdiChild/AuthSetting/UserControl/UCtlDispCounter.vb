@@ -7,33 +7,33 @@ Namespace GUI.MdiChild.AuthSetting.UserControl
 Public Class UCtlDispCounter
     Inherits System.Windows.Forms.UserControl
 
-    Friend lblTitle_Acs As New Label()
-    Friend lblData_No As New Label()
+    Friend lblTitle As New Label()
+    Friend lblData As New Label()
     Friend lblDetail As New TextBox()
 
     Public Sub New()
-        lblTitle_Acs.Name = "lblTitle_Acs"
-        lblData_No.Name = "lblData_No"
+        lblTitle.Name = "lblTitle"
+        lblData.Name = "lblData"
         lblDetail.Name = "lblDetail"
-        lblTitle_Acs.SetBounds(16, 12, 200, 20)
-        lblData_No.SetBounds(220, 12, 260, 20)
+        lblTitle.SetBounds(16, 12, 200, 20)
+        lblData.SetBounds(220, 12, 260, 20)
         lblDetail.SetBounds(16, 48, 464, 140)
         lblDetail.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         lblDetail.Multiline = True
         lblDetail.ReadOnly = True
         lblDetail.BorderStyle = BorderStyle.None
         lblDetail.BackColor = SystemColors.Control
-        Me.Controls.AddRange(New Control() {lblTitle_Acs, lblData_No, lblDetail})
+        Me.Controls.AddRange(New Control() {lblTitle, lblData, lblDetail})
         Me.Size = New Size(496, 204)
     End Sub
 
     ''' <summary>タイトル</summary>
     Public Property TitleText() As String
         Get
-            Return lblTitle_Acs.Text
+            Return lblTitle.Text
         End Get
         Set(ByVal value As String)
-            lblTitle_Acs.Text = value
+            lblTitle.Text = value
         End Set
     End Property
 
@@ -48,15 +48,15 @@ Public Class UCtlDispCounter
     End Property
 
     Public Sub InitControl(ByRef objToolTip As ToolTip, ByVal objParameterInfo As CParameterInfo)
-        CTitle.DispToolTip(lblData_No, objToolTip, CTitle.GetItemName(lblTitle_Acs.Text), "")
+        CTitle.DispToolTip(lblData, objToolTip, CTitle.GetItemName(lblTitle.Text), "")
     End Sub
 
     Public Sub SetData(ByVal objAuthentication As DataObjectV511s.Device.CAuthentication)
-        lblData_No.Text = Main.AuthRestore.CWizardResource.GetUSerCounter(objAuthentication)
+        lblData.Text = Main.AuthRestore.CWizardResource.GetUSerCounter(objAuthentication)
     End Sub
 
     Public Function GetText() As String
-        Return lblData_No.Text
+        Return lblData.Text
     End Function
 End Class
 End Namespace
