@@ -393,7 +393,7 @@ Namespace Address
          End With
          ' The edited key's row shows the update label.
          Assert.Equal("Update", lstProgram.Items(0).SubItems(0).Text)
-         Assert.Equal({"Select Refer/Group"}, myReferTexts)
+         Assert.Equal({"Select Refer/Reference Allowed Group"}, myReferTexts)
       End Sub
 
       <Fact>
@@ -416,7 +416,7 @@ Namespace Address
                Assert.Equal(CEnumDefine.EEditFlag.UnchangedEdit, .EditFlag)
             End With
          Next
-         Assert.Equal({"Select Refer Multi/Group"}, myReferTexts)
+         Assert.Equal({"Select Refer Multi/Reference Allowed Group"}, myReferTexts)
       End Sub
 
    End Class
