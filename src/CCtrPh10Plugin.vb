@@ -156,7 +156,7 @@ Public Class CCtrPh10Plugin
       dev40.DeviceDataB02 = V34toV40.CConvertDevice.DataDataToV40(dev34.DeviceDataB02)
       '----------------
       dev32 = V40toV32.CConvertDevice.DeviceToV32(dev40)
-      ' dev32 only feeds dev31 and is not placed in the result array.
+      ' dev32 feeds dev31 and is also placed in the result array.
       dev32.DeviceDataB02 = V40toV32.CConvertDevice.DataDataToV32(dev40.DeviceDataB02)
       dev31 = V32toV31.CConvertDevice.DeviceToV31(dev32)
       dev31.DeviceDataB02 = V32toV31.CConvertDevice.DataDataToV31(dev32.DeviceDataB02)
@@ -173,8 +173,8 @@ Public Class CCtrPh10Plugin
       'v5.1 s
       Dim array(10) As IDevice
 
-      ' An upper bound of 10 gives eleven slots, 0 to 10, all filled. Slot 7 receives dev31
-      ' (v3.1), and slot 9 holds dev23 ahead of dev20 in slot 10.
+      ' An upper bound of 10 gives eleven slots, 0 to 10, all filled. Slot 7 receives dev32
+      ' (v3.2), and slot 9 holds dev23 ahead of dev20 in slot 10.
       array(0) = dev
       'v4.1
       array(1) = dev41
@@ -189,7 +189,7 @@ Public Class CCtrPh10Plugin
       'v4
       array(6) = dev40
       'v3.2
-      array(7) = dev31
+      array(7) = dev32
       'v3
       array(8) = dev30
       'v2.0/2.3
@@ -236,11 +236,11 @@ Public Class CCtrPh10Plugin
 
       '認証連携の設定がONの場合
       loadConfigAuth = objDeviceManagementInfo.LoadConfigList.ItemByFunction(EFunction.Auth)
-      ' Auth and Address stamps never set jobChange. If only they change, no notification is
-      ' sent and the new dates stay on the caller's object alone.
+      ' Auth and Address stamps also set jobChange, so a change to them alone is notified.
       If loadConfigAuth.DoLoad Then
          If loadConfigAuth.LoadOption = ELoadOption.LoadDevice OrElse objDeviceManagementInfo.IsLocalFileManagement Then
             objDeviceManagementInfo.LoadConfigList.ItemByFunction(EFunction.Auth).LastAccessDate = runDate
+            jobChange = True
          End If
       End If
 
@@ -250,6 +250,7 @@ Public Class CCtrPh10Plugin
          '宛先連携の連携オプションがデバイスからの場合
          If loadConfigAds.LoadOption = ELoadOption.LoadDevice OrElse objDeviceManagementInfo.IsLocalFileManagement Then
             objDeviceManagementInfo.LoadConfigList.ItemByFunction(EFunction.Address).LastAccessDate = runDate
+            jobChange = True
          End If
       End If
 

@@ -49,7 +49,7 @@ Namespace Files
       Public Sub AllElevenFormatsCarryTheFilesEntries()
          Dim aryDevices As DRADEVIO.bt.psa.v2.DataObject.IDevice() = New CCtrPh10Plugin().ConvertToAllDataFormat(myFolder & myInfo.LocalFileName, "key-1")
 
-         Dim aryKeys As String() = {"", "V4.1", "V4.0.1", "V3.4.5", "V3.4", "V3.2.2", "V4.0", "V3.1", "V3.0", "V2.3", "V2.0"}
+         Dim aryKeys As String() = {"", "V4.1", "V4.0.1", "V3.4.5", "V3.4", "V3.2.2", "V4.0", "V3.2", "V3.0", "V2.3", "V2.0"}
          Assert.Equal(11, aryDevices.Length)
          Assert.Equal("Sales", CType(aryDevices(0), CDevice).DeviceDataB02.Address.AbbrCollection(0).Name)
          For intIndex As Integer = 1 To 10

@@ -138,7 +138,7 @@ Namespace Main
          End With
 
          ' A local file is no device access: with only the address book and authentication loaded,
-         ' they are stamped and the host hears nothing.
+         ' they are stamped and the host hears of their new dates.
          myNotified.Clear()
          objInfo = New CDeviceManagementInfo With {.IsLocalFileManagement = True}
          For Each eFunc As CEnumDefine.EFunction In {CEnumDefine.EFunction.Device, CEnumDefine.EFunction.Address, CEnumDefine.EFunction.Admin, CEnumDefine.EFunction.Auth}
@@ -150,8 +150,9 @@ Namespace Main
             Assert.NotEqual(Date.MinValue, .ItemByFunction(CEnumDefine.EFunction.Address).LastAccessDate)
             Assert.NotEqual(Date.MinValue, .ItemByFunction(CEnumDefine.EFunction.Auth).LastAccessDate)
          End With
-         Assert.Empty(myNotified)
+         Assert.Single(myNotified)
 
+         myNotified.Clear()
          objInfo.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.Admin).DoLoad = True
          objPlugin.NotifyLastAccessDate(objInfo)
          Assert.NotEqual(Date.MinValue, objInfo.LoadConfigList.ItemByFunction(CEnumDefine.EFunction.Admin).LastAccessDate)
