@@ -37,14 +37,14 @@ Namespace Define.Objects.Address.Parameter.ProgramKey
         End Sub
 
         ''' <summary>
-        ''' Items are assigned to the new object as they stand and are not passed through a Copy of
-        ''' their own.
+        ''' Each item is passed through a Copy of its own, so the new object holds its own
+        ''' instances.
         ''' </summary>
         Public Function Copy() As CPageList
             Dim objCopy As CPageList = New CPageList
             With objCopy
-                .ArraySize = Me.ArraySize
-                .Page = Me.Page
+                .ArraySize = Me.ArraySize.Copy()
+                .Page = Me.Page.Copy()
             End With
             Return objCopy
         End Function
@@ -122,10 +122,10 @@ Namespace Define.Objects.Address.Parameter.ProgramKey
         Public Function Copy() As COverlay
             Dim objCopy As COverlay = New COverlay
             With objCopy
-                .Enable = Me.Enable
-                .OverlayID = Me.OverlayID
-                .Only1stPage = Me.Only1stPage
-                .Color = Me.Color
+                .Enable = Me.Enable.Copy()
+                .OverlayID = Me.OverlayID.Copy()
+                .Only1stPage = Me.Only1stPage.Copy()
+                .Color = Me.Color.Copy()
             End With
             Return objCopy
         End Function
