@@ -98,7 +98,7 @@ Namespace Define.Valid.Address
                 blnRet = False
             End If
             '正当な文字(0-9あるいは.)で構成されているか? チェック
-            If Not Regex.IsMatch(strIpadress, "^[0-9]|.$") Then
+            If Not Regex.IsMatch(strIpadress, "^[0-9.]+$") Then
                 blnRet = False
             End If
         Catch ex As Exception
@@ -122,9 +122,9 @@ Namespace Define.Valid.Address
         End If
         'IPV6省略数で入力している場合、return false;
         Dim stringIpaddress As String = strIpadress.Replace(IPV6_OMIT_STRING & SPLIT_STRING, REPLACE_STRING)
-        ' A ":::" that does not begin the string is turned into "-" here and the address is
+        ' A ":::" anywhere in the string is turned into "-" here and the address is
         ' rejected.
-        If stringIpaddress.IndexOf(REPLACE_STRING) > 0 Then
+        If stringIpaddress.IndexOf(REPLACE_STRING) >= 0 Then
             Return False
         End If
         ' Each "::" becomes one "-", so the split below yields one piece for each side of it, e.g.
