@@ -592,8 +592,8 @@ Namespace Define.Valid.Address
                                 ' Every element is checked against the one BoxJobID definition,
                                 ' regardless of its position in the list.
                                 If Not (chkDefineItem(.BoxJobIDList(i), objDefObject.JobCommonConfiguration.JobInfo.BoxJobIDList.BoxJobID)) Then
-                                    errorItemSetting(Constant.Fixed.PROGRAM_KEY.JobCommonConfiguration_JobInfo_BoxJobIDList_BoxJobID)
                                     Validater.ErrorArrayPoint = i
+                                    errorItemSetting(Constant.Fixed.PROGRAM_KEY.JobCommonConfiguration_JobInfo_BoxJobIDList_BoxJobID)
                                 End If
                             Next
                         End If
