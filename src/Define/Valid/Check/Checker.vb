@@ -415,13 +415,13 @@ Namespace Define.Valid.Check
             AndAlso (Not CStr(aryPattern.Item(0)) = "" _
                 And Not CStr(aryPattern.Item(1)) = "") _
             AndAlso (((CStr(aryPattern.Item(0)).ToUpper = Boolean.TrueString.ToUpper) _
-                    And (CStr(aryPattern.Item(1)) = Boolean.FalseString.ToUpper)) _
+                    And (CStr(aryPattern.Item(1)).ToUpper = Boolean.FalseString.ToUpper)) _
                 Or ((CStr(aryPattern.Item(1)).ToUpper = Boolean.TrueString.ToUpper) _
-                    And (CStr(aryPattern.Item(0)) = Boolean.FalseString.ToUpper))) Then
+                    And (CStr(aryPattern.Item(0)).ToUpper = Boolean.FalseString.ToUpper))) Then
 
             ' A two-entry list of True and False marks a boolean value, which must then be True or
-            ' False in any letter case. For this branch to apply, the entry paired with True must
-            ' be exactly upper-case FALSE.
+            ' False in any letter case. Both entries of the list are also compared in any letter
+            ' case.
             If strValue.ToUpper = Boolean.TrueString.ToUpper Or strValue.ToUpper = Boolean.FalseString.ToUpper Then
                 Return True
             Else
