@@ -69,7 +69,7 @@ Namespace Define.Valid.DeviceInfoDetail
                         If Not chkDefineItem(oCheckPortInfo.Enable, _
                             oDefObject.PortInfoList.PortInfo.Enable) Then
                             Validater.ErrorArrayPoint = i
-                            setErrorItem(ConstFixed.ROW_PORT.PortInfoList_PortInfo_Index)
+                            setErrorItem(ConstFixed.ROW_PORT.PortInfoList_PortInfo_Enable)
                         End If
 
                         If Not chkDefineItem(oCheckPortInfo.PortNo, _
