@@ -615,7 +615,7 @@ Namespace Define.Valid.DeviceInfoDetail
                 Dim dummy As String = strIpadress.Replace(":::", "-")
 
                 '2つ以上":"が続く場合ダメ
-                If dummy.IndexOf("-") > 0 Then
+                If dummy.IndexOf("-") > -1 Then
                     Throw New Exception("Is NOT IPv6 Address!!!")
                 End If
                 ' Hyphens were refused above, so after this replacement a hyphen can only mark the
