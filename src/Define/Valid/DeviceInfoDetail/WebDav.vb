@@ -145,7 +145,7 @@ Namespace Define.Valid.DeviceInfoDetail
                 End If
 
                 'IPAdressCheck
-                If Not (System.Text.RegularExpressions.Regex.IsMatch(strIpadress, "^[0-9]|" + ".$")) Then
+                If Not (System.Text.RegularExpressions.Regex.IsMatch(strIpadress, "^[0-9.]+$")) Then
                     bResult = False
                 End If
 
@@ -168,7 +168,7 @@ Namespace Define.Valid.DeviceInfoDetail
         '''----------------------------------------------------------------------------------
         Private Shared Function checkIPv6(ByVal strIpadress As String) As Boolean
             ' IPv6でもドメイン名が設定された場合、失敗とする
-            If strIpadress.IndexOf(DOMAIN_HAIFUN) > 0 OrElse (strIpadress.IndexOf(SPLIT_DOMAIN)) > 0 Then
+            If strIpadress.IndexOf(DOMAIN_HAIFUN) >= 0 OrElse (strIpadress.IndexOf(SPLIT_DOMAIN)) > 0 Then
                 Return False
             End If
             Dim iMinusNo As Integer '省略していないアドレスの要素数
@@ -178,7 +178,7 @@ Namespace Define.Valid.DeviceInfoDetail
             '符字数が8でない場合（::を含んでいない場合）はfalse
 
             ' ::::と設定した場合は　unlike false　true
-            If strIpadress.Replace(":::", "-").IndexOf(DOMAIN_HAIFUN) > 0 Then
+            If strIpadress.Replace(":::", "-").IndexOf(DOMAIN_HAIFUN) >= 0 Then
                 ' Three colons in a row, for example "1:::2", become "1-2" and are rejected. Only
                 ' an exact "::" may compress groups.
                 Return False
