@@ -50,9 +50,9 @@ Namespace Define.Valid.DeviceInfoDetail
                     If Not Check.CommonCheck.chkDefineItem(.ReinputPass, objDefObject.CounterPassword) Then Check.CommonCheck.setErrorItem(Constant.Fixed.WEBDAVSERVER.CounterPasswordRe)
 
                     '新しいパスワード、再入力のパスワードが違う場合
-                    If Not .CounterPassword.Equals(.ReinputPass) Then
+                    If Not String.Equals(.CounterPassword, .ReinputPass) Then
                         ' String.Equals is an ordinal, case-sensitive comparison, and
-                        ' CounterPassword must not be Nothing. A mismatch sets ErrorStatus and
+                        ' either value may be Nothing. A mismatch sets ErrorStatus and
                         ' records the error against the new password, not against the re-input
                         ' field.
                         Validater.ErrorStatus = Constant.Fixed.ERR_STATUS.CheckPassword
