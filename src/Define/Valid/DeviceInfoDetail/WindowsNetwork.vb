@@ -194,7 +194,7 @@ Public Class WindowsNetwork
                                 ByVal tgtPattern As String) As Boolean
 
         Dim match As Match
-        match = Regex.Match(tgtVal, "^" & tgtPattern & "$")
+        match = Regex.Match(If(tgtVal, String.Empty), "^" & tgtPattern & "$")
 
         Return match.Success
 
