@@ -96,16 +96,19 @@ Namespace Define.Valid.DevicePermanentSetting
 
                         If Not chkDefineItem(checkStoker.SubjectNo _
                                    , objDefObject.SubjectInfoList.SubjectInfo.SubjectNo) Then
+                            ErrorArrayPoint = i
                             setErrorItem(Constant.Fixed.Scan.SubjectInfoList_SubjectInfo_SubjectNo)
                         End If
 
                         If Not chkDefineItem(checkStoker.Entry _
                                    , objDefObject.SubjectInfoList.SubjectInfo.Entry) Then
+                            ErrorArrayPoint = i
                             setErrorItem(Constant.Fixed.Scan.SubjectInfoList_SubjectInfo_Entry)
                         End If
 
                         If Not chkDefineItem(checkStoker.SubjectTitle _
                                    , objDefObject.SubjectInfoList.SubjectInfo.SubjectTitle) Then
+                            ErrorArrayPoint = i
                             setErrorItem(Constant.Fixed.Scan.SubjectInfoList_SubjectInfo_SubjectTitle)
                         End If
                         checkStoker = Nothing
