@@ -154,12 +154,12 @@ Public Class AuthCounter
             ' checked against the single SizeCounter definition.
             If .TotalSizeCounterList Is Nothing Then
                 If chkDefineItem("0", objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    ErrorItem_AUTH_COUNTER = AUTH_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_AUTH_COUNTER = AUTH_COUNTER.TotalSizeCounterList_ArraySize
                     Return (False)
                 End If
             Else
                 If chkDefineItem(.TotalSizeCounterList.Count.ToString, objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    ErrorItem_AUTH_COUNTER = AUTH_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_AUTH_COUNTER = AUTH_COUNTER.TotalSizeCounterList_ArraySize
                     Return (False)
                 End If
 
