@@ -95,7 +95,7 @@ Namespace Define.Valid.UserAuth
 
                     '個人ホーム機種であっても、全体設定取得では
                     '個人ホーム関連の取得は行わないため、戻り値には影響させない
-                    If chkDefineItem(.EnableHomeAddress, objDefObject.AuthMode.EnableHomeAddress) = True Then
+                    If chkDefineItem(.EnableHomeAddress, objDefObject.AuthMode.EnableHomeAddress) = False Then
                         ' The result of this check only sets the recorded item and never returns
                         ' False. A later failure overwrites the recorded item, so the last
                         ' assignment wins.
@@ -104,7 +104,7 @@ Namespace Define.Valid.UserAuth
 
                     '個人ホーム機種であっても、全体設定取得では
                     '個人ホーム関連の取得は行わないため、戻り値には影響させない
-                    If chkDefineItem(.SendAddressLimit, objDefObject.AuthMode.SendAddressLimit) = True Then
+                    If chkDefineItem(.SendAddressLimit, objDefObject.AuthMode.SendAddressLimit) = False Then
                         ' As with EnableHomeAddress, this never changes the return value. It may
                         ' leave ErrorItem_AUTH_SETTING set even when the method returns True.
                         Validater.ErrorItem_AUTH_SETTING = AUTH_SETTING.AuthMode_SendAddressLimit
