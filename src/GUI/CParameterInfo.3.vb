@@ -629,9 +629,9 @@ Namespace GUI
             ' empty string.
             Select Case strBind
                 Case "LeftBind"
-                    Return myPageCopyBindNameRight
-                Case "RightBind"
                     Return myPageCopyBindNameLeft
+                Case "RightBind"
+                    Return myPageCopyBindNameRight
                 Case Else
                     Return ""
             End Select
