@@ -626,15 +626,15 @@ Namespace GUI
                 SetNodeText(NodeType.OnError, intItemIndex)
                 myIsErrorNode(intItemIndex) = True
 
-            ElseIf Utility.CPrefixSuffix.IsPrefixEdited(objPrefixSettingCollection) = True Then
-
-                SetNodeText(NodeType.Edited, intItemIndex)
-                myIsEditedNode(intItemIndex) = True
-
             ElseIf Utility.CPrefixSuffix.IsSuffixError(objSuffixSettingCollection) = True Then
 
                 SetNodeText(NodeType.OnError, intItemIndex)
                 myIsErrorNode(intItemIndex) = True
+
+            ElseIf Utility.CPrefixSuffix.IsPrefixEdited(objPrefixSettingCollection) = True Then
+
+                SetNodeText(NodeType.Edited, intItemIndex)
+                myIsEditedNode(intItemIndex) = True
 
             ElseIf Utility.CPrefixSuffix.IsSuffixEdited(objSuffixSettingCollection) = True Then
 
@@ -678,8 +678,10 @@ Namespace GUI
                         ' The Normal case restores the regular style and adds no suffix or
                         ' padding, so a node that returns to normal shrinks back to its plain
                         ' label.
-                        objNodeFont = New Font(.NodeFont.Name, _
-                                               .NodeFont.Size, FontStyle.Regular)
+                        If Not .NodeFont Is Nothing Then
+                            objNodeFont = New Font(.NodeFont.Name, _
+                                                   .NodeFont.Size, FontStyle.Regular)
+                        End If
 
 
                     Case NodeType.Edited
@@ -692,8 +694,10 @@ Namespace GUI
                         ' leaves room for the bold or bold italic font set below.
                         strBuilderText.Append(Space(Len(strBuilderText.ToString)))
 
-                        objNodeFont = New Font(.NodeFont.Name, _
-                                               .NodeFont.Size, FontStyle.Bold)
+                        If Not .NodeFont Is Nothing Then
+                            objNodeFont = New Font(.NodeFont.Name, _
+                                                   .NodeFont.Size, FontStyle.Bold)
+                        End If
 
                     Case NodeType.OnError
                         strBuilderText.Append("(")
@@ -703,8 +707,10 @@ Namespace GUI
                         ' length.
                         strBuilderText.Append(Space(Len(strBuilderText.ToString)))
 
-                        objNodeFont = New Font(.NodeFont.Name, _
-                                               .NodeFont.Size, FontStyle.Bold Or FontStyle.Italic)
+                        If Not .NodeFont Is Nothing Then
+                            objNodeFont = New Font(.NodeFont.Name, _
+                                                   .NodeFont.Size, FontStyle.Bold Or FontStyle.Italic)
+                        End If
 
                 End Select
 
