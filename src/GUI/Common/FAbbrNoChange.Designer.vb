@@ -72,7 +72,7 @@ Partial Class FAbbrNoChange
         '
         'btnOK
         '
-        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnOK.Location = New System.Drawing.Point(236, 9)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(108, 23)

@@ -126,8 +126,8 @@ Public Class FAbbrNoChange
 #End Region
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' btnOK's DialogResult is Cancel in the designer, so any path that leaves without setting
-        ' OK closes the dialog as cancelled.
+        ' btnOK sets no DialogResult of its own, so a path that leaves without setting OK keeps
+        ' the dialog open.
         Select Case lstAbbrNo.SelectedItems.Count
             Case 0 'チェックなしの場合
 
