@@ -129,6 +129,7 @@ Namespace GUI.Common
                     pctImage.Visible = True
                 End If
             Finally
+                myFIconSelect.Dispose()
                 myFIconSelect = Nothing
             End Try
 
@@ -176,12 +177,17 @@ Namespace GUI.Common
             pctImage.Visible = False
 
             'ファイルの内容によってダイアログを変更する
-            Using mySelectedImage As System.Drawing.Image = System.Drawing.Image.FromFile(myFilePictureName)
-                If mySelectedImage.Height <> 48 Or mySelectedImage.Width <> 48 Then
-                    myMessageBox.ShowErrorMsg("Message_FailedFileFormat", "")
-                    Exit Sub
-                End If
-            End Using
+            Try
+                Using mySelectedImage As System.Drawing.Image = System.Drawing.Image.FromFile(myFilePictureName)
+                    If mySelectedImage.Height <> 48 Or mySelectedImage.Width <> 48 Then
+                        myMessageBox.ShowErrorMsg("Message_FailedFileFormat", "")
+                        Exit Sub
+                    End If
+                End Using
+            Catch exp As Exception
+                myMessageBox.ShowErrorMsg("Message_FailedFileFormat", "")
+                Exit Sub
+            End Try
 
             myFilePath = myFilePictureName
 
