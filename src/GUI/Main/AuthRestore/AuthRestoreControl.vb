@@ -52,16 +52,16 @@ Public Class AuthRestoreControl
 
     Public Function Execute() As Boolean
 
-        Dim wizard As New AuthRestoreWizard(m_HelpFolderPath)
+        Using wizard As New AuthRestoreWizard(m_HelpFolderPath)
         wizard.AuthRestoreSetting = m_AuthRestoreSetting
-        ' CenterParent centers on the owner, which is the active form at call time. With no active
-        ' form the dialog has no owner.
+        ' CenterParent centers on the owner, which is the parent form given to the constructor.
         wizard.StartPosition = FormStartPosition.CenterParent
         'ウィザードを開く
-        If wizard.ShowDialog(System.Windows.Forms.Form.ActiveForm) = Windows.Forms.DialogResult.Cancel Then
+        If wizard.ShowDialog(m_ParentForm) = Windows.Forms.DialogResult.Cancel Then
             ' Only Cancel counts as failure. Any other dialog result returns True.
             Return False
         End If
+        End Using
 
         Return True
 
