@@ -48,6 +48,8 @@ Public Class AuthRestoreProgressPanel
     Private myThread As System.Threading.Thread
     '終了処理側面Flag
     Private myTaskEnd As Boolean = False
+    ' 完了処理の実行済みフラグ（0:未実行 1:実行済み）
+    Private m_Finishing As Integer = 0
     '経過時間測定用タイマ
     Private m_ProgressTimer As System.Threading.Timer
     'ステップタイマ
@@ -168,6 +170,7 @@ Public Class AuthRestoreProgressPanel
         ' Me.Invoke.
         If myThread Is Nothing OrElse myThread.IsAlive = False Then
             If myTaskEnd Then
+                If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Exit Sub
                 Try
                     If Not (m_ProgressTimer Is Nothing) Then
                         m_ProgressTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)
@@ -213,6 +216,7 @@ Public Class AuthRestoreProgressPanel
 
         '■終了通知があったらタイマーを停止してOnNextイベントを発生
         If myTaskEnd Then
+            If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Exit Sub
             Try
                 If Not (m_ProgressTimer Is Nothing) Then
                     m_ProgressTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)
@@ -304,6 +308,9 @@ Public Class AuthRestoreProgressPanel
                                                                                    m_AuthRestoreSetting.Device, _
                                                                                    m_AuthRestoreSetting.DataFolderPath & "\" & m_AuthRestoreSetting.ManagementInfo.LocalFileName, _
                                                                                    m_AuthRestoreSetting.CryptoKey)
+            If Not successWriteLocalFile Then
+                m_AuthRestoreSetting.EndWithSuccess = False
+            End If
         Else
             ' A zero error code is not copied, so an earlier LastErrorInfo is kept.
             If Not (ComExecutable.LastErrorInfo).Equals(CType(0, CSdkSequence.ESDKLIBERROR)) Then
