@@ -187,7 +187,9 @@ Namespace GUI.Main.AuthRestore
             If pnlClient_No.Controls.Count > 0 Then
                 Dim panel As IWizardPanel = pnlClient_No.Controls.Item(0)
                 RemoveHandler panel.OnNextEvent, New IWizardPanel.OnNextEventEventHandler(AddressOf panel_onNext)
+                Dim oldControl As Control = pnlClient_No.Controls.Item(0)
                 pnlClient_No.Controls.RemoveAt(0)
+                oldControl.Dispose()
             End If
             pnlClient_No.Controls.Add(oPanel)
 
