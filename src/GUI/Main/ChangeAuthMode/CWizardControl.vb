@@ -42,13 +42,14 @@ Public Class CWizardControl
     ''' <summary>ウィザード実行</summary>
     ''' <returns>成功場合True</returns>
     Public Function Execute() As Boolean
-        Dim mainWizard As FWizardMain = New FWizardMain(Me.m_HelpFolderPath)
-        mainWizard.WizardSetting = Me.m_WizardSetting
-        mainWizard.StartPosition = FormStartPosition.CenterParent  '中央表示
-        ' Only Cancel maps to False; any other dialog result, such as OK or Abort, counts as
-        ' success.
-        If mainWizard.ShowDialog(Me.m_ParentForm) = DialogResult.Cancel Then Return False
-        Return True
+        Using mainWizard As FWizardMain = New FWizardMain(Me.m_HelpFolderPath)
+            mainWizard.WizardSetting = Me.m_WizardSetting
+            mainWizard.StartPosition = FormStartPosition.CenterParent  '中央表示
+            ' Only Cancel maps to False; any other dialog result, such as OK or Abort, counts as
+            ' success.
+            If mainWizard.ShowDialog(Me.m_ParentForm) = DialogResult.Cancel Then Return False
+            Return True
+        End Using
     End Function
 
 
