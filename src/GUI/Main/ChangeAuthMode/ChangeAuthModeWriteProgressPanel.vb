@@ -196,6 +196,7 @@ Public Class ChangeAuthModeWriteProgressPanel : Inherits UserControl : Implement
         ' and the wizard moves on.
         If myThread Is Nothing OrElse _
                 (Not myThread.IsAlive AndAlso myTaskEnd) Then
+            If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Return
             Try
                 If Not m_ProgressTimer Is Nothing Then
                     ' Stopping the timer before Dispose prevents further ticks; the empty Catch
@@ -237,6 +238,7 @@ Public Class ChangeAuthModeWriteProgressPanel : Inherits UserControl : Implement
             ' The task has ended but the worker is still alive: stop ticking, abort the worker,
             ' then move on.
             If myTaskEnd Then
+                If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Return
                 '2.タスクが停止したらタイマーを停止する
                 Try
                     If Not Me.m_ProgressTimer Is Nothing Then
@@ -327,6 +329,9 @@ Public Class ChangeAuthModeWriteProgressPanel : Inherits UserControl : Implement
                         m_WizardSetting.Device, _
                         m_WizardSetting.DataFolderPath & "\" & m_WizardSetting.ManagementInfo.LocalFileName, _
                         m_WizardSetting.CryptoKey)
+            If Not successWrite Then
+                m_WizardSetting.EndWithSuccess = False
+            End If
         Else
             ' Error detail is recorded only for device writes; the completion panel compares it
             ' with its log-limit key.
@@ -348,6 +353,7 @@ Public Class ChangeAuthModeWriteProgressPanel : Inherits UserControl : Implement
     Private culture As Globalization.CultureInfo
     Private m_NextProgressValue As Integer
     Private m_StepValue As Integer = 0
+    Private m_Finishing As Integer = 0
 #End Region
 
     ''' <summary>次へボタンの処理</summary>
