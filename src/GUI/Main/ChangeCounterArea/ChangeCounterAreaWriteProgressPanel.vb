@@ -23,6 +23,8 @@ Namespace GUI.Main.ChangeCounterArea
         Private Const PROGRESS_VALUE As Integer = 10
         ''' <summary>タスク終了フラグ（スレッドのみで書き込みも行う為、Volatileは不要）</summary>
         Private myTaskEnd As Boolean = False
+        ''' <summary>完了処理の実行済みフラグ（0:未実行 1:実行済み）</summary>
+        Private m_Finishing As Integer = 0
 
 #End Region
 
@@ -188,6 +190,7 @@ Namespace GUI.Main.ChangeCounterArea
 
             ' The flag is reset on each Load so that an earlier finished run is not taken as done.
             myTaskEnd = False
+            m_Finishing = 0
 
             ' Local-file management writes through CChangeCounterWriteLocal; otherwise the device
             ' sequence is used. Both take the same four arguments.
@@ -263,6 +266,7 @@ Namespace GUI.Main.ChangeCounterArea
             ' after TaskEnd. It stops the timer, fills the bar quickly and moves the wizard on.
             If Me.myThread Is Nothing OrElse _
                 ((Me.myThread.IsAlive = False) AndAlso (Me.myTaskEnd = True)) Then
+                If Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Return
                 '通信が終了したら、呼び出したスレッドを終了させる
                 Try
                     If Not m_ProgressTimer Is Nothing Then
@@ -314,6 +318,7 @@ Namespace GUI.Main.ChangeCounterArea
                 Invoke(OnNext)
 
             ElseIf myTaskEnd = True Then
+                If Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Return
 
                 ' The task has ended but the worker thread is still alive. The results are already
                 ' stored by then, so the timer is stopped, the thread is ended and the wizard
