@@ -470,7 +470,7 @@ Partial Public Class CFileAccess
                 ' entries unchanged below, so the dialog's choices would not apply to them.
                 If (isSmb Or isFtp Or isSipFax Or isWebDav) And (Not IsLoadedBinFile(objV3Result.FileClass)) Then
 
-                    Dim op As New FFileImportOptionSetting(Me.myParameterInfo, isSipFax, isFtp, isSmb, isWebDav)
+                    Using op As New FFileImportOptionSetting(Me.myParameterInfo, isSipFax, isFtp, isSmb, isWebDav)
                     Dim r As DialogResult = op.ShowDialog(Me.myParentForm)
 
                     If r = DialogResult.OK Then
@@ -496,6 +496,7 @@ Partial Public Class CFileAccess
                         ' entry from the file reaches the device list.
                         Exit Select
                     End If
+                    End Using
 
                 End If
 
@@ -618,7 +619,7 @@ Partial Public Class CFileAccess
                     ' send mode decides whether the fax dialog is shown; an empty list skips it.
                     If 0 < objReturnData.DeviceData.Address.AbbrCollection.Count _
                     AndAlso objReturnData.DeviceData.Address.AbbrCollection.Item(0).WhatIsMySendMode = DataObjectV511s.Device.Common.CEnumDefine.SendModeType.FAX Then
-                        Dim objFaxSendModeForm As New FFaxOptionSetting(myParameterInfo)
+                        Using objFaxSendModeForm As New FFaxOptionSetting(myParameterInfo)
                         'OKボタンを押された場合
                         If objFaxSendModeForm.ShowDialog(Me.myParentForm) = DialogResult.OK Then
                             Dim sendModeTypeSelect As DataObjectV511s.Device.Common.CEnumDefine.SendModeType = objFaxSendModeForm.SendMode
@@ -634,6 +635,7 @@ Partial Public Class CFileAccess
                             ' below is never called, so cancelling the fax dialog adds no entries.
                             Exit Select
                         End If
+                        End Using
                     End If
                 End If
 
