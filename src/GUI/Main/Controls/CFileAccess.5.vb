@@ -160,6 +160,7 @@ Namespace GUI.Main.Controls
                                 Dim enmDeviceType As CEnumDefine.TargetModelType
                                 Dim enmSendModeType As CEnumDefine.SendModeType
                                 frmFaxOptionSetting = New FFaxOptionSetting(myParameterInfo)
+                                Try
                                 If frmFaxOptionSetting.ShowDialog(Me.myParentForm) = Windows.Forms.DialogResult.OK Then
                                     enmSendModeType = frmFaxOptionSetting.SendMode
                                     enmDeviceType = frmFaxOptionSetting.DeviceType
@@ -174,6 +175,9 @@ Namespace GUI.Main.Controls
                                     '処理をキャンセルする
                                     Return "Message_CancelDataLoad"
                                 End If
+                                Finally
+                                    frmFaxOptionSetting.Dispose()
+                                End Try
                             End If
                         End If
 
