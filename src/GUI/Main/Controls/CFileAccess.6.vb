@@ -173,7 +173,7 @@ Namespace GUI.Main.Controls
                 ' or the write goes to the Catch block, so no completion message is shown.
                 objMsg.ShowMsgWithProduct("Message_CompleteCreateTabTextFile", MessageBoxButtons.OK)
             Catch ex As Exception
-                'do nothing
+                objMsg.ShowSystemErrorMsg(ex.Message)
             Finally
                 strbData = Nothing
                 objMsg = Nothing
