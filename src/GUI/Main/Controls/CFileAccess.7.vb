@@ -17,15 +17,15 @@ Namespace GUI.Main.Controls
             ' dialog only opens once at least one row exists. If the collection has no entry rows,
             ' the user gets an error message and nothing is written.
             Dim strSaveTextBuffer As StringBuilder = New StringBuilder()
-            ' This one message box object is used for the no-data error and the completion notice,
-            ' so both carry the same title.
+            ' This one message box object is used for the no-data error, the completion notice and
+            ' the error of a failed step, so all carry the same title.
             Dim objMsg As CMessageBox = New CMessageBox(objParameterInfo.MessageBoxTitle)
             Dim i As Integer
             ' This flag only becomes True after a full data row has been appended. The header
             ' alone never counts as data worth saving.
             Dim bDataSaving As Boolean = False
 
-            ' Any exception in the steps below ends the method with no message. The completion
+            ' Any exception in the steps below ends the method with an error message. The completion
             ' notice at the end is reached only if every earlier step returns normally.
             Try
                 '--- title ---------------------------------------------------------
@@ -202,7 +202,7 @@ Namespace GUI.Main.Controls
                 objMsg.ShowMsgWithProduct("Message_CompleteCreateTabTextFile", MessageBoxButtons.OK)
 
             Catch ex As Exception
-                '--- 処理なし ---
+                objMsg.ShowSystemErrorMsg(ex.Message)
             Finally
                 strSaveTextBuffer = Nothing
                 objMsg = Nothing
