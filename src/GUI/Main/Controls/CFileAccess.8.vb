@@ -344,15 +344,15 @@ Namespace GUI.Main.Controls
 
                 ' Encoding.Default is the system ANSI code page on .NET Framework, so user names
                 ' or resource text outside that code page may not be stored as typed. If this
-                ' write throws, the empty catch below skips the completion message and nothing is
-                ' shown.
+                ' write throws, the catch below skips the completion message and shows the error
+                ' text instead.
                 CTextUtility.WriteStringBuilderFile(strFileName, csvData, System.Text.Encoding.Default)
 
                 ' Shown only after the write call returns, so it is not reached when the user
                 ' cancels the dialog or the write fails.
                 objMsgBox.ShowMsgWithProduct("Message_CompleteCreateTabTextFile", MessageBoxButtons.OK)
             Catch ex As Exception
-
+                objMsgBox.ShowSystemErrorMsg(ex.Message)
             Finally
                 csvData = Nothing
                 objMsgBox = Nothing
