@@ -138,6 +138,10 @@ Namespace GUI.Main.Controls
                 objTrackTemplateFList = Nothing
             End If
 
+            If objTrackInfoV40 Is Nothing Then
+                Exit Sub
+            End If
+
             ' Apply Track Template
             For Each objTrackInfoV45 In objTrackCollection
 
@@ -214,6 +218,10 @@ Namespace GUI.Main.Controls
                     .Dispose()
                 End With
                 objUserTemplateFList = Nothing
+            End If
+
+            If objUserInfoV40 Is Nothing Then
+                Exit Sub
             End If
 
             ' Apply User Template
