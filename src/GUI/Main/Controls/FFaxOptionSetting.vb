@@ -29,6 +29,8 @@ Public Class FFaxOptionSetting
         End Get
         Set(ByVal value As DataObject.SendModeType)
             mySendMode = value
+            updateDisplay()
+            updateEnableDisable()
         End Set
     End Property
     'END PROPATY
@@ -42,6 +44,8 @@ Public Class FFaxOptionSetting
         End Get
         Set(ByVal value As DataObject.TargetModelType)
             myDeviceType = value
+            updateDisplay()
+            updateEnableDisable()
         End Set
     End Property
     'END PROPATY
