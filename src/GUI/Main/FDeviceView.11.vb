@@ -41,7 +41,9 @@ Namespace GUI.Main
                     _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.ContentUpdate OrElse _
                     _userInfo.EditFlag = Device.Common.CEnumDefine.EEditFlag.REFER Then
 
-                    _userTable(_userInfo.AuthUserSetting.UserName) = _userInfo.UserAuthData.AuthData
+                    If _userInfo.AuthUserSetting.UserName IsNot Nothing Then
+                        _userTable(_userInfo.AuthUserSetting.UserName) = _userInfo.UserAuthData.AuthData
+                    End If
 
                 End If
             Next
