@@ -533,8 +533,8 @@ Namespace GUI.Main
       ''' <remarks></remarks>
       Private Function SetNodeParameter(ByRef objTreeNode As System.Windows.Forms.TreeNode, ByVal intItem As Integer, ByVal intImageIndex As Integer) As System.Windows.Forms.TreeNode
          With objTreeNode
-            ' Each node gets its own Font built from the tree's font and style.
-            .NodeFont = New System.Drawing.Font(Me.treFunc.Font, Me.treFunc.Font.Style)
+            ' Each node uses the tree's font.
+            .NodeFont = Me.treFunc.Font
             .SelectedImageIndex = intImageIndex
             .ImageIndex = intImageIndex
             ' The tag holds the function value. SelectedFunction and SearchNode read it back with
