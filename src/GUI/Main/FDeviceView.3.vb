@@ -93,7 +93,7 @@ Namespace GUI.Main
             Call AskEditedOrError(objCheckResult)
 
             '認証・部署
-            If objCheckResult.Errors.Auth Then
+            If objCheckResult.Errors.Auth OrElse objCheckResult.Errors.OperationLevel Then
                 strError &= CResource.GetResource("Message_CannotWriteByAuthDataError", "", "")
             End If
             If objCheckResult.Errors.AuthServer Then
@@ -152,9 +152,9 @@ Namespace GUI.Main
 
             'IP Filter Validator : Admin Setting is Error
             If DoAdminSetting Then
-                ' This runs only when no other data error was found, so strError is empty here and
-                ' the message holds only the IP filter text.
-                If CAdmin.IpFilteringValidator(m_DeviceInfo.DeviceData.DeviceAdminSetting) = False Then
+                ' This runs only when no other data error was found, so strError is empty here. An
+                ' admin setting error and a failed IP filter check give the same message.
+                If objCheckResult.Errors.Admin OrElse CAdmin.IpFilteringValidator(m_DeviceInfo.DeviceData.DeviceAdminSetting) = False Then
                     strError &= CResource.GetResource("Message_CannotWriteByIpFilterDataError", "", "")
                     m_MessageBox.ShowDetailMsg(Me, strError)
                     Return False
