@@ -287,9 +287,25 @@ Partial Public Class FDeviceView
             With cdg
                 ' Only the formats listed here are checked by key; a payload with none of them
                 ' falls through to the 2.0 cast.
+                Dim cV60Version As New DRADEVIO.bt.psa.v4.DataObjectV41.Device.UserAuth.CUserInfoCollection
+                If .ContainsData(cV60Version.VersionKey) = True Then
+                    Return DirectCast(.GetData(cV60Version.VersionKey), v4.DataObjectV41.Device.UserAuth.CUserInfoCollection).Count
+                End If
+                Dim cV54Version As New DRADEVIO.bt.psa.v4.DataObjectV401.Device.UserAuth.CUserInfoCollection
+                If .ContainsData(cV54Version.VersionKey) = True Then
+                    Return DirectCast(.GetData(cV54Version.VersionKey), v4.DataObjectV401.Device.UserAuth.CUserInfoCollection).Count
+                End If
+                Dim cV51Version As New DRADEVIO.bt.psa.v4.DataObjectV345.Device.UserAuth.CUserInfoCollection
+                If .ContainsData(cV51Version.VersionKey) = True Then
+                    Return DirectCast(.GetData(cV51Version.VersionKey), v4.DataObjectV345.Device.UserAuth.CUserInfoCollection).Count
+                End If
                 Dim cV40Version As New DRADEVIO.bt.psa.v4.DataObjectV34.Device.UserAuth.CUserInfoCollection
                 If .ContainsData(cV40Version.VersionKey) = True Then
                     Return DirectCast(.GetData(cV40Version.VersionKey), v4.DataObjectV34.Device.UserAuth.CUserInfoCollection).Count
+                End If
+                Dim cV322Version As New DRADEVIO.bt.psa.v4.DataObjectV322.Device.UserAuth.CUserInfoCollection
+                If .ContainsData(cV322Version.VersionKey) = True Then
+                    Return DirectCast(.GetData(cV322Version.VersionKey), v4.DataObjectV322.Device.UserAuth.CUserInfoCollection).Count
                 End If
                 Dim cV52Version As New DRADEVIO.bt.psa.v4.DataObjectV40.Device.UserAuth.CUserInfoCollection
                 If .ContainsData(cV52Version.VersionKey) = True Then
