@@ -101,6 +101,7 @@ Partial Public Class FDeviceView
 		'ダイアログを表示する
 		dialog.ShowInTaskbar() = False
 		Dim okcancel As DialogResult = dialog.ShowDialog(Me)
+		dialog.Dispose()
 
 		'OK
 		If (okcancel = Windows.Forms.DialogResult.OK) Then
