@@ -621,13 +621,12 @@ Namespace GUI.Main
 
                         Next i
 
-                        ' Closes whatever gap the fixed-size steps left.
-                        If prgSequence.Value < prgSequence.Maximum Then
-                            m_StepValue = prgSequence.Maximum - prgSequence.Value
-                            Me.Invoke(New CallDelegate(AddressOf Me.SetProgressValue))
-                        End If
+                    End If
 
-
+                    ' Closes whatever gap the fixed-size steps left.
+                    If prgSequence.Value < prgSequence.Maximum Then
+                        m_StepValue = prgSequence.Maximum - prgSequence.Value
+                        Me.Invoke(New CallDelegate(AddressOf Me.SetProgressValue))
                     End If
 
                 Else
