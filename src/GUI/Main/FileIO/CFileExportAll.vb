@@ -59,10 +59,12 @@ Namespace GUI.Main.FileIO
             work.EnableConfirm = True
             ' Any result other than OK, including closing the window, counts as a cancel.
             If work.ShowDialog(m_ParentForm) <> Windows.Forms.DialogResult.OK Then
+                work.Dispose()
                 Me.UserCancel = True
                 Return (False)
             End If
             Dim strCryptoKey As String = work.Key
+            work.Dispose()
 
             'エクスポート
             _retDB = CtrPh10Plugin.MainControl.CLocalFileConctol.ExportToFile(_Device, _DeviceManagementInfo, strFilePath, strCryptoKey)
