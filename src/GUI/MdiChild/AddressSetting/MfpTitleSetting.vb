@@ -443,10 +443,9 @@ Partial Public Class MfpTitleSetting
 
         'デフォルト通知件名設定処理
         With Me.m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.ScanDefault.SendDetailMode.Email
-            ' The title column text is the two-digit number plus "*" or a space. CInt turns "03 "
-            ' into 3, and ToString stores "3". This button is disabled for the row that is already
-            ' default, so the "*" form is not reached from it.
-            .SubjectNo = CInt(Me.lstTitle.SelectedItems(0).SubItems(CSubjectContent.ITEMINFO.TITLE).Text).ToString
+            ' The number is taken from the selected subject itself. CInt turns "03" into 3, and
+            ' ToString stores "3".
+            .SubjectNo = CInt(Me.SelectedObject(0).SubjectNo).ToString
         End With
 
 		'一覧表示行を再描画する
