@@ -203,13 +203,29 @@ Namespace GUI.MdiChild.AdminSetting.Common.ErrorList
             For i As Integer = 0 To MyBase.Count - 1
                 ' Errors are compared pair by pair at the same position, so two lists holding the
                 ' same errors in a different order count as different.
-                If Not objInfo.Item(i).Equals(Me.Item(i)) Then
+                If Not IsSameItem(objInfo.Item(i), Me.Item(i)) Then
                     Return False
                 End If
             Next
 
             Return True
 
+        End Function
+
+        ''' <summary>
+        ''' エラー情報比較処理
+        ''' </summary>
+        Private Shared Function IsSameItem(ByVal objA As CErrorItem, ByVal objB As CErrorItem) As Boolean
+            If objA Is objB Then
+                Return True
+            End If
+            If objA Is Nothing OrElse objB Is Nothing Then
+                Return False
+            End If
+            Return objA.AdminType = objB.AdminType AndAlso _
+                objA.ItemIndex = objB.ItemIndex AndAlso _
+                String.Equals(objA.ResourceCode, objB.ResourceCode) AndAlso _
+                String.Equals(objA.DetailMessage, objB.DetailMessage)
         End Function
 
         ''' <summary>
