@@ -325,8 +325,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                 Case CConst.TypeAdminSetting.ctlReceiveType
                     Return defAdmin.CircuitParameter.ReceiveType
                 Case CConst.TypeAdminSetting.ctlNumberOfReceive
-                    ' Max is written only for Taiwan and ChinaPRC. For every other region, or when
-                    ' objDevice is Nothing, the item keeps whatever Max it already holds. Example:
+                    ' Max is written for every region, and regions other than Taiwan and ChinaPRC get
+                    ' "15". When objDevice is Nothing, the item keeps whatever Max it already holds. Example:
                     ' a Taiwan device gets a receive count Max of "3", and a ChinaPRC device gets
                     ' "2".
                     If objDevice IsNot Nothing Then
@@ -338,6 +338,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                                 defAdmin.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
                             Case DataObjectV511s.Device.Common.CEnumDefine.FaxMarketAreaType.ChinaPRC
                                 defAdmin.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
+                            Case Else
+                                defAdmin.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
                         End Select
                     End If
                     Return defAdmin.CircuitParameter.NumberOfReceive
@@ -347,8 +349,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                         objDevice.WhatIsMyFaxMarketArea()
 
                         ' NorthAmerica, ChinaPRC and Taiwan get a redial Max of "2". Australia,
-                        ' Thailand, NewZealand and NorthChina get "1". Other regions leave Max
-                        ' unchanged. So a Taiwan device ends with receive Max "3" and redial Max
+                        ' Thailand, NewZealand and NorthChina get "1". Other regions get Max
+                        ' "7". So a Taiwan device ends with receive Max "3" and redial Max
                         ' "2".
                         Select Case objFaxMarketType
                             Case DataObjectV511s.Device.Common.CEnumDefine.FaxMarketAreaType.NorthAmerica, _
@@ -360,6 +362,8 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process
                                  DataObjectV511s.Device.Common.CEnumDefine.FaxMarketAreaType.NewZealand, _
                                  DataObjectV511s.Device.Common.CEnumDefine.FaxMarketAreaType.NorthChina
                                 defAdmin.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_1
+                            Case Else
+                                defAdmin.CircuitParameter.NumberOfReDial.Max = DEF_NUMBEROFREDIAL_7
                         End Select
                     End If
                     Return defAdmin.CircuitParameter.NumberOfReDial
