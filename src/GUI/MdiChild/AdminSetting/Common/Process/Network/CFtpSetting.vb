@@ -274,7 +274,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                                           CConst.DoDispValueOnSpread.Yes)
 
                 .ctlFtpTimeOut.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlFtpTimeOut), _
-                                           PsaInputText.ControlType.IPv4, _
+                                           PsaInputText.ControlType.TextNumber, _
                                            .ToolTip1, _
                                            objParameterInfo, _
                                            CConst.IsReadOnly.No, _
