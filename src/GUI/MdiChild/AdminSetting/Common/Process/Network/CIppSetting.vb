@@ -237,6 +237,10 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
 					strValue = objIpp.PrinterUriList.GetItemByIndex("5").Uri
 				Case CConst.TypeAdminSetting.ctlIppPrinterUri6
 					strValue = objIpp.PrinterUriList.GetItemByIndex("6").Uri
+				Case CConst.TypeAdminSetting.ctlIppPrinterUri7
+					If Not objIpp.PrinterUriList.GetItemByIndex("7") Is Nothing Then strValue = objIpp.PrinterUriList.GetItemByIndex("7").Uri
+				Case CConst.TypeAdminSetting.ctlIppPrinterUri8
+					If Not objIpp.PrinterUriList.GetItemByIndex("8") Is Nothing Then strValue = objIpp.PrinterUriList.GetItemByIndex("8").Uri
 				Case CConst.TypeAdminSetting.ctlIppAuthSetting
 					' The six authentication properties are packed into one string by
 					' CreateValueList. The argument order (enable, type, user name, password
