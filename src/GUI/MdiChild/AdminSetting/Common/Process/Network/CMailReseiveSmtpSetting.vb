@@ -328,7 +328,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                 .ctlMlRcvSmtpSslType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), UserComponent.PsaInputText.ControlType.Read, .ToolTip1, objParameterInfo, CConst.IsReadOnly.Yes, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpPortNo), UserComponent.PsaInputText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
                 .ctlMlRcvSmtpSslPortNo.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslPortNo), UserComponent.PsaInputText.ControlType.ReadWriteNumber, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
-                .ctlMlRcvSmtpAuthType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpSslType), CAdmin.GetMailRcvSmtpAuthTypeItemList(), .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
+                .ctlMlRcvSmtpAuthType.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpAuthType), CAdmin.GetMailRcvSmtpAuthTypeItemList(), .ToolTip1, objParameterInfo, CConst.DoDispValueOnSpread.Yes)
                 ' The timeout field uses the ReadWriteTel text mode, unlike the two port fields,
                 ' which use ReadWriteNumber.
                 .ctlMlRcvSmtpTimeOut.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlMlRcvSmtpTimeOut), UserComponent.PsaInputText.ControlType.ReadWriteTel, .ToolTip1, objParameterInfo, CConst.IsReadOnly.No, CConst.DoDispValueOnSpread.Yes)
