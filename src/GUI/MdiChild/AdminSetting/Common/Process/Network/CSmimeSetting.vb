@@ -74,7 +74,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
             'Object Type: Dropdown Type. Init
             With objControlType.ctlSmimeSignature
                 'Combine Value No Menu SMimeSignature Item List And ValueList of Control.
-                .InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEnable),
+                .InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeSignature),
                              CAdmin.GetSmimeSignatureItemList, objControlType.ToolTip1,
                              objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             End With
@@ -83,7 +83,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
             'Object Type: Dropdown Type. Init
             With objControlType.ctlSmimeEncryption
                 'Combine Value No Menu SMimeEncryption Item List And ValueList of Control.
-                .InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEnable),
+                .InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSmimeEncryption),
                              CAdmin.GetSmimeEncryptionItemList(objDevice), objControlType.ToolTip1,
                              objParameterInfo, CConst.DoDispValueOnSpread.Yes)
             End With
