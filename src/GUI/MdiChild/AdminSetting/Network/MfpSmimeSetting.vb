@@ -101,6 +101,10 @@ Public Class MfpSmimeSetting
                 , CConst.TypeAdminSetting.ctlSmimeEncryption _
                 , myTypeList)
             .CreateViewSubItem( _
+                  "ColumnName_SmimeUntrustedMail" _
+                , CConst.TypeAdminSetting.ctlSmimeUntrustedMail _
+                , myTypeList)
+            .CreateViewSubItem( _
                   "ColumnName_SmimeAutomaticObtain" _
                 , CConst.TypeAdminSetting.ctlSmimeAutomaticObtain _
                 , myTypeList)
