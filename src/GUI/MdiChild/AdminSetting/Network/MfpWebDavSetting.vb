@@ -213,6 +213,7 @@ Public Class MfpWebDavSetting
         ctlWebDavCharSet.Enabled = blnEnable
         Call SetEnableListItem(blnEnable, ctlWebDavCharSet.Name)
         ctlWebDavCheckCertificate.Enabled = blnEnable
+        Call SetEnableListItem(blnEnable, ctlWebDavCheckCertificate.Name)
 
         ctlWebDavChunkSend.Enabled = blnEnable
         Call SetEnableListItem(blnEnable, ctlWebDavChunkSend.Name)
