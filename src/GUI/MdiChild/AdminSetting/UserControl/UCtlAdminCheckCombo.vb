@@ -151,7 +151,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             ' EnableまたはスプレッドでDisplayVlaueをする場合
             If Me.Enabled Or CConst.GetDoDispValueOnSpread(myDispSpread) Then
                 ' チェックボックスがOFFの場合
-                If Me.cmbData.Enabled Then
+                If Me.cmbData.Enabled OrElse (Not Me.Enabled AndAlso _
+                        (Not CConst.GetDoControlEnable(myDoEnableControl) OrElse Me.chkData_Acs.Checked)) Then
                     ' The display text uses the combo's shown text, not its value. Example:
                     ' checked message "ON", item name "Port" and shown text "80" give "ON,
                     ' Port=80". An empty item name gives "ON, 80".
