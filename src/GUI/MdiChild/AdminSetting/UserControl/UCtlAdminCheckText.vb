@@ -164,7 +164,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             ' EnableまたはスプレッドでDisplayVlaueをする場合
             If Me.Enabled Or CConst.GetDoDispValueOnSpread(myDispSpread) Then
                 ' チェックボックスがOFFの場合
-                If Me.txtItem.Enabled Then
+                If Me.txtItem.Enabled OrElse (Not Me.Enabled AndAlso _
+                        (Not CConst.GetDoControlEnable(myDoEnableControl) OrElse Me.chkData_Acs.Checked)) Then
 
                     ' 機器登録台帳設定のパスワード入力専用のため
                     ' IPアドレスの専用処理を取り込む
