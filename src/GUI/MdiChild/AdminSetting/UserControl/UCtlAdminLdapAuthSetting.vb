@@ -99,6 +99,9 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
           myInitIsPasswordEnable = .IsPasswordEnable
           myInitPassword = .Password
           myInitDomainName = .DomainName
+          myReUserName = .User
+          myRePassword = .Password
+          myReDomainName = .DomainName
         End With
         myAuth = .AuthenticationMethod
         ' SetEnabled must run again here. Assigning SelectedValue and Checked above fires the
@@ -528,8 +531,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
 #Region "BTS(Gui For DradeVio)T_0000337 Device Setting of Management and Ldap changed was keeped in ListInfo "
 
 		''' <summary>
-		''' These hold the last non-empty text typed or loaded into each box. SetTextBoxValue puts
-		''' them back when the method changes.
+		''' These hold the values loaded by SetData, then the last non-empty text typed into each
+		''' box. SetTextBoxValue puts them back when the method changes.
 		''' </summary>
 		Private myReUserName As String
 		Private myRePassword As String
