@@ -724,14 +724,18 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                 strData1 = "0"
 
             Else
-                strData1 = _MailReceiveSmtpDomain.DomainInfoList.Count.ToString
+                If _MailReceiveSmtpDomain.DomainInfoList Is Nothing = True Then
+                    strData1 = "0"
+                Else
+                    strData1 = _MailReceiveSmtpDomain.DomainInfoList.Count.ToString
 
-                For Each objMailReceiveSmtpDomainInfo As CMailReceiveSmtpDomainInfo In _MailReceiveSmtpDomain.DomainInfoList
-                    With objMailReceiveSmtpDomainInfo
-                        strData2 &= .IsEntry.ToString & ","
-                        strData2 &= .Domain & ","
-                    End With
-                Next
+                    For Each objMailReceiveSmtpDomainInfo As CMailReceiveSmtpDomainInfo In _MailReceiveSmtpDomain.DomainInfoList
+                        With objMailReceiveSmtpDomainInfo
+                            strData2 &= .IsEntry.ToString & ","
+                            strData2 &= .Domain & ","
+                        End With
+                    Next
+                End If
                 strData2 &= _MailReceiveSmtpDomain.IsEnable.ToString & ","
 
             End If
