@@ -102,7 +102,7 @@ Partial Class UCtlAdminNetworkFax
         Me.txtAdapterPortNo.Location = New System.Drawing.Point(184, 71)
         Me.txtAdapterPortNo.MaxLength = 32767
         Me.txtAdapterPortNo.Name = "txtAdapterPortNo"
-        Me.txtAdapterPortNo.PasswordChar = "*"c
+        Me.txtAdapterPortNo.PasswordChar = Microsoft.VisualBasic.ChrW(0)
         Me.txtAdapterPortNo.Size = New System.Drawing.Size(376, 20)
         Me.txtAdapterPortNo.SupplementText = "Label1"
         Me.txtAdapterPortNo.TabIndex = 4
