@@ -197,19 +197,19 @@ Public Class UCtlAdminNetworkFax
                                     ByVal _ValueAdapterPortNo As String, _
                                     ByVal _ValueNetworkFaxCompressMono As String, _
                                     ByVal _ValueNetworkFaxError As Boolean) As String
-        ' The type name is followed by the first field with no comma between them. Type
-        ' "IPAddressFax", compression "A" and error True give "IPAddressFaxA,True"; "None" or any
+        ' The type name is followed by the fields, separated by commas. Type
+        ' "IPAddressFax", compression "A" and error True give "IPAddressFax,A,True"; "None" or any
         ' other type gives the type name alone.
         Dim value As String = _ValueNetworkFaxType
         Select Case _ValueNetworkFaxType
             Case "SipFax"
-                value = value & _
+                value = value & "," & _
                     _ValueAdapterIPAddress & "," & _
                     _ValueAdapterPortNo & "," & _
                     _ValueNetworkFaxCompressMono & "," & _
                     _ValueNetworkFaxError
             Case "IPAddressFax"
-                value = value & _
+                value = value & "," & _
                     _ValueNetworkFaxCompressMono & "," & _
                     _ValueNetworkFaxError
             Case "None"
