@@ -193,8 +193,15 @@ Public Class UCtlAdminStartTLS
         ' Read-only controls still print their values when myDispSpread asks for it.
         If Me.Enabled OrElse (CConst.GetDoDispValueOnSpread(myDispSpread)) Then
             Dim strBuf As String
+            Dim blnComboOn As Boolean = cmbData.Enabled
+            Dim blnPortOn As Boolean = txtItem.Enabled
+            If Not Me.Enabled Then
+                ' Child controls read as disabled under a disabled parent, so use the intended states.
+                blnComboOn = chkData_Acs.Checked OrElse Not CConst.GetDoControlEnable(myDoEnableControl)
+                blnPortOn = Not CConst.GetDoControlEnable(myDoEnableControl) OrElse (chkData_Acs.Checked AndAlso CStr(cmbData.SelectedValue) = ENC_USERSSLTSL)
+            End If
             '暗号化設定をする場合
-            If cmbData.Enabled Then
+            If blnComboOn Then
                 If chkData_Acs.Checked Then
                     strBuf = myCheckedMessage
                 Else
@@ -209,7 +216,7 @@ Public Class UCtlAdminStartTLS
                 End If
 
                 'ポート設定ラベルが指定されていた場合
-                If myItemName <> "" AndAlso txtItem.Enabled Then
+                If myItemName <> "" AndAlso blnPortOn Then
                     strBuf += ", " & myItemName & "=" & txtItem.Text
                 End If
 
@@ -268,7 +275,7 @@ Public Class UCtlAdminStartTLS
             End If
         Else
             '保持している初期値を設定
-            Return CreateValueList(myInitCheck, myInitValue)
+            Return CreateValueList(myInitCheck, myInitValue, Me.myInitPortValue)
         End If
     End Function
 
