@@ -1611,19 +1611,19 @@ Namespace GUI.MdiChild.AuthSetting
 
             Select Case objSecurityErrorItemList
                 Case Fixed.AUTH_SETTING.CommonMode_LimitAction    'カウンタ上限到達時
-                    intErrorIndex = ctlCounterLimitAction.Tag
+                    intErrorIndex = If(ctlCounterLimitAction.Tag Is Nothing, -1, CInt(ctlCounterLimitAction.Tag))
                 Case Fixed.AUTH_SETTING.CommonMode_NoAuthPrintOn  '認証指定なしのプリントを許可する
-                    intErrorIndex = ctlNotSpecify.Tag
+                    intErrorIndex = If(ctlNotSpecify.Tag Is Nothing, -1, CInt(ctlNotSpecify.Tag))
                 Case Fixed.AUTH_SETTING.CommonMode_NoAuthPullScanOn   '認証指定なしのスキャンを許可する
 
                 Case Fixed.AUTH_SETTING.AuthMode_AuthType 'ユーザー認証方式
 
                 Case Fixed.AUTH_SETTING.AuthMode_ListOn   '装置のパネルにユーザリストを表示する
-                    intErrorIndex = ctlUserList.Tag
+                    intErrorIndex = If(ctlUserList.Tag Is Nothing, -1, CInt(ctlUserList.Tag))
                 Case Fixed.AUTH_SETTING.AuthMode_AssignedAuthUser
 
                 Case Fixed.AUTH_SETTING.AuthMode_PublicUser
-                    intErrorIndex = ctlPublicUser.Tag
+                    intErrorIndex = If(ctlPublicUser.Tag Is Nothing, -1, CInt(ctlPublicUser.Tag))
                 Case Fixed.AUTH_SETTING.AuthMode_BoxAdmin
 
                 Case Fixed.AUTH_SETTING.AuthMode_ServerSetting_ServerType
@@ -1656,9 +1656,9 @@ Namespace GUI.MdiChild.AuthSetting
                 Case Fixed.AUTH_SETTING.AuthMode_ServerSetting_FunctionLimit_EnableScanToUsb
 
                 Case Fixed.AUTH_SETTING.AuthMode_EnableHomeAddress
-                    intErrorIndex = ctlEnableHomeAddress.Tag
+                    intErrorIndex = If(ctlEnableHomeAddress.Tag Is Nothing, -1, CInt(ctlEnableHomeAddress.Tag))
                 Case Fixed.AUTH_SETTING.AuthMode_SendAddressLimit
-                    intErrorIndex = ctlSendAddressLimit.Tag
+                    intErrorIndex = If(ctlSendAddressLimit.Tag Is Nothing, -1, CInt(ctlSendAddressLimit.Tag))
 
 
             End Select
