@@ -643,6 +643,7 @@ Partial Public Class MfpServerSetting
                         ' The type is stored before CreateForm so the matching dialog is created.
                         GetObject(intObjectIndex).ServerType = myFSelectMode.AuthServerType
                     Else
+                        myFSelectMode.Dispose()
                         Exit Sub
                     End If
                 Finally
