@@ -140,7 +140,7 @@ Partial Public Class FScanSetting
                 If .SelectedItems.Count > 0 Then
                     .SelectedItems(0).Selected = False
                 Else
-                    .Items.Item(0).Selected = True
+                    .SelectedItems.Clear()
                 End If
             End If
         End With
