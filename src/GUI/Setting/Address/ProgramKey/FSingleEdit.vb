@@ -501,12 +501,13 @@ Namespace GUI.Setting.Address.ProgramKey
                     phoneNumber = myEditProgramKey.SendConfiguration.AddressInfo.FaxMode.PhoneNumber
                 End If
 
-                Dim FFaxNoInputTwice As New UserControl.FFaxNoInputTwice(phoneNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two ")
+                Using FFaxNoInputTwice As New UserControl.FFaxNoInputTwice(phoneNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two ")
                 ' Cancelling the second entry leaves this dialog open with no DialogResult set, so
                 ' the user can correct the number.
                 If FFaxNoInputTwice.ShowDialog() = DialogResult.Cancel Then
                     Exit Sub
                 End If
+                End Using
             End If
             ' Setting DialogResult closes the modal dialog. This is the only place that returns
             ' OK.
