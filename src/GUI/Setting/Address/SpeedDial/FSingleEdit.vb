@@ -614,6 +614,7 @@ CheckTwiceInput:
             End If
             fTwice = New FFaxNoInputTwice(aPhoneNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two")
             objDialogResult = fTwice.ShowDialog
+            fTwice.Dispose()
             If (objDialogResult = Windows.Forms.DialogResult.Cancel) Then
                 Exit Sub
             End If
@@ -783,6 +784,7 @@ CheckTwiceInput:
                     dispIcon()
                 End If
             Finally
+                frmWhichIcon.Dispose()
                 frmWhichIcon = Nothing
             End Try
         Else
@@ -802,6 +804,7 @@ CheckTwiceInput:
                     dispIcon()
                 End If
             Finally
+                fIconSel.Dispose()
                 fIconSel = Nothing
             End Try
         End If
