@@ -89,7 +89,7 @@ Public Class UCtlDetailButton
             ' CInt throws on a non-numeric port, giving the generic error. Target is
             ' "address:port", e.g. "server:636".
             Dim _LdapDirectoryIdentifier As New System.DirectoryServices.Protocols.LdapDirectoryIdentifier(String.Format("{0}:{1}", myLdapServer.ServerAddress, CInt(_PortNo)))
-            Dim _LdapConnection As New System.DirectoryServices.Protocols.LdapConnection(_LdapDirectoryIdentifier, _NetworkCredential, _AuthType)
+            Using _LdapConnection As New System.DirectoryServices.Protocols.LdapConnection(_LdapDirectoryIdentifier, _NetworkCredential, _AuthType)
             _LdapConnection.SessionOptions.SecureSocketLayer = myLdapServer.IsSslOn
             ' TimeOut is in seconds; a tick is 100 ns. Example: "30" gives 300,000,000 ticks,
             ' which is 30 s, and CDbl allows "2.5".
@@ -102,6 +102,7 @@ Public Class UCtlDetailButton
             End If
             ' Connection and authentication happen here, so success is reported only after this.
             _LdapConnection.Bind()
+            End Using
             MessageBox.Show(Library.CResource.GetResource("Message_LDAP_Connected_Ok", "", ""), Application.ProductName,
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As System.DirectoryServices.Protocols.LdapException
