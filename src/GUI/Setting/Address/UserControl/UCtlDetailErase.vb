@@ -195,7 +195,7 @@ Public Class UCtlDetailErase
             ' 枠の値が設定されていない場合、 または、枠の値が0の場合
             If _ValueFrame Is Nothing OrElse _
                     _ValueFrame.Length = 0 OrElse _
-                    CDbl(_ValueFrame) = 0 Then
+                    (IsNumeric(_ValueFrame) AndAlso CDbl(_ValueFrame) = 0) Then
                 ' An empty or zero frame width summarises as "0", the same text an all-zero side
                 ' setting gives.
                 Return "0"
