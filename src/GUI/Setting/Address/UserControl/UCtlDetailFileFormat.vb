@@ -42,7 +42,11 @@ Public Class UCtlDetailFileFormat
 	Public Sub GetData(ByRef _FileFormat As String, ByRef _OutputPageMode As String, ByRef _PageUnit As String)
 		_FileFormat = CStr(cmbData.SelectedValue)
 		_OutputPageMode = OutputPageMode
-		_OutputPageMode.Equals("AllPage")
+		If _OutputPageMode.Equals("PerPage") Then
+			_PageUnit = txtPageUnit_Asc.Text
+		Else
+			_PageUnit = myPageUnit
+		End If
 	End Sub
 
 	Public Sub InitCombo(ByVal _DataList As ArrayList)
