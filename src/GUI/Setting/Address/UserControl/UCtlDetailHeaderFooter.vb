@@ -17,8 +17,8 @@ Partial Public Class UCtlDetailHeaderFooter
 
 #Region " メンバー変数宣言 "
     ''' <summary>
-    ''' Only the dialog result updates this field. SetData fills the text box but leaves this field
-    ''' unchanged.
+    ''' SetData and the dialog result update this field. SetData also fills the text box with the
+    ''' same value.
     ''' </summary>
     Private mySelectRegHeaderFooterID As String          '選択されているHeaderFooterID
     Private mySelectRegHeaderFooterName As String        '選択されているHeaderFooter名
@@ -129,6 +129,7 @@ Partial Public Class UCtlDetailHeaderFooter
         txtRegestID.Text = _Value
 
         myOriginalID = _Value
+        mySelectRegHeaderFooterID = _Value
 
         ' The list must be rebuilt before SetControlEnabled runs, because the browse button's
         ' state depends on the item count. Setting Checked and Text above already raises
@@ -252,7 +253,8 @@ Partial Public Class UCtlDetailHeaderFooter
     ''' <remarks></remarks>
     ''' ===========================================================================
     Private Sub btnBrowze_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBrowze.Click
-        With New FSelectHeaderFooter(Me.ParentForm, myParameterInfo, myDeviceInfo, myRegHeaderFooterList, "TreeItem_BoxInfo")
+        Using dlg As New FSelectHeaderFooter(Me.ParentForm, myParameterInfo, myDeviceInfo, myRegHeaderFooterList, "TreeItem_BoxInfo")
+        With dlg
             .SelectedID = mySelectRegHeaderFooterID
             ' Only OK updates the selection. On Cancel the shown ID stays as it was.
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -262,6 +264,7 @@ Partial Public Class UCtlDetailHeaderFooter
                 Call DispData()
             End If
         End With
+        End Using
     End Sub
 
     ''' ===========================================================================
