@@ -17,6 +17,7 @@ Namespace GUI.Setting.Address.UserControl
         Private mySelectLanguage As String
         Private myDirectionCorrectionSetting As Boolean
         Private myOutlinePdf As Boolean
+        Private myIsPdf As Boolean = True
 #End Region
 
 #Region "クラスイベント定義"
@@ -119,9 +120,9 @@ Namespace GUI.Setting.Address.UserControl
             If _SearchablePdf = True Then
 
                 ret = CResource.GetResource("Enable", "", "") & "," & _
-                            Me.cmbLanguage.SelectedValue
+                            _SelectLanguage
 
-                If Me.chkdirection.Checked = True Then
+                If _DirectionCorrectionSetting = True Then
                     ret = ret & "," & CResource.GetResource("Enable", "", "") & ","
 
                 Else
@@ -194,7 +195,7 @@ Namespace GUI.Setting.Address.UserControl
         Public Sub SetSearchablepdPdfEnable()
             If Me.chkSearchablepdf.Checked = True Then
                 Me.cmbLanguage.Enabled = True
-                Me.chkdirection.Enabled = True
+                Me.chkdirection.Enabled = Me.myIsPdf
             Else
                 Me.cmbLanguage.Enabled = False
                 Me.chkdirection.Enabled = False
@@ -208,6 +209,7 @@ Namespace GUI.Setting.Address.UserControl
         Public Sub SetCtlSearchablepdfEnable(ByVal Enable As Boolean, ByVal IsPdf As Boolean)
             'サーチャブルPDFを有効にする
             Me.chkSearchablepdf.Enabled = Enable
+            Me.myIsPdf = IsPdf
 
             'チェックがはずれている場合
             '言語選択
