@@ -41,9 +41,13 @@ Public Class UCtlWebDav
             Me.txtPortNo.Text = .PortNo
         End With
 
-        ' A blank or all-space port falls back to 80 even when SSL is on.
+        ' A blank or all-space port falls back to 443 when SSL is on, otherwise to 80.
         If Trim(txtPortNo.Text) = "" Then
-            Me.txtPortNo.Text = DEF_WEBDAV_PORTNO
+            If Me.chkSsl_Acs.Checked Then
+                Me.txtPortNo.Text = DEF_WEBDAV_PORTNO_ON
+            Else
+                Me.txtPortNo.Text = DEF_WEBDAV_PORTNO
+            End If
         End If
     End Sub
 #End Region
