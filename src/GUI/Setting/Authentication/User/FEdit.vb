@@ -192,7 +192,7 @@ Partial Public Class FEdit
                             lblNecessary, ttpUserEdit)
 
         txtMailAddress.InitControl(DefAuth_AuthUserSetting.Address, _
-                            PsaInputText.ControlType.PASSWORD_BOX, _
+                            PsaInputText.ControlType.TEXT_BOX, _
                             lblNecessary, ttpUserEdit)
 
         'キー：グループ名
@@ -1694,6 +1694,7 @@ Partial Public Class FEdit
                 dispIcon()
             End If
         Finally
+            frm.Dispose()
             frm = Nothing
         End Try
     End Sub
