@@ -200,6 +200,10 @@ Public Class FList
             If Not defaultflg = -1 Then
                 .Items(defaultflg).Selected = True
                 myDefaultTemplate = defaultflg
+            Else
+                ' With no default row to lock on, OK stays disabled until a template is chosen,
+                ' so the control box returns and the dialog can still be closed.
+                Me.ControlBox = True
             End If
         End With
 
