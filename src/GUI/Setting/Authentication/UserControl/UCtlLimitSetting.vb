@@ -43,11 +43,11 @@ Public Class UCtlLimitSetting
         End Get
         Set(ByVal Value As Boolean)
             ' The handler is detached so that setting the value from code neither replaces the
-            ' limit with "1" nor raises CheckedChanged. It has no Handles clause, and this
-            ' AddHandler is the only place shown that attaches it, so clicks have no effect until
-            ' DoSetting has been set once.
+            ' limit with "1" nor raises CheckedChanged. It has no Handles clause, and it is attached
+            ' only here and in the mixed state of SetData, so clicks have no effect until one of
+            ' them has run.
             RemoveHandler chkSetting_Acs.CheckedChanged, AddressOf chkSetting_Acs_CheckedChanged
-            Me.chkSetting_Acs.Checked = Value
+            Me.chkSetting_Acs.CheckState = If(Value, CheckState.Checked, CheckState.Unchecked)
             Me.txtSettingLimitValue.Enabled = Value
             AddHandler chkSetting_Acs.CheckedChanged, AddressOf chkSetting_Acs_CheckedChanged
         End Set
@@ -101,7 +101,7 @@ Public Class UCtlLimitSetting
                 Me.LimitSettingValue = "1"
             End If
             '2012/02/01 add Start (Redmine#3481)
-            If CInt(Me.LimitSettingValue) = 0 Then
+            If Math.Round(CDbl(Me.LimitSettingValue)) = 0 Then
                 Me.LimitSettingValue = "1"
             End If
             '2012/02/01 add End (Redmine#3481)
@@ -127,9 +127,11 @@ Public Class UCtlLimitSetting
 
         'チェック状態をセット
         If objLimitBox.CheckState = CheckState.Indeterminate Then
-            ' In the mixed state, DoSetting is not touched, so the handler is not attached here
+            ' In the mixed state, DoSetting is not touched, so the handler is attached here
             ' and the fields are blanked and locked.
+            RemoveHandler chkSetting_Acs.CheckedChanged, AddressOf chkSetting_Acs_CheckedChanged
             Me.chkSetting_Acs.CheckState = CheckState.Indeterminate
+            AddHandler chkSetting_Acs.CheckedChanged, AddressOf chkSetting_Acs_CheckedChanged
             Me.LimitDefaultValue = "-"
             Me.lblLimitValue.TextAlign = ContentAlignment.MiddleCenter
             Me.LimitSettingValue = ""
