@@ -118,7 +118,7 @@ Public Class UCtlLimitSettingAll
             Me.chkClearCounter_Acs.CheckState = CheckState.Indeterminate
             ''１つのユーサの設定クリアは不定ではない場合
         Else
-            Me.chkClearCounter_Acs.Checked = blnClearCounter
+            Me.chkClearCounter_Acs.CheckState = If(blnClearCounter, CheckState.Checked, CheckState.Unchecked)
         End If
 
         ' When Equals is true, editing is forced on and the switch is hidden, so the rows are
@@ -182,7 +182,7 @@ Public Class UCtlLimitSettingAll
             Me.chkClearCounter_Acs.CheckState = CheckState.Indeterminate
             ''１つのユーサの設定クリアは不定ではない場合
         Else
-            Me.chkClearCounter_Acs.Checked = blnClearCounter
+            Me.chkClearCounter_Acs.CheckState = If(blnClearCounter, CheckState.Checked, CheckState.Unchecked)
         End If
         ''一括制限設定の場合チェックボックス制御
         If objLimitSetting.Equals Then
