@@ -44,7 +44,7 @@ Partial Public Class UCtlReferSetting
             '不定
             Me.chkReferLevelEnable_Acs.CheckState = CheckState.Indeterminate
         Else
-            Me.chkReferLevelEnable_Acs.Checked = objUserReferLicence.ReferLevelSetting.IsEnableReferLevel
+            Me.chkReferLevelEnable_Acs.CheckState = If(objUserReferLicence.ReferLevelSetting.IsEnableReferLevel, CheckState.Checked, CheckState.Unchecked)
         End If
         Me.cmbReferLevel.SelectedValue = objUserReferLicence.ReferLevelSetting.ReferLevel
         'オリジナルの値を保持
@@ -54,7 +54,7 @@ Partial Public Class UCtlReferSetting
             '不定
             Me.chkReferGroupEnable_Acs.CheckState = CheckState.Indeterminate
         Else
-            Me.chkReferGroupEnable_Acs.Checked = objUserReferLicence.ReferGroupSetting.IsEnableReferGroup
+            Me.chkReferGroupEnable_Acs.CheckState = If(objUserReferLicence.ReferGroupSetting.IsEnableReferGroup, CheckState.Checked, CheckState.Unchecked)
         End If
         Call BeginUpdate()
         With objUserReferLicence.ReferGroupSetting.ReferGroupList
@@ -69,11 +69,14 @@ Partial Public Class UCtlReferSetting
         Call EndUpdate()
     End Sub
     Private Sub BeginUpdate()
+        RemoveHandler clbReferGroup.ItemCheck, AddressOf Me.clbReferGroup_ItemCheck
         With Me.clbReferGroup
             .BeginUpdate()
             .Items.Clear()
             .EndUpdate()
         End With
+        Me.myItemIndex.Clear()
+        Me.myItemState.Clear()
     End Sub
     Private Sub EndUpdate()
         AddHandler clbReferGroup.ItemCheck, AddressOf Me.clbReferGroup_ItemCheck
