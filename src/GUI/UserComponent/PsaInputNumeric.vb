@@ -35,9 +35,13 @@ Public Class PsaInputNumeric
             Return Me.lblSupplement
         End Get
         Set(ByVal Value As Label)
-            ' Only the field is replaced. Controls still holds the label set up in
-            ' InitializeComponent, while SupplementText then reads and writes the new one.
-            Me.lblSupplement = Value
+            ' The previous label is taken out of Controls and the new one is shown in its
+            ' place, so SupplementText reads and writes the label that is displayed.
+            If Value IsNot Me.lblSupplement Then
+                Me.Controls.Remove(Me.lblSupplement)
+                Me.lblSupplement = Value
+                Me.Controls.Add(Value)
+            End If
         End Set
     End Property
     ''' <summary>
