@@ -429,9 +429,10 @@ Namespace Library
         End Function
 
         Private Sub ShowMessageBoxWarning()
-            Dim frmShowMsgBox As New FMsgBoxWithLog(myMessageBoxTitle, myMessage, myLogFileName)
-            ' The box is modal to myParent. The result is always OK, however the box is closed.
-            frmShowMsgBox.ShowDialog(myParent)
+            Using frmShowMsgBox As New FMsgBoxWithLog(myMessageBoxTitle, myMessage, myLogFileName)
+                ' The box is modal to myParent. The result is always OK, however the box is closed.
+                frmShowMsgBox.ShowDialog(myParent)
+            End Using
             myDialogResult = DialogResult.OK
         End Sub
 #End Region
