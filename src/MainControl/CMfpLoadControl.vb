@@ -270,8 +270,15 @@ Namespace MainControl
 
         End If
 
-      Catch ex As Exception
+      Catch ex As System.Threading.ThreadAbortException
+        ' A cancel aborts this thread; it shows no error box.
 
+      Catch ex As Exception
+        m_LoadResult = False
+        If m_Reload = False Then
+          Dim msg As Library.CMessageBox = New Library.CMessageBox(m_CtrPh10Plugin.MessageBoxTitle)
+          msg.ShowErrorMsg("Message_LoadError", "")
+        End If
 
       Finally
         ' This runs whether the load succeeded, failed or threw, and it forces a collection each
