@@ -253,6 +253,8 @@ Public Class CAbbr
             Select Case objAbbr.EditFlag
                 Case CEnumDefine.EEditFlag.Entried, CEnumDefine.EEditFlag.Add, CEnumDefine.EEditFlag.Edit
                     intEntryCount += 1
+                Case CEnumDefine.EEditFlag.Errors
+                    intErrorCount += 1
             End Select
         Next
         ' Example: 10 slots with 3 used gives intEmptyCount = 7.
