@@ -743,7 +743,7 @@ Public Class CAdmin
 
         End With
 
-        Validator = (objErrorCategoryList Is Nothing)
+        Validator = (objErrorCategoryList Is Nothing OrElse objErrorCategoryList.Count = 0)
 
     End Function
 
@@ -815,6 +815,8 @@ Public Class CAdmin
             End If
 
         End With
+
+        Return Not retResult
 
     End Function
 
@@ -961,6 +963,8 @@ Public Class CAdmin
             End If
 
         End With
+
+        Return Not retResult
 
     End Function
 
