@@ -1041,7 +1041,7 @@ Namespace Utility
                 End With
                 .EditFlag = objClipUserInfo.EditFlag
                 .ExecuteCounterClear = objClipUserInfo.ExecuteCounterClear
-                .UserAuthData = objClipUserInfo.UserAuthData
+                .UserAuthData = objClipUserInfo.Copy.UserAuthData
             End With
             Return objNewUserInfo
 
