@@ -150,6 +150,7 @@ Public Class FWizardMain
             RemoveHandler removePanel.OnNextEvent, AddressOf panel_onNext
             RemoveHandler removePanel.OnButtonEnableChanged, AddressOf panel_OnButtonEnableChanged
             Me.pnlClient_No.Controls.RemoveAt(0)
+            CType(removePanel, Control).Dispose()
         End If
 
         Me.pnlClient_No.Controls.Add(CType(panel, Control))
