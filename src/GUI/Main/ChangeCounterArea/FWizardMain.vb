@@ -78,7 +78,11 @@ Public Class FWizardMain
         Dim panel As Control = getPanel(index)
         CObj(panel).WizardSetting = m_WizardSetting
         lblTitle_No.Text = String.Format("{0} / {1}", index + 1, TOTAL_PAGE_COUNT)
-        If pnlClient_No.Controls.Count > 0 Then pnlClient_No.Controls.RemoveAt(0)
+        If pnlClient_No.Controls.Count > 0 Then
+            Dim oldPanel As Control = pnlClient_No.Controls(0)
+            pnlClient_No.Controls.RemoveAt(0)
+            oldPanel.Dispose()
+        End If
         panel.Dock = DockStyle.Fill
         pnlClient_No.Controls.Add(panel)
         m_CurrentPanel = panel
