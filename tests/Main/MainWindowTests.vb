@@ -168,6 +168,30 @@ Namespace Main
       End Sub
 
       <Fact>
+      Public Sub ThePrefixSuffixNodeShowsASuffixErrorBesideAnEditedPrefix()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = NewPrinter(objPlugin)
+         With objPrinter.Device.DeviceData.DeviceAdminSetting.DeviceDetailInfo
+            .SystemConnection.IsPrefixSuffix = True
+            .LoadingOption.Hdd.IsInstalled = True
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+
+         ' A prefix edited and a suffix in error, and the tree brought up to date as the panel does.
+         With DeviceOf(objView).DeviceData.DeviceAdminSetting.PermanentSetting.Scan
+            .PrefixSettingList(0).EditFlag = CEnumDefine.EEditFlag.Edit
+            .SuffixSettingList(1).EditFlag = CEnumDefine.EEditFlag.Error
+         End With
+         Dim objInfo As DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.CParameterInfo = CType(GetType(FDeviceView).GetField("m_ParameterInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objView), DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.CParameterInfo)
+         objInfo.UpdateTree(DeviceOf(objView), False, False)
+
+         Dim objTree As TreeView = CType(objView.Controls.Find("treFunc", True).Single(), TreeView)
+         Dim objNode As TreeNode = AllNodes(objTree.Nodes).Single(Function(n) CCtrPh10PluginTypes.FunctionTreeNodeType.AddressPrefixSuffixType.Equals(n.Tag))
+         Assert.Contains("(" & Library.CResource.GetResource("EditMode_Error", "", "") & ")", objNode.Text)
+      End Sub
+
+      <Fact>
       Public Sub AProhibitionLockChangedInItsPanelIsWrittenToThePrinter()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          NewPrinter(objPlugin)
