@@ -8,8 +8,8 @@ Namespace Address
    ''' <summary>
    ''' The Utility classes the address panels use, on a device built here: the speed dial check of
    ''' the edit dialog, the group combination rule of the group dialog, deleting a speed dial that a
-   ''' group holds, pasting copied speed dials into empty slots, and the speed-dial list's counts and
-   ''' status column.
+   ''' group holds, pasting copied speed dials into empty slots, the speed-dial list's counts and
+   ''' status column, and the binding side chosen for the automatic page copy.
    ''' </summary>
    Public Class AddressUtilityTests
 
@@ -136,6 +136,21 @@ Namespace Address
             Dim lstAbbr As ListView = CType(objPanel.Controls.Find("lstAbbr", True).Single(), ListView)
             Assert.Equal("Update", lstAbbr.Items(0).SubItems(0).Text)
             Assert.Equal("Delete", lstAbbr.Items(1).SubItems(0).Text)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub TheAutomaticPageCopyChoiceShownAsLeftGivesTheLeftBinding()
+         Dim objParam As New PluginGui.CParameterInfo(New DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo, "", Global.Tests.Define.DefinitionFilesTests.DataFolder(), "", New DRADEVIO.bt.psa.v4.DataObjectV511s.CDevice)
+         Using objForm As New Form, ctlPageCopy As New PluginGui.Setting.Address.UserControl.UCtlDetailPageCopy
+            objForm.Controls.Add(ctlPageCopy)
+            ctlPageCopy.InitControl(New ToolTip(), objParam)
+            objForm.Show()
+            CType(ctlPageCopy.Controls.Find("chkSetting_Acs", True).Single(), CheckBox).Checked = True
+            Dim cmbBind As ComboBox = CType(ctlPageCopy.Controls.Find("cmbBind", True).Single(), ComboBox)
+            cmbBind.SelectedIndex = cmbBind.FindStringExact(Library.CResource.GetResource("PageCopyBind_Left", "", ""))
+            Assert.Equal("True,Divide,LeftBind", ctlPageCopy.GetValue())
+            Assert.Equal(Library.CResource.GetResource("PageCopyBind_Left", "", ""), ctlPageCopy.GetText(""))
          End Using
       End Sub
 
