@@ -196,7 +196,8 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         Public Function GetText() As String
             ' Values are still shown when read-only if the spread-display flag is set.
             If Me.Enabled Or CConst.GetDoDispValueOnSpread(myDispSpread) Then
-                If txtItem.Enabled Then
+                If txtItem.Enabled OrElse (Not Me.Enabled AndAlso _
+                        (Not CConst.GetDoControlEnable(myDoEnableControl) OrElse chkData_Acs.Checked)) Then
                     ' Only the exact mask '*' is tested. A masked entry then shows the Function_On
                     ' resource text instead of its content.
                     If txtItem.PasswordChar = "*"c Then
