@@ -110,5 +110,18 @@ Namespace Gui
          End Using
       End Sub
 
+      <Fact>
+      Public Sub AReadOnlyEncryptionSettingListsItsPort()
+         Using frm As New Form(), ctl As New UCtlAdminStartTLS()
+            frm.Controls.Add(ctl)
+            frm.Show()
+            ctl.InitControl(New CDefineItem(), PsaInputText.ControlType.PortNumber, ItemList("StartTls", "UserSslTsl"), New ToolTip(), ParameterInfo(),
+                            "On", "Off", "Mode", "Port", CConst.DoControlEnable.Yes, CConst.IsReadOnly.Yes)
+            ctl.SetData(True, "UserSslTsl", "465")
+            Assert.Equal("True,UserSslTsl,465", ctl.GetValue())
+            Assert.Equal("On, Mode=UserSslTsl text, Port=465", ctl.GetText())
+         End Using
+      End Sub
+
    End Class
 End Namespace
