@@ -6,6 +6,7 @@ Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.UserCo
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.UserComponent
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Library
 Imports DefMailSend = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.MailSend
+Imports DefLdap = DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.DeviceInfoDetail.Parameter.Ldap
 Imports ComboItem = DRADEVIO.bt.psa.v2.Library.Combo.CComboBoxListItem
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 
@@ -122,6 +123,26 @@ Namespace Gui
             Assert.Equal("On, Mode=UserSslTsl text, Port=465", ctl.GetText())
          End Using
       End Sub
+
+      <Fact>
+      Public Sub AnLdapServerLoadedAfterAnotherKeepsItsOwnEmptyDomain()
+         Using frm As New Form(), ctl As New UCtlAdminLdapAuthSetting()
+            frm.Controls.Add(ctl)
+            frm.Show()
+            ctl.InitControl(New DefLdap.CServer(), ItemList("Anonymous", "Simple", "ActiveDirectory"), ParameterInfo(), New ToolTip())
+            ctl.SetData(LdapServer("admin", "corp.example"))
+            ctl.SetData(LdapServer("guest", ""))
+            Dim result As CLdapServer = LdapServer("", "")
+            ctl.GetData(result)
+            Assert.Equal({"ActiveDirectory", "guest", ""}, {result.AuthenticationMethod, result.AuthenticationUserList(0).User, result.AuthenticationUserList(0).DomainName})
+         End Using
+      End Sub
+
+      Private Shared Function LdapServer(user As String, domain As String) As CLdapServer
+         Dim server As New CLdapServer With {.AuthenticationMethod = "ActiveDirectory"}
+         server.AuthenticationUserList.Add(New CAuthenticationUser With {.User = user, .DomainName = domain})
+         Return server
+      End Function
 
    End Class
 End Namespace
