@@ -214,6 +214,10 @@ Public Class FList
             If (iDefaultTemplate <> -1) Then
                 .Items.Item(iDefaultTemplate).Selected = True
                 myDefaultTemplate = iDefaultTemplate
+            Else
+                ' With no default row to lock on, OK stays disabled until a template is chosen,
+                ' so the control box returns and the dialog can still be closed.
+                Me.ControlBox = True
             End If
         End With
 
