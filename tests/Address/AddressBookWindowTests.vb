@@ -237,6 +237,30 @@ Namespace Address
       End Sub
 
       <Fact>
+      Public Sub AWebDavSpeedDialWithSslOnAndNoPortIsSavedWithTheSslPort()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         With objPrinter.Device.DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo
+            .SendMode = "WebDav"
+            .WebDavMode.Address = "dav.example.com"
+            .WebDavMode.Folder = "scans"
+            .WebDavMode.IsSsl = True
+            .WebDavMode.PortNo = ""
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("443", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo.WebDavMode.PortNo)
+      End Sub
+
+      <Fact>
       Public Sub AGroupReadFromThePrinterIsDeletedAndWritten()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          PrinterWithEntries(objPlugin)
