@@ -421,6 +421,31 @@ Namespace Address
       End Sub
 
       <Fact>
+      Public Sub APageCountTypedInAProgramKeysScanSettingIsSaved()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithEntries(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstProgram As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressProgramType, "lstProgram")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnScanSetting_AcsD"))
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FScanSetting" Then Return False
+                              CType(f.Controls.Find("rdoEntryOn_Acs", True).Single(), RadioButton).Checked = True
+                              Dim ctlFileFormat As Control = f.Controls.Find("ctlFileFormat", True).Single()
+                              CType(ctlFileFormat.Controls.Find("rdoSingle_Acs", True).Single(), RadioButton).Checked = True
+                              ctlFileFormat.Controls.Find("txtPageUnit_Asc", True).Single().Text = "5"
+                              Return Press(f, "FScanSetting", "btnOK")
+                           End Function)
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstProgram, 0)
+            Click(lstProgram, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("5", DeviceOf(objView).DeviceData.Address.ProgramKeyCollection(0).ScanConfiguration.PageUnit)
+      End Sub
+
+      <Fact>
       Public Sub EditingSeveralProgramKeysSetsOneReferGroupOnEach()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          PrinterWithEntries(objPlugin)
