@@ -60,11 +60,14 @@ Public Class UCtlCheckList
     '	戻値 ：	無し
     '----------------------------------------------------------------------
     Public Sub BeginUpdate()
+        RemoveHandler clbList.ItemCheck, AddressOf clbList_ItemCheck
         With clbList
             .BeginUpdate()
             .Items.Clear()
             .EndUpdate()
         End With
+        Me.myItemIndex.Clear()
+        Me.myItemState.Clear()
 
     End Sub
 
@@ -89,8 +92,8 @@ Public Class UCtlCheckList
         ' in clbList because both grow by one per call; for example, the third call gets index 2.
         intIndex = myItemState.Count
 
-        ' Hashtable.Add throws on a repeated key, so each strItem can be added only once per
-        ' control instance.
+        ' Hashtable.Add throws on a repeated key, so each strItem can be added only once after
+        ' BeginUpdate.
         Me.myItemIndex.Add(intIndex, strItem)
 
         '値の設定状態を反映部門設定状態がグレーの場合はグレーで出力
