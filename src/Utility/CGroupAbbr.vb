@@ -39,7 +39,7 @@ Namespace Utility
 
 		''' <summary>
 		''' The registered groups (IsEntry, as the list shows them: read from the device, added or
-		''' edited) count as entries, every other slot as empty. intErrorCount is always left at 0.
+		''' edited) count as entries, every other slot as empty; those in error also count in intErrorCount.
 		''' Example: 10 groups with 6 registered give 6 entries and 4 empty.
 		''' </summary>
 		Public Shared Sub DataCount(ByVal objGroupAbbrCollection As DRADEVIO.bt.psa.v4.DataObjectV511s.Device.Address.CGroupAbbrCollection, ByRef intEntryCount As Integer, ByRef intEmptyCount As Integer, ByRef intErrorCount As Integer)
@@ -52,6 +52,9 @@ Namespace Utility
 			For Each objGroupAbbr In objGroupAbbrCollection
 				If objGroupAbbr.IsEntry Then
 					intEntryCount = intEntryCount + 1
+				End If
+				If objGroupAbbr.IsError Then
+					intErrorCount = intErrorCount + 1
 				End If
 			Next
 
