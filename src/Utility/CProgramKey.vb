@@ -183,6 +183,9 @@ Public Class CProgramKey
             If objProgramKey.IsEntry Then
                 intEntryCount += 1
             End If
+            If objProgramKey.IsError Then
+                intErrorCount += 1
+            End If
         Next
 
         intEmptyCount = objProgramKeyCollection.Count - intEntryCount
