@@ -61,5 +61,31 @@ Namespace Define
          Assert.True(Validater.Executes(objBonjour))
       End Sub
 
+      <Theory>
+      <InlineData(":::1")>
+      <InlineData("-1")>
+      Public Sub AMalformedWebDavProxyAddressIsAnError(ByVal strAddress As String)
+         Validater.InitDevicePermanentSetting_WebDav()
+         Dim objWebDav As New DevNetwork.CWebDavSetting
+         objWebDav.Proxy.ServerAddress = "192.168.0.1"
+         Validater.Executes(objWebDav)
+         Assert.DoesNotContain(WEBDAV.Proxy_ServerAddress, Validater.ErrorLists.Cast(Of ErrorListItem)().Select(Function(e) e.ErrorItem_WEBDAV))
+
+         objWebDav.Proxy.ServerAddress = strAddress
+         Assert.False(Validater.Executes(objWebDav))
+         Assert.Contains(WEBDAV.Proxy_ServerAddress, Validater.ErrorLists.Cast(Of ErrorListItem)().Select(Function(e) e.ErrorItem_WEBDAV))
+      End Sub
+
+      <Fact>
+      Public Sub AnIpsecPeerAddressStartingWithThreeColonsIsAnError()
+         Validater.InitDevicePermanentSetting_TcpipGeneral()
+         Dim objPfs As New DevNetwork.Parameter.CPfsInfo With {.Index = "1", .Entry = "True", .Address = "fe80::1", .PreSharedKey = "key1", .CapsuleMode = "Tunnel"}
+         Assert.True(Validater.Execute(objPfs))
+
+         objPfs.Address = ":::1"
+         Assert.False(Validater.Execute(objPfs))
+         Assert.Equal(ERR_STATUS.FormatPattern, Validater.ErrorStatus)
+      End Sub
+
    End Class
 End Namespace
