@@ -62,6 +62,7 @@ Partial Public Class FDeviceView
 
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
+            If currentUser.AuthUserSetting.UserName Is Nothing Then Continue For
 
             If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL OrElse _
                     currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE OrElse _
@@ -266,6 +267,7 @@ Partial Public Class FDeviceView
 
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
+            If currentUser.AuthUserSetting.UserName Is Nothing Then Continue For
             If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
@@ -377,6 +379,7 @@ Partial Public Class FDeviceView
 
         Dim myCardUserList As New Hashtable()
         For Each currentUser As Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
+            If currentUser.AuthUserSetting.UserName Is Nothing Then Continue For
             If currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NORMAL _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.CHANGE _
             OrElse currentUser.EditFlag = Device.Common.CEnumDefine.EEditFlag.NoChange Then
