@@ -254,6 +254,7 @@ Namespace GUI.Main
             ' keyed by user name, so when two users share a name, the later user's card data is
             ' the one sent.
             For Each item As VIEWDATA.Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
+                If item.AuthUserSetting.UserName Is Nothing Then Continue For
                 If item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.NORMAL _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Modify _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Disuse _
