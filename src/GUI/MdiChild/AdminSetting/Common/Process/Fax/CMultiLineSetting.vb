@@ -325,6 +325,8 @@ Public Class CMultiLineSetting
                             objDefine.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_3
                         Case FaxMarketAreaType.USA
                             objDefine.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_2
+                        Case Else
+                            objDefine.CircuitParameter.NumberOfReceive.Max = DEF_NUMBEROFRECIVE_15
                     End Select
                 End If
                 Return objDefine.CircuitParameter.NumberOfReceive
