@@ -136,6 +136,23 @@ Namespace Files
          Assert.Equal("", User("alice").UserAuthData.AuthData)
       End Sub
 
+      ''' <summary>A user that the list holds with no name is left out of each card import, which goes on for the others.</summary>
+      <Theory>
+      <InlineData("mnuFileImportFromICCardFile", "0123456789ABCDEF", "0123456789ABCDEF")>
+      <InlineData("mnuFileImportFromH10301File", "18" & vbTab & "4660", "0000000002242469")>
+      <InlineData("mnuFileImportFromH10302File", vbTab & "123456789", "000000100EB79A2A")>
+      <InlineData("mnuFileImportFromH10304File", "1234" & vbTab & "56789", "000000104D21BBAA")>
+      Public Sub ACardFileGivesTheNamedUserItsCardBesideAUserWithNoName(ByVal strMenu As String, ByVal strCard As String, ByVal strAuthData As String)
+         Dim objNoName As New DevUserAuth.CUserInfo With {.EditFlag = DevEditFlag.REFER}
+         objNoName.AuthUserSetting.UserName = Nothing
+         DeviceOf(myView).DeviceData.Authentication.UserCollection.Add(objNoName)
+
+         ImportFile(strMenu, "bob" & vbTab & strCard)
+
+         Assert.Equal(strAuthData, User("bob").UserAuthData.AuthData)
+         Assert.Equal("", objNoName.UserAuthData.AuthData)
+      End Sub
+
       <Fact>
       Public Sub CardsReadOneAfterAnotherGoToTheirUsers()
          ReadCards("bob", "FEDCBA9876543210")
