@@ -22,6 +22,7 @@ Namespace Files
       Private ReadOnly myDevice As New CDevice
       Private ReadOnly myView As PluginGui.Main.FDeviceView
       Private ReadOnly myAccess As CFileAccess
+      Private ReadOnly myPlugin As CCtrPh10Plugin
 
       Public Sub New()
          Global.Tests.Define.DefinitionFilesTests.InitDefinitions()
@@ -46,11 +47,11 @@ Namespace Files
             .TrackCollection.Add(objSales)
          End With
          ' The host's templates, applied to the new entries without asking.
-         Dim objPlugin As New CCtrPh10Plugin
-         objPlugin.Template = New CTemplate With {.UserTemplateAutoApply = True, .TrackTemplateAutoApply = True}
-         objPlugin.Template.UserTemplateList.Add(New CUserSettingTemplate With {.TemplateName = "User", .IsDefault = True})
-         objPlugin.Template.TrackTemplateList.Add(New CTrackSettingTemplate With {.TemplateName = "Track", .IsDefault = True})
-         myView = New PluginGui.Main.FDeviceView(objPlugin)
+         myPlugin = New CCtrPh10Plugin
+         myPlugin.Template = New CTemplate With {.UserTemplateAutoApply = True, .TrackTemplateAutoApply = True}
+         myPlugin.Template.UserTemplateList.Add(New CUserSettingTemplate With {.TemplateName = "User", .IsDefault = True})
+         myPlugin.Template.TrackTemplateList.Add(New CTrackSettingTemplate With {.TemplateName = "Track", .IsDefault = True})
+         myView = New PluginGui.Main.FDeviceView(myPlugin)
          Dim objParam As New PluginGui.CParameterInfo(New CDeviceManagementInfo, "Title", "", "", myDevice)
          objParam.FDeviceView = myView
          myAccess = New CFileAccess(myView, objParam, DateTime.Now.ToString())
@@ -102,6 +103,26 @@ Namespace Files
             Assert.Equal("carol@example.com", .Item(2).AuthUserSetting.Address)
             Assert.Equal(CEnumDefine.EEditFlag.NORMAL, .Item(2).EditFlag)
          End With
+      End Sub
+
+      <Fact>
+      Public Sub TheFilesUsersJoinTheListWhenTheTemplateListIsClosed()
+         ' The host has no user template and leaves the choice to the user, who closes the list.
+         myPlugin.Template = New CTemplate With {.UserTemplateAutoApply = False}
+         File.WriteAllLines(myFile, {"Name" & vbTab & "Password", "bob" & vbTab & "pw-bob"})
+         Using objAnswers As New DialogAnswers
+            objAnswers.FileName(myFile)
+            objAnswers.Act(Function(objForm As Form)
+                              If objForm.GetType().Name <> "FList" Then Return False
+                              objForm.BeginInvoke(New MethodInvoker(AddressOf objForm.Close))
+                              Return True
+                           End Function)
+            Assert.Equal("", myAccess.LoadUserFromFile(myDevice))
+            Assert.True(objAnswers.AllAnswered)
+         End Using
+
+         Assert.Equal(New String() {"alice", "bob"}, UserNames())
+         Assert.Equal("pw-bob", myDevice.DeviceData.Authentication.UserCollection(1).AuthUserSetting.Password)
       End Sub
 
       <Fact>
