@@ -32,7 +32,6 @@ Public Class FMsgBoxWithLog
         Me.m_LogFilePath = sFilePath
         Me.lnkLog.Text = CResource.GetResource("DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.Common.FMsgBoxWithLog.LinkShowlog", "", "")
         '2015/10/13 add start CItemman V5.1.1 Single Thread
-        '2015/10/15 add start 修正指示書No.100
         If Me.Width < Me.lblMsg.Location.X + Me.lblMsg.Size.Width Then
             ' Widen so the label's right edge plus a 5-pixel margin fits, e.g. X 52 + width 852 +
             ' 5 = 909.
@@ -48,7 +47,6 @@ Public Class FMsgBoxWithLog
             Me.btnOK.Location = New System.Drawing.Point(Me.btnOK.Location.X, Me.lblMsg.Location.Y + Me.lblMsg.Size.Height + 5)
             Me.Height += iAdjustHeight
         End If
-        '2015/10/15 add end 修正指示書No.100
         'Message of 4 lines or more fixes, no exception also the display screen error message
         Me.Size = New System.Drawing.Size(Me.Size.Width, Me.Size.Height + lnkLog.Size.Height * 2)
         ' The link sits one link-height below the label; this and the next move use the two
@@ -85,7 +83,6 @@ Public Class FMsgBoxWithLog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    'No. 20 Modify Start
     Private Sub lnkLog_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLog.LinkClicked
         Dim FilePath As String
         If Me.m_LogFilePath Is Nothing Then
@@ -103,7 +100,6 @@ Public Class FMsgBoxWithLog
             objMsg.ShowConfirmMsg("Error_MissingLogFile", System.Windows.Forms.MessageBoxButtons.OK, "")
         End If
     End Sub
-    'No. 20 Modify End
 
 End Class
 End Namespace

@@ -375,7 +375,7 @@ Namespace GUI.Main
 
             nodeLevel_2 = AddNode(nodeLevel_1, 56, 58)
 
-            '-- 2013.02.28 ADD Case No.2109 スマートコネクト対応
+            '-- スマートコネクト対応
             nodeLevel_2 = AddNode(nodeLevel_1, 57, 60)
             nodeLevel_3 = AddNode(nodeLevel_2, 58, 61)
 

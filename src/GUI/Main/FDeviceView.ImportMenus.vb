@@ -50,15 +50,11 @@ Partial Public Class FDeviceView
             ' is then given the new copy, not the one the wizard started from.
             m_DeviceManagementInfo = oChangeCounterArea.ResultManagementInfo.Copy
             m_CtrPh10Plugin.NotifyLastAccessDate(m_DeviceManagementInfo)
-            'Issue-No.M-012 2016/09/28 deleted usercontrol properties begin ------------------------------------------------
             Dim oTrackListColumn As CListView.CListColumnCollection = m_ParameterInfo.TrackListColumn
             Dim oUserListColumn As CListView.CListColumnCollection = m_ParameterInfo.UserListColumn
-            'Issue-No.M-012 2016/09/28 deleted usercontrol properties end --------------------------------------------------
             Call m_ParameterInfo.CreateListColumn(m_DeviceInfo)
-            'Issue-No.M-012 2016/09/28 deleted usercontrol properties begin ------------------------------------------------
             m_ParameterInfo.TrackListColumn = oTrackListColumn
             m_ParameterInfo.UserListColumn = oUserListColumn
-            'Issue-No.M-012 2016/09/28 deleted usercontrol properties end --------------------------------------------------
             m_ParameterInfo.SetEnabledWriteButton(False)
             ' Only the authentication and device-info branches are redrawn, because those are the
             ' ones the wizard changes in every case.
@@ -116,9 +112,7 @@ Partial Public Class FDeviceView
             ' Convert.ToInt32 throws on a non-numeric part, and New DateTime throws on an
             ' out-of-range month or day such as "13" or "31" in April. Neither is caught here.
             DefaultDate = New DateTime(Convert.ToInt32(oCommonTime.Year), Convert.ToInt32(oCommonTime.Month), Convert.ToInt32(oCommonTime.Day))
-            'Issue No.188 2009.01.19 Mod Start -------------------------------------------------------------------------------------
             StrDate = DefaultDate.ToString
-            'Issue No.188 2009.01.19 Mod End ---------------------------------------------------------------------------------------
         End If
         oCommonTime = Nothing
         ' dev starts as Nothing and is only read on success, so a True result must come with dev
@@ -134,7 +128,6 @@ Partial Public Class FDeviceView
             CFileImport.MarkAddress(dev.DeviceData.Address, m_DeviceInfo.DeviceDataB02.Address)
             m_DeviceInfo.DeviceData.Address = dev.DeviceData.Address
 
-            'Issue No.392 2009/07/28 START -------------------------------------------------------------------------------------
             m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList = dev.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Copy()
             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList = dev.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Copy()
             m_DeviceInfo.DeviceDataB01.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList = dev.DeviceDataB01.DeviceAdminSetting.PermanentSetting.Scan.SubjectSettingList.Copy()
@@ -147,7 +140,6 @@ Partial Public Class FDeviceView
             m_DeviceInfo.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList = dev.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Copy
             m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList = dev.DeviceData.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Copy()
             m_DeviceInfo.DeviceDataB01.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList = dev.DeviceDataB01.DeviceAdminSetting.PermanentSetting.Scan.PrefixSettingList.Copy
-            'Issue No.392 2009/07/28 END ---------------------------------------------------------------------------------------
             View = GetTargetView(CCtrPh10PluginTypes.FunctionTreeNodeType.AddressSpeedDialType)
             If Not View Is Nothing Then
                 AbstractMfpView.ListViewAbbr(View, False)
@@ -198,28 +190,22 @@ Partial Public Class FDeviceView
     ''' validators serve both the address and admin groups.
     ''' </summary>
     Private Sub initDefines()
-        'Issue-No.858 2010/03/03 Add Start ----------------------------------------------------
         If DoAuthSetting() Then
             Call Validater.InitAuth_AuthSetting()
             Call Validater.InitAuth_AuthSettingServerInfo()
-            'Issue-No.856 2010/03/03 Add Begin ----------------------------------------------
             Call Validater.InitAuth_TrackSetting()
             Call Validater.InitAuth_TrackCounter()
-            'Issue-No.856 2010/03/03 Add End ----------------------------------------------
             Call Validater.InitAuth_AuthUserSetting()
             Call Validater.InitAuth_AuthCounter()
-            'Issue-No.858 2010/03/03 Add End ------------------------------------------------------
         End If
 
-        'Issue-No.858 2010/03/03 Add Start ------------------------------------------------------------------
         If DoAbbrSetting() Then
             ' The prefix/suffix flag is read from DeviceData, so that buffer must be filled before
             ' this runs.
-            Call Validater.InitAddress_Abbr(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix)  'Issue-No.739 add
+            Call Validater.InitAddress_Abbr(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix)
             Call Validater.InitAddress_GroupAbbr()
-            Call Validater.InitAddress_ProgramKey(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix)   'Issue-No.739 add
+            Call Validater.InitAddress_ProgramKey(m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix)
             Call Validater.InitAddress_PageNameList()
-            'Issue-No.858 2010/03/03 Add End --------------------------------------------------------------------
         End If
 
         ' Or evaluates both DoAbbrSetting and DoAdminSetting, and either one being True sets up
@@ -250,7 +236,6 @@ Partial Public Class FDeviceView
             Call Validater.InitDevicePermanentSetting_WeeklyTimer()
             Call Validater.InitDevicePermanentSetting_WindowsNetwork()
             Call Validater.InitDevicePermanentSetting_WorkingDayInf()
-            'Issue No.18 2008.6.10 add start --------------------------'
             Call Validater.InitDevicePermanentSetting_NetworkFax()
             Call Validater.InitDevicePermanentSetting_SMime()
             Call Validater.InitDevicePermanentSetting_ReferLicence()
@@ -258,7 +243,6 @@ Partial Public Class FDeviceView
             Call Validater.InitDevicePermanentSetting_WebDav()
             Call Validater.InitDevicePermanentSetting_WebDavServerSetting()
             Call Validater.InitDevicePermanentSetting_WebService()
-            'Issue No.18 2008.6.10 add end ----------------------------'
         End If
 
     End Sub
@@ -292,7 +276,7 @@ Partial Public Class FDeviceView
     Private Sub mnuFileImportFromDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileImportFromDevice.Click
         ' An empty StrError means success, "Message_CancelDataLoad" means the user cancelled, and
         ' any other value is a message key to show.
-        Dim StrError As String = ""    'Issue-No.427 2009/09/13 Add
+        Dim StrError As String = ""
         Dim deviceAccess As CDeviceAccess = New CDeviceAccess(Me, m_ParameterInfo)
         ' The view is captured before the load, because the row focus is restored on this same
         ' view after the list is rebuilt.
@@ -343,9 +327,8 @@ Partial Public Class FDeviceView
 
     Private Sub mnuFileImportFromFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileImportFromFile.Click
 
-        Dim StrError As String = ""    'Issue-No.427 2009/09/13 Add
+        Dim StrError As String = ""
 
-        'Issue No.188 2009.01.19 Add Strat ---------------------------------------'
         Dim StrDate As String = ""
         Dim DefaultDate As DateTime
         ' This is the same date rule as the full address import: the device date when a year is
@@ -360,19 +343,16 @@ Partial Public Class FDeviceView
             StrDate = DefaultDate.ToString
         End If
         oCommonTime = Nothing
-        'Issue No.188 2009.01.19 Add End ----------------------------------------'
 
         Dim deviceAccess As CFileAccess = New CFileAccess(Me, m_ParameterInfo, StrDate)
         Dim currentView As AbstractMfpView = GetTargetView()
 
         Select Case SelectedFunction()
             Case CCtrPh10PluginTypes.FunctionTreeNodeType.AuthAccountType
-                'Issue No.22 2008.7.9 Mod Start --------------------'
                 StrError = deviceAccess.LoadTrackFromFile(m_DeviceInfo)
                 If StrError = "" Then
                     Call AbstractMfpView.ListViewTrack(GetTargetView())
                 End If
-                'Issue No.22 2008.7.9 Mod End ----------------------'
             Case CCtrPh10PluginTypes.FunctionTreeNodeType.AuthUserType
                 StrError = deviceAccess.LoadUserFromFile(m_DeviceInfo)
                 If StrError = "" Then
@@ -412,7 +392,6 @@ Partial Public Class FDeviceView
 
         Dim StrError As String = ""
 
-        'Issue No.188 2009.01.19 Add Strat ---------------------------------------'
         Dim StrDate As String = ""
         Dim DefaultDate As DateTime
         ' This is the same date rule as the file import: the device date when a year is set, and
@@ -427,7 +406,6 @@ Partial Public Class FDeviceView
             StrDate = DefaultDate.ToString
         End If
         oCommonTime = Nothing
-        'Issue No.188 2009.01.19 Add End ----------------------------------------'
 
         Dim deviceAccess As CFileAccess = New CFileAccess(Me, m_ParameterInfo, StrDate)
         Dim currentView As AbstractMfpView = GetTargetView()

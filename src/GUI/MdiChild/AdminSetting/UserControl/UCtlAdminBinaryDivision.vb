@@ -115,9 +115,7 @@ Public Class UCtlAdminBinaryDivision
                     ' reads "message, name=text" followed by the unit, and the "name=" part is
                     ' left out when there is no item name.
                     If Not txtItem.Text = "" Then
-                        '(2008/11/06) .net変換修正No.978 -Start-
                         retValue = retValue + ", "
-                        '(2008/11/06) .net変換修正No.978 -End-
                         If Not myItemName = "" Then
                             retValue = retValue & myItemName & "="
                         End If
@@ -138,7 +136,6 @@ Public Class UCtlAdminBinaryDivision
         End If
     End Function
 
-    '(2008/11/21) 仕様変更No.129 -Start-
     '******************************************************************************
     '	機能   : 一覧画面に格納している値を作成する関数
     '	引数   : ARG1 - チェック状態
@@ -174,7 +171,6 @@ Public Class UCtlAdminBinaryDivision
             Return CreateValueList(myInitCheck, myInitValue)
         End If
     End Function
-    '(2008/11/21) 仕様変更No.129 -End-
 
     ''' <summary>
     ''' コントロールの有効設定処理

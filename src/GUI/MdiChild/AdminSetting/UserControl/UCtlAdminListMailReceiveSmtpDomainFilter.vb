@@ -24,7 +24,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' <summary>
         ''' Number of slots in DomainInfoList, refreshed by GetDataCount.
         ''' </summary>
-        Private myDataCount As Integer              ' 2010.04.17 add 不具合No.66,67,68対応
+        Private myDataCount As Integer
         Private myDispSpread As Common.CConst.DoDispValueOnSpread
         Private myMailReceiveSmtpDomain As CMailReceiveSmtpDomain
         ''' <summary>
@@ -174,13 +174,12 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             SetButtonsEnabled()
 
             ' The count must be refreshed before DispCounter formats it.
-            GetDataCount() 'add start 不具合No.66,67,68対応
-            DispCounter()  'add end
+            GetDataCount()
+            DispCounter()
 
             ' 通常のカーソルに戻す
             Me.Cursor = Cursors.Default
         End Sub
-        'add start 不具合No.66,67,68対応
         Private Sub DispCounter()
             ' カウンタ表示
             Me.lblCount.Text = String.Format(myDispCounterResource, myDataCount.ToString, 50.ToString())
@@ -198,7 +197,6 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             End If
 
         End Sub
-        'add end
 
         '**************************************************************
         '* Name:     SetButtonsEnabled

@@ -66,14 +66,12 @@ Partial Public Class FSingleEdit
             myOriginalAbbr = Value
         End Set
     End Property
-    '追加 No51 : 20141028 Start--------
     Public WriteOnly Property IsSSLOn As Boolean
         Set(ByVal value As Boolean)
             myIsSSLOn = value
         End Set
     End Property
 
-    '追加 No51 : 20141028 End----------
 
 #End Region
 

@@ -56,7 +56,6 @@ Partial Public Class UCtlIfax
         End With
 
         'インターネットファクス設定のチェックボックス個別設定
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 start
         With objCapability
 
             '圧縮形式
@@ -90,7 +89,6 @@ Partial Public Class UCtlIfax
             Call controlEnabled(True)
 
         End With
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 end
 
 
         Return
@@ -128,7 +126,6 @@ Partial Public Class UCtlIfax
         End With
 
 
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 start
         With objCapability
 
             '有効/無効 チェックを外す
@@ -164,7 +161,6 @@ Partial Public Class UCtlIfax
             objResolution.IsResol200_200 = chkResolution_200_200.Checked
             objResolution.IsResol200_100 = chkResolution_200_100.Checked
         End With
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 end
 
 
         Return
@@ -189,7 +185,6 @@ Partial Public Class UCtlIfax
                                objLabelNecessary, _
                                objToolTip)
 
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 start
         'チェックボックス　個別設定
         CtrPh10Plugin.GUI.UserComponent.CCheckBox.InitControl( _
             chkCompressionMMR, objToolTip)
@@ -217,7 +212,6 @@ Partial Public Class UCtlIfax
             chkResolution_200_200, objToolTip)
         CtrPh10Plugin.GUI.UserComponent.CCheckBox.InitControl( _
             chkResolution_200_100, objToolTip)
-        'CIP#22337,21697 21697,22337 Iｆax設定を個別に行うよう修正 end
 
 
     End Sub

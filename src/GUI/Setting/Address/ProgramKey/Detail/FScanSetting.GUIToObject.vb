@@ -225,23 +225,19 @@ Partial Public Class FScanSetting
             Case CConst.TypeProgramKey.ctlOverLay_D_SetAdjustLR
                 result = ctlOverLay_D_SetAdjustLR.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_D_AmountAdjustLR
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_D_SetAdjustLR.GetValue <> CStr(False) Then
                     result = ctlOverLay_D_AmountAdjustLR.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Horizontal.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlOverLay_D_SetAdjustTB
                 result = ctlOverLay_D_SetAdjustTB.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_D_AmountAdjustTB
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_D_SetAdjustTB.GetValue <> CStr(False) Then
                     result = ctlOverLay_D_AmountAdjustTB.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.DateStamp.PositionAdjust.Vertical.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlOverLay_P
                 result = ctlOverLay_P.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_P_StartPage
@@ -261,30 +257,25 @@ Partial Public Class FScanSetting
             Case CConst.TypeProgramKey.ctlOverLay_P_SetAdjustLR
                 result = ctlOverLay_P_SetAdjustLR.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_P_AmountAdjustLR
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_P_SetAdjustLR.GetValue <> CStr(False) Then
                     result = ctlOverLay_P_AmountAdjustLR.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Horizontal.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlOverLay_P_SetAdjustTB
                 result = ctlOverLay_P_SetAdjustTB.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_P_AmountAdjustTB
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_P_SetAdjustTB.GetValue <> CStr(False) Then
                     result = ctlOverLay_P_AmountAdjustTB.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.PageStamp.PositionAdjust.Vertical.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlOverLay_S
                 result = ctlOverLay_S.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_S_TypeSelect
                 result = ctlOverLay_S_TypeSelect.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_S_StampTypeUser
                 result = ctlOverLay_S_StampTypeUser.GetValue
-                ' 2012/06/21 対応No.71 No.104(点数) 2011年度
                 If result = Nothing Then
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.Stamp.DownloadFileID
                 End If
@@ -301,23 +292,19 @@ Partial Public Class FScanSetting
             Case CConst.TypeProgramKey.ctlOverLay_S_SetAdjustLR
                 result = ctlOverLay_S_SetAdjustLR.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_S_AmountAdjustLR
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_S_SetAdjustLR.GetValue <> CStr(False) Then
                     result = ctlOverLay_S_AmountAdjustLR.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Horizontal.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlOverLay_S_SetAdjustTB
                 result = ctlOverLay_S_SetAdjustTB.GetValue
             Case CConst.TypeProgramKey.ctlOverLay_S_AmountAdjustTB
-                ' 2012/06/21 対応No.71 No.104(開始) 2011年度
                 If ctlOverLay_S_SetAdjustTB.GetValue <> CStr(False) Then
                     result = ctlOverLay_S_AmountAdjustTB.GetValue
                 Else
                     result = myOriginalProgramKey.PrintConfiguration.TextPrintInfo.Stamp.PositionAdjust.Vertical.Value
                 End If
-                ' 2012/06/21 対応No.71 No.104(終了) 2011年度
             Case CConst.TypeProgramKey.ctlHeaderFooter
                 result = ctlHeaderFooter.GetValue
             Case CConst.TypeProgramKey.ctlSharpNess
