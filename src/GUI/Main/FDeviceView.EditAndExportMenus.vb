@@ -394,7 +394,7 @@ Namespace GUI.Main
                     Dim tempAddress As VIEWDATA.Device.CAddress = control.ResultDevice.DeviceData.Address.Copy
 #End Region
 #Region "Operation Level"
-                    Dim tmp03 As VIEWDATA.Device.AdminSetting.Permanent.COperationLevel = control.ResultDevice.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.Copy()
+                    Dim tempOperationLevel As VIEWDATA.Device.AdminSetting.Permanent.COperationLevel = control.ResultDevice.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.Copy()
 #End Region
 
 
@@ -431,9 +431,9 @@ Namespace GUI.Main
                         .DeviceDataB01.Address = tempAddress.Copy()
                         .DeviceDataB02.Address = tempAddress.Copy()
 
-                        .DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
-                        .DeviceDataB01.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
-                        .DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
+                        .DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
+                        .DeviceDataB01.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
+                        .DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
 
                         ' ReferLicenceSetting is carried over only when the restore reports that
                         ' it can be; otherwise the current value stays.

@@ -209,7 +209,7 @@ Public Class AuthRestoreProgressPanel
                         End If
                     Loop
                 End If
-                Dim x2 As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(x2)
+                Dim del As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(del)
                 Exit Sub
             End If
         End If
@@ -237,7 +237,7 @@ Public Class AuthRestoreProgressPanel
                 End Try
             End If
 
-            Dim x2 As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(x2)
+            Dim del As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(del)
 
             '終了報告が来ないときはプログレスの値を進める
         ElseIf (Me.ProgressBar1.Value < Me.ProgressBar1.Maximum) AndAlso (Me.ProgressBar1.Value < m_NextProgressValue) Then
