@@ -451,9 +451,7 @@ Namespace GUI.Main
          nodeLevel_0 = AddNode(Me.treFunc, 7, 31)
          nodeLevel_1 = AddNode(nodeLevel_0, 8, 32)
          nodeLevel_1 = AddNode(nodeLevel_0, 9, 33)
-         ' The item number comes from PROGRESS_VALUE, which is 10, so this is item 10, between 9
-         ' and 11. Changing that constant moves this node to another item.
-         nodeLevel_1 = AddNode(nodeLevel_0, PROGRESS_VALUE, 34)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_ProgramKeySetting, 34)
          nodeLevel_1 = AddNode(nodeLevel_0, 61, 64)
          nodeLevel_1 = AddNode(nodeLevel_0, 11, 35)
          nodeLevel_1 = AddNode(nodeLevel_0, 12, 36)
