@@ -264,14 +264,14 @@ Namespace GUI.Main
          ' The title is item 0's text plus the register name, e.g. "Device(REG1)". It is added
          ' straight to treFunc; objTreeView is not used.
          node = AddNode(Me.treFunc, _
-                            CType(m_ParameterInfo.FunctionStringArray(0), String) & _
-                            "(" & m_DeviceManagementInfo.RegisterName & ")", 0, 0)
+                            CType(m_ParameterInfo.FunctionStringArray(CParameterInfo.TreeItem_DeviceInfo), String) & _
+                            "(" & m_DeviceManagementInfo.RegisterName & ")", CParameterInfo.TreeItem_DeviceInfo, 0)
          With node
             Dim nodeConfirm As System.Windows.Forms.TreeNode = Nothing
             ' The confirmation child is item 1, with image 1.
-            nodeConfirm = AddNode(node, 1, 1)
-            nodeConfirm = AddNode(node, 2, 1)
-            nodeConfirm = AddNode(node, 3, 1)
+            nodeConfirm = AddNode(node, CParameterInfo.TreeItem_SystemInfo, 1)
+            nodeConfirm = AddNode(node, CParameterInfo.TreeItem_InOutputDevice_Setting, 1)
+            nodeConfirm = AddNode(node, CParameterInfo.TreeItem_CounterInfo, 1)
          End With
 
          Return node
@@ -288,108 +288,108 @@ Namespace GUI.Main
 
          ' In AddNode calls, the second argument is the item number (text, tag and node slot) and
          ' the third is the image index. Item 15 is the admin root.
-         nodeLevel_0 = AddNode(Me.treFunc, 15, 3)
+         nodeLevel_0 = AddNode(Me.treFunc, CParameterInfo.TreeItem_AdminSetting, 3)
 
          With nodeLevel_0
             ' Item 16 is always the first admin child. The others depend on the device's options.
-            nodeLevel_1 = AddNode(nodeLevel_0, 16, 39)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_OnLineSupport, 39)
             'SCAN
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportScan = True Then
                'INSTALLED OPTION HDD
                If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-                  nodeLevel_1 = AddNode(nodeLevel_0, 17, 6)
+                  nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_Scan, 6)
                End If
             End If
 
             'FAX
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax = True AndAlso m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SystemConnection.IsPrefixSuffix = False Then
-               nodeLevel_1 = AddNode(nodeLevel_0, 18, 7)
+               nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_FaxRoot, 7)
                If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.SupportFunction.IsSupportFax2nd = True Then
-                  nodeLevel_2 = AddNode(nodeLevel_1, 19, 41)
+                  nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_FaxMultiLine, 41)
                End If
             End If
 
             'HOLD＆一時保存('10/6/22 ADD)
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_1 = AddNode(nodeLevel_0, 49, 52)
+               nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_NetworkFaxSetting, 52)
             End If
 
             '印刷('10/6/22 ADD)
-            nodeLevel_1 = AddNode(nodeLevel_0, 20, 9)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_SecurityRoot, 9)
 
 
             'ファンクション利用権限('12/09/11 ADD)
-            nodeLevel_1 = AddNode(nodeLevel_0, 21, 12)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_PowerManageRoot, 12)
 
             'プライバシーモード連動機能('12/10/03 ADD)
-            nodeLevel_2 = AddNode(nodeLevel_1, 22, 13)
-            nodeLevel_2 = AddNode(nodeLevel_1, 23, 14)
-            nodeLevel_2 = AddNode(nodeLevel_1, 24, 15)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_SleepSetting, 13)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_WeeklySetting, 14)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_OperatingDaySetting, 15)
 
             'ネットワーク設定
-            nodeLevel_1 = AddNode(nodeLevel_0, 25, 16)
-            nodeLevel_2 = AddNode(nodeLevel_1, 26, 42)
-            nodeLevel_2 = AddNode(nodeLevel_1, 53, 56)
-            nodeLevel_2 = AddNode(nodeLevel_1, 54, 57)
-            nodeLevel_2 = AddNode(nodeLevel_1, 27, 43)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_NetworkRoot, 16)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Dns, 42)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_IpV6AddressSetting, 56)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_IpSecSetting, 57)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Raw, 43)
 
-            nodeLevel_2 = AddNode(nodeLevel_1, 28, 50)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_IpFilterRoot, 50)
             Dim nodeLevel_3 As TreeNode
-            nodeLevel_3 = AddNode(nodeLevel_2, 29, 44)
-            nodeLevel_3 = AddNode(nodeLevel_2, 30, 45)
+            nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_IpFilterAdmission, 44)
+            nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_IpFilterRejection, 45)
 
-            nodeLevel_2 = AddNode(nodeLevel_1, 31, 19)
-            nodeLevel_2 = AddNode(nodeLevel_1, 32, 20)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_NetWare, 19)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Ipp, 20)
             ' The HDD-only items 33, 35, 38 (with its five children), 55 and 59 all use the same
             ' IsInstalled check.
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_2 = AddNode(nodeLevel_1, 33, 21)
+               nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Ftp, 21)
             End If
-            nodeLevel_2 = AddNode(nodeLevel_1, 34, 22)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Snmp, 22)
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_2 = AddNode(nodeLevel_1, 35, 23)
+               nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Smb, 23)
             End If
-            nodeLevel_2 = AddNode(nodeLevel_1, 36, 24)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_AppleTalk, 24)
 
-            nodeLevel_2 = AddNode(nodeLevel_1, 37, 46)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Bonjour, 46)
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_2 = AddNode(nodeLevel_1, 38, 47)
+               nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_Ldap, 47)
                'SNMPv3のその他NODE
-               nodeLevel_3 = AddNode(nodeLevel_2, 39, 25)
-               nodeLevel_3 = AddNode(nodeLevel_2, 40, 25)
-               nodeLevel_3 = AddNode(nodeLevel_2, 41, 25)
-               nodeLevel_3 = AddNode(nodeLevel_2, 42, 25)
-               nodeLevel_3 = AddNode(nodeLevel_2, 43, 25)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_LdapServer1, 25)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_LdapServer2, 25)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_LdapServer3, 25)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_LdapServer4, 25)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_LdapServer5, 25)
             End If
 
-            nodeLevel_2 = AddNode(nodeLevel_1, 44, 48)
-            nodeLevel_2 = AddNode(nodeLevel_1, 45, 49)
-            nodeLevel_2 = AddNode(nodeLevel_1, 46, 17)
-            nodeLevel_2 = AddNode(nodeLevel_1, 47, 5)
-            nodeLevel_2 = AddNode(nodeLevel_1, 50, 53)
-            nodeLevel_2 = AddNode(nodeLevel_1, 51, 54)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_EMailSmtp, 48)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_EMailPop, 49)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_TcpSocket, 17)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_TimeCompensation, 5)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_SmimeSetting, 53)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_EmailSmtpSetting, 54)
 
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_2 = AddNode(nodeLevel_1, 55, 63)
+               nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_WebDavServerSetting, 63)
             End If
 
-            nodeLevel_2 = AddNode(nodeLevel_1, 56, 58)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_WebDavSetting, 58)
 
             '-- スマートコネクト対応
-            nodeLevel_2 = AddNode(nodeLevel_1, 57, 60)
-            nodeLevel_3 = AddNode(nodeLevel_2, 58, 61)
+            nodeLevel_2 = AddNode(nodeLevel_1, CParameterInfo.TreeItem_WebServiceSetting, 60)
+            nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_PrintServiceSetting, 61)
 
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.IsInstalled = True Then
-               nodeLevel_3 = AddNode(nodeLevel_2, 59, 62)
+               nodeLevel_3 = AddNode(nodeLevel_2, CParameterInfo.TreeItem_ScanServiceSetting, 62)
             End If
 
             'ＨＤＤがインストールだったら
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.Installed.ToUpper().Equals(Boolean.TrueString.ToUpper()) = True Then
-               nodeLevel_1 = AddNode(nodeLevel_0, 52, 55)
+               nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_ReferenceGroupSetting, 55)
             End If
             'ＨＤＤがインストールだったら
             If m_DeviceInfo.DeviceData.DeviceAdminSetting.DeviceDetailInfo.LoadingOption.Hdd.Installed.ToUpper().Equals(Boolean.TrueString.ToUpper()) = True Then
-               nodeLevel_1 = AddNode(nodeLevel_0, 63, 67)
+               nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_BoxSetting, 67)
             End If
 
          End With
@@ -411,28 +411,28 @@ Namespace GUI.Main
          Dim nodeLevel_0 As TreeNode
          Dim nodeLevel_1 As TreeNode
 
-         nodeLevel_0 = AddNode(Me.treFunc, 4, 28)
+         nodeLevel_0 = AddNode(Me.treFunc, CParameterInfo.TreeItem_AuthSetting, 28)
          If m_ParameterInfo.DoTrackSetting(m_DeviceInfo.DeviceData.Authentication.AuthSetting) Then
             '部課設定
-            nodeLevel_1 = AddNode(nodeLevel_0, 5, 29)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_TrackSetting, 29)
          End If
          If m_ParameterInfo.DoUserSetting(m_DeviceInfo.DeviceData.Authentication.AuthSetting) Then
             'ユーザー設定
-            nodeLevel_1 = AddNode(nodeLevel_0, 6, 30)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_UserSetting, 30)
          End If
 
          'Server設定
          If m_ParameterInfo.DoAuthServerSetting(m_DeviceInfo.DeviceData.Authentication.AuthSetting) Then
-            nodeLevel_1 = AddNode(nodeLevel_0, 48, 51)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_AuthModeServer, 51)
          End If
 
          '認証デバイス情報
          If m_ParameterInfo.ShowAuthDeviceInfo(m_DeviceInfo.DeviceData.DeviceAdminSetting.PermanentSetting.AuthDeviceSetting) Then
-            nodeLevel_1 = AddNode(nodeLevel_0, 60, 66)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_AuthDeviceInfo, 66)
          End If
 
          '利用制限設定の設定画面を作成する
-         nodeLevel_1 = AddNode(nodeLevel_0, 62, 65)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_ProhibitionSetting, 65)
          m_MfpView(62) = AbstractMfpView.CreateView(CCtrPh10PluginTypes.FunctionTreeNodeType.AuthProhibitionSetting, Me.m_DeviceManagementInfo, m_DeviceInfo, m_ParameterInfo)
 
          Return nodeLevel_0
@@ -448,15 +448,15 @@ Namespace GUI.Main
          Dim nodeLevel_0 As TreeNode
          Dim nodeLevel_1 As TreeNode
 
-         nodeLevel_0 = AddNode(Me.treFunc, 7, 31)
-         nodeLevel_1 = AddNode(nodeLevel_0, 8, 32)
-         nodeLevel_1 = AddNode(nodeLevel_0, 9, 33)
+         nodeLevel_0 = AddNode(Me.treFunc, CParameterInfo.TreeItem_AddressInfo, 31)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_AddressSetting, 32)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_GroupSetting, 33)
          nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_ProgramKeySetting, 34)
-         nodeLevel_1 = AddNode(nodeLevel_0, 61, 64)
-         nodeLevel_1 = AddNode(nodeLevel_0, 11, 35)
-         nodeLevel_1 = AddNode(nodeLevel_0, 12, 36)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_PageNameSetting, 64)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_TitleSetting, 35)
+         nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_TextSetting, 36)
          If m_ParameterInfo.IsSupportPrefixSuffix(m_DeviceInfo) Then
-            nodeLevel_1 = AddNode(nodeLevel_0, 13, 37)
+            nodeLevel_1 = AddNode(nodeLevel_0, CParameterInfo.TreeItem_PrefixSetting, 37)
          End If
 
          Return nodeLevel_0
@@ -470,7 +470,7 @@ Namespace GUI.Main
       Private Function CreateNode_BoxInformation(ByRef objTreeView As TreeView) As TreeNode
          Dim nodeMMI As System.Windows.Forms.TreeNode
 
-         nodeMMI = AddNode(Me.treFunc, 14, 38)
+         nodeMMI = AddNode(Me.treFunc, CParameterInfo.TreeItem_BoxInfo, 38)
 
          Return nodeMMI
 
