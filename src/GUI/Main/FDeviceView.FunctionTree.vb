@@ -264,7 +264,7 @@ Namespace GUI.Main
          ' The title is item 0's text plus the register name, e.g. "Device(REG1)". It is added
          ' straight to treFunc; objTreeView is not used.
          node = AddNode(Me.treFunc, _
-                            CType(m_ParameterInfo.FunctionStringArray(CParameterInfo.TreeItem_DeviceInfo), String) & _
+                            m_ParameterInfo.FunctionStringArray(CParameterInfo.TreeItem_DeviceInfo) & _
                             "(" & m_DeviceManagementInfo.RegisterName & ")", CParameterInfo.TreeItem_DeviceInfo, 0)
          With node
             Dim nodeConfirm As System.Windows.Forms.TreeNode = Nothing

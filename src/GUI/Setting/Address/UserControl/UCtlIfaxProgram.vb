@@ -149,7 +149,7 @@ Namespace GUI.Setting.Address.UserControl
         Public Sub GUIToObject(ByRef objIfaxMode As CIfaxMode, _
                                ByRef objCapability As CCapability)
             With objIfaxMode
-                .ToInfo = CStr(txtAddress.Text)
+                .ToInfo = txtAddress.Text
             End With
 
             With objCapability
