@@ -133,9 +133,9 @@ Partial Class FDeviceView
 		'
 		Me.lnkHelp.BackColor = System.Drawing.Color.Transparent
 		Me.lnkHelp.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-		Me.lnkHelp.Location = New System.Drawing.Point(PROGRESS_VALUE, 14)
+		Me.lnkHelp.Location = New System.Drawing.Point(10, 14)
 		Me.lnkHelp.Name = "lnkHelp"
-		Me.lnkHelp.Size = New System.Drawing.Size(TIMER_INTERVAL, 16)
+		Me.lnkHelp.Size = New System.Drawing.Size(100, 16)
 		Me.lnkHelp.TabIndex = 25
 		Me.lnkHelp.TabStop = True
 		Me.lnkHelp.Tag = "02611"
@@ -228,7 +228,7 @@ Partial Class FDeviceView
 		Me.imgForTree.Images.SetKeyName(7, "")
 		Me.imgForTree.Images.SetKeyName(8, "")
 		Me.imgForTree.Images.SetKeyName(9, "")
-		Me.imgForTree.Images.SetKeyName(PROGRESS_VALUE, "")
+		Me.imgForTree.Images.SetKeyName(10, "")
 		Me.imgForTree.Images.SetKeyName(11, "")
 		Me.imgForTree.Images.SetKeyName(12, "")
 		Me.imgForTree.Images.SetKeyName(13, "")
@@ -581,7 +581,7 @@ Partial Class FDeviceView
 		'mnuEditSetDefault
 		'
 		Me.mnuEditSetDefault.MergeAction = System.Windows.Forms.MergeAction.Insert
-		Me.mnuEditSetDefault.MergeIndex = PROGRESS_VALUE
+		Me.mnuEditSetDefault.MergeIndex = 10
 		Me.mnuEditSetDefault.Name = "mnuEditSetDefault"
 		Me.mnuEditSetDefault.Size = New System.Drawing.Size(154, 22)
 		Me.mnuEditSetDefault.Text = "既定に設定"
@@ -607,7 +607,7 @@ Partial Class FDeviceView
 		Me.mnuSettingLimitTrack.MergeAction = System.Windows.Forms.MergeAction.Insert
 		Me.mnuSettingLimitTrack.MergeIndex = 0
 		Me.mnuSettingLimitTrack.Name = "mnuSettingLimitTrack"
-		Me.mnuSettingLimitTrack.Size = New System.Drawing.Size(TIMER_INTERVAL, 22)
+		Me.mnuSettingLimitTrack.Size = New System.Drawing.Size(100, 22)
 		Me.mnuSettingLimitTrack.Text = "部門"
 		'
 		'mnuSettingLimitUser
@@ -615,7 +615,7 @@ Partial Class FDeviceView
 		Me.mnuSettingLimitUser.MergeAction = System.Windows.Forms.MergeAction.Insert
 		Me.mnuSettingLimitUser.MergeIndex = 1
 		Me.mnuSettingLimitUser.Name = "mnuSettingLimitUser"
-		Me.mnuSettingLimitUser.Size = New System.Drawing.Size(TIMER_INTERVAL, 22)
+		Me.mnuSettingLimitUser.Size = New System.Drawing.Size(100, 22)
 		Me.mnuSettingLimitUser.Text = "ユーザ"
 		'
 		'mnuClearCounter
@@ -632,7 +632,7 @@ Partial Class FDeviceView
 		Me.mnuClearCounterTrack.MergeAction = System.Windows.Forms.MergeAction.Insert
 		Me.mnuClearCounterTrack.MergeIndex = 0
 		Me.mnuClearCounterTrack.Name = "mnuClearCounterTrack"
-		Me.mnuClearCounterTrack.Size = New System.Drawing.Size(TIMER_INTERVAL, 22)
+		Me.mnuClearCounterTrack.Size = New System.Drawing.Size(100, 22)
 		Me.mnuClearCounterTrack.Text = "部門"
 		'
 		'mnuClearCounterUser
@@ -640,7 +640,7 @@ Partial Class FDeviceView
 		Me.mnuClearCounterUser.MergeAction = System.Windows.Forms.MergeAction.Insert
 		Me.mnuClearCounterUser.MergeIndex = 1
 		Me.mnuClearCounterUser.Name = "mnuClearCounterUser"
-		Me.mnuClearCounterUser.Size = New System.Drawing.Size(TIMER_INTERVAL, 22)
+		Me.mnuClearCounterUser.Size = New System.Drawing.Size(100, 22)
 		Me.mnuClearCounterUser.Text = "ユーザ"
 		'
 		'mnuAuthSetting

@@ -698,8 +698,8 @@ Namespace GUI.Main
             With childForm
 
                 .StartPosition = FormStartPosition.Manual
-                .Left = PROGRESS_VALUE
-                .Top = PROGRESS_VALUE
+                .Left = 10
+                .Top = 10
                 .FormBorderStyle = FormBorderStyle.Sizable
                 .ControlBox = True
                 .MaximizeBox = True
