@@ -237,6 +237,30 @@ Namespace Address
       End Sub
 
       <Fact>
+      Public Sub AWebDavSpeedDialWithSslOnAndNoPortIsSavedWithTheSslPort()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         Dim objPrinter As CStandInPrinter = PrinterWithEntries(objPlugin)
+         With objPrinter.Device.DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo
+            .SendMode = "WebDav"
+            .WebDavMode.Address = "dav.example.com"
+            .WebDavMode.Folder = "scans"
+            .WebDavMode.IsSsl = True
+            .WebDavMode.PortNo = ""
+         End With
+         objPrinter.Save()
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstAbbr As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressSpeedDialType, "lstAbbr")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstAbbr, 0)
+            Click(lstAbbr, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("443", DeviceOf(objView).DeviceData.Address.AbbrCollection(0).SendConfiguration.AddressInfo.WebDavMode.PortNo)
+      End Sub
+
+      <Fact>
       Public Sub AGroupReadFromThePrinterIsDeletedAndWritten()
          Dim objPlugin As CCtrPh10Plugin = NewPlugin()
          PrinterWithEntries(objPlugin)
@@ -394,6 +418,31 @@ Namespace Address
          ' The edited key's row shows the update label.
          Assert.Equal("Update", lstProgram.Items(0).SubItems(0).Text)
          Assert.Equal({"Select Refer/Reference Allowed Group"}, myReferTexts)
+      End Sub
+
+      <Fact>
+      Public Sub APageCountTypedInAProgramKeysScanSettingIsSaved()
+         Dim objPlugin As CCtrPh10Plugin = NewPlugin()
+         PrinterWithEntries(objPlugin)
+         Dim objView As FDeviceView = OpenWindow(objPlugin)
+         Dim lstProgram As ListView = ShowPanel(Of ListView)(objView, NodeType.AddressProgramType, "lstProgram")
+
+         Using objAnswers As New Global.Tests.Files.DialogAnswers
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnScanSetting_AcsD"))
+            objAnswers.Act(Function(f)
+                              If f.Name <> "FScanSetting" Then Return False
+                              CType(f.Controls.Find("rdoEntryOn_Acs", True).Single(), RadioButton).Checked = True
+                              Dim ctlFileFormat As Control = f.Controls.Find("ctlFileFormat", True).Single()
+                              CType(ctlFileFormat.Controls.Find("rdoSingle_Acs", True).Single(), RadioButton).Checked = True
+                              ctlFileFormat.Controls.Find("txtPageUnit_Asc", True).Single().Text = "5"
+                              Return Press(f, "FScanSetting", "btnOK")
+                           End Function)
+            objAnswers.Act(Function(f) Press(f, "FSingleEdit", "btnOK"))
+            SelectRows(lstProgram, 0)
+            Click(lstProgram, "btnEdit_AcsD")
+            WaitUntil(Function() objAnswers.AllAnswered)
+         End Using
+         Assert.Equal("5", DeviceOf(objView).DeviceData.Address.ProgramKeyCollection(0).ScanConfiguration.PageUnit)
       End Sub
 
       <Fact>

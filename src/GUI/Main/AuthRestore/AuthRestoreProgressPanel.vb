@@ -48,6 +48,8 @@ Public Class AuthRestoreProgressPanel
     Private myThread As System.Threading.Thread
     '終了処理側面Flag
     Private myTaskEnd As Boolean = False
+    ' 完了処理の実行済みフラグ（0:未実行 1:実行済み）
+    Private m_Finishing As Integer = 0
     '経過時間測定用タイマ
     Private m_ProgressTimer As System.Threading.Timer
     'ステップタイマ
@@ -168,6 +170,7 @@ Public Class AuthRestoreProgressPanel
         ' Me.Invoke.
         If myThread Is Nothing OrElse myThread.IsAlive = False Then
             If myTaskEnd Then
+                If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Exit Sub
                 Try
                     If Not (m_ProgressTimer Is Nothing) Then
                         m_ProgressTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)
@@ -206,13 +209,14 @@ Public Class AuthRestoreProgressPanel
                         End If
                     Loop
                 End If
-                Dim x2 As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(x2)
+                Dim del As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(del)
                 Exit Sub
             End If
         End If
 
         '■終了通知があったらタイマーを停止してOnNextイベントを発生
         If myTaskEnd Then
+            If Threading.Interlocked.CompareExchange(m_Finishing, 1, 0) <> 0 Then Exit Sub
             Try
                 If Not (m_ProgressTimer Is Nothing) Then
                     m_ProgressTimer.Change(System.Threading.Timeout.Infinite, System.Threading.Timeout.Infinite)
@@ -233,7 +237,7 @@ Public Class AuthRestoreProgressPanel
                 End Try
             End If
 
-            Dim x2 As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(x2)
+            Dim del As New OnNextEventDelegate(AddressOf InvokeOnNextEvent) : Me.Invoke(del)
 
             '終了報告が来ないときはプログレスの値を進める
         ElseIf (Me.ProgressBar1.Value < Me.ProgressBar1.Maximum) AndAlso (Me.ProgressBar1.Value < m_NextProgressValue) Then
@@ -304,6 +308,9 @@ Public Class AuthRestoreProgressPanel
                                                                                    m_AuthRestoreSetting.Device, _
                                                                                    m_AuthRestoreSetting.DataFolderPath & "\" & m_AuthRestoreSetting.ManagementInfo.LocalFileName, _
                                                                                    m_AuthRestoreSetting.CryptoKey)
+            If Not successWriteLocalFile Then
+                m_AuthRestoreSetting.EndWithSuccess = False
+            End If
         Else
             ' A zero error code is not copied, so an earlier LastErrorInfo is kept.
             If Not (ComExecutable.LastErrorInfo).Equals(CType(0, CSdkSequence.ESDKLIBERROR)) Then

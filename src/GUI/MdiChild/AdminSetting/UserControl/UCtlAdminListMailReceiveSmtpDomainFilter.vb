@@ -24,7 +24,7 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
         ''' <summary>
         ''' Number of slots in DomainInfoList, refreshed by GetDataCount.
         ''' </summary>
-        Private myDataCount As Integer              ' 2010.04.17 add 不具合No.66,67,68対応
+        Private myDataCount As Integer
         Private myDispSpread As Common.CConst.DoDispValueOnSpread
         Private myMailReceiveSmtpDomain As CMailReceiveSmtpDomain
         ''' <summary>
@@ -174,13 +174,12 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             SetButtonsEnabled()
 
             ' The count must be refreshed before DispCounter formats it.
-            GetDataCount() 'add start 不具合No.66,67,68対応
-            DispCounter()  'add end
+            GetDataCount()
+            DispCounter()
 
             ' 通常のカーソルに戻す
             Me.Cursor = Cursors.Default
         End Sub
-        'add start 不具合No.66,67,68対応
         Private Sub DispCounter()
             ' カウンタ表示
             Me.lblCount.Text = String.Format(myDispCounterResource, myDataCount.ToString, 50.ToString())
@@ -198,7 +197,6 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
             End If
 
         End Sub
-        'add end
 
         '**************************************************************
         '* Name:     SetButtonsEnabled
@@ -724,14 +722,18 @@ Namespace GUI.MdiChild.AdminSetting.UserControl
                 strData1 = "0"
 
             Else
-                strData1 = _MailReceiveSmtpDomain.DomainInfoList.Count.ToString
+                If _MailReceiveSmtpDomain.DomainInfoList Is Nothing = True Then
+                    strData1 = "0"
+                Else
+                    strData1 = _MailReceiveSmtpDomain.DomainInfoList.Count.ToString
 
-                For Each objMailReceiveSmtpDomainInfo As CMailReceiveSmtpDomainInfo In _MailReceiveSmtpDomain.DomainInfoList
-                    With objMailReceiveSmtpDomainInfo
-                        strData2 &= .IsEntry.ToString & ","
-                        strData2 &= .Domain & ","
-                    End With
-                Next
+                    For Each objMailReceiveSmtpDomainInfo As CMailReceiveSmtpDomainInfo In _MailReceiveSmtpDomain.DomainInfoList
+                        With objMailReceiveSmtpDomainInfo
+                            strData2 &= .IsEntry.ToString & ","
+                            strData2 &= .Domain & ","
+                        End With
+                    Next
+                End If
                 strData2 &= _MailReceiveSmtpDomain.IsEnable.ToString & ","
 
             End If

@@ -66,14 +66,12 @@ Partial Public Class FSingleEdit
             myOriginalAbbr = Value
         End Set
     End Property
-    '追加 No51 : 20141028 Start--------
     Public WriteOnly Property IsSSLOn As Boolean
         Set(ByVal value As Boolean)
             myIsSSLOn = value
         End Set
     End Property
 
-    '追加 No51 : 20141028 End----------
 
 #End Region
 
@@ -614,6 +612,7 @@ CheckTwiceInput:
             End If
             fTwice = New FFaxNoInputTwice(aPhoneNumber, myParameterInfo, "/data/ABU2_addressEdit.html#Two")
             objDialogResult = fTwice.ShowDialog
+            fTwice.Dispose()
             If (objDialogResult = Windows.Forms.DialogResult.Cancel) Then
                 Exit Sub
             End If
@@ -783,6 +782,7 @@ CheckTwiceInput:
                     dispIcon()
                 End If
             Finally
+                frmWhichIcon.Dispose()
                 frmWhichIcon = Nothing
             End Try
         Else
@@ -802,6 +802,7 @@ CheckTwiceInput:
                     dispIcon()
                 End If
             Finally
+                fIconSel.Dispose()
                 fIconSel = Nothing
             End Try
         End If

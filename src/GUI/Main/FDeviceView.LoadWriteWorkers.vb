@@ -621,13 +621,12 @@ Namespace GUI.Main
 
                         Next i
 
-                        ' Closes whatever gap the fixed-size steps left.
-                        If prgSequence.Value < prgSequence.Maximum Then
-                            m_StepValue = prgSequence.Maximum - prgSequence.Value
-                            Me.Invoke(New CallDelegate(AddressOf Me.SetProgressValue))
-                        End If
+                    End If
 
-
+                    ' Closes whatever gap the fixed-size steps left.
+                    If prgSequence.Value < prgSequence.Maximum Then
+                        m_StepValue = prgSequence.Maximum - prgSequence.Value
+                        Me.Invoke(New CallDelegate(AddressOf Me.SetProgressValue))
                     End If
 
                 Else
@@ -699,8 +698,8 @@ Namespace GUI.Main
             With childForm
 
                 .StartPosition = FormStartPosition.Manual
-                .Left = PROGRESS_VALUE
-                .Top = PROGRESS_VALUE
+                .Left = 10
+                .Top = 10
                 .FormBorderStyle = FormBorderStyle.Sizable
                 .ControlBox = True
                 .MaximizeBox = True

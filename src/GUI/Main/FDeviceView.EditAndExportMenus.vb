@@ -254,6 +254,7 @@ Namespace GUI.Main
             ' keyed by user name, so when two users share a name, the later user's card data is
             ' the one sent.
             For Each item As VIEWDATA.Device.UserAuth.CUserInfo In m_DeviceInfo.DeviceData.Authentication.UserCollection
+                If item.AuthUserSetting.UserName Is Nothing Then Continue For
                 If item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.NORMAL _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Modify _
                     OrElse item.EditFlag = VIEWDATA.Device.Common.CEnumDefine.EEditFlag.Disuse _
@@ -393,7 +394,7 @@ Namespace GUI.Main
                     Dim tempAddress As VIEWDATA.Device.CAddress = control.ResultDevice.DeviceData.Address.Copy
 #End Region
 #Region "Operation Level"
-                    Dim tmp03 As VIEWDATA.Device.AdminSetting.Permanent.COperationLevel = control.ResultDevice.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.Copy()
+                    Dim tempOperationLevel As VIEWDATA.Device.AdminSetting.Permanent.COperationLevel = control.ResultDevice.DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel.Copy()
 #End Region
 
 
@@ -430,9 +431,9 @@ Namespace GUI.Main
                         .DeviceDataB01.Address = tempAddress.Copy()
                         .DeviceDataB02.Address = tempAddress.Copy()
 
-                        .DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
-                        .DeviceDataB01.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
-                        .DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel = tmp03.Copy
+                        .DeviceData.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
+                        .DeviceDataB01.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
+                        .DeviceDataB02.DeviceAdminSetting.PermanentSetting.OperationLevel = tempOperationLevel.Copy
 
                         ' ReferLicenceSetting is carried over only when the restore reports that
                         ' it can be; otherwise the current value stays.
