@@ -129,7 +129,7 @@ Partial Public Class FDeviceView
     Private m_ActionID As String
     Private m_ErrorMessage As String = ""
     Private m_Discription1 As String = ""
-    Private m_ErrorLevel As String = "I"    ' DEF_LASTERRORLEVEL_INFOMATION
+    Private m_ErrorLevel As String = DEF_LASTERRORLEVEL_INFOMATION
     Private m_AccessInfoBean As DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean
     Private disposedValue As Boolean = False       ' 重複する呼び出しを検出するには
 
@@ -178,7 +178,7 @@ Partial Public Class FDeviceView
 
     Private DEF_LASTERRORLEVEL_WARNING As String = "W"
     Private DEF_LASTERRORLEVEL_ERROR As String = "E"
-    Private DEF_LASTERRORLEVEL_INFOMATION As String = "I"
+    Private Const DEF_LASTERRORLEVEL_INFOMATION As String = "I"
 
     'MultiLanguage対応（カルチャー情報の設定）
     Dim myCulture As System.Globalization.CultureInfo

@@ -139,8 +139,6 @@ Partial Public Class FScanSetting
                 ' selection.
                 If .SelectedItems.Count > 0 Then
                     .SelectedItems(0).Selected = False
-                Else
-                    .SelectedItems.Clear()
                 End If
             End If
         End With
