@@ -56,12 +56,12 @@ Namespace Define.Valid.DeviceInfoDetail
                         ' A missing list is checked as if it had zero entries against the array
                         ' size allowed for the model.
                         If chkDefineItem("0", objDefObject.Address.AutoConfigList.ArraySize) = False Then
-                            setErrorItem(Constant.Fixed.TCPIP_GENERAL.Dns_DnsSearchDomainList_ArraySize)
+                            setErrorItem(Constant.Fixed.TCPIP_GENERAL.Address_AutoConfigList_ArraySize)
                         End If
                     Else
                         num1 = .AutoConfigList.Count
                         If chkDefineItem(num1.ToString(), objDefObject.Address.AutoConfigList.ArraySize) = False Then
-                            setErrorItem(Constant.Fixed.TCPIP_GENERAL.Dns_DnsSearchDomainList_ArraySize)
+                            setErrorItem(Constant.Fixed.TCPIP_GENERAL.Address_AutoConfigList_ArraySize)
                         Else
                             ' Entries are examined only when the list size is accepted. After a
                             ' size error none of its items are checked.
