@@ -204,7 +204,7 @@ Public Class TrackCounter
                 If chkDefineItem("0", objDefObject.TotalSizeCounterList.ArraySize) = False Then
                     ' A missing TotalSizeCounterList passes only when its definition allows a size
                     ' of "0".
-                    ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 End If
 
@@ -212,7 +212,7 @@ Public Class TrackCounter
 
                 'TotalSizeCounterListの数をチェック
                 If chkDefineItem(.TotalSizeCounterList.Count.ToString, objDefObject.TotalSizeCounterList.ArraySize) = False Then
-                    ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.ScanFaxCounterList_ArraySize
+                    ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.TotalSizeCounterList_ArraySize
                     Return False
                 End If
 
@@ -225,7 +225,7 @@ Public Class TrackCounter
 
                         ' Size entries are matched by SizeCode rather than CounterType, against
                         ' the SizeCounter rules of the definition.
-                        ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.ScanFaxCounterList_ScanFaxCounter_CounterType
+                        ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode
                         ErrorArrayPoint = cnt
                         Return False
                     End If
@@ -234,7 +234,7 @@ Public Class TrackCounter
                     If chkDefineItem(.TotalSizeCounterList(cnt).Count, _
                                      objDefObject.TotalSizeCounterList.SizeCounter.Count) = False Then
 
-                        ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.ScanFaxCounterList_ScanFaxCounter_Count
+                        ErrorItem_TRACK_COUNTER = Fixed.TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count
                         ErrorArrayPoint = cnt
                         Return False
                     End If
