@@ -167,12 +167,12 @@ Public Class AuthCounter
                 ' entries are not examined.
                 For intCnt As Integer = 0 To .TotalSizeCounterList.Count - 1
                     If chkDefineItem(.TotalSizeCounterList(intCnt).SizeCode, objDefObject.TotalSizeCounterList.SizeCounter.SizeCode) = False Then
-                        ErrorItem_AUTH_COUNTER = AUTH_COUNTER.ScanFaxCounterList_ScanFaxCounter_CounterType
+                        ErrorItem_AUTH_COUNTER = AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode
                         ErrorArrayPoint = intCnt
                         Return (False)
                     End If
                     If chkDefineItem(.TotalSizeCounterList(intCnt).Count, objDefObject.TotalSizeCounterList.SizeCounter.Count) = False Then
-                        ErrorItem_AUTH_COUNTER = AUTH_COUNTER.ScanFaxCounterList_ScanFaxCounter_Count
+                        ErrorItem_AUTH_COUNTER = AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count
                         ErrorArrayPoint = intCnt
                         Return (False)
                     End If
