@@ -48,5 +48,34 @@ Namespace Define
          Assert.True(Validater.Execute(objAuth, objTrack))
       End Sub
 
+      <Fact>
+      Public Sub ASizeCounterErrorNamesTheSizeCounterList()
+         Validater.InitAuth_TrackCounter()
+         Validater.InitAuth_AuthCounter()
+         Dim objTrack As New DevUserAuth.Parameter.CTrackCounter
+         Dim objAuth As New DevUserAuth.Parameter.CAuthCounter
+         objTrack.TotalSizeCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.SizeCode = "A4", .Count = "12x"})
+         objAuth.TotalSizeCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.SizeCode = "A4", .Count = "12x"})
+         Assert.False(Validater.Execute(objTrack))
+         Assert.Equal(TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count, Validater.ErrorItem_TRACK_COUNTER)
+         Assert.False(Validater.Execute(objAuth))
+         Assert.Equal(AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_Count, Validater.ErrorItem_AUTH_COUNTER)
+
+         ' A model whose size codes are at most two characters and that keeps at most one size counter.
+         Validater.DefAuth_TrackCounter.TotalSizeCounterList.SizeCounter.SizeCode.MaxLength = "2"
+         Validater.DefAuth_AuthCounter.TotalSizeCounterList.SizeCounter.SizeCode.MaxLength = "2"
+         Validater.DefAuth_TrackCounter.TotalSizeCounterList.ArraySize.Max = "1"
+         objTrack.TotalSizeCounterList(0).SizeCode = "Letter"
+         objAuth.TotalSizeCounterList(0).SizeCode = "Letter"
+         Assert.False(Validater.Execute(objTrack))
+         Assert.Equal(TRACK_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode, Validater.ErrorItem_TRACK_COUNTER)
+         Assert.False(Validater.Execute(objAuth))
+         Assert.Equal(AUTH_COUNTER.TotalSizeCounterList_TotalSizeCounter_SizeCode, Validater.ErrorItem_AUTH_COUNTER)
+
+         objTrack.TotalSizeCounterList.Add(New DevUserAuth.Parameter.CTypeCounter With {.SizeCode = "A3", .Count = "1"})
+         Assert.False(Validater.Execute(objTrack))
+         Assert.Equal(TRACK_COUNTER.TotalSizeCounterList_ArraySize, Validater.ErrorItem_TRACK_COUNTER)
+      End Sub
+
    End Class
 End Namespace

@@ -87,5 +87,22 @@ Namespace Define
          Assert.Equal(ERR_STATUS.FormatPattern, Validater.ErrorStatus)
       End Sub
 
+      <Fact>
+      Public Sub TooManyAutoConfigEntriesAreReportedOnTheAutoConfigList()
+         Validater.InitDevicePermanentSetting_TcpipGeneral()
+         ' A model that keeps at most two auto-config entries.
+         Validater.DefDeviceInfoDetail_TcpipGeneral.Address.AutoConfigList.ArraySize.Max = "2"
+         Dim objTcpip As New DevNetwork.CTcpipGeneral
+         For intNo As Integer = 1 To 3
+            objTcpip.Address.AutoConfigList.Add(New DevNetwork.Parameter.CAutoConfig With {.Index = intNo.ToString(), .Enable = "True"})
+         Next
+
+         Assert.False(Validater.Executes(objTcpip))
+         Assert.Equal(1, Validater.ErrorLists.Count)
+         Assert.Equal(CATEGORY.TCPIP_GENERAL, FirstError().ErrorCatecory)
+         Assert.Equal(TCPIP_GENERAL.Address_AutoConfigList_ArraySize, FirstError().ErrorItem_TCPIP_GENERAL)
+         Assert.Equal(ERR_STATUS.MaxValue, FirstError().ErrorStatus)
+      End Sub
+
    End Class
 End Namespace
