@@ -7,8 +7,8 @@ Namespace Define.Objects.Address.Parameter.ProgramKey
     Public Class CAuthorizeSetting
 
         ''' <summary>
-        ''' All five authorization items are plain CDefineItem values. None is a nested settings
-        ''' object, so Copy calls no Copy method here.
+        ''' All five authorization items are plain CDefineItem values, and Copy gives each its own
+        ''' CDefineItem.Copy.
         ''' </summary>
         Private myEnableAuthority As ParameterDefinition.CDefineItem
         Private myChangeAuthorizePassword As ParameterDefinition.CDefineItem
@@ -110,12 +110,13 @@ Namespace Define.Objects.Address.Parameter.ProgramKey
 
             'インスタンスの各プロパティの値をコピーする
             With tmpObject
-                ' Each of the five items is assigned directly, without a Copy call on it.
-                .EnableAuthority = Me.EnableAuthority
-                .ChangeAuthorizePassword = Me.ChangeAuthorizePassword
-                .PermitPrintLevel = Me.PermitPrintLevel
-                .PermitChangeLevel = Me.PermitChangeLevel
-                .ExtractImage = Me.ExtractImage
+                ' Each of the five items gets a Copy of its own, so the copy shares no item
+                ' instance with this one.
+                .EnableAuthority = Me.EnableAuthority.Copy
+                .ChangeAuthorizePassword = Me.ChangeAuthorizePassword.Copy
+                .PermitPrintLevel = Me.PermitPrintLevel.Copy
+                .PermitChangeLevel = Me.PermitChangeLevel.Copy
+                .ExtractImage = Me.ExtractImage.Copy
             End With
             Return tmpObject
         End Function
