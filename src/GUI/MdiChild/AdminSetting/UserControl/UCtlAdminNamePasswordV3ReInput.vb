@@ -623,9 +623,8 @@ Public Class UCtlAdminNamePasswordV3ReInput
         CComboBox.InitControl(objDefineSecurityLevel, cmbSecurityLevel, lblSecurityLevel_Acs, objToolTip)
         CCheckBox.InitControl(chkEnableAuthPassword_Acs, objToolTip)
         CCheckBox.InitControl(chkEnablePrivatePassword_Acs, objToolTip)
-        ' The user name field is set up with the IPAddress control type and the user-name define
-        ' item.
-        txtUserName.InitControl(objDefineUserName, PsaInputText.ControlType.IPAddress, lblUserName_Acs, Nothing, objToolTip)
+        ' The user name field takes any text, within the user-name define item's limits.
+        txtUserName.InitControl(objDefineUserName, PsaInputText.ControlType.Normal, lblUserName_Acs, Nothing, objToolTip)
         txtAuthPassword.InitControl(objDefineAuthPassword, PsaInputText.ControlType.Password, lblAuthPassword_Acs, Nothing, objToolTip)
         txtPrivPassword.InitControl(objDefinePrivPassword, PsaInputText.ControlType.Password, lblPrivPassword_Acs, Nothing, objToolTip)
         ' The current-value and confirmation fields use the same define item as their main
