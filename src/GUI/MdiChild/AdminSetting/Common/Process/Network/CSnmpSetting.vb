@@ -423,20 +423,20 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
             ' The read and write community names use the same input type and the same definition
             ' item. They are therefore validated by identical rules.
             objTargetPanel.ctlSnmpReadCommunityName.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSnmpReadCommunityName), _
-                CType(1, GUI.UserComponent.PsaInputText.ControlType), _
+                GUI.UserComponent.PsaInputText.ControlType.Normal, _
                 objTargetPanel.ToolTip1, _
                 objParameterInfo, _
                 CConst.IsReadOnly.No, _
                 CConst.DoDispValueOnSpread.Yes)
             objTargetPanel.ctlSnmpWriteCommunityName.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSnmpWriteCommunityName), _
-                CType(1, GUI.UserComponent.PsaInputText.ControlType), _
+                GUI.UserComponent.PsaInputText.ControlType.Normal, _
                 objTargetPanel.ToolTip1, _
                 objParameterInfo, _
                 CConst.IsReadOnly.No, _
                 CConst.DoDispValueOnSpread.Yes)
 
             objTargetPanel.ctlSnmpContextName.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSnmpContextName), _
-                CType(1, GUI.UserComponent.PsaInputText.ControlType), _
+                GUI.UserComponent.PsaInputText.ControlType.Normal, _
                 objTargetPanel.ToolTip1, _
                 objParameterInfo, _
                 CConst.IsReadOnly.No, _
@@ -446,7 +446,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
             ' enable flag, as its text rule. The On and Off messages label its toggle, and the
             ' resource supplies the column name shown in the spread.
             objTargetPanel.ctlSnmpDiscoveryUser.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlSnmpDiscoveryUserName), _
-                CType(1, GUI.UserComponent.PsaInputText.ControlType), _
+                GUI.UserComponent.PsaInputText.ControlType.Normal, _
                 objTargetPanel.ToolTip1, _
                 objParameterInfo, _
                 objParameterInfo.OnMessage, _
