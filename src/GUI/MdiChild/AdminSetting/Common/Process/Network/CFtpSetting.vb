@@ -246,7 +246,7 @@ Namespace GUI.MdiChild.AdminSetting.Common.Process.Network
                 ' The items are set up one at a time, so an exception partway leaves the earlier
                 ' controls initialised and the later ones not.
                 .ctlProxyServerAddress.InitControl(GetDefineItem(CConst.TypeAdminSetting.ctlProxyServerAddress), _
-                                                   PsaInputText.ControlType.Password, _
+                                                   PsaInputText.ControlType.Normal, _
                                                    .ToolTip1, _
                                                    objParameterInfo, _
                                                    CConst.IsReadOnly.No, _
