@@ -88,8 +88,8 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 intColumResult = 350
             Else
                 ' Read-only layout: 200 plus 545 gives the same 745 pixels as the editable layout.
-                ' The zero widths belong to the Status and Result columns, which are not added in
-                ' this mode.
+                ' The Status and Result columns are still added, with zero width, so the rows'
+                ' name and value stay under the Item and Value columns.
                 intColumStatus = 0
                 intColumItem = 200
                 intColumValue = 545
@@ -113,16 +113,12 @@ Namespace GUI.MdiChild.AdminSetting.Common
                 .HeaderStyle = ColumnHeaderStyle.Nonclickable
                 .FullRowSelect = True
                 .HoverSelection = False
-                ' Columns are added in the order Status, Item, Value, Result. Rows always carry
-                ' all four values in that order, whichever columns exist.
-                If Not blnReadOnly Then
-                    .Columns.Add(CResource.GetResource("ColumnName_Status", "", ""), intColumStatus, HorizontalAlignment.Left)
-                End If
+                ' Columns are added in the order Status, Item, Value, Result, as rows carry their
+                ' four values in that order.
+                .Columns.Add(CResource.GetResource("ColumnName_Status", "", ""), intColumStatus, HorizontalAlignment.Left)
                 .Columns.Add(CResource.GetResource("ColumnName_Item", "", ""), intColumItem, HorizontalAlignment.Left)
                 .Columns.Add(CResource.GetResource("ColumnName_Value", "", ""), intColumValue, HorizontalAlignment.Left)
-                If Not blnReadOnly Then
-                    .Columns.Add(CResource.GetResource("ColumnName_Result", "", ""), intColumResult, HorizontalAlignment.Left)
-                End If
+                .Columns.Add(CResource.GetResource("ColumnName_Result", "", ""), intColumResult, HorizontalAlignment.Left)
                 .EndUpdate()
             End With
 
