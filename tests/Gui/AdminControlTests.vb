@@ -1,4 +1,6 @@
+Imports System.Reflection
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
+Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.GUI.MdiChild.AdminSetting.Common
@@ -135,6 +137,63 @@ Namespace Gui
             Dim result As CLdapServer = LdapServer("", "")
             ctl.GetData(result)
             Assert.Equal({"ActiveDirectory", "guest", ""}, {result.AuthenticationMethod, result.AuthenticationUserList(0).User, result.AuthenticationUserList(0).DomainName})
+         End Using
+      End Sub
+
+      ''' <summary>Types the text into the box key by key, as the keyboard does: a key the box refuses is not entered.</summary>
+      Private Shared Sub TypeKeys(box As TextBox, text As String)
+         box.Text = ""
+         For Each ch As Char In text
+            Dim e As New KeyPressEventArgs(ch)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
+            If Not e.Handled Then box.SelectedText = ch
+         Next
+      End Sub
+
+      Private Shared Function Box(objPanel As Admin.AdminPanel, strControl As String, strInput As String) As TextBox
+         Return objPanel.Part(Of PsaInputText)(strInput, objPanel.Part(Of Control)(strControl)).TextControl
+      End Function
+
+      <Fact>
+      Public Sub TheSnmpPanelsNamesTakeLettersAsTyped()
+         Using objPanel As New Admin.AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminSnmpType, Admin.AdminPanel.NewDevice())
+            For Each aryName As String() In {({"ctlSnmpReadUserName", "txtUserName", "operator1"}),
+                                              ({"ctlSnmpWriteUserName", "txtUserName", "admin-2"}),
+                                              ({"ctlSnmpDiscoveryUser", "txtItem", "discover1"}),
+                                              ({"ctlSnmpReadCommunityName", "txtData", "public"}),
+                                              ({"ctlSnmpWriteCommunityName", "txtData", "private"}),
+                                              ({"ctlSnmpContextName", "txtData", "ctx"})}
+               Dim txtName As TextBox = Box(objPanel, aryName(0), aryName(1))
+               TypeKeys(txtName, aryName(2))
+               Assert.Equal(aryName(0) & "=" & aryName(2), aryName(0) & "=" & txtName.Text)
+            Next
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub TheFtpProxyAddressIsShownAsTyped()
+         Using objPanel As New Admin.AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFtpType, Admin.AdminPanel.NewDevice())
+            Dim txtProxy As TextBox = Box(objPanel, "ctlProxyServerAddress", "txtData")
+            TypeKeys(txtProxy, "proxy.example.com")
+            Assert.Equal(ChrW(0), txtProxy.PasswordChar)
+            Assert.Equal("proxy.example.com", objPanel.Setting.NetworkSetting.FtpClient.Proxy.ServerAddress)
+            Assert.Equal("proxy.example.com", objPanel.Row(CConst.TypeAdminSetting.ctlProxyServerAddress).SubItems(2).Text)
+         End Using
+      End Sub
+
+      <Fact>
+      Public Sub AReadOnlyListShowsEachSettingsNameAndValueUnderTheirColumns()
+         Using objPanel As New Admin.AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFtpType, Admin.AdminPanel.NewDevice()), lst As New ListView()
+            TypeKeys(Box(objPanel, "ctlFtpPortNo", "txtData"), "2121")
+            Dim objControl As New CControl(objPanel.View, objPanel.Device.DeviceDataB02.DeviceAdminSetting, lst, objPanel.Param)
+            objControl.InitListView(22, True)
+            Dim aryTypes() As CConst.TypeAdminSetting = Nothing
+            objControl.CreateViewSubItem("ColumnName_FtpPortNo", CConst.TypeAdminSetting.ctlFtpPortNo, aryTypes)
+            ' What a user reads: the text under each column that has a width.
+            Dim objShown As Dictionary(Of String, String) = lst.Columns.Cast(Of ColumnHeader)().Where(Function(c) c.Width > 0) _
+               .ToDictionary(Function(c) c.Text, Function(c) lst.Items(0).SubItems(c.Index).Text)
+            Assert.Equal(CResource.GetResource("ColumnName_FtpPortNo", "", ""), objShown(CResource.GetResource("ColumnName_Item", "", "")))
+            Assert.Equal("2121", objShown(CResource.GetResource("ColumnName_Value", "", "")))
          End Using
       End Sub
 
