@@ -127,21 +127,21 @@ Partial Public Class CParameterInfo
                         enmEditFlag(i) = CType(myAbstractMfpView(i), MfpBoxSetting).ReviewSubItem()
                     Else
                         enmEditFlag(i) = myAdminErrorList.GetEditFlag(FunctionValueArray(i))
-                        ' Unlike the other sections, the USB list is compared whatever flag the
-                        ' error list returned. A difference therefore turns All, or any other
-                        ' flag, into Add. With no open view, objDevice and both data trees are
-                        ' always read for this node.
-                        Dim listCmp As DataAdmin.Permanent.Parameter.CUsbList = objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList
-                        If (listCmp.ScanToUsb.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.ScanToUsb) = False) Then
-                            enmEditFlag(i) = CEnumDefine.EEditFlag.Add
+                        If (enmEditFlag(i) = CEnumDefine.EEditFlag.Edit) Then
+                            ' As in the other sections, the USB list is compared only when the error
+                            ' list returned Edit; any other flag is kept unchanged.
+                            Dim listCmp As DataAdmin.Permanent.Parameter.CUsbList = objDevice.DeviceData.DeviceAdminSetting.PermanentSetting.Box.UsbList
+                            If (listCmp.ScanToUsb.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.ScanToUsb) = False) Then
+                                enmEditFlag(i) = CEnumDefine.EEditFlag.Add
+                            End If
+                            If (listCmp.UsbPrint.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbPrint) = False) Then
+                                enmEditFlag(i) = CEnumDefine.EEditFlag.Add
+                            End If
+                            If (listCmp.UsbToBox.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbToBox) = False) Then
+                                enmEditFlag(i) = CEnumDefine.EEditFlag.Add
+                            End If
+                            listCmp = Nothing
                         End If
-                        If (listCmp.UsbPrint.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbPrint) = False) Then
-                            enmEditFlag(i) = CEnumDefine.EEditFlag.Add
-                        End If
-                        If (listCmp.UsbToBox.Equals(objDevice.DeviceDataB02.DeviceAdminSetting.PermanentSetting.Box.UsbList.UsbToBox) = False) Then
-                            enmEditFlag(i) = CEnumDefine.EEditFlag.Add
-                        End If
-                        listCmp = Nothing
                     End If
                 Case CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFaxRootType
                     If myAbstractMfpView(i) IsNot Nothing Then
