@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DRADEVIO.bt.psa.v4.DataObjectV511s.Device.AdminSetting.Network.Parameter
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin
 Imports DRADEVIO.bt.psa.v4.Plugin.CtrPh10Plugin.Define.Objects.Defines.Parameter
@@ -141,17 +140,16 @@ Namespace Gui
       End Sub
 
       ''' <summary>Types the text into the box key by key, as the keyboard does: a key the box refuses is not entered.</summary>
-      Private Shared Sub TypeKeys(box As TextBox, text As String)
-         box.Text = ""
+      Private Shared Function TypeKeys(ctl As PsaInputText, text As String) As TextBox
+         ctl.TextControl.Text = ""
          For Each ch As Char In text
-            Dim e As New KeyPressEventArgs(ch)
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
-            If Not e.Handled Then box.SelectedText = ch
+            If PsaInputTextTests.KeyAccepted(ctl, ch) Then ctl.TextControl.SelectedText = ch
          Next
-      End Sub
+         Return ctl.TextControl
+      End Function
 
-      Private Shared Function Box(objPanel As Admin.AdminPanel, strControl As String, strInput As String) As TextBox
-         Return objPanel.Part(Of PsaInputText)(strInput, objPanel.Part(Of Control)(strControl)).TextControl
+      Private Shared Function Box(objPanel As Admin.AdminPanel, strControl As String, strInput As String) As PsaInputText
+         Return objPanel.Part(Of PsaInputText)(strInput, objPanel.Part(Of Control)(strControl))
       End Function
 
       <Fact>
@@ -163,8 +161,7 @@ Namespace Gui
                                               ({"ctlSnmpReadCommunityName", "txtData", "public"}),
                                               ({"ctlSnmpWriteCommunityName", "txtData", "private"}),
                                               ({"ctlSnmpContextName", "txtData", "ctx"})}
-               Dim txtName As TextBox = Box(objPanel, aryName(0), aryName(1))
-               TypeKeys(txtName, aryName(2))
+               Dim txtName As TextBox = TypeKeys(Box(objPanel, aryName(0), aryName(1)), aryName(2))
                Assert.Equal(aryName(0) & "=" & aryName(2), aryName(0) & "=" & txtName.Text)
             Next
          End Using
@@ -173,8 +170,7 @@ Namespace Gui
       <Fact>
       Public Sub TheFtpProxyAddressIsShownAsTyped()
          Using objPanel As New Admin.AdminPanel(CCtrPh10PluginTypes.FunctionTreeNodeType.AdminFtpType, Admin.AdminPanel.NewDevice())
-            Dim txtProxy As TextBox = Box(objPanel, "ctlProxyServerAddress", "txtData")
-            TypeKeys(txtProxy, "proxy.example.com")
+            Dim txtProxy As TextBox = TypeKeys(Box(objPanel, "ctlProxyServerAddress", "txtData"), "proxy.example.com")
             Assert.Equal(ChrW(0), txtProxy.PasswordChar)
             Assert.Equal("proxy.example.com", objPanel.Setting.NetworkSetting.FtpClient.Proxy.ServerAddress)
             Assert.Equal("proxy.example.com", objPanel.Row(CConst.TypeAdminSetting.ctlProxyServerAddress).SubItems(2).Text)

@@ -10,7 +10,7 @@ Namespace Gui
    Public Class PsaInputTextTests
 
       ''' <summary>Presses one key on the inner box as the keyboard would.</summary>
-      Private Shared Function KeyAccepted(ctl As PsaInputText, key As Char) As Boolean
+      Friend Shared Function KeyAccepted(ctl As PsaInputText, key As Char) As Boolean
          Dim e As New KeyPressEventArgs(key)
          GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance) _
             .Invoke(ctl.TextControl, New Object() {e})

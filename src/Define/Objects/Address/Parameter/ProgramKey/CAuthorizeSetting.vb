@@ -104,8 +104,8 @@ Namespace Define.Objects.Address.Parameter.ProgramKey
         '' 機能: このインスタンス情報をディープコピーします。
         ''--------------------------------------------------------------------------
         Public Function Copy() As CAuthorizeSetting
-            ' The five defaults created by this constructor are overwritten below, so only this
-            ' instance's items reach the copy.
+            ' The five defaults created by this constructor are overwritten below, so only copies
+            ' of this instance's items reach the copy.
             Dim tmpObject As CAuthorizeSetting = New CAuthorizeSetting
 
             'インスタンスの各プロパティの値をコピーする
